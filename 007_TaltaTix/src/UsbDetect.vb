@@ -1,0 +1,44 @@
+Imports System.Management
+Imports Microsoft.Win32
+
+Public Class UsbDetect
+    Public Function SearchforCom() As String
+        Dim key As RegistryKey = Registry.LocalMachine.OpenSubKey("HARDWARE\\DEVICEMAP\\SERIALCOMM")
+        If key Is Nothing Then
+            Return ""
+        End If
+        Dim values As String() = key.GetValueNames
+        Dim name As String
+        Dim portname As String
+        For i As Integer = 0 To values.Length - 1
+            portname = ""
+            portname = key.GetValue(values(i)).ToString
+            If portname = "" Then
+                Continue For
+            End If
+            name = values(i)
+            ' Value names are device paths and the value data is the port name; only the first
+            ' name containing ProlificSerial0 is returned.
+            If values(i).Contains("\Device\ProlificSerial0") Then
+                Return portname
+            End If
+        Next
+        Return ""
+    End Function
+
+    Public Function SerachUsbComm() As String
+        ' A ManagementException from the query yields empty text.
+        Try
+            Dim Searcher2 As New ManagementObjectSearcher("root\WMI", "SELECT * FROM MSSerial_PortName")
+            For Each Port As ManagementObject In Searcher2.Get()  'Cari perangkat di .WMI Buat Pelacakan
+                ' The match is case-sensitive, and the first port whose instance name contains USB
+                ' is returned.
+                If Port!InstanceName.ToString.Contains("USB") Then  'Lihat USB bisa.....
+                    Return Port!PortName.ToString
+                End If
+            Next
+        Catch ex As ManagementException
+        End Try
+        Return ""
+    End Function
+End Class

@@ -1,0 +1,161 @@
+Imports PrireNo
+Imports CRDal
+Imports System.Math
+Imports LogicNP
+Imports DevExpress.XtraEditors.Repository
+Imports DevExpress.XtraBars
+Imports DevExpress.XtraBars.Ribbon
+Imports DevExpress.XtraTreeList.Nodes
+Imports DevExpress.XtraReports.UI
+Imports Xtenssions
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class frmMain
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    ''' <summary>
+    ''' WithEvents lets Handles clauses bind to whatever object the field currently holds. Assigning
+    ''' a new object moves those handlers to it, and setting the field to Nothing detaches them.
+    ''' Friend access lets other types in the assembly reach these controls.
+    ''' </summary>
+    Friend WithEvents RibbonControl As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonStatusBar As DevExpress.XtraBars.Ribbon.RibbonStatusBar
+    Friend WithEvents bbtn_tags As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_path As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_dtype As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents nb As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents nb_reports As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavBarItem6 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem7 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem8 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem9 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem10 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem11 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem12 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem13 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem14 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem15 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem16 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem17 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem18 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem19 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem20 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem21 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem22 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem23 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem24 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents LayoutControl1 As DevExpress.XtraLayout.LayoutControl
+    Friend WithEvents LayoutControlGroup1 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents bbtn_add_site As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_deps_modif As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_deps_del As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_add_emps As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_edit_emps As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_del_emps As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rpg_site As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rpg_guard As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents nb_randier As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents nb_planning As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents ta_info As CRDal.ds_empsTableAdapters.infoTableAdapter
+    Friend WithEvents bs_info As System.Windows.Forms.BindingSource
+    Friend WithEvents ic_tree As DevExpress.Utils.ImageCollection
+    Friend WithEvents Ds_emps As PrireNo.ds_emps
+    Friend WithEvents nb_container As DevExpress.XtraNavBar.NavBarGroupControlContainer
+    Friend WithEvents nb_report_container As DevExpress.XtraNavBar.NavBarGroupControlContainer
+    Friend WithEvents ta_deps As CRDal.ds_empsTableAdapters.depsTableAdapter
+    Friend WithEvents ta_emps As CRDal.ds_empsTableAdapters.empsTableAdapter
+    Friend WithEvents tr_deps As DevExpress.XtraTreeList.TreeList
+    Friend WithEvents collib As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents gc_pln As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gv_pln As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colpl_date As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents coldt_libelle As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents coldt_color As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cole_fname As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cole_lname As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cole_mat As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemCheckEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents cole_id1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colpl_date2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents coldt_id1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents LayoutControlItem9 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem14 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents bbtn_view_report As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pm_rpt As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents bbtn_refresh_report As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    ''' <summary>
+    ''' A check item only keeps its Checked state. Code that builds the view must read the state
+    ''' each time, because toggling the item raises its own event and nothing is recomputed
+    ''' otherwise.
+    ''' </summary>
+    Friend WithEvents bed_check_pln As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents bed_check_only As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents lcg_report_real As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents gc_report_real As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gv_report_real As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents RepositoryItemButtonEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents RepositoryItemTextEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents LayoutControlGroup4 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LayoutControlItem10 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents bs_rlx_calc As System.Windows.Forms.BindingSource
+    Friend WithEvents GridColumn11 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn12 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn13 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn14 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn15 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn16 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn17 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn18 As DevExpress.XtraGrid.Columns.GridColumn
+    ''' <summary>
+    ''' This is the ds_pln tags1 adapter. The ta_tagrecs field is the ds_recs adapter of the same
+    ''' name. Mixing them up fails at compile time where a typed table is passed.
+    ''' </summary>
+    Friend WithEvents ta_tag_calc As CRDal.ds_plnTableAdapters.tags1TableAdapter
+    ''' <summary>
+    ''' The type name is unqualified and is resolved through the project namespace and the Imports
+    ''' above. Removing or renaming one of those imports can leave ds_su unresolved.
+    ''' </summary>
+    Friend WithEvents ds_users As ds_su
+    Friend WithEvents rpg_register As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents bbtn_register As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbsi_skins As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents lf As DevExpress.LookAndFeel.DefaultLookAndFeel
+    Friend WithEvents bes_export As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents rpg_export As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents ApplicationMenu1 As DevExpress.XtraBars.Ribbon.ApplicationMenu
+    Friend WithEvents bbtn_excel_2003 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_excel_2007 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_pdf As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_export_pln As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_export_mac As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colpt_order As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents bbtn_db_connect As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_export_real As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_test_reader As DevExpress.XtraBars.BarButtonItem
+
+    ''' <summary>
+    ''' Unlike the other members, this field is Public, so code outside this assembly can read or
+    ''' replace it. It is Nothing until something assigns it.
+    ''' </summary>
+    Public xsec As XSecure
+
+#Region "Declarations"
+    ''' <summary>
+    ''' These hold nodes of a tree control and are Nothing until a node is stored. Check for Nothing
+    ''' before reading them, and do not assume a node stays attached after the tree reloads its
+    ''' data.
+    ''' </summary>
+    Private _node_emp As TreeListNode
+    Private _node_dep As TreeListNode
+    ''' <summary>
+    ''' Both fields start as Nothing until assigned, so any handler that reads them must run after
+    ''' that assignment. The As clause covers both names, so splitting this line must keep the same
+    ''' type on each.
+    ''' </summary>
+    Private _PlDateInterval, _RlDateInterval As XDateIntervalEditor
+#End Region
+
+End Class

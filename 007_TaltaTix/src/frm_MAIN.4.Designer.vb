@@ -1,0 +1,53 @@
+Partial Class frm_main
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents RibbonStatusBar As DevExpress.XtraBars.Ribbon.RibbonStatusBar
+    Friend WithEvents ClientPanel As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents fl As DevExpress.LookAndFeel.DefaultLookAndFeel
+    Friend WithEvents SplitContainerControl1 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents LayoutControl1 As DevExpress.XtraLayout.LayoutControl
+    Friend WithEvents LayoutControlGroup1 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LayoutControlItem1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents Ds_tags As PrireNo.ds_tags
+    Friend WithEvents Ds_dtype As PrireNo.ds_dtype2
+    Friend WithEvents ic_tree As DevExpress.Utils.ImageCollection
+    Friend WithEvents Ds_itinerary As PrireNo.ds_itinerary
+    Friend WithEvents Ds_emps As PrireNo.ds_emps
+    Friend WithEvents ta_emps As CRDal.ds_empsTableAdapters.empsTableAdapter
+    Friend WithEvents ta_deps As CRDal.ds_empsTableAdapters.depsTableAdapter
+    Friend WithEvents bs_info As System.Windows.Forms.BindingSource
+    Friend WithEvents ta_info As CRDal.ds_empsTableAdapters.infoTableAdapter
+    Friend WithEvents tc As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents tp_tags As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tp_paths As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tp_itinerary As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tp_dtype As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tp_pln As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tp_mac As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tp_rec_info As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents RibbonControl As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents bbtn_add_tag As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_modif_tag As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_del_tag As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rgbiskins As DevExpress.XtraBars.RibbonGalleryBarItem
+    Friend WithEvents bbtn_add_path As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_modif_path As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_del_paths As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_add_itinerary As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_modif_itinerary As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_del_itinerary As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_add_dtype As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_modif_dtype As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_del_dtype As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_add_emps As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_edit_emps As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_del_emps As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_deps_add As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_deps_modif As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_deps_del As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtnn_affect_pln As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_sync_time As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_dow_chks As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,4 @@
+Partial Class frm_affect_tags
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,5 @@
+namespace Xtenssions {
+    public interface IConverter<T> {
+        T Value { get; }
+    }
+}
