@@ -37,4 +37,50 @@ Public Class DataSetTests
         ds.d_it.Rows.Add(9, 4, 2, 480, "Ronde nuit", "")
         Assert.Equal("Semaine", ds.d_it(0).dt_name)
     End Sub
+
+    ' MacOper's cpn_comm.SaveRlx copies the downloaded readings into a fresh rlx table and writes
+    ' temp\rlx.xml with its schema; frm_main merges the file's first table into a new rlx table.
+    <Fact>
+    Public Sub Readings_go_through_rlx_xml_as_MacOper_writes_and_the_main_window_reads_them()
+        Dim path As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "rlx_" & Guid.NewGuid().ToString("N") & ".xml")
+        Try
+            Dim ds_recs As New PrireNo.ds_recs
+            Dim nRec As PrireNo.ds_recs.rlxRow = ds_recs.rlx.NewrlxRow
+            nRec.r_dte = New Date(2024, 3, 5, 14, 30, 0)
+            nRec.t_num = Convert.ToInt32("12AB34", 16)
+            nRec.e_id = 0
+            nRec.t_id = 0
+            ds_recs.rlx.AddrlxRow(nRec)
+
+            Dim ds = New DataSet()
+            Dim dt = New PrireNo.ds_recs.rlxDataTable()
+            dt.Merge(ds_recs.rlx)
+            ds.Tables.Add(dt)
+            ds.WriteXml(path, System.Data.XmlWriteMode.WriteSchema)
+
+            Dim ds_rlx As New DataSet
+            Dim rlxtb As New PrireNo.ds_recs.rlxDataTable
+            ds_rlx.ReadXml(path, XmlReadMode.Auto)
+            rlxtb.Merge(ds_rlx.Tables(0))
+            Assert.Equal(1, rlxtb.Count)
+            Assert.Equal("1223476", rlxtb(0).t_num)
+            Assert.Equal(New Date(2024, 3, 5, 14, 30, 0), rlxtb(0).r_dte)
+        Finally
+            File.Delete(path)
+        End Try
+    End Sub
+
+    ' A reading shows its guard as "matricule - first name last name" through the e2rkx relation.
+    <Fact>
+    Public Sub Reading_names_its_guard_from_emps1()
+        Dim ds As New PrireNo.ds_recs
+        ds.emps1.Rows.Add(3, 12, "Ben", "Ali")
+        Dim r = ds.rlx.NewrlxRow
+        r.e_id = 3
+        r.t_id = 0
+        r.t_num = "1223476"
+        r.r_dte = New Date(2024, 3, 5)
+        ds.rlx.AddrlxRow(r)
+        Assert.Equal("12 - Ali Ben", r.e_fullname)
+    End Sub
 End Class
