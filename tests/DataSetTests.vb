@@ -83,4 +83,23 @@ Public Class DataSetTests
         ds.rlx.AddrlxRow(r)
         Assert.Equal("12 - Ali Ben", r.e_fullname)
     End Sub
+
+    ' frm_userrights stores a right as u_id*si_id*3-19 (view) and u_id*si_id*5-17 (edit), and the
+    ' boss flag as (u_id+1)*25+3; ds_su decodes them for the user's rows and the interface list.
+    <Fact>
+    Public Sub User_rights_are_read_back_from_their_encoded_values()
+        Dim ds As New TaltaTix.ds_su
+        Dim boss = ds.syrevan_user.Addsft_userRow("chef", "", (2 + 1) * 25 + 3)
+        boss.u_id = 2
+        Dim plain = ds.syrevan_user.Addsft_userRow("agent", "", 0)
+        Dim ui = ds.syrevan_ui.Addsft_uiRow(2, 5, 2 * 5 * 3 - 19, 0, "uc_tags", "")
+        Dim intrf = ds.syrevan_intrf.Addsft_intrfRow("uc_tags", "", 0, 0)
+        intrf.si_id = 5
+        Assert.True(boss.is_boss)
+        Assert.False(plain.is_boss)
+        Assert.True(ui.can_view)
+        Assert.False(ui.can_edit)
+        Assert.Equal(1, intrf.can_view)
+        Assert.Equal(0, intrf.can_edit)
+    End Sub
 End Class
