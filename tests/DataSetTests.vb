@@ -102,4 +102,24 @@ Public Class DataSetTests
         Assert.Equal(1, intrf.can_view)
         Assert.Equal(0, intrf.can_edit)
     End Sub
+
+    ' frm_calc_prgs.CalcRes reads each planned visit's guard, checkpoint and itinerary window from
+    ' pls_det; ds_pln takes them from the rows the visit points at.
+    <Fact>
+    Public Sub Planned_visit_takes_guard_checkpoint_and_window_from_its_parents()
+        Dim ds As New PrireNo.ds_pln
+        ds.plx_emps.Rows.Add(7, 1, 12, "Ben", "Ali", 1, "99")
+        ds.dt.Rows.Add(3, "Semaine", "", -65536)
+        ds.tags.Rows.Add(5, "Porte nord", "1223476", "")
+        ds.i_info.Rows.Add(40, 2, 0, New Date(2024, 3, 5, 8, 0, 0), New Date(2024, 3, 5, 10, 0, 0))
+        Dim v = ds.pls_det.Newpls_detRow
+        v.e_id = 7 : v.dt_id = 3 : v.t_id = 5 : v.ii_id = 40
+        ds.pls_det.Addpls_detRow(v)
+        Assert.Equal("Ali", v.e_fname)
+        Assert.Equal("1223476", v.t_num)
+        Assert.Equal("Porte nord", v.t_lib)
+        Assert.Equal(-65536, v.dt_color)
+        Assert.Equal(New Date(2024, 3, 5, 8, 0, 0), v.i_dstart)
+        Assert.Equal(New Date(2024, 3, 5, 10, 0, 0), v.i_dend)
+    End Sub
 End Class
