@@ -1,0 +1,1119 @@
+// Stand-in for DevExpress.XtraEditors: forms, message box, buttons, labels, panels and the data
+// editors, on plain WinForms controls (TextBox, ComboBox, DateTimePicker, NumericUpDown, CheckBox...).
+// Each editor keeps its settings in a repository item (Properties) and its value in EditValue.
+using System;
+using System.ComponentModel;
+using System.Drawing;
+using System.Globalization;
+using System.IO;
+using System.Windows.Forms;
+using DevExpress.LookAndFeel;
+using DevExpress.Utils;
+using DevExpress.XtraEditors.Controls;
+using DevExpress.XtraEditors.Repository;
+
+namespace DevExpress.XtraEditors
+{
+    public enum HighlightStyle { Default, Standard, Skinned }
+    public enum ImageLocation { Default, TopCenter, TopLeft, TopRight, MiddleCenter, MiddleLeft, MiddleRight, BottomCenter, BottomLeft, BottomRight }
+    public enum SplitCollapsePanel { None, Panel1, Panel2 }
+    public enum LabelAutoSizeMode { Default, None, Horizontal, Vertical }
+
+    /// <summary>A control that can open as a drop-down under a button (popup menus implement it).</summary>
+    public interface IDXDropDownControl
+    {
+        void Show(Control control, Point location);
+    }
+
+    public class XtraForm : Form, ISupportLookAndFeel
+    {
+        public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
+        public bool IgnoreChildren => false;
+        public bool AllowFormSkin { get; set; } = true;
+    }
+
+    public class XtraUserControl : UserControl, ISupportLookAndFeel
+    {
+        public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
+        public bool IgnoreChildren => false;
+    }
+
+    /// <summary>A real message box; returns the button the user pressed.</summary>
+    public static class XtraMessageBox
+    {
+        public static DialogResult Show(string text) => MessageBox.Show(text);
+        public static DialogResult Show(string text, string caption) => MessageBox.Show(text, caption);
+        public static DialogResult Show(string text, string caption, MessageBoxButtons buttons) => MessageBox.Show(text, caption, buttons);
+        public static DialogResult Show(string text, string caption, MessageBoxButtons buttons, MessageBoxIcon icon) => MessageBox.Show(text, caption, buttons, icon);
+        public static DialogResult Show(string text, string caption, MessageBoxButtons buttons, MessageBoxIcon icon, MessageBoxDefaultButton defaultButton)
+            => MessageBox.Show(text, caption, buttons, icon, defaultButton);
+        public static DialogResult Show(IWin32Window owner, string text) => MessageBox.Show(owner, text);
+        public static DialogResult Show(IWin32Window owner, string text, string caption) => MessageBox.Show(owner, text, caption);
+        public static DialogResult Show(IWin32Window owner, string text, string caption, MessageBoxButtons buttons) => MessageBox.Show(owner, text, caption, buttons);
+        public static DialogResult Show(IWin32Window owner, string text, string caption, MessageBoxButtons buttons, MessageBoxIcon icon)
+            => MessageBox.Show(owner, text, caption, buttons, icon);
+    }
+
+    /// <summary>Base of the editors: look and feel, tooltips and style controller.</summary>
+    public class BaseControl : Control, ISupportLookAndFeel
+    {
+        public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
+        public bool IgnoreChildren => false;
+        /// <summary>The layout control whose style the control takes (not painted here).</summary>
+        public object StyleController { get; set; }
+        public string ToolTip { get; set; }
+        public string ToolTipTitle { get; set; }
+        public ToolTipIconType ToolTipIconType { get; set; }
+        public SuperToolTip SuperTip { get; set; }
+    }
+
+    /// <summary>An editor: a value (EditValue) shown and changed through a hosted WinForms control.</summary>
+    public class BaseEdit : BaseControl
+    {
+        readonly RepositoryItem properties;
+        object editValue;
+        int updating;
+        Control editorControl;
+
+        public BaseEdit() : this(new RepositoryItem()) { }
+        protected BaseEdit(RepositoryItem properties)
+        {
+            this.properties = properties;
+            properties.OwnerEdit = this;
+            properties.PropertiesChanged += (s, e) => OnPropertiesChanged();
+            Size = new Size(100, 20);
+        }
+
+        [Browsable(false)]
+        public RepositoryItem Properties => properties;
+        public virtual string EditorTypeName => properties.EditorTypeName;
+
+        /// <summary>The WinForms control that shows the value.</summary>
+        protected Control EditorControl => editorControl;
+
+        protected void SetEditorControl(Control c)
+        {
+            editorControl = c;
+            c.Dock = DockStyle.Fill;
+            c.KeyDown += (s, e) => OnKeyDown(e);
+            c.KeyUp += (s, e) => OnKeyUp(e);
+            c.KeyPress += (s, e) => OnKeyPress(e);
+            c.Click += (s, e) => { properties.RaiseClick(this); OnClick(e); };
+            c.DoubleClick += (s, e) => OnDoubleClick(e);
+            c.MouseDown += (s, e) => OnMouseDown(e);
+            c.MouseUp += (s, e) => OnMouseUp(e);
+            c.Enter += (s, e) => properties.RaiseEnter(this);
+            c.Leave += (s, e) => properties.RaiseLeave(this);
+            Controls.Add(c);
+        }
+
+        public event EventHandler EditValueChanged { add => properties.EditValueChanged += value; remove => properties.EditValueChanged -= value; }
+        public event ChangingEventHandler EditValueChanging { add => properties.EditValueChanging += value; remove => properties.EditValueChanging -= value; }
+
+        [Bindable(true)]
+        public virtual object EditValue { get => editValue; set => SetEditValue(value, true); }
+
+        public virtual object OldEditValue { get; private set; }
+        public bool IsModified { get; set; }
+
+        /// <summary>Takes a new value: EditValueChanging may refuse or change it, then the display
+        /// follows and EditValueChanged is raised.</summary>
+        protected bool SetEditValue(object value, bool updateDisplay)
+        {
+            if (Equals(editValue, value)) { if (updateDisplay) UpdateDisplay(); return true; }
+            var e = new ChangingEventArgs(editValue, value);
+            properties.RaiseEditValueChanging(this, e);
+            if (e.Cancel) { UpdateDisplay(); return false; }
+            OldEditValue = editValue;
+            editValue = e.NewValue;
+            if (updateDisplay || !Equals(e.NewValue, value)) UpdateDisplay();
+            OnEditValueChanged();
+            return true;
+        }
+
+        protected virtual void OnEditValueChanged()
+        {
+            IsModified = true;
+            properties.RaiseEditValueChanged(this);
+        }
+
+        /// <summary>Called when the hosted control changed its value from user input.</summary>
+        protected void OnEditorValueChanged(object value) { if (updating == 0) SetEditValue(value, false); }
+
+        /// <summary>Shows EditValue in the hosted control.</summary>
+        protected void UpdateDisplay()
+        {
+            updating++;
+            try { ShowValue(editValue); } finally { updating--; }
+        }
+
+        protected bool IsUpdating => updating > 0;
+        protected virtual void ShowValue(object value) { }
+
+        protected virtual void OnPropertiesChanged()
+        {
+            if (editorControl != null) editorControl.Enabled = Enabled;
+            UpdateDisplay();
+        }
+
+        /// <summary>The value as it reads in the editor.</summary>
+        public virtual string DisplayText => properties.GetDisplayText(editValue);
+
+        public override string Text
+        {
+            get => DisplayText;
+            set => EditValue = value;
+        }
+
+        public bool ReadOnly { get => properties.ReadOnly; set => properties.ReadOnly = value; }
+
+        public virtual void Reset() { EditValue = null; }
+        public virtual void SelectAll() { }
+
+        protected override void OnGotFocus(EventArgs e)
+        {
+            base.OnGotFocus(e);
+            if (editorControl != null && editorControl.CanFocus) editorControl.Focus();
+        }
+
+        protected override void OnValidating(CancelEventArgs e)
+        {
+            properties.RaiseValidating(this, e);
+            base.OnValidating(e);
+        }
+
+        protected override void OnEnabledChanged(EventArgs e)
+        {
+            base.OnEnabledChanged(e);
+            if (editorControl != null) editorControl.Enabled = Enabled;
+        }
+
+        protected override void OnFontChanged(EventArgs e)
+        {
+            base.OnFontChanged(e);
+            if (editorControl != null) editorControl.Font = Font;
+        }
+
+        internal static bool IsNull(object v) => v == null || v is DBNull;
+    }
+
+    /// <summary>A text box editor; EditValue is the typed text (a number with a Numeric mask).</summary>
+    public class TextEdit : BaseEdit
+    {
+        string lastGoodText = "";
+        public TextEdit() : this(new RepositoryItemTextEdit()) { }
+        protected TextEdit(RepositoryItemTextEdit properties) : base(properties)
+        {
+            var c = CreateEditorControl();
+            SetEditorControl(c);
+            c.TextChanged += (s, e) => OnEditorTextChanged();
+            c.Validating += (s, e) => OnEditorValidating(e);
+            ApplyProperties();
+        }
+
+        public new RepositoryItemTextEdit Properties => (RepositoryItemTextEdit)base.Properties;
+        protected virtual Control CreateEditorControl() => new TextBox();
+        TextBoxBase TextBox => EditorControl as TextBoxBase;
+
+        /// <summary>The text in the hosted control as typed.</summary>
+        protected string EditorText { get => EditorControl.Text; set => EditorControl.Text = value ?? ""; }
+
+        protected virtual void OnEditorTextChanged()
+        {
+            if (IsUpdating) return;
+            var t = EditorText;
+            if (!Properties.Mask.IsAcceptable(t) && Properties.Mask.MaskType == Mask.MaskType.Numeric)
+            {
+                if (Properties.Mask.BeepOnError) System.Media.SystemSounds.Beep.Play();
+                EditorText = lastGoodText;
+                return;
+            }
+            lastGoodText = t;
+            OnEditorValueChanged(ParseText(t));
+        }
+
+        void OnEditorValidating(CancelEventArgs e)
+        {
+            if (!Properties.Mask.IsAcceptable(EditorText)) UpdateDisplay();
+        }
+
+        /// <summary>The value typed text stands for.</summary>
+        protected virtual object ParseText(string text)
+        {
+            if (Properties.Mask.MaskType == Mask.MaskType.Numeric)
+                return decimal.TryParse(text, NumberStyles.Number, CultureInfo.CurrentCulture, out var d) ? (object)d : null;
+            return text;
+        }
+
+        protected override void ShowValue(object value)
+        {
+            var t = Focused || EditorControl.Focused || Properties.DisplayFormat.FormatType == FormatType.None
+                ? FormatEdit(value) : Properties.GetDisplayText(value);
+            EditorText = t;
+            lastGoodText = EditorText;
+        }
+
+        protected virtual string FormatEdit(object value)
+            => Properties.EditFormat.FormatType != FormatType.None ? Properties.EditFormat.GetDisplayText(value) : IsNull(value) ? "" : Convert.ToString(value);
+
+        public override string Text { get => EditorText; set => EditValue = value; }
+
+        protected override void OnPropertiesChanged()
+        {
+            ApplyProperties();
+            base.OnPropertiesChanged();
+        }
+
+        protected virtual void ApplyProperties()
+        {
+            if (TextBox is TextBox tb)
+            {
+                tb.PasswordChar = Properties.PasswordChar;
+                tb.CharacterCasing = Properties.CharacterCasing;
+            }
+            if (TextBox != null)
+            {
+                TextBox.ReadOnly = Properties.ReadOnly;
+                TextBox.MaxLength = Properties.MaxLength > 0 ? Properties.MaxLength : 32767;
+            }
+        }
+
+        public string SelectedText
+        {
+            get => TextBox?.SelectedText ?? "";
+            set { if (TextBox != null) TextBox.SelectedText = value; }
+        }
+        public int SelectionStart { get => TextBox?.SelectionStart ?? 0; set { if (TextBox != null) TextBox.SelectionStart = value; } }
+        public int SelectionLength { get => TextBox?.SelectionLength ?? 0; set { if (TextBox != null) TextBox.SelectionLength = value; } }
+        public override void SelectAll() { TextBox?.SelectAll(); }
+        public void Select(int start, int length) { TextBox?.Select(start, length); }
+    }
+
+    public class MemoEdit : TextEdit
+    {
+        public MemoEdit() : base(new RepositoryItemMemoEdit()) { }
+        public new RepositoryItemMemoEdit Properties => (RepositoryItemMemoEdit)base.Properties;
+        protected override Control CreateEditorControl() => new TextBox { Multiline = true, ScrollBars = ScrollBars.Vertical, AcceptsReturn = true };
+    }
+
+    /// <summary>A text editor with buttons beside it; pressing one raises ButtonClick with it.</summary>
+    public class ButtonEdit : TextEdit
+    {
+        readonly Panel leftButtons = new Panel { Dock = DockStyle.Left, Width = 0 };
+        readonly Panel rightButtons = new Panel { Dock = DockStyle.Right, Width = 0 };
+
+        public ButtonEdit() : this(new RepositoryItemButtonEdit()) { }
+        protected ButtonEdit(RepositoryItemButtonEdit properties) : base(properties)
+        {
+            Controls.Add(leftButtons);
+            Controls.Add(rightButtons);
+            EditorControl.BringToFront();
+            CreateButtons();
+        }
+
+        public new RepositoryItemButtonEdit Properties => (RepositoryItemButtonEdit)base.Properties;
+        public event ButtonPressedEventHandler ButtonClick { add => Properties.ButtonClick += value; remove => Properties.ButtonClick -= value; }
+        public event ButtonPressedEventHandler ButtonPressed { add => Properties.ButtonPressed += value; remove => Properties.ButtonPressed -= value; }
+        public BorderStyles BorderStyle { get => Properties.BorderStyle; set => Properties.BorderStyle = value; }
+
+        /// <summary>Presses a button: ButtonPressed and ButtonClick are raised with it.</summary>
+        public void PerformClick(EditorButton button)
+        {
+            if (button == null || !button.Enabled) return;
+            Properties.RaiseButtonClick(this, new ButtonPressedEventArgs(button));
+        }
+
+        /// <summary>Buttons the hosted control draws itself (a combo box's arrow).</summary>
+        protected virtual bool IsBuiltIn(EditorButton b) => false;
+
+        protected override void OnPropertiesChanged()
+        {
+            base.OnPropertiesChanged();
+            CreateButtons();
+        }
+
+        protected override void ApplyProperties()
+        {
+            base.ApplyProperties();
+            if (EditorControl is TextBoxBase tb)
+                tb.ReadOnly = Properties.ReadOnly || Properties.TextEditStyle != TextEditStyles.Standard;
+        }
+
+        void CreateButtons()
+        {
+            if (leftButtons == null) return;
+            leftButtons.Controls.Clear(); rightButtons.Controls.Clear();
+            foreach (var b in Properties.Buttons)
+            {
+                if (!b.Visible || IsBuiltIn(b)) continue;
+                var btn = new Button
+                {
+                    Text = b.DisplayText, Image = b.Image, Tag = b, Enabled = b.Enabled && Enabled, TabStop = false,
+                    Width = b.Width > 0 ? b.Width : (b.Image != null ? b.Image.Width + 8 : 22),
+                    Dock = DockStyle.Left, FlatStyle = FlatStyle.System,
+                };
+                var current = b;
+                btn.Click += (s, e) => PerformClick(current);
+                var host = b.IsLeft ? leftButtons : rightButtons;
+                host.Controls.Add(btn);
+                btn.BringToFront();
+            }
+            leftButtons.Width = Sum(leftButtons); rightButtons.Width = Sum(rightButtons);
+        }
+
+        static int Sum(Panel p) { int w = 0; foreach (Control c in p.Controls) w += c.Width; return w; }
+
+        protected override void OnEnabledChanged(EventArgs e) { base.OnEnabledChanged(e); CreateButtons(); }
+
+        protected override void OnKeyDown(KeyEventArgs e)
+        {
+            base.OnKeyDown(e);
+            if (e.Handled) return;
+            foreach (var b in Properties.Buttons)
+                if (b.Shortcut != null && b.Shortcut.Key != Keys.None && b.Shortcut.Key == e.KeyData) { PerformClick(b); e.Handled = true; return; }
+        }
+    }
+
+    /// <summary>A button editor with a drop-down part.</summary>
+    public class PopupBaseEdit : ButtonEdit
+    {
+        public PopupBaseEdit() : this(new RepositoryItemPopupBase()) { }
+        protected PopupBaseEdit(RepositoryItemPopupBase properties) : base(properties) { }
+        public new RepositoryItemPopupBase Properties => (RepositoryItemPopupBase)base.Properties;
+        public event CloseUpEventHandler CloseUp { add => Properties.CloseUp += value; remove => Properties.CloseUp -= value; }
+        public event EventHandler Popup { add => Properties.Popup += value; remove => Properties.Popup -= value; }
+        public event EventHandler QueryPopUp { add => Properties.QueryPopUp += value; remove => Properties.QueryPopUp -= value; }
+
+        protected override bool IsBuiltIn(EditorButton b)
+            => (b.Kind == ButtonPredefines.Combo || b.Kind == ButtonPredefines.DropDown) && !(EditorControl is TextBoxBase);
+
+        public virtual bool IsPopupOpen => EditorControl is ComboBox cb && cb.DroppedDown;
+        public virtual void ShowPopup() { if (EditorControl is ComboBox cb) cb.DroppedDown = true; }
+        public virtual void ClosePopup() { if (EditorControl is ComboBox cb) cb.DroppedDown = false; }
+        public virtual void CancelPopup() { ClosePopup(); }
+
+        protected void RaisePopup() { Properties.RaisePopup(this); }
+        protected void RaiseCloseUp() { Properties.RaiseCloseUp(this, new CloseUpEventArgs(EditValue)); }
+    }
+
+    /// <summary>A combo box; EditValue is the chosen item (or the typed text).</summary>
+    public class ComboBoxEdit : PopupBaseEdit
+    {
+        public ComboBoxEdit() : this(new RepositoryItemComboBox()) { }
+        protected ComboBoxEdit(RepositoryItemComboBox properties) : base(properties)
+        {
+            var cb = Combo;
+            cb.SelectedIndexChanged += (s, e) => { if (!IsUpdating) OnComboSelected(); OnSelectedIndexChanged(); };
+            cb.DropDown += (s, e) => RaisePopup();
+            cb.DropDownClosed += (s, e) => RaiseCloseUp();
+            FillItems();
+        }
+
+        public new RepositoryItemComboBox Properties => (RepositoryItemComboBox)base.Properties;
+        protected override Control CreateEditorControl() => new ComboBox { DropDownStyle = ComboBoxStyle.DropDown };
+        protected ComboBox Combo => (ComboBox)EditorControl;
+        public event EventHandler SelectedIndexChanged;
+        public event EventHandler SelectedValueChanged;
+
+        protected virtual void OnSelectedIndexChanged()
+        {
+            SelectedIndexChanged?.Invoke(this, EventArgs.Empty);
+            SelectedValueChanged?.Invoke(this, EventArgs.Empty);
+        }
+
+        protected virtual void OnComboSelected()
+        {
+            var i = Combo.SelectedIndex;
+            OnEditorValueChanged(i >= 0 && i < Properties.Items.Count ? Properties.Items[i] : (object)Combo.Text);
+        }
+
+        protected override void OnEditorTextChanged()
+        {
+            if (IsUpdating || Combo.SelectedIndex >= 0 || Combo.DropDownStyle == ComboBoxStyle.DropDownList) return;
+            OnEditorValueChanged(Combo.Text);
+        }
+
+        public int SelectedIndex
+        {
+            get => Combo.SelectedIndex;
+            set => EditValue = value >= 0 && value < Properties.Items.Count ? Properties.Items[value] : null;
+        }
+
+        public object SelectedItem { get => SelectedIndex >= 0 ? Properties.Items[SelectedIndex] : null; set => EditValue = value; }
+
+        protected virtual void FillItems()
+        {
+            if (Combo == null) return;
+            Combo.BeginUpdate();
+            Combo.Items.Clear();
+            foreach (var i in Properties.Items) Combo.Items.Add(ItemText(i));
+            Combo.EndUpdate();
+        }
+
+        protected virtual string ItemText(object item) => Convert.ToString(item);
+        protected virtual int IndexOfValue(object value) => Properties.Items.IndexOf(value);
+
+        protected override void ShowValue(object value)
+        {
+            var i = IsNull(value) ? -1 : IndexOfValue(value);
+            if (Combo.SelectedIndex != i) Combo.SelectedIndex = i;
+            if (i < 0 && Combo.DropDownStyle != ComboBoxStyle.DropDownList) Combo.Text = IsNull(value) ? "" : Convert.ToString(value);
+        }
+
+        protected override void ApplyProperties()
+        {
+            base.ApplyProperties();
+            if (Combo == null) return;
+            Combo.DropDownStyle = Properties.TextEditStyle == TextEditStyles.Standard && AllowTyping ? ComboBoxStyle.DropDown : ComboBoxStyle.DropDownList;
+            Combo.Enabled = Enabled && !Properties.ReadOnly;
+            Combo.MaxDropDownItems = Math.Max(1, Math.Min(100, Properties.DropDownRows));
+        }
+
+        protected virtual bool AllowTyping => true;
+        public override string Text { get => Combo.Text; set => EditValue = value; }
+
+        protected override void OnPropertiesChanged()
+        {
+            FillItems();
+            base.OnPropertiesChanged();
+        }
+    }
+
+    /// <summary>A list of (description, value, image) items; EditValue is the chosen item's value.</summary>
+    public class ImageComboBoxEdit : ComboBoxEdit
+    {
+        public ImageComboBoxEdit() : base(new RepositoryItemImageComboBox()) { }
+        public new RepositoryItemImageComboBox Properties => (RepositoryItemImageComboBox)base.Properties;
+        protected override bool AllowTyping => false;
+        protected override string ItemText(object item) => ((ImageComboBoxItem)item).Description;
+        protected override int IndexOfValue(object value) => Properties.Items.IndexOf(Properties.Items.GetItem(value));
+
+        protected override void OnComboSelected()
+        {
+            var i = Combo.SelectedIndex;
+            OnEditorValueChanged(i >= 0 ? Properties.Items[i].Value : null);
+        }
+    }
+
+    /// <summary>A list of the rows of a data source: shows DisplayMember, EditValue is ValueMember.</summary>
+    public class LookUpEditBase : PopupBaseEdit
+    {
+        System.Collections.Generic.List<RepositoryItemLookUpEditBase.KeyValuePair> rows = new System.Collections.Generic.List<RepositoryItemLookUpEditBase.KeyValuePair>();
+
+        protected LookUpEditBase(RepositoryItemLookUpEditBase properties) : base(properties)
+        {
+            var cb = Combo;
+            cb.SelectedIndexChanged += (s, e) => { if (!IsUpdating) OnEditorValueChanged(cb.SelectedIndex >= 0 ? rows[cb.SelectedIndex].Value : null); };
+            cb.DropDown += (s, e) => RaisePopup();
+            cb.DropDownClosed += (s, e) => RaiseCloseUp();
+            FillRows();
+        }
+
+        public new RepositoryItemLookUpEditBase Properties => (RepositoryItemLookUpEditBase)base.Properties;
+        protected override Control CreateEditorControl() => new ComboBox { DropDownStyle = ComboBoxStyle.DropDownList };
+        protected ComboBox Combo => (ComboBox)EditorControl;
+        protected override void OnEditorTextChanged() { }
+
+        void FillRows()
+        {
+            if (Combo == null) return;
+            rows = Properties.GetRows();
+            Combo.BeginUpdate();
+            Combo.Items.Clear();
+            foreach (var r in rows) Combo.Items.Add(r.Text);
+            Combo.EndUpdate();
+        }
+
+        protected override void ShowValue(object value)
+        {
+            int index = -1;
+            if (!IsNull(value))
+                for (int i = 0; i < rows.Count; i++)
+                    if (RepositoryItemLookUpEditBase.KeyEquals(rows[i].Value, value)) { index = i; break; }
+            Combo.SelectedIndex = index;
+        }
+
+        protected override void OnPropertiesChanged()
+        {
+            FillRows();
+            base.OnPropertiesChanged();
+        }
+
+        protected override void ApplyProperties()
+        {
+            base.ApplyProperties();
+            if (Combo != null) Combo.Enabled = Enabled && !Properties.ReadOnly;
+        }
+
+        public override string Text { get => Properties.GetDisplayText(EditValue); set { } }
+
+        /// <summary>The data source row of the current value.</summary>
+        public object GetSelectedDataRow() => Properties.GetDataSourceRowByKeyValue(EditValue);
+        public object GetColumnValue(string fieldName)
+        {
+            var row = GetSelectedDataRow();
+            if (row == null) return null;
+            var p = TypeDescriptor.GetProperties(row).Find(fieldName, true);
+            return p?.GetValue(row);
+        }
+
+        /// <summary>Reads the data source again (after its rows changed).</summary>
+        public void RefreshEditValue() { FillRows(); UpdateDisplay(); }
+    }
+
+    public class LookUpEdit : LookUpEditBase
+    {
+        public LookUpEdit() : base(new RepositoryItemLookUpEdit()) { }
+        public new RepositoryItemLookUpEdit Properties => (RepositoryItemLookUpEdit)base.Properties;
+    }
+
+    public class GridLookUpEdit : LookUpEditBase
+    {
+        public GridLookUpEdit() : base(new RepositoryItemGridLookUpEdit()) { }
+        public new RepositoryItemGridLookUpEdit Properties => (RepositoryItemGridLookUpEdit)base.Properties;
+    }
+
+    /// <summary>Shows a DateTime (or nothing) in a DateTimePicker in a .NET date format.</summary>
+    static class Picker
+    {
+        internal static string ToCustomFormat(string f)
+        {
+            var dtf = CultureInfo.CurrentCulture.DateTimeFormat;
+            switch (f)
+            {
+                case "d": return dtf.ShortDatePattern;
+                case "D": return dtf.LongDatePattern;
+                case "t": return dtf.ShortTimePattern;
+                case "T": return dtf.LongTimePattern;
+                case "g": return dtf.ShortDatePattern + " " + dtf.ShortTimePattern;
+                case "G": return dtf.ShortDatePattern + " " + dtf.LongTimePattern;
+                default: return f;
+            }
+        }
+
+        internal static void Show(DateTimePicker p, object value, string format)
+        {
+            var has = value is DateTime;
+            p.Format = DateTimePickerFormat.Custom;
+            p.CustomFormat = has ? ToCustomFormat(format) : " ";
+            if (!has) return;
+            var d = (DateTime)value;
+            if (d < p.MinDate) d = p.MinDate;
+            if (d > p.MaxDate) d = p.MaxDate;
+            p.Value = d;
+        }
+    }
+
+    /// <summary>A date picker; EditValue is a DateTime, or null when empty.</summary>
+    public class DateEdit : PopupBaseEdit
+    {
+        public DateEdit() : base(new RepositoryItemDateEdit())
+        {
+            DatePicker.ValueChanged += (s, e) =>
+            {
+                if (IsUpdating) return;
+                Picker.Show(DatePicker, DatePicker.Value, PickerFormat);
+                OnEditorValueChanged(DatePicker.Value);
+            };
+            DatePicker.DropDown += (s, e) => RaisePopup();
+            DatePicker.CloseUp += (s, e) => RaiseCloseUp();
+            UpdateDisplay();
+        }
+
+        public new RepositoryItemDateEdit Properties => (RepositoryItemDateEdit)base.Properties;
+        protected override Control CreateEditorControl() => new DateTimePicker();
+        protected DateTimePicker DatePicker => (DateTimePicker)EditorControl;
+        protected override void OnEditorTextChanged() { }
+        protected override bool IsBuiltIn(EditorButton b) => b.Kind == ButtonPredefines.Combo || b.Kind == ButtonPredefines.DropDown;
+
+        public DateTime DateTime
+        {
+            get => EditValue is DateTime d ? d : DateTime.MinValue;
+            set => EditValue = value;
+        }
+
+        string PickerFormat
+            => !string.IsNullOrEmpty(Properties.Mask.EditMask) ? Properties.Mask.EditMask : Properties.VistaEditTime ? "g" : "d";
+
+        protected override void ShowValue(object value) { Picker.Show(DatePicker, value, PickerFormat); }
+
+        protected override void ApplyProperties()
+        {
+            base.ApplyProperties();
+            if (EditorControl is DateTimePicker p) p.Enabled = Enabled && !Properties.ReadOnly;
+        }
+
+        protected override object ParseText(string text) => DateTime.TryParse(text, out var d) ? (object)d : null;
+        public override string Text { get => IsNull(EditValue) ? "" : Properties.GetDisplayText(EditValue); set => EditValue = ParseText(value); }
+        public override bool IsPopupOpen => false;
+        public override void ShowPopup() { DatePicker.Focus(); SendKeys.Send("%{DOWN}"); }
+        public override void ClosePopup() { }
+    }
+
+    public class BaseSpinEdit : ButtonEdit
+    {
+        protected BaseSpinEdit(RepositoryItemBaseSpinEdit properties) : base(properties) { }
+        public new RepositoryItemBaseSpinEdit Properties => (RepositoryItemBaseSpinEdit)base.Properties;
+        protected override void OnEditorTextChanged() { }
+        protected override bool IsBuiltIn(EditorButton b) => b.Kind == ButtonPredefines.Combo || b.Kind == ButtonPredefines.SpinUp || b.Kind == ButtonPredefines.SpinDown;
+    }
+
+    /// <summary>A time spinner; EditValue and Time are a DateTime.</summary>
+    public class TimeEdit : BaseSpinEdit
+    {
+        public TimeEdit() : base(new RepositoryItemTimeEdit())
+        {
+            TimePicker.ValueChanged += (s, e) =>
+            {
+                if (IsUpdating) return;
+                Picker.Show(TimePicker, TimePicker.Value, TimeFormat);
+                OnEditorValueChanged(TimePicker.Value);
+            };
+            UpdateDisplay();
+        }
+
+        public new RepositoryItemTimeEdit Properties => (RepositoryItemTimeEdit)base.Properties;
+        protected override Control CreateEditorControl() => new DateTimePicker { ShowUpDown = true };
+        protected DateTimePicker TimePicker => (DateTimePicker)EditorControl;
+        string TimeFormat => !string.IsNullOrEmpty(Properties.Mask.EditMask) ? Properties.Mask.EditMask : "t";
+        public DateTime Time { get => EditValue is DateTime d ? d : DateTime.MinValue; set => EditValue = value; }
+        protected override void ShowValue(object value) { Picker.Show(TimePicker, value, TimeFormat); }
+        protected override object ParseText(string text) => DateTime.TryParse(text, out var d) ? (object)d : null;
+        public override string Text { get => IsNull(EditValue) ? "" : Properties.GetDisplayText(EditValue); set => EditValue = ParseText(value); }
+
+        protected override void ApplyProperties()
+        {
+            base.ApplyProperties();
+            if (EditorControl is DateTimePicker p) p.Enabled = Enabled && !Properties.ReadOnly;
+        }
+    }
+
+    /// <summary>A number spinner; EditValue is a decimal kept between MinValue and MaxValue.</summary>
+    public class SpinEdit : BaseSpinEdit
+    {
+        public SpinEdit() : base(new RepositoryItemSpinEdit())
+        {
+            Spinner.ValueChanged += (s, e) => { if (!IsUpdating) OnEditorValueChanged(Spinner.Value); };
+            EditValue = 0m;
+        }
+
+        public new RepositoryItemSpinEdit Properties => (RepositoryItemSpinEdit)base.Properties;
+        protected override Control CreateEditorControl() => new NumericUpDown { Minimum = decimal.MinValue, Maximum = decimal.MaxValue };
+        protected NumericUpDown Spinner => (NumericUpDown)EditorControl;
+        public decimal Value { get => EditValue == null ? 0m : Convert.ToDecimal(EditValue); set => EditValue = value; }
+
+        bool HasRange => Properties.MinValue != 0m || Properties.MaxValue != 0m;
+
+        public override object EditValue
+        {
+            get => base.EditValue;
+            set
+            {
+                if (value != null && !(value is DBNull) && HasRange)
+                {
+                    var d = Convert.ToDecimal(value);
+                    if (d < Properties.MinValue) value = Properties.MinValue;
+                    else if (d > Properties.MaxValue) value = Properties.MaxValue;
+                }
+                base.EditValue = value;
+            }
+        }
+
+        protected override void ShowValue(object value)
+        {
+            var d = IsNull(value) ? 0m : Convert.ToDecimal(value);
+            if (d < Spinner.Minimum) d = Spinner.Minimum;
+            if (d > Spinner.Maximum) d = Spinner.Maximum;
+            Spinner.Value = d;
+        }
+
+        protected override void ApplyProperties()
+        {
+            base.ApplyProperties();
+            if (!(EditorControl is NumericUpDown n)) return;
+            n.Minimum = HasRange ? Properties.MinValue : decimal.MinValue;
+            n.Maximum = HasRange ? Properties.MaxValue : decimal.MaxValue;
+            n.Increment = Properties.Increment;
+            n.DecimalPlaces = Properties.IsFloatValue ? 2 : 0;
+            n.ReadOnly = Properties.ReadOnly;
+        }
+    }
+
+    /// <summary>A check box; EditValue is ValueChecked / ValueUnchecked of the properties.</summary>
+    public class CheckEdit : BaseEdit
+    {
+        public CheckEdit() : base(new RepositoryItemCheckEdit())
+        {
+            SetEditorControl(new CheckBox { Text = Properties.Caption });
+            Box.CheckStateChanged += (s, e) =>
+            {
+                if (IsUpdating) return;
+                OnEditorValueChanged(Properties.GetValue(Box.CheckState));
+            };
+            EditValue = false;
+        }
+
+        public new RepositoryItemCheckEdit Properties => (RepositoryItemCheckEdit)base.Properties;
+        CheckBox Box => (CheckBox)EditorControl;
+        public event EventHandler CheckedChanged { add => Properties.CheckedChanged += value; remove => Properties.CheckedChanged -= value; }
+        public event EventHandler CheckStateChanged;
+
+        public bool Checked { get => CheckState == CheckState.Checked; set => CheckState = value ? CheckState.Checked : CheckState.Unchecked; }
+        public CheckState CheckState { get => Properties.GetCheckState(EditValue); set => EditValue = Properties.GetValue(value); }
+
+        protected override void OnEditValueChanged()
+        {
+            base.OnEditValueChanged();
+            Properties.RaiseCheckedChanged(this);
+            CheckStateChanged?.Invoke(this, EventArgs.Empty);
+        }
+
+        protected override void ShowValue(object value)
+        {
+            Box.ThreeState = Properties.AllowGrayed;
+            Box.CheckState = Properties.GetCheckState(value);
+        }
+
+        protected override void OnPropertiesChanged()
+        {
+            if (EditorControl is CheckBox b) { b.Text = Properties.Caption; b.AutoCheck = !Properties.ReadOnly; }
+            base.OnPropertiesChanged();
+        }
+
+        public override string Text { get => Properties.Caption; set => Properties.Caption = value; }
+    }
+
+    /// <summary>An image; EditValue is the picture's bytes (or an Image).</summary>
+    public class PictureEdit : BaseEdit
+    {
+        public PictureEdit() : base(new RepositoryItemPictureEdit())
+        {
+            SetEditorControl(new PictureBox { SizeMode = PictureBoxSizeMode.Zoom });
+        }
+
+        public new RepositoryItemPictureEdit Properties => (RepositoryItemPictureEdit)base.Properties;
+        PictureBox Box => (PictureBox)EditorControl;
+        public Image Image { get => Box.Image; set => EditValue = value; }
+
+        protected override void ShowValue(object value)
+        {
+            if (value is Image img) Box.Image = img;
+            else if (value is byte[] bytes && bytes.Length > 0)
+            {
+                try { Box.Image = Image.FromStream(new MemoryStream(bytes)); } catch (ArgumentException) { Box.Image = null; }
+            }
+            else Box.Image = null;
+            Box.SizeMode = Properties.SizeMode == PictureSizeMode.Stretch ? PictureBoxSizeMode.StretchImage
+                : Properties.SizeMode == PictureSizeMode.Clip ? PictureBoxSizeMode.Normal : PictureBoxSizeMode.Zoom;
+        }
+    }
+
+    /// <summary>A colour chooser (ColorDialog); EditValue is a Color, or its ARGB number.</summary>
+    public class ColorEdit : PopupBaseEdit
+    {
+        public ColorEdit() : base(new RepositoryItemColorEdit())
+        {
+            Properties.TextEditStyle = TextEditStyles.DisableTextEditor;
+            EditorControl.Click += (s, e) => ShowPopup();
+        }
+
+        public new RepositoryItemColorEdit Properties => (RepositoryItemColorEdit)base.Properties;
+        protected override bool IsBuiltIn(EditorButton b) => false;
+
+        public Color Color
+        {
+            get => EditValue is Color c ? c : EditValue is int i ? Color.FromArgb(i) : Color.Empty;
+            set => EditValue = Properties.StoreColorAsInteger ? (object)value.ToArgb() : value;
+        }
+
+        public override void ShowPopup()
+        {
+            using (var d = new ColorDialog { Color = Color })
+                if (d.ShowDialog(FindForm()) == DialogResult.OK) Color = d.Color;
+        }
+
+        protected override void ShowValue(object value)
+        {
+            var c = value is Color col ? col : value is int i ? Color.FromArgb(i) : Color.Empty;
+            EditorControl.BackColor = c.IsEmpty ? SystemColors.Window : Color.FromArgb(255, c);
+            EditorText = c.IsEmpty ? "" : Properties.ColorText == ColorText.Integer ? c.ToArgb().ToString() : c.IsNamedColor ? c.Name : $"{c.R}, {c.G}, {c.B}";
+        }
+
+        protected override object ParseText(string text) => EditValue;
+    }
+
+    /// <summary>Radio buttons built from Properties.Items; EditValue is the chosen item's value.</summary>
+    public class RadioGroup : BaseEdit
+    {
+        readonly FlowLayoutPanel panel = new FlowLayoutPanel { FlowDirection = FlowDirection.TopDown, WrapContents = false, AutoScroll = true };
+        public RadioGroup() : base(new RepositoryItemRadioGroup())
+        {
+            SetEditorControl(panel);
+            Build();
+        }
+
+        public new RepositoryItemRadioGroup Properties => (RepositoryItemRadioGroup)base.Properties;
+        public event EventHandler SelectedIndexChanged;
+
+        public int SelectedIndex
+        {
+            get { for (int i = 0; i < Properties.Items.Count; i++) if (Equals(Properties.Items[i].Value, EditValue)) return i; return -1; }
+            set => EditValue = value >= 0 && value < Properties.Items.Count ? Properties.Items[value].Value : null;
+        }
+
+        void Build()
+        {
+            panel.Controls.Clear();
+            for (int i = 0; i < Properties.Items.Count; i++)
+            {
+                var item = Properties.Items[i];
+                var rb = new RadioButton { Text = item.Description, AutoSize = true, Enabled = item.Enabled, Tag = item };
+                rb.CheckedChanged += (s, e) => { if (rb.Checked && !IsUpdating) OnEditorValueChanged(item.Value); };
+                panel.Controls.Add(rb);
+            }
+            UpdateDisplay();
+        }
+
+        protected override void OnEditValueChanged()
+        {
+            base.OnEditValueChanged();
+            SelectedIndexChanged?.Invoke(this, EventArgs.Empty);
+        }
+
+        protected override void ShowValue(object value)
+        {
+            var index = SelectedIndex;
+            for (int i = 0; i < panel.Controls.Count; i++) ((RadioButton)panel.Controls[i]).Checked = i == index;
+        }
+
+        protected override void OnPropertiesChanged()
+        {
+            if (panel.Controls.Count != Properties.Items.Count) Build();
+            base.OnPropertiesChanged();
+        }
+    }
+
+    public class ProgressBarBaseControl : BaseEdit
+    {
+        protected ProgressBarBaseControl(RepositoryItemBaseProgressBar properties) : base(properties)
+        {
+            SetEditorControl(new ProgressBar());
+        }
+        public new RepositoryItemBaseProgressBar Properties => (RepositoryItemBaseProgressBar)base.Properties;
+        protected ProgressBar Bar => (ProgressBar)EditorControl;
+
+        protected override void OnPropertiesChanged()
+        {
+            if (Bar != null) { Bar.Minimum = Properties.Minimum; Bar.Maximum = Math.Max(Properties.Minimum, Properties.Maximum); Bar.Step = Properties.Step; }
+            base.OnPropertiesChanged();
+        }
+    }
+
+    /// <summary>A progress bar; Position (EditValue) stays between Minimum and Maximum.</summary>
+    public class ProgressBarControl : ProgressBarBaseControl
+    {
+        public ProgressBarControl() : base(new RepositoryItemProgressBar()) { EditValue = 0; }
+        public new RepositoryItemProgressBar Properties => (RepositoryItemProgressBar)base.Properties;
+
+        public int Position
+        {
+            get => EditValue == null ? 0 : Convert.ToInt32(EditValue);
+            set => EditValue = Math.Max(Properties.Minimum, Math.Min(Properties.Maximum, value));
+        }
+
+        public void Increment(int value) { Position += value; }
+        public void PerformStep() { Position += Properties.Step; }
+
+        protected override void ShowValue(object value)
+        {
+            var p = IsNull(value) ? 0 : Convert.ToInt32(value);
+            Bar.Value = Math.Max(Bar.Minimum, Math.Min(Bar.Maximum, p));
+        }
+    }
+
+    public class MarqueeProgressBarControl : ProgressBarBaseControl
+    {
+        public MarqueeProgressBarControl() : base(new RepositoryItemMarqueeProgressBar())
+        {
+            Bar.Style = ProgressBarStyle.Marquee;
+        }
+        public new RepositoryItemMarqueeProgressBar Properties => (RepositoryItemMarqueeProgressBar)base.Properties;
+    }
+
+    /// <summary>A track bar; EditValue is its position.</summary>
+    public class TrackBarControl : BaseEdit
+    {
+        public TrackBarControl() : this(new RepositoryItemTrackBar()) { }
+        protected TrackBarControl(RepositoryItemTrackBar properties) : base(properties)
+        {
+            SetEditorControl(new TrackBar());
+            Track.ValueChanged += (s, e) => { if (!IsUpdating) OnEditorValueChanged(Track.Value); };
+        }
+        public new RepositoryItemTrackBar Properties => (RepositoryItemTrackBar)base.Properties;
+        protected TrackBar Track => (TrackBar)EditorControl;
+        public int Value { get => EditValue == null ? 0 : Convert.ToInt32(EditValue); set => EditValue = value; }
+
+        protected override void ShowValue(object value)
+        {
+            if (value is int v) Track.Value = Math.Max(Track.Minimum, Math.Min(Track.Maximum, v));
+        }
+
+        protected override void OnPropertiesChanged()
+        {
+            if (Track != null) { Track.Minimum = Properties.Minimum; Track.Maximum = Math.Max(Properties.Minimum, Properties.Maximum); }
+            base.OnPropertiesChanged();
+        }
+    }
+
+    public class RangeTrackBarControl : TrackBarControl
+    {
+        public RangeTrackBarControl() : base(new RepositoryItemRangeTrackBar()) { }
+        public new RepositoryItemRangeTrackBar Properties => (RepositoryItemRangeTrackBar)base.Properties;
+        public new TrackBarRange Value { get => EditValue is TrackBarRange r ? r : default(TrackBarRange); set => EditValue = value; }
+        protected override void ShowValue(object value) { }
+    }
+
+    public class SimpleButton : Button, ISupportLookAndFeel
+    {
+        public SimpleButton()
+        {
+            Appearance.Changed += (s, e) => Appearance.ApplyTo(this);
+        }
+        public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
+        public bool IgnoreChildren => false;
+        public AppearanceObject Appearance { get; } = new AppearanceObject();
+        public object StyleController { get; set; }
+        public ImageLocation ImageLocation
+        {
+            get => imageLocation;
+            set
+            {
+                imageLocation = value;
+                switch (value)
+                {
+                    case ImageLocation.MiddleLeft: ImageAlign = ContentAlignment.MiddleLeft; TextImageRelation = TextImageRelation.ImageBeforeText; break;
+                    case ImageLocation.MiddleRight: ImageAlign = ContentAlignment.MiddleRight; TextImageRelation = TextImageRelation.TextBeforeImage; break;
+                    case ImageLocation.TopCenter: ImageAlign = ContentAlignment.TopCenter; TextImageRelation = TextImageRelation.ImageAboveText; break;
+                    case ImageLocation.MiddleCenter: ImageAlign = ContentAlignment.MiddleCenter; break;
+                }
+            }
+        }
+        ImageLocation imageLocation;
+        public string ToolTip { get; set; }
+        public bool AllowFocus { get => TabStop; set => TabStop = value; }
+    }
+
+    /// <summary>A button that opens its DropDownControl (a popup menu) under itself.</summary>
+    public class DropDownButton : SimpleButton
+    {
+        public IDXDropDownControl DropDownControl { get; set; }
+        public object MenuManager { get; set; }
+
+        protected override void OnClick(EventArgs e)
+        {
+            base.OnClick(e);
+            DropDownControl?.Show(this, new Point(0, Height));
+        }
+    }
+
+    public class LabelControl : Label
+    {
+        public LabelControl()
+        {
+            AutoSize = true;
+            Appearance.Changed += (s, e) => ApplyAppearance();
+        }
+        public AppearanceObject Appearance { get; } = new AppearanceObject();
+        public object StyleController { get; set; }
+        public LabelAutoSizeMode AutoSizeMode { get => autoSizeMode; set { autoSizeMode = value; AutoSize = value != LabelAutoSizeMode.None; } }
+        LabelAutoSizeMode autoSizeMode;
+        public bool AllowHtmlString { get; set; }
+
+        void ApplyAppearance()
+        {
+            Appearance.ApplyTo(this);
+            var h = Appearance.TextOptions.HAlignment;
+            TextAlign = h == HorzAlignment.Center ? ContentAlignment.MiddleCenter : h == HorzAlignment.Far ? ContentAlignment.MiddleRight : ContentAlignment.MiddleLeft;
+        }
+    }
+
+    public class PanelControl : Panel, ISupportLookAndFeel
+    {
+        public PanelControl() { Appearance.Changed += (s, e) => Appearance.ApplyTo(this); }
+        public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
+        public bool IgnoreChildren => false;
+        public AppearanceObject Appearance { get; } = new AppearanceObject();
+        public new BorderStyles BorderStyle
+        {
+            get => borderStyle;
+            set { borderStyle = value; base.BorderStyle = value == BorderStyles.NoBorder ? System.Windows.Forms.BorderStyle.None : System.Windows.Forms.BorderStyle.FixedSingle; }
+        }
+        BorderStyles borderStyle;
+    }
+}
+
+namespace DevExpress.XtraEditors
+{
+    public class SplitGroupPanel : Panel { }
+
+    /// <summary>Two panels and a splitter (a SplitContainer); Collapsed hides CollapsePanel.</summary>
+    public class SplitContainerControl : SplitContainer
+    {
+        bool collapsed;
+        public SplitContainerControl() { Orientation = Orientation.Vertical; }
+        public SplitCollapsePanel CollapsePanel { get; set; }
+        public bool FireScrollEventOnMouseWheel { get; set; }
+        public bool Horizontal { get => Orientation == Orientation.Vertical; set => Orientation = value ? Orientation.Vertical : Orientation.Horizontal; }
+        public int SplitterPosition
+        {
+            get => SplitterDistance;
+            set { try { SplitterDistance = value; } catch (ArgumentException) { } catch (InvalidOperationException) { } }
+        }
+        public bool Collapsed
+        {
+            get => collapsed;
+            set
+            {
+                collapsed = value;
+                Panel1Collapsed = value && CollapsePanel == SplitCollapsePanel.Panel1;
+                Panel2Collapsed = value && CollapsePanel == SplitCollapsePanel.Panel2;
+            }
+        }
+    }
+
+    /// <summary>A list of check boxes (a CheckedListBox) kept in step with its Items.</summary>
+    public class CheckedListBoxControl : BaseControl
+    {
+        readonly CheckedListBox list = new CheckedListBox { Dock = DockStyle.Fill, IntegralHeight = false };
+        bool filling;
+        public CheckedListBoxControl()
+        {
+            Controls.Add(list);
+            Items.CollectionChanged += (s, e) => Fill();
+            Items.ItemChecked += i => { if (!filling) { var n = Items.IndexOf(i); if (n >= 0) list.SetItemCheckState(n, i.CheckState); } };
+            list.ItemCheck += (s, e) =>
+            {
+                if (filling) return;
+                if (!Items[e.Index].Enabled) { e.NewValue = e.CurrentValue; return; }
+                filling = true; Items[e.Index].CheckState = e.NewValue; filling = false;
+                ItemCheck?.Invoke(this, e);
+            };
+        }
+        public CheckedListBoxItemCollection Items { get; } = new CheckedListBoxItemCollection();
+        public bool CheckOnClick { get => list.CheckOnClick; set => list.CheckOnClick = value; }
+        public HighlightStyle HighlightedItemStyle { get; set; }
+        public event ItemCheckEventHandler ItemCheck;
+        public int SelectedIndex { get => list.SelectedIndex; set => list.SelectedIndex = value; }
+        public override ContextMenuStrip ContextMenuStrip { get => list.ContextMenuStrip; set => list.ContextMenuStrip = value; }
+
+        void Fill()
+        {
+            filling = true;
+            list.BeginUpdate();
+            list.Items.Clear();
+            foreach (var i in Items) list.Items.Add(i.ToString(), i.CheckState);
+            list.EndUpdate();
+            filling = false;
+        }
+    }
+}
