@@ -165,8 +165,14 @@ namespace DevExpress.Utils
     {
         public DXMouseEventArgs(MouseButtons buttons, int clicks, int x, int y, int delta) : base(buttons, clicks, x, y, delta) { }
         public bool Handled { get; set; }
-        public static DXMouseEventArgs GetMouseArgs(MouseEventArgs e)
-            => e as DXMouseEventArgs ?? new DXMouseEventArgs(e.Button, e.Clicks, e.X, e.Y, e.Delta);
+        /// <summary>The mouse arguments of an event, or the mouse position over the control.</summary>
+        public static DXMouseEventArgs GetMouseArgs(Control control, EventArgs e)
+        {
+            if (e is DXMouseEventArgs dx) return dx;
+            if (e is MouseEventArgs m) return new DXMouseEventArgs(m.Button, m.Clicks, m.X, m.Y, m.Delta);
+            var p = control.PointToClient(Control.MousePosition);
+            return new DXMouseEventArgs(Control.MouseButtons, 0, p.X, p.Y, 0);
+        }
     }
 }
 
@@ -238,4 +244,9 @@ namespace DevExpress.Utils.Menu
             CreateContextMenu().Show(control, location);
         }
     }
+}
+
+namespace DevExpress.Utils.Controls
+{
+    public enum ExpandButtonMode { Normal, Inverted }
 }

@@ -168,6 +168,8 @@ namespace DevExpress.XtraEditors
         public bool ReadOnly { get => properties.ReadOnly; set => properties.ReadOnly = value; }
 
         public virtual void Reset() { EditValue = null; }
+        /// <summary>Where the editor's parts are, in its own coordinates.</summary>
+        public virtual ViewInfo.BaseEditViewInfo GetViewInfo() => new ViewInfo.BaseEditViewInfo(this);
         public virtual void SelectAll() { }
 
         protected override void OnGotFocus(EventArgs e)
@@ -338,6 +340,16 @@ namespace DevExpress.XtraEditors
             if (EditorControl is TextBoxBase tb)
                 tb.ReadOnly = Properties.ReadOnly || Properties.TextEditStyle != TextEditStyles.Standard;
         }
+
+        /// <summary>The control that shows an editor button (null when hidden).</summary>
+        internal Control ButtonControl(EditorButton button)
+        {
+            foreach (var p in new[] { leftButtons, rightButtons })
+                foreach (Control c in p.Controls) if (c.Tag == button) return c;
+            return null;
+        }
+
+        public override ViewInfo.BaseEditViewInfo GetViewInfo() => new ViewInfo.ButtonEditViewInfo(this);
 
         void CreateButtons()
         {
