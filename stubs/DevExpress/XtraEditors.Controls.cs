@@ -232,12 +232,12 @@ namespace DevExpress.XtraEditors.Controls
     {
         public event EventHandler CollectionChanged;
         internal event Action<CheckedListBoxItem> ItemChecked;
-        public CheckedListBoxItem Add(object value) { var i = value as CheckedListBoxItem ?? new CheckedListBoxItem(value); Add(i); return i; }
-        public CheckedListBoxItem Add(object value, bool isChecked) { var i = new CheckedListBoxItem(value, isChecked); Add(i); return i; }
-        public CheckedListBoxItem Add(object value, string description) { var i = new CheckedListBoxItem(value, description); Add(i); return i; }
+        public CheckedListBoxItem Add(object value) { var i = value as CheckedListBoxItem ?? new CheckedListBoxItem(value); base.Add(i); return i; }
+        public CheckedListBoxItem Add(object value, bool isChecked) { var i = new CheckedListBoxItem(value, isChecked); base.Add(i); return i; }
+        public CheckedListBoxItem Add(object value, string description) { var i = new CheckedListBoxItem(value, description); base.Add(i); return i; }
         public CheckedListBoxItem Add(object value, string description, CheckState checkState, bool enabled)
-        { var i = new CheckedListBoxItem(value, description, checkState, enabled); Add(i); return i; }
-        public void AddRange(CheckedListBoxItem[] items) { foreach (var i in items) Add(i); }
+        { var i = new CheckedListBoxItem(value, description, checkState, enabled); base.Add(i); return i; }
+        public void AddRange(CheckedListBoxItem[] items) { foreach (var i in items) base.Add(i); }
         internal void OnItemChecked(CheckedListBoxItem item) { ItemChecked?.Invoke(item); }
         protected override void InsertItem(int index, CheckedListBoxItem item) { item.Owner = this; base.InsertItem(index, item); OnChanged(); }
         protected override void RemoveItem(int index) { this[index].Owner = null; base.RemoveItem(index); OnChanged(); }

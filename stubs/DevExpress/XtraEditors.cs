@@ -210,6 +210,9 @@ namespace DevExpress.XtraEditors
             SetEditorControl(c);
             c.TextChanged += (s, e) => OnEditorTextChanged();
             c.Validating += (s, e) => OnEditorValidating(e);
+            // The edit format shows while the editor has focus, the display format after.
+            c.Enter += (s, e) => { if (Properties.DisplayFormat.FormatType != FormatType.None) UpdateDisplay(); };
+            c.Leave += (s, e) => { if (Properties.DisplayFormat.FormatType != FormatType.None) UpdateDisplay(); };
             ApplyProperties();
         }
 
@@ -258,7 +261,7 @@ namespace DevExpress.XtraEditors
         protected virtual string FormatEdit(object value)
             => Properties.EditFormat.FormatType != FormatType.None ? Properties.EditFormat.GetDisplayText(value) : IsNull(value) ? "" : Convert.ToString(value);
 
-        public override string Text { get => EditorText; set => EditValue = value; }
+        public override string Text { get => EditorText; set => EditValue = ParseText(value); }
 
         protected override void OnPropertiesChanged()
         {
