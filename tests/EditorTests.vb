@@ -25,4 +25,23 @@ Public Class EditorTests
             Assert.Empty(vp.GetInvalidControls())
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Tag_type_lookup_shows_the_name_and_keeps_the_key()
+        Using frm As New Form()
+            Dim ed As New LookUpEdit()
+            frm.Controls.Add(ed)
+            frm.Show()
+            ' As frm_tag_identfy fills its type choice.
+            XLookUpEdit.xSimple(Of Integer)(ed, "1;Point de contôle#2;Tag Gardien", "#"c, ";"c, False)
+
+            ed.EditValue = 2
+            Assert.Equal("Tag Gardien", ed.Text)
+
+            ' The user picks the first line of the list.
+            ed.Controls.OfType(Of ComboBox)().Single().SelectedIndex = 0
+            Assert.Equal(1, ed.EditValue)
+            Assert.Equal("Point de contôle", ed.Text)
+        End Using
+    End Sub
 End Class
