@@ -236,18 +236,23 @@ namespace DevExpress.XtraEditors.Repository
             { dataSource = l.dataSource; displayMember = l.displayMember; valueMember = l.valueMember; NullText = l.NullText; DropDownRows = l.DropDownRows; }
         }
 
+        /// <summary>The list behind the data source (a table's default view, a binding source...).</summary>
+        public System.Collections.IList GetDataList()
+        {
+            if (dataSource == null) return null;
+            try { return ((CurrencyManager)new BindingContext()[dataSource]).List; } catch (ArgumentException) { return null; }
+        }
+
         /// <summary>The rows of the data source with their value and shown text.</summary>
         public System.Collections.Generic.List<KeyValuePair> GetRows()
         {
             var rows = new System.Collections.Generic.List<KeyValuePair>();
-            if (dataSource == null) return rows;
-            var bc = new BindingContext();
-            CurrencyManager cm;
-            try { cm = (CurrencyManager)bc[dataSource]; } catch (ArgumentException) { return rows; }
-            var props = cm.GetItemProperties();
+            var list = GetDataList();
+            if (list == null) return rows;
+            var props = list is ITypedList t ? t.GetItemProperties(null) : list.Count > 0 ? TypeDescriptor.GetProperties(list[0]) : new PropertyDescriptorCollection(null);
             var vp = string.IsNullOrEmpty(valueMember) ? null : props.Find(valueMember, true);
             var dp = string.IsNullOrEmpty(displayMember) ? null : props.Find(displayMember, true);
-            foreach (var row in cm.List)
+            foreach (var row in list)
             {
                 var v = vp != null ? vp.GetValue(row) : row;
                 var d = dp != null ? dp.GetValue(row) : v;
@@ -280,8 +285,8 @@ namespace DevExpress.XtraEditors.Repository
         public override string GetDisplayText(object editValue)
         {
             if (editValue == null || editValue is DBNull) return NullText;
-            var d = GetDisplayValueByKeyValue(editValue);
-            return d != null ? d.ToString() : base.GetDisplayText(editValue);
+            // A value that no row holds shows nothing.
+            return Convert.ToString(GetDisplayValueByKeyValue(editValue)) ?? "";
         }
 
         public class KeyValuePair
@@ -369,7 +374,8 @@ namespace DevExpress.XtraEditors.Repository
     public class RepositoryItemCheckEdit : RepositoryItem
     {
         object valueChecked = true, valueUnchecked = false, valueGrayed;
-        public string Caption { get; set; } = "";
+        string caption = "";
+        public string Caption { get => caption; set { caption = value; OnPropertiesChanged(); } }
         public object ValueChecked { get => valueChecked; set { valueChecked = value; OnPropertiesChanged(); } }
         public object ValueUnchecked { get => valueUnchecked; set { valueUnchecked = value; OnPropertiesChanged(); } }
         public object ValueGrayed { get => valueGrayed; set { valueGrayed = value; OnPropertiesChanged(); } }
@@ -408,7 +414,7 @@ namespace DevExpress.XtraEditors.Repository
             base.Assign(item);
             if (item is RepositoryItemCheckEdit c)
             {
-                Caption = c.Caption; valueChecked = c.valueChecked; valueUnchecked = c.valueUnchecked; valueGrayed = c.valueGrayed;
+                caption = c.caption; valueChecked = c.valueChecked; valueUnchecked = c.valueUnchecked; valueGrayed = c.valueGrayed;
                 NullStyle = c.NullStyle; AllowGrayed = c.AllowGrayed; CheckStyle = c.CheckStyle;
                 CheckedChanged += (s, e) => c.CheckedChanged?.Invoke(s, e);
             }

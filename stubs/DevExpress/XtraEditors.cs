@@ -529,14 +529,37 @@ namespace DevExpress.XtraEditors
         protected ComboBox Combo => (ComboBox)EditorControl;
         protected override void OnEditorTextChanged() { }
 
+        IBindingList watched;
+
         void FillRows()
         {
             if (Combo == null) return;
+            // The list is read again when the rows of the data source change (a Fill, an edit).
+            var list = Properties.GetDataList() as IBindingList;
+            if (list != watched)
+            {
+                if (watched != null) watched.ListChanged -= OnListChanged;
+                watched = list;
+                if (watched != null) watched.ListChanged += OnListChanged;
+            }
             rows = Properties.GetRows();
             Combo.BeginUpdate();
             Combo.Items.Clear();
             foreach (var r in rows) Combo.Items.Add(r.Text);
             Combo.EndUpdate();
+        }
+
+        protected override void Dispose(bool disposing)
+        {
+            if (disposing && watched != null) { watched.ListChanged -= OnListChanged; watched = null; }
+            base.Dispose(disposing);
+        }
+
+        void OnListChanged(object sender, ListChangedEventArgs e)
+        {
+            if (e.ListChangedType == ListChangedType.ItemMoved) return;
+            FillRows();
+            UpdateDisplay();
         }
 
         protected override void ShowValue(object value)
@@ -606,13 +629,22 @@ namespace DevExpress.XtraEditors
             }
         }
 
+        /// <summary>The date a value stands for (a DateTime, a time of day or a date text).</summary>
+        internal static DateTime? AsDate(object value)
+        {
+            if (value is DateTime d) return d;
+            if (value is TimeSpan t) return DateTime.Today + t;
+            if (value is string s && DateTime.TryParse(s, out var p)) return p;
+            return null;
+        }
+
         internal static void Show(DateTimePicker p, object value, string format)
         {
-            var has = value is DateTime;
+            var date = AsDate(value);
             p.Format = DateTimePickerFormat.Custom;
-            p.CustomFormat = has ? ToCustomFormat(format) : " ";
-            if (!has) return;
-            var d = (DateTime)value;
+            p.CustomFormat = date.HasValue ? ToCustomFormat(format) : " ";
+            if (!date.HasValue) return;
+            var d = date.Value;
             if (d < p.MinDate) d = p.MinDate;
             if (d > p.MaxDate) d = p.MaxDate;
             p.Value = d;
@@ -643,7 +675,7 @@ namespace DevExpress.XtraEditors
 
         public DateTime DateTime
         {
-            get => EditValue is DateTime d ? d : DateTime.MinValue;
+            get => Picker.AsDate(EditValue) ?? DateTime.MinValue;
             set => EditValue = value;
         }
 
@@ -691,7 +723,7 @@ namespace DevExpress.XtraEditors
         protected override Control CreateEditorControl() => new DateTimePicker { ShowUpDown = true };
         protected DateTimePicker TimePicker => (DateTimePicker)EditorControl;
         string TimeFormat => !string.IsNullOrEmpty(Properties.Mask.EditMask) ? Properties.Mask.EditMask : "t";
-        public DateTime Time { get => EditValue is DateTime d ? d : DateTime.MinValue; set => EditValue = value; }
+        public DateTime Time { get => Picker.AsDate(EditValue) ?? DateTime.MinValue; set => EditValue = value; }
         protected override void ShowValue(object value) { Picker.Show(TimePicker, value, TimeFormat); }
         protected override object ParseText(string text) => DateTime.TryParse(text, out var d) ? (object)d : null;
         public override string Text { get => IsNull(EditValue) ? "" : Properties.GetDisplayText(EditValue); set => EditValue = ParseText(value); }
