@@ -73,6 +73,7 @@ namespace DevExpress.XtraEditors
     {
         static readonly string[] Texts = { "|<", "<<", "<", ">", ">>", ">|", "+", "-", "...", "OK", "X" };
         readonly ToolStrip strip = new ToolStrip { Dock = DockStyle.Fill, GripStyle = ToolStripGripStyle.Hidden };
+        readonly ToolStripLabel counter = new ToolStripLabel();
         string textStringFormat = "Record {0} of {1}";
         internal XtraGrid.GridControl Owner;
 
@@ -98,10 +99,16 @@ namespace DevExpress.XtraEditors
         {
             if (Buttons == null) return;
             strip.Items.Clear();
-            var view = Owner?.MainView as XtraGrid.Views.Base.ColumnView;
             foreach (var b in Buttons.Standard) Add(b, Texts[(int)b.ButtonType - 1]);
             foreach (var b in CustomButtons) Add(b, string.IsNullOrEmpty(b.Hint) ? Convert.ToString(b.Tag) : b.Hint);
-            if (view != null) strip.Items.Add(new ToolStripLabel(string.Format(textStringFormat, view.FocusedRowHandle + 1, view.RowCount)));
+            strip.Items.Add(counter);
+            UpdateCounter();
+        }
+
+        internal void UpdateCounter()
+        {
+            var view = Owner?.MainView as XtraGrid.Views.Base.ColumnView;
+            counter.Text = view == null ? "" : string.Format(textStringFormat, view.FocusedRowHandle + 1, view.RowCount);
         }
 
         void Add(NavigatorButton b, string text)

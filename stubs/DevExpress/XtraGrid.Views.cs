@@ -178,7 +178,7 @@ namespace DevExpress.XtraGrid.Views.Base
                 try { cm.Position = i; } finally { syncing = false; }
             }
             FocusedRowChanged?.Invoke(this, new FocusedRowChangedEventArgs(prev, focused));
-            GridControl?.EmbeddedNavigator.Build();
+            GridControl?.EmbeddedNavigator.UpdateCounter();
         }
 
         public int RowCount => Rows.Count;
@@ -420,7 +420,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             finally { moving = false; }
             OnFocusMoved();
             g.Invalidate();
-            GridControl.EmbeddedNavigator.Build();
+            GridControl.EmbeddedNavigator.UpdateCounter();
         }
 
         internal override void OnFocusMoved()
