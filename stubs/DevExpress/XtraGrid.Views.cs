@@ -47,6 +47,7 @@ namespace DevExpress.XtraGrid.Views.Base
         public event FocusedRowChangedEventHandler FocusedRowChanged;
         public event CustomColumnDisplayTextEventHandler CustomColumnDisplayText;
         public event UnboundExpressionEditorEventHandler UnboundExpressionEditorCreated;
+        public event CustomColumnDataEventHandler CustomUnboundColumnData;
 
         internal List<GridColumn> VisibleColumns => Columns.Where(c => c.Order >= 0).OrderBy(c => c.Order).ToList();
         bool Locked => locks > 0 || (GridControl?.Locks ?? 0) > 0;
@@ -200,7 +201,8 @@ namespace DevExpress.XtraGrid.Views.Base
 
         internal object GetValue(object row, GridColumn column)
         {
-            if (column.UnboundType == UnboundColumnType.Bound || column.UnboundExpression.Length == 0) return Property(column.FieldName)?.GetValue(row);
+            if (column.UnboundType == UnboundColumnType.Bound) return Property(column.FieldName)?.GetValue(row);
+            if (column.UnboundExpression.Length == 0) return UnboundData(row, column, true, null);
             if (!(row is DataRowView v)) return null;
             try
             {
@@ -212,6 +214,13 @@ namespace DevExpress.XtraGrid.Views.Base
             catch (DataException) { return null; }
         }
 
+        object UnboundData(object row, GridColumn column, bool get, object value)
+        {
+            var e = new CustomColumnDataEventArgs(column, cm?.List.IndexOf(row) ?? -1, row, get, value);
+            CustomUnboundColumnData?.Invoke(this, e);
+            return e.Value;
+        }
+
         public object GetRowCellValue(int rowHandle, string fieldName)
             => !IsRow(rowHandle) ? null : Columns[fieldName] is GridColumn c ? GetValue(Rows[rowHandle], c) : Property(fieldName)?.GetValue(Rows[rowHandle]);
         public object GetRowCellValue(int rowHandle, GridColumn column) => IsRow(rowHandle) ? GetValue(Rows[rowHandle], column) : null;
@@ -221,6 +230,8 @@ namespace DevExpress.XtraGrid.Views.Base
         {
             if (!IsRow(rowHandle)) return;
             var row = Rows[rowHandle];
+            var c = Columns[fieldName];
+            if (c != null && c.UnboundType != UnboundColumnType.Bound) { UnboundData(row, c, false, value); Invalidate(); return; }
             var p = Property(fieldName);
             if (value == null || value is string s && s.Length == 0 && p?.PropertyType != typeof(string)) value = DBNull.Value;
             try
@@ -310,6 +321,20 @@ namespace DevExpress.XtraGrid.Views.Base
     }
 
     public delegate void UnboundExpressionEditorEventHandler(object sender, UnboundExpressionEditorEventArgs e);
+
+    public class CustomColumnDataEventArgs : EventArgs
+    {
+        public CustomColumnDataEventArgs(GridColumn column, int listSourceRowIndex, object row, bool isGetData, object value)
+        { Column = column; ListSourceRowIndex = listSourceRowIndex; Row = row; IsGetData = isGetData; Value = value; }
+        public GridColumn Column { get; }
+        public int ListSourceRowIndex { get; }
+        public object Row { get; }
+        public bool IsGetData { get; }
+        public bool IsSetData => !IsGetData;
+        public object Value { get; set; }
+    }
+
+    public delegate void CustomColumnDataEventHandler(object sender, CustomColumnDataEventArgs e);
 }
 
 namespace DevExpress.XtraGrid.Views.Grid
