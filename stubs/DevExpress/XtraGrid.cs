@@ -101,6 +101,12 @@ namespace DevExpress.XtraGrid
 
         protected override void OnBindingContextChanged(EventArgs e) { base.OnBindingContextChanged(e); Rebind(); }
 
+        protected override void OnControlAdded(ControlEventArgs e)
+        {
+            base.OnControlAdded(e);
+            if (e.Control != Grid && e.Control != Footer && e.Control != EmbeddedNavigator) e.Control.BringToFront();
+        }
+
         public void BeginUpdate() { Locks++; }
         public void EndUpdate() { if (--Locks <= 0) { Locks = 0; Rebind(); EmbeddedNavigator.Build(); } }
         public void BeginInit() { BeginUpdate(); }
