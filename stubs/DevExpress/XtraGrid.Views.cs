@@ -223,7 +223,6 @@ namespace DevExpress.XtraGrid.Views.Base
 
         public object GetRowCellValue(int rowHandle, string fieldName)
             => !IsRow(rowHandle) ? null : Columns[fieldName] is GridColumn c ? GetValue(Rows[rowHandle], c) : Property(fieldName)?.GetValue(Rows[rowHandle]);
-        public object GetRowCellValue(int rowHandle, GridColumn column) => IsRow(rowHandle) ? GetValue(Rows[rowHandle], column) : null;
         public object GetFocusedRowCellValue(string fieldName) => GetRowCellValue(focused, fieldName);
 
         public void SetRowCellValue(int rowHandle, string fieldName, object value)

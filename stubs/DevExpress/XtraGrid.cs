@@ -170,11 +170,7 @@ namespace DevExpress.XtraGrid
         public string GetDisplayText() => string.Format(string.IsNullOrEmpty(DisplayFormat) ? "{0}" : DisplayFormat, SummaryValue);
     }
 
-    public class GridColumnSummaryItem : GridSummaryItem
-    {
-        public GridColumnSummaryItem() { }
-        public GridColumnSummaryItem(SummaryItemType summaryType, string fieldName, string displayFormat) : base(summaryType, fieldName, displayFormat) { }
-    }
+    public class GridColumnSummaryItem : GridSummaryItem { }
 
     public class GridColumnSummaryItemCollection : Collection<GridSummaryItem>
     {
@@ -191,8 +187,7 @@ namespace DevExpress.XtraGrid.Columns
     {
         public ColumnFilterInfo() { }
         public ColumnFilterInfo(string filterString) : this(ColumnFilterType.Custom, filterString) { }
-        public ColumnFilterInfo(ColumnFilterType type, object value) { Type = type; FilterString = Convert.ToString(value); }
-        public ColumnFilterType Type { get; }
+        public ColumnFilterInfo(ColumnFilterType type, object value) { FilterString = Convert.ToString(value); }
         public string FilterString { get; } = "";
     }
 
@@ -386,7 +381,6 @@ namespace DevExpress.XtraGrid.Registrator
 {
     public class GridInfoRegistrator
     {
-        public virtual string ViewName => "GridView";
         public virtual BaseView CreateView(GridControl grid) => new GridView { GridControl = grid };
     }
 }
