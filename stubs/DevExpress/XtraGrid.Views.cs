@@ -433,13 +433,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             try
             {
                 g.RowCount = g.ColumnCount > 0 ? Rows.Count : 0;
-                if (CalcRowHeight != null)
-                    for (int h = 0; h < g.RowCount; h++)
-                    {
-                        var e = new RowHeightEventArgs(h, g.RowTemplate.Height);
-                        CalcRowHeight(this, e);
-                        if (e.RowHeight > 0) g.Rows[h].Height = e.RowHeight;
-                    }
+                RowHeights();
             }
             finally { moving = false; }
             OnFocusMoved();
@@ -456,9 +450,25 @@ namespace DevExpress.XtraGrid.Views.Grid
             finally { moving = false; }
         }
 
+        void RowHeights()
+        {
+            var g = Grid;
+            if (CalcRowHeight != null)
+                for (int h = 0; h < g.RowCount; h++)
+                {
+                    var e = new RowHeightEventArgs(h, g.RowTemplate.Height);
+                    CalcRowHeight(this, e);
+                    g.Rows[h].Height = e.RowHeight > 0 ? e.RowHeight : g.RowTemplate.Height;
+                }
+        }
+
         internal override void Invalidate() { Grid?.Invalidate(); }
         internal void CurrentCellChanged() { var g = Grid; if (!moving && g?.CurrentCell != null) FocusedRowHandle = g.CurrentCell.RowIndex; }
-        internal void RaiseMouse(int kind, MouseEventArgs e) { (kind == 0 ? MouseDown : kind == 1 ? MouseUp : MouseMove)?.Invoke(this, e); }
+        internal void RaiseMouse(int kind, MouseEventArgs e)
+        {
+            (kind == 0 ? MouseDown : kind == 1 ? MouseUp : MouseMove)?.Invoke(this, e);
+            if (kind == 1) RowHeights();
+        }
         internal void RaiseDoubleClick(EventArgs e) { DoubleClick?.Invoke(this, e); }
 
         internal void CellValueNeeded(DataGridViewCellValueEventArgs e)
