@@ -60,9 +60,8 @@ namespace DevExpress.XtraGrid.Views.Base
         public void BeginInit() { BeginUpdate(); }
         public void EndInit() { EndUpdate(); }
 
-        internal void Bind()
+        internal void Bind(CurrencyManager m)
         {
-            var m = GridControl?.Manager;
             if (m != cm)
             {
                 if (list != null) list.ListChanged -= OnListChanged;

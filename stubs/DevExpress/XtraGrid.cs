@@ -81,6 +81,7 @@ namespace DevExpress.XtraGrid
             get => mainView;
             set
             {
+                (mainView as ColumnView)?.Bind(null);
                 mainView = value;
                 if (value != null && value.GridControl != this) value.GridControl = this;
                 Rebind();
@@ -97,7 +98,7 @@ namespace DevExpress.XtraGrid
             }
         }
 
-        internal void Rebind() { if (Locks == 0) (mainView as ColumnView)?.Bind(); }
+        internal void Rebind() { if (Locks == 0) (mainView as ColumnView)?.Bind(Manager); }
 
         protected override void OnBindingContextChanged(EventArgs e) { base.OnBindingContextChanged(e); Rebind(); }
 
