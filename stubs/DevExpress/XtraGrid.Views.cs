@@ -50,7 +50,7 @@ namespace DevExpress.XtraGrid.Views.Base
         public event CustomColumnDataEventHandler CustomUnboundColumnData;
 
         internal List<GridColumn> VisibleColumns => Columns.Where(c => c.Order >= 0).OrderBy(c => c.Order).ToList();
-        bool Locked => locks > 0 || (GridControl?.Locks ?? 0) > 0;
+        internal bool Locked => locks > 0 || (GridControl?.Locks ?? 0) > 0;
         internal bool IsRow(int rowHandle) => rowHandle >= 0 && rowHandle < Rows.Count;
 
         public void BeginUpdate() { locks++; }

@@ -269,7 +269,11 @@ namespace DevExpress.XtraGrid.Columns
             set
             {
                 if (value >= 0 && View != null)
-                    foreach (var c in View.Columns) if (c != this && c.visibleIndex >= value) c.visibleIndex = c.VisibleIndex + 1;
+                {
+                    int i = 0;
+                    if (!View.Locked) foreach (var c in View.VisibleColumns) c.visibleIndex = i++;
+                    foreach (var c in View.Columns) if (c != this && c.visibleIndex >= value && c.visibleIndex < int.MaxValue) c.visibleIndex++;
+                }
                 visibleIndex = value < 0 ? -1 : value;
                 Changed();
             }
