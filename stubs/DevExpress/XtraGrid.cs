@@ -122,8 +122,8 @@ namespace DevExpress.XtraGrid
             switch (type)
             {
                 case NavigatorButtonType.First: v.FocusedRowHandle = 0; break;
-                case NavigatorButtonType.PrevPage: v.FocusedRowHandle = Math.Max(0, h - page); break;
-                case NavigatorButtonType.Prev: v.FocusedRowHandle = Math.Max(0, h - 1); break;
+                case NavigatorButtonType.PrevPage: v.FocusedRowHandle = h - page; break;
+                case NavigatorButtonType.Prev: v.FocusedRowHandle = h - 1; break;
                 case NavigatorButtonType.Next: v.FocusedRowHandle = h + 1; break;
                 case NavigatorButtonType.NextPage: v.FocusedRowHandle = h + page; break;
                 case NavigatorButtonType.Last: v.FocusedRowHandle = v.RowCount - 1; break;
