@@ -24,7 +24,7 @@ namespace DevExpress.XtraGrid
     public enum ColumnGroupInterval { Default, Value, Date, DateMonth, DateYear, DateRange, Alphabetical, DisplayText }
     public enum ColumnSortMode { Default, Value, DisplayText, Custom }
 
-    public class GridControl : Control, ISupportInitialize
+    public partial class GridControl : Control, ISupportInitialize
     {
         public const int InvalidRowHandle = int.MinValue;
         BaseView mainView;
