@@ -43,18 +43,17 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=""D:\CONTROLE DE RONDE\AcurGua"& _ 
-            "rd\db.mdb""")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\db.mdb")>  _
         Public ReadOnly Property conn() As String
             Get
-                Return CType(Me("conn"),String)
+                ' The database the user chose (connection dialog, config.ini) is read by every job.
+                Return Me.Conn_User
             End Get
         End Property
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=""D:\CONTROLE DE RONDE\AcurGua"& _ 
-            "rd\TaltaTix\db.mdb""")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\db.mdb")>  _
         Public Property Conn_User() As String
             Get
                 Return CType(Me("Conn_User"),String)
@@ -75,21 +74,113 @@ Namespace My
                 Me("SkinName") = value
             End Set
         End Property
-    End Class
-End Namespace
 
-Namespace My
-    
-    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
-     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
-    Friend Module MySettingsProperty
-        
-        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
-        Friend ReadOnly Property Settings() As Global.My.MySettings
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property port() As String
             Get
-                Return Global.My.MySettings.Default
+                Return CType(Me("port"),String)
             End Get
+            Set
+                Me("port") = value
+            End Set
         End Property
-    End Module
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property UserId() As Integer
+            Get
+                Return CType(Me("UserId"),Integer)
+            End Get
+            Set
+                Me("UserId") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property IsBoss() As Boolean
+            Get
+                Return CType(Me("IsBoss"),Boolean)
+            End Get
+            Set
+                Me("IsBoss") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("30")>  _
+        Public Property lic_eval() As Integer
+            Get
+                Return CType(Me("lic_eval"),Integer)
+            End Get
+            Set
+                Me("lic_eval") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property lic_serial() As String
+            Get
+                Return CType(Me("lic_serial"),String)
+            End Get
+            Set
+                Me("lic_serial") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property lic_company() As String
+            Get
+                Return CType(Me("lic_company"),String)
+            End Get
+            Set
+                Me("lic_company") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property is_actv() As Boolean
+            Get
+                Return CType(Me("is_actv"),Boolean)
+            End Get
+            Set
+                Me("is_actv") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property is_created() As Boolean
+            Get
+                Return CType(Me("is_created"),Boolean)
+            End Get
+            Set
+                Me("is_created") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("10")>  _
+        Public Property nbre_tags_evts() As Integer
+            Get
+                Return CType(Me("nbre_tags_evts"),Integer)
+            End Get
+            Set
+                Me("nbre_tags_evts") = value
+            End Set
+        End Property
+    End Class
 End Namespace

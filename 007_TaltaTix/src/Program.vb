@@ -71,7 +71,7 @@ Friend Class Program
       My.Settings.Save()
       If CRDal.AppClass.ConnIsOk(CnBuilder2.ConnectionString) Then
 
-        If AppClass.ConnIsOk() Then
+        If CRDal.AppClass.ConnIsOk() Then
           Dim frm_user As New frm_users
           If frm_user.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             Dim ID As Int32 = CType(frm_user.ed_u_id.EditValue, Int32)

@@ -16,6 +16,19 @@ Public Class AppClass
     End Function
 
     ''' <summary>
+    ''' Takes the given connection (config.ini's) when it opens. Otherwise it shows the connection
+    ''' dialog and returns whether a new connection was accepted.
+    ''' </summary>
+    Public Shared Function ConnIsOk(ByVal cs As String) As Boolean
+        If xValidation.xTestOleDbConnection(cs, False, False) Then
+            SetConnectionString(cs)
+            Return True
+        Else
+            Return ChangeConn()
+        End If
+    End Function
+
+    ''' <summary>
     ''' Keeps user settings and config.ini in step. Both hold the same string, and settings are
     ''' saved right away.
     ''' </summary>

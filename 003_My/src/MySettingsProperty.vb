@@ -1,0 +1,18 @@
+' The My.Settings accessor. Compiled here and, as a linked file, into each project that reads
+' My.Settings (CRDal, MacOper, TaltaTix): there My is the project's own namespace, whose Settings
+' hands on to the one MySettings of this assembly.
+Namespace My
+    
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+    Friend Module MySettingsProperty
+        
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+        Friend ReadOnly Property Settings() As Global.My.MySettings
+            Get
+                Return Global.My.MySettings.Default
+            End Get
+        End Property
+    End Module
+End Namespace
