@@ -2,6 +2,7 @@ Imports System.IO
 Imports Xunit
 
 ''' <summary>The database connection the user chooses: kept in config.ini and in the settings.</summary>
+<Collection("The program's settings")>
 Public Class DatabaseTests
 
     <Fact>

@@ -154,21 +154,24 @@ Namespace ds_empsTableAdapters
             tableMapping.ColumnMappings.Add("e_fname", "e_fname")
             tableMapping.ColumnMappings.Add("e_activ", "e_activ")
             tableMapping.ColumnMappings.Add("e_tag", "e_tag")
+            tableMapping.ColumnMappings.Add("e_photo", "e_photo")
             Me._adapter.TableMappings.Add(tableMapping)
-            Me._adapter.InsertCommand = New OleDbCommand("INSERT INTO emps (d_id, e_mat, e_lname, e_fname, e_activ, e_tag) VALUES (?, ?, ?, ?, ?, ?)", Me.Connection)
+            Me._adapter.InsertCommand = New OleDbCommand("INSERT INTO emps (d_id, e_mat, e_lname, e_fname, e_activ, e_tag, e_photo) VALUES (?, ?, ?, ?, ?, ?, ?)", Me.Connection)
             Me._adapter.InsertCommand.Parameters.Add("d_id", OleDbType.[Integer], 0, "d_id")
             Me._adapter.InsertCommand.Parameters.Add("e_mat", OleDbType.[Integer], 0, "e_mat")
             Me._adapter.InsertCommand.Parameters.Add("e_lname", OleDbType.WChar, 0, "e_lname")
             Me._adapter.InsertCommand.Parameters.Add("e_fname", OleDbType.WChar, 0, "e_fname")
             Me._adapter.InsertCommand.Parameters.Add("e_activ", OleDbType.[Integer], 0, "e_activ")
             Me._adapter.InsertCommand.Parameters.Add("e_tag", OleDbType.WChar, 0, "e_tag")
-            Me._adapter.UpdateCommand = New OleDbCommand("UPDATE emps SET d_id = ?, e_mat = ?, e_lname = ?, e_fname = ?, e_activ = ?, e_tag = ? WHERE (e_id = ?)", Me.Connection)
+            Me._adapter.InsertCommand.Parameters.Add("e_photo", OleDbType.LongVarBinary, 0, "e_photo")
+            Me._adapter.UpdateCommand = New OleDbCommand("UPDATE emps SET d_id = ?, e_mat = ?, e_lname = ?, e_fname = ?, e_activ = ?, e_tag = ?, e_photo = ? WHERE (e_id = ?)", Me.Connection)
             Me._adapter.UpdateCommand.Parameters.Add("d_id", OleDbType.[Integer], 0, "d_id")
             Me._adapter.UpdateCommand.Parameters.Add("e_mat", OleDbType.[Integer], 0, "e_mat")
             Me._adapter.UpdateCommand.Parameters.Add("e_lname", OleDbType.WChar, 0, "e_lname")
             Me._adapter.UpdateCommand.Parameters.Add("e_fname", OleDbType.WChar, 0, "e_fname")
             Me._adapter.UpdateCommand.Parameters.Add("e_activ", OleDbType.[Integer], 0, "e_activ")
             Me._adapter.UpdateCommand.Parameters.Add("e_tag", OleDbType.WChar, 0, "e_tag")
+            Me._adapter.UpdateCommand.Parameters.Add("e_photo", OleDbType.LongVarBinary, 0, "e_photo")
             Me._adapter.UpdateCommand.Parameters.Add("Original_e_id", OleDbType.[Integer], 0, "e_id").SourceVersion = Global.System.Data.DataRowVersion.Original
         End Sub
 
@@ -178,7 +181,7 @@ Namespace ds_empsTableAdapters
 
         Private Sub InitCommandCollection()
             Me._commandCollection = New OleDbCommand(7) {}
-            Me._commandCollection(0) = New OleDbCommand("SELECT e_id, d_id, e_mat, e_lname, e_fname, e_activ, e_tag FROM emps", Me.Connection)
+            Me._commandCollection(0) = New OleDbCommand("SELECT e_id, d_id, e_mat, e_lname, e_fname, e_activ, e_tag, e_photo FROM emps", Me.Connection)
             Me._commandCollection(1) = New OleDbCommand("DELETE FROM emps WHERE (e_id = ?)", Me.Connection)
             Me._commandCollection(1).Parameters.Add("e_id", OleDbType.[Integer], 0, "e_id")
             Me._commandCollection(2) = New OleDbCommand("SELECT e_mat FROM emps WHERE (e_mat = ?)", Me.Connection)

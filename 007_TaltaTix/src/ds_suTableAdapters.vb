@@ -332,7 +332,7 @@ Namespace ds_suTableAdapters
         Public Overridable Overloads Function GetDataById(ByVal u_id As Integer) As Global.TaltaTix.ds_su.syrevan_userDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(2)
             Me.Adapter.SelectCommand.Parameters(0).Value = u_id
-            Dim dataTable As New Global.TaltaTix.ds_su.syrevan_userDataTable()
+            Dim dataTable As New Global.TaltaTix.ds_su.syrevan_userDataTable(True)
             Me.Adapter.Fill(dataTable)
             Return dataTable
         End Function
