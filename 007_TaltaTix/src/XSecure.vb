@@ -8,7 +8,7 @@ Imports LogicNP.CryptoLicensing
 ''' LicDir\LicFN in the user's application data). The state goes to My.Settings.lic_eval: -1
 ''' registered, else the days left. No licence server can be reached: the online check refuses.
 ''' </summary>
-Public Class XSecure
+Partial Public Class XSecure
     Private ReadOnly _registred As Boolean
     Private ReadOnly _days As Integer
     Private ReadOnly _version_ok As Boolean
@@ -22,8 +22,8 @@ Public Class XSecure
         My.Settings.lic_eval = If(_registred, -1, _days)
     End Sub
 
-    ''' <summary>This machine, which an activation code and a registration are bound to.</summary>
-    Public Shared ReadOnly Property PcId As String = String.Concat(Security.Cryptography.MD5.Create.ComputeHash(
+    ''' <summary>This machine: its activation code, which a serial is checked against.</summary>
+    Public ReadOnly Property PcId As String = String.Concat(Security.Cryptography.MD5.Create.ComputeHash(
         Text.Encoding.UTF8.GetBytes(Environment.MachineName)).Take(8).Select(Function(b) b.ToString("X2")))
 
     Public ReadOnly Property canRun As Boolean
@@ -46,8 +46,30 @@ Public Class XSecure
         Return False
     End Function
 
+    ''' <summary>
+    ''' The serial that goes with an activation code. Serials are made by the maker's key generator,
+    ''' which is no part of the program: none is made here, so no serial typed or loaded matches.
+    ''' </summary>
+    Public Function GetSerial(ByVal act_code As String) As String
+        Return ""
+    End Function
+
+    ''' <summary>As GetSerial, for one module of the program.</summary>
+    Public Function GetModuleSerial(ByVal mdl As Integer, ByVal act_code As String) As String
+        Return GetSerial(act_code)
+    End Function
+
+    ''' <summary>An activation file's text (base64 AES, the key and IV drawn from key).</summary>
+    Public Function AES_Decrypt(ByVal cypher As String, ByVal key As String) As String
+        Dim k = Text.Encoding.UTF8.GetBytes(key), b = Convert.FromBase64String(cypher)
+        Using aes = Security.Cryptography.Aes.Create()
+            Return Text.Encoding.UTF8.GetString(aes.CreateDecryptor(Security.Cryptography.SHA256.Create.ComputeHash(k),
+                Security.Cryptography.MD5.Create.ComputeHash(k)).TransformFinalBlock(b, 0, b.Length))
+        End Using
+    End Function
+
     ''' <summary>The date of the first run, written on that run.</summary>
-    Private Shared Function FirstRun() As Date
+    Private Function FirstRun() As Date
         Dim fn = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), XLicGenInfo.LicDir, XLicGenInfo.LicFN)
         Dim ds As New ds_serial
         If File.Exists(fn) Then ds.ReadXml(fn)
