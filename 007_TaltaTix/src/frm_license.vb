@@ -13,6 +13,8 @@ Public Class frm_license
     Private _mail_request_path As String
     Private _mail_valid_path As String
     Private _soft_tm As String = "elrofen"
+    ' The licence server, from config.ini; by default this machine, where none answers.
+    Private _lic_server As String = GetIniConfigValue("LicServer", "Options", "ftp://localhost/www/BelreMex 1.5/")
 
     Public Enum UseTypeEnum
         FirstTime = 1
@@ -199,7 +201,7 @@ Public Class frm_license
 
     Public Function GetOnlineLicence() As Boolean
 
-        Dim ftp_req = CType(Net.WebRequest.Create("ftp://ftp.elrofen.example/www/BelreMex 1.5/Validated/"), System.Net.FtpWebRequest)
+        Dim ftp_req = CType(Net.WebRequest.Create(_lic_server & "Validated/"), System.Net.FtpWebRequest)
         ftp_req.Credentials = New System.Net.NetworkCredential("<FTP_USER>", "<FTP_PASSWORD>")
         ftp_req.Method = System.Net.WebRequestMethods.Ftp.ListDirectory
         Dim SACLa_iv As New Guid("00000000-0000-0000-0000-000000000002")
@@ -218,7 +220,7 @@ Public Class frm_license
             If find <> "" Then
                 SplashScreenManager.ShowForm(GetType(WaitForm1))
 
-                Dim ftp_req_file = CType(Net.WebRequest.Create(String.Format("ftp://ftp.elrofen.example/www/BelreMex 1.5/Validated/{0}", find)), System.Net.FtpWebRequest)
+                Dim ftp_req_file = CType(Net.WebRequest.Create(String.Format(_lic_server & "Validated/{0}", find)), System.Net.FtpWebRequest)
 
                 ftp_req_file.Credentials = ftp_req.Credentials
                 ftp_req_file.KeepAlive = True
@@ -277,7 +279,7 @@ Public Class frm_license
                 Try
                     SplashScreenManager.ShowForm(GetType(WaitForm1))
 
-                    Dim ftp_req_file = CType(Net.WebRequest.Create(XString.xFormat("ftp://ftp.elrofen.example/www/BelreMex 1.5/Licences/{0}.lic", _XSecure.PcId)), System.Net.FtpWebRequest)
+                    Dim ftp_req_file = CType(Net.WebRequest.Create(XString.xFormat(_lic_server & "Licences/{0}.lic", _XSecure.PcId)), System.Net.FtpWebRequest)
 
                     ftp_req_file.Credentials = New System.Net.NetworkCredential("<FTP_USER>", "<FTP_PASSWORD>")
                     ftp_req_file.Method = System.Net.WebRequestMethods.Ftp.UploadFile
