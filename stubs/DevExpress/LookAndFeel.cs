@@ -18,7 +18,7 @@ namespace DevExpress.LookAndFeel
 
     /// <summary>The look of a control: a skin name and style, inherited from a parent
     /// (the default look and feel) unless set on the control itself.</summary>
-    public class UserLookAndFeel
+    public class UserLookAndFeel : DevExpress.Skins.ISkinProvider
     {
         public static UserLookAndFeel Default { get; } = new UserLookAndFeel();
         string skinName;

@@ -76,8 +76,15 @@ namespace DevExpress.XtraEditors
         Control editorControl;
 
         public BaseEdit() : this(new RepositoryItem()) { }
+        /// <summary>Without settings given, those named RepositoryItem(EditorTypeName) where the
+        /// editor class is are taken, else CreateDefaultRepositoryItem's.</summary>
         protected BaseEdit(RepositoryItem properties)
         {
+            if (properties == null)
+            {
+                var t = GetType().Assembly.GetType("DevExpress.XtraEditors.Repository.RepositoryItem" + EditorTypeName);
+                properties = t != null ? (RepositoryItem)Activator.CreateInstance(t) : CreateDefaultRepositoryItem();
+            }
             this.properties = properties;
             properties.OwnerEdit = this;
             properties.PropertiesChanged += (s, e) => OnPropertiesChanged();
@@ -86,7 +93,8 @@ namespace DevExpress.XtraEditors
 
         [Browsable(false)]
         public RepositoryItem Properties => properties;
-        public virtual string EditorTypeName => properties.EditorTypeName;
+        public virtual string EditorTypeName => properties?.EditorTypeName ?? "BaseEdit";
+        protected virtual RepositoryItem CreateDefaultRepositoryItem() => new RepositoryItem();
 
         /// <summary>The WinForms control that shows the value.</summary>
         protected Control EditorControl => editorControl;
@@ -993,31 +1001,93 @@ namespace DevExpress.XtraEditors
         public TrackBarControl() : this(new RepositoryItemTrackBar()) { }
         protected TrackBarControl(RepositoryItemTrackBar properties) : base(properties)
         {
-            SetEditorControl(new TrackBar());
-            Track.ValueChanged += (s, e) => { if (!IsUpdating) OnEditorValueChanged(Track.Value); };
+            SetEditorControl(CreateTrack());
+            if (EditorControl is TrackBar t) t.ValueChanged += (s, e) => { if (!IsUpdating) OnEditorValueChanged(t.Value); };
+            OnPropertiesChanged();
         }
         public new RepositoryItemTrackBar Properties => (RepositoryItemTrackBar)base.Properties;
-        protected TrackBar Track => (TrackBar)EditorControl;
+        protected virtual Control CreateTrack() => new TrackBar();
         public int Value { get => EditValue == null ? 0 : Convert.ToInt32(EditValue); set => EditValue = value; }
 
         protected override void ShowValue(object value)
         {
-            if (value is int v) Track.Value = Math.Max(Track.Minimum, Math.Min(Track.Maximum, v));
+            if (EditorControl is TrackBar t && value is int v) t.Value = Math.Max(t.Minimum, Math.Min(t.Maximum, v));
         }
 
         protected override void OnPropertiesChanged()
         {
-            if (Track != null) { Track.Minimum = Properties.Minimum; Track.Maximum = Math.Max(Properties.Minimum, Properties.Maximum); }
+            if (EditorControl is TrackBar t)
+            {
+                t.Minimum = Properties.Minimum; t.Maximum = Math.Max(Properties.Minimum, Properties.Maximum);
+                t.TickFrequency = Math.Max(1, Properties.TickFrequency);
+            }
             base.OnPropertiesChanged();
         }
     }
 
+    /// <summary>A track bar with two thumbs; EditValue is the chosen TrackBarRange. It is drawn by
+    /// the painter of its view info (a subclass finds its own view info by its editor name).</summary>
     public class RangeTrackBarControl : TrackBarControl
     {
-        public RangeTrackBarControl() : base(new RepositoryItemRangeTrackBar()) { }
+        int dragging = -1;
+        public RangeTrackBarControl() : base(null) { }
         public new RepositoryItemRangeTrackBar Properties => (RepositoryItemRangeTrackBar)base.Properties;
-        public new TrackBarRange Value { get => EditValue is TrackBarRange r ? r : default(TrackBarRange); set => EditValue = value; }
-        protected override void ShowValue(object value) { }
+        public override string EditorTypeName => "RangeTrackBarControl";
+        public new TrackBarRange Value { get => EditValue is TrackBarRange r ? r : new TrackBarRange(Properties.Minimum, Properties.Minimum); set => EditValue = value; }
+        protected override RepositoryItem CreateDefaultRepositoryItem() => new RepositoryItemRangeTrackBar();
+
+        protected override Control CreateTrack()
+        {
+            var c = new DoubleBufferedControl();
+            c.Paint += (s, e) => PaintTrack(e.Graphics);
+            c.MouseDown += (s, e) => { dragging = NearestThumb(e.X); Drag(e.X); };
+            c.MouseMove += (s, e) => { if (e.Button == MouseButtons.Left) Drag(e.X); };
+            c.MouseUp += (s, e) => dragging = -1;
+            return c;
+        }
+
+        /// <summary>The view info of the editor's kind: ViewInfo.(EditorTypeName)ViewInfo where the
+        /// editor class is, else RangeTrackBarViewInfo.</summary>
+        ViewInfo.RangeTrackBarViewInfo CreateViewInfo()
+        {
+            var t = GetType().Assembly.GetType("DevExpress.XtraEditors.ViewInfo." + EditorTypeName + "ViewInfo");
+            var vi = t != null && typeof(ViewInfo.RangeTrackBarViewInfo).IsAssignableFrom(t)
+                ? (ViewInfo.RangeTrackBarViewInfo)Activator.CreateInstance(t, base.Properties)
+                : new ViewInfo.RangeTrackBarViewInfo(base.Properties);
+            vi.Bounds = EditorControl.ClientRectangle;
+            vi.Value = Value;
+            return vi;
+        }
+
+        void PaintTrack(Graphics g)
+        {
+            var vi = CreateViewInfo();
+            using (var cache = new Utils.Drawing.GraphicsCache(g))
+                vi.GetTrackPainter().DrawObject(new Drawing.TrackBarObjectInfoArgs(cache, vi, Properties.Appearance) { Bounds = vi.Bounds });
+        }
+
+        int NearestThumb(int x)
+        {
+            var vi = CreateViewInfo();
+            return Math.Abs(x - vi.MinThumbPos.X) <= Math.Abs(x - vi.MaxThumbPos.X) ? 0 : 1;
+        }
+
+        void Drag(int x)
+        {
+            if (dragging < 0) return;
+            var v = CreateViewInfo().ValueAt(x);
+            var r = Value;
+            r = dragging == 0 ? new TrackBarRange(Math.Min(v, r.Maximum), r.Maximum) : new TrackBarRange(r.Minimum, Math.Max(v, r.Minimum));
+            if (!r.Equals(Value)) OnEditorValueChanged(r);
+            EditorControl.Invalidate();
+        }
+
+        protected override void ShowValue(object value) { EditorControl?.Invalidate(); }
+
+        class DoubleBufferedControl : Control
+        {
+            public DoubleBufferedControl() { DoubleBuffered = true; SetStyle(ControlStyles.ResizeRedraw, true); }
+        }
     }
 
     public class SimpleButton : Button, ISupportLookAndFeel
