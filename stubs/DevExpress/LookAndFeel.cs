@@ -8,47 +8,34 @@ using DevExpress.Utils.Drawing;
 
 namespace DevExpress.LookAndFeel
 {
-    public enum LookAndFeelStyle { Flat, UltraFlat, Style3D, Office2003, WindowsXP, Skin }
-
     public interface ISupportLookAndFeel
     {
         UserLookAndFeel LookAndFeel { get; }
-        bool IgnoreChildren { get; }
     }
 
-    /// <summary>The look of a control: a skin name and style, inherited from a parent
+    /// <summary>The look of a control: a skin name, inherited from a parent
     /// (the default look and feel) unless set on the control itself.</summary>
     public class UserLookAndFeel : DevExpress.Skins.ISkinProvider
     {
         public static UserLookAndFeel Default { get; } = new UserLookAndFeel();
         string skinName;
-        LookAndFeelStyle style = LookAndFeelStyle.Skin;
-        public event EventHandler StyleChanged;
 
         public UserLookAndFeel ParentLookAndFeel { get; set; }
         public bool UseDefaultLookAndFeel { get; set; } = true;
-        public bool UseWindowsXPTheme { get; set; }
 
         public string SkinName
         {
             get => skinName ?? DevExpress.Skins.SkinManager.DefaultSkinName;
-            set { skinName = value; if (this != Default) UseDefaultLookAndFeel = false; OnStyleChanged(); }
+            set { skinName = value; if (this != Default) UseDefaultLookAndFeel = false; }
         }
 
-        public LookAndFeelStyle Style
-        {
-            get => style;
-            set { style = value; if (this != Default) UseDefaultLookAndFeel = false; OnStyleChanged(); }
-        }
-
-        public void SetSkinStyle(string skinName) { Style = LookAndFeelStyle.Skin; SkinName = skinName; }
+        public void SetSkinStyle(string skinName) { SkinName = skinName; }
 
         public void Assign(UserLookAndFeel source)
         {
             if (source == null) return;
-            skinName = source.skinName; style = source.style;
-            UseDefaultLookAndFeel = source.UseDefaultLookAndFeel; UseWindowsXPTheme = source.UseWindowsXPTheme;
-            OnStyleChanged();
+            skinName = source.skinName;
+            UseDefaultLookAndFeel = source.UseDefaultLookAndFeel;
         }
 
         /// <summary>The look and feel that is in effect: this one, its parent's or the default one.</summary>
@@ -56,10 +43,7 @@ namespace DevExpress.LookAndFeel
             => !UseDefaultLookAndFeel || this == Default ? this : (ParentLookAndFeel ?? Default).ActiveLookAndFeel;
 
         public string ActiveSkinName => ActiveLookAndFeel.SkinName;
-        public LookAndFeelStyle ActiveStyle => ActiveLookAndFeel.Style;
         public BaseLookAndFeelPainters Painter { get; } = new BaseLookAndFeelPainters();
-
-        protected virtual void OnStyleChanged() { StyleChanged?.Invoke(this, EventArgs.Empty); }
     }
 
     /// <summary>The component a form sets its default skin on: it is UserLookAndFeel.Default.</summary>

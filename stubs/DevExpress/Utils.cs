@@ -11,9 +11,6 @@ namespace DevExpress.Utils
 {
     public enum DefaultBoolean { True, False, Default }
     public enum HorzAlignment { Default, Near, Center, Far }
-    public enum VertAlignment { Default, Top, Center, Bottom }
-    public enum WordWrap { Default, NoWrap, Wrap }
-    public enum Trimming { Default, None, Character, Word, EllipsisCharacter, EllipsisWord, EllipsisPath }
     public enum FormatType { None, Numeric, DateTime, Custom }
     public enum Locations { Default, Top, Bottom, Left, Right }
     public enum EditorShowMode { Default, MouseDown, MouseUp, Click, MouseDownFocused }
@@ -41,7 +38,6 @@ namespace DevExpress.Utils
         public bool UseFont { get; set; }
         public bool UseForeColor { get; set; }
         public bool UseBackColor { get; set; }
-        public bool UseBorderColor { get; set; }
         public bool UseTextOptions { get; set; }
         public bool UseImage { get; set; }
     }
@@ -49,9 +45,6 @@ namespace DevExpress.Utils
     public class TextOptions
     {
         public HorzAlignment HAlignment { get; set; }
-        public VertAlignment VAlignment { get; set; }
-        public WordWrap WordWrap { get; set; }
-        public Trimming Trimming { get; set; }
     }
 
     /// <summary>Colours, font and text options of a painted element.</summary>
@@ -65,8 +58,6 @@ namespace DevExpress.Utils
         public Font Font { get => font ?? Control.DefaultFont; set { font = value; Options.UseFont = value != null; OnChanged(); } }
         public Color ForeColor { get => foreColor; set { foreColor = value; Options.UseForeColor = !value.IsEmpty; OnChanged(); } }
         public Color BackColor { get => backColor; set { backColor = value; Options.UseBackColor = !value.IsEmpty; OnChanged(); } }
-        public Color BackColor2 { get; set; }
-        public Color BorderColor { get; set; }
         public LinearGradientMode GradientMode { get; set; }
         public Image Image { get; set; }
 
@@ -77,9 +68,7 @@ namespace DevExpress.Utils
             var sf = new StringFormat();
             sf.Alignment = TextOptions.HAlignment == HorzAlignment.Center ? StringAlignment.Center
                 : TextOptions.HAlignment == HorzAlignment.Far ? StringAlignment.Far : StringAlignment.Near;
-            sf.LineAlignment = TextOptions.VAlignment == VertAlignment.Top ? StringAlignment.Near
-                : TextOptions.VAlignment == VertAlignment.Bottom ? StringAlignment.Far : StringAlignment.Center;
-            if (TextOptions.WordWrap != WordWrap.Wrap) sf.FormatFlags |= StringFormatFlags.NoWrap;
+            sf.LineAlignment = StringAlignment.Center;
             return sf;
         }
 
@@ -151,7 +140,6 @@ namespace DevExpress.Utils
         public ImageCollection(IContainer container) : this() { container?.Add(this); }
         public ImageList ImageList { get; } = new ImageList { ColorDepth = ColorDepth.Depth32Bit };
         public Images Images { get; }
-        public Size ImageSize { get => ImageList.ImageSize; set => ImageList.ImageSize = value; }
         public ImageCollectionStreamer ImageStream
         {
             get { var l = new List<Image>(); for (int i = 0; i < Images.Count; i++) l.Add(Images[i]); return new ImageCollectionStreamer(l); }
@@ -164,7 +152,6 @@ namespace DevExpress.Utils
     public class DXMouseEventArgs : MouseEventArgs
     {
         public DXMouseEventArgs(MouseButtons buttons, int clicks, int x, int y, int delta) : base(buttons, clicks, x, y, delta) { }
-        public bool Handled { get; set; }
         /// <summary>The mouse arguments of an event, or the mouse position over the control.</summary>
         public static DXMouseEventArgs GetMouseArgs(Control control, EventArgs e)
         {
@@ -189,13 +176,12 @@ namespace DevExpress.Utils.Menu
         public object Tag { get; set; }
         public bool BeginGroup { get; set; }
         public bool Enabled { get; set; } = true;
-        public bool Visible { get; set; } = true;
         public event EventHandler Click;
         public void PerformClick() { Click?.Invoke(this, EventArgs.Empty); }
 
         public virtual ToolStripItem CreateToolStripItem()
         {
-            var t = new ToolStripMenuItem(Caption, Image) { Enabled = Enabled, Visible = Visible, Tag = this };
+            var t = new ToolStripMenuItem(Caption, Image) { Enabled = Enabled, Tag = this };
             t.Click += (s, e) => PerformClick();
             return t;
         }
@@ -208,8 +194,6 @@ namespace DevExpress.Utils.Menu
         public DXSubMenuItem() { }
         public DXSubMenuItem(string caption) : base(caption) { }
         public DXMenuItemCollection Items { get; } = new DXMenuItemCollection();
-        public event EventHandler BeforePopup;
-        protected void OnBeforePopup() { BeforePopup?.Invoke(this, EventArgs.Empty); }
 
         public override ToolStripItem CreateToolStripItem()
         {
@@ -233,7 +217,6 @@ namespace DevExpress.Utils.Menu
 
         public ContextMenuStrip CreateContextMenu()
         {
-            OnBeforePopup();
             var m = new ContextMenuStrip();
             foreach (var i in Items) AddTo(m.Items, i);
             return m;

@@ -52,7 +52,6 @@ namespace DevExpress.XtraEditors.Controls
         public string ToolTip { get; set; }
         public SuperToolTip SuperTip { get; set; }
         public object Tag { get; set; }
-        public int Index => Collection == null ? -1 : Collection.IndexOf(this);
         internal EditorButtonCollection Collection { get; set; }
 
         /// <summary>The text drawn on the button for its kind.</summary>
@@ -84,11 +83,6 @@ namespace DevExpress.XtraEditors.Controls
     {
         public event EventHandler CollectionChanged;
         public void AddRange(EditorButton[] buttons) { foreach (var b in buttons) Add(b); }
-        public EditorButton VisibleButton(int index)
-        {
-            foreach (var b in this) if (b.Visible && index-- == 0) return b;
-            return null;
-        }
         protected override void InsertItem(int index, EditorButton item) { item.Collection = this; base.InsertItem(index, item); OnChanged(); }
         protected override void SetItem(int index, EditorButton item) { item.Collection = this; base.SetItem(index, item); OnChanged(); }
         protected override void RemoveItem(int index) { this[index].Collection = null; base.RemoveItem(index); OnChanged(); }

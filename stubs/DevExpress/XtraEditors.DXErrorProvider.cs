@@ -118,7 +118,6 @@ namespace DevExpress.XtraEditors.DXErrorProvider
         public DXErrorProvider() { }
         public DXErrorProvider(IContainer container) { container?.Add(this); }
         public ContainerControl ContainerControl { get => provider.ContainerControl; set => provider.ContainerControl = value; }
-        public bool HasErrors => errors.Count > 0;
 
         public void SetError(Control control, string errorText) { SetError(control, errorText, ErrorType.Default); }
         public void SetError(Control control, string errorText, ErrorType errorType)
@@ -126,7 +125,6 @@ namespace DevExpress.XtraEditors.DXErrorProvider
             if (string.IsNullOrEmpty(errorText)) errors.Remove(control); else errors[control] = errorText;
             provider.SetError(control, errorText ?? "");
         }
-        public string GetError(Control control) => errors.TryGetValue(control, out var t) ? t : "";
 
         public void ClearErrors()
         {

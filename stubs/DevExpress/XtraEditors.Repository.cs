@@ -34,9 +34,6 @@ namespace DevExpress.XtraEditors.Repository
         public string Name { get; set; }
         public object Tag { get; set; }
         public AppearanceObject Appearance { get; } = new AppearanceObject();
-        public AppearanceObject AppearanceDisabled { get; } = new AppearanceObject();
-        public AppearanceObject AppearanceFocused { get; } = new AppearanceObject();
-        public AppearanceObject AppearanceReadOnly { get; } = new AppearanceObject();
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
         public bool AutoHeight { get; set; } = true;
         public BorderStyles BorderStyle { get; set; }
@@ -54,7 +51,6 @@ namespace DevExpress.XtraEditors.Repository
 
         /// <summary>The editor these settings belong to (null for a stand-alone item).</summary>
         public BaseEdit OwnerEdit { get; internal set; }
-        public bool IsDesignMode => DesignMode;
 
         public void BeginInit() { }
         public void EndInit() { OnPropertiesChanged(); }
@@ -106,7 +102,6 @@ namespace DevExpress.XtraEditors.Repository
         public MaskProperties Mask { get; } = new MaskProperties();
         public char PasswordChar { get => passwordChar; set { passwordChar = value; OnPropertiesChanged(); } }
         public int MaxLength { get => maxLength; set { maxLength = value; OnPropertiesChanged(); } }
-        public CharacterCasing CharacterCasing { get; set; }
         public bool ValidateOnEnterKey { get; set; }
         public override string EditorTypeName => "TextEdit";
         protected override BaseEdit CreateEditorCore() => new TextEdit();
@@ -116,7 +111,7 @@ namespace DevExpress.XtraEditors.Repository
             base.Assign(item);
             if (item is RepositoryItemTextEdit t)
             {
-                passwordChar = t.passwordChar; maxLength = t.maxLength; CharacterCasing = t.CharacterCasing; ValidateOnEnterKey = t.ValidateOnEnterKey;
+                passwordChar = t.passwordChar; maxLength = t.maxLength; ValidateOnEnterKey = t.ValidateOnEnterKey;
                 Mask.EditMask = t.Mask.EditMask; Mask.MaskType = t.Mask.MaskType; Mask.UseMaskAsDisplayFormat = t.Mask.UseMaskAsDisplayFormat;
             }
         }
@@ -124,8 +119,6 @@ namespace DevExpress.XtraEditors.Repository
 
     public class RepositoryItemMemoEdit : RepositoryItemTextEdit
     {
-        public ScrollBars ScrollBars { get; set; } = ScrollBars.Vertical;
-        public bool WordWrap { get; set; } = true;
         public override string EditorTypeName => "MemoEdit";
         protected override BaseEdit CreateEditorCore() => new MemoEdit();
     }
@@ -137,13 +130,11 @@ namespace DevExpress.XtraEditors.Repository
         public EditorButtonCollection Buttons { get; } = new EditorButtonCollection();
         public TextEditStyles TextEditStyle { get => textEditStyle; set { textEditStyle = value; OnPropertiesChanged(); } }
         public event ButtonPressedEventHandler ButtonClick;
-        public event ButtonPressedEventHandler ButtonPressed;
         public override string EditorTypeName => "ButtonEdit";
         protected override BaseEdit CreateEditorCore() => new ButtonEdit();
 
         protected internal void RaiseButtonClick(object sender, ButtonPressedEventArgs e)
         {
-            ButtonPressed?.Invoke(sender, e);
             ButtonClick?.Invoke(sender, e);
         }
 
@@ -157,15 +148,12 @@ namespace DevExpress.XtraEditors.Repository
                 // The buttons themselves are shared, so a Tag lookup finds the same objects.
                 foreach (var btn in b.Buttons) { Buttons.Add(btn); btn.Collection = b.Buttons; }
                 ButtonClick += (s, e) => b.ButtonClick?.Invoke(s, e);
-                ButtonPressed += (s, e) => b.ButtonPressed?.Invoke(s, e);
             }
         }
     }
 
     public class RepositoryItemPopupBase : RepositoryItemButtonEdit
     {
-        public bool ShowDropDown { get; set; } = true;
-        public int PopupFormMinSize { get; set; }
         public event CloseUpEventHandler CloseUp;
         public event EventHandler Popup;
         public event EventHandler QueryPopUp;
@@ -186,7 +174,6 @@ namespace DevExpress.XtraEditors.Repository
         internal ComboBoxItemCollection ItemsCore { get; }
         public ComboBoxItemCollection Items => ItemsCore;
         public int DropDownRows { get; set; } = 7;
-        public bool Sorted { get; set; }
         public override string EditorTypeName => "ComboBoxEdit";
         protected override BaseEdit CreateEditorCore() => new ComboBoxEdit();
 
@@ -203,7 +190,6 @@ namespace DevExpress.XtraEditors.Repository
         public RepositoryItemImageComboBox() : base(new ImageComboBoxItemCollection()) { }
         public new ImageComboBoxItemCollection Items => (ImageComboBoxItemCollection)ItemsCore;
         public object SmallImages { get; set; }
-        public object LargeImages { get; set; }
         public HorzAlignment GlyphAlignment { get; set; }
         public override string EditorTypeName => "ImageComboBoxEdit";
         protected override BaseEdit CreateEditorCore() => new ImageComboBoxEdit();
@@ -227,7 +213,6 @@ namespace DevExpress.XtraEditors.Repository
         public bool ShowFooter { get; set; } = true;
         public bool ShowHeader { get; set; } = true;
         public int DropDownRows { get; set; } = 7;
-        public bool ImmediatePopup { get; set; }
 
         public override void Assign(RepositoryItem item)
         {
@@ -303,7 +288,6 @@ namespace DevExpress.XtraEditors.Repository
     {
         public LookUpColumnInfoCollection Columns { get; } = new LookUpColumnInfoCollection();
         public HighlightStyle HighlightedItemStyle { get; set; }
-        public bool AutoSearchColumnIndex { get; set; }
         public override string EditorTypeName => "LookUpEdit";
         protected override BaseEdit CreateEditorCore() => new LookUpEdit();
     }
@@ -326,18 +310,14 @@ namespace DevExpress.XtraEditors.Repository
         public RepositoryItemTimeEdit VistaTimeProperties { get; } = new RepositoryItemTimeEdit();
         public DefaultBoolean VistaDisplayMode { get; set; }
         public bool VistaEditTime { get; set; }
-        public DefaultBoolean VistaEditTimeMode { get; set; }
         public bool ShowClear { get; set; } = true;
-        public bool ShowToday { get; set; } = true;
-        public DateTime MinValue { get; set; } = DateTime.MinValue;
-        public DateTime MaxValue { get; set; } = DateTime.MaxValue;
         public override string EditorTypeName => "DateEdit";
         protected override BaseEdit CreateEditorCore() => new DateEdit();
 
         public override void Assign(RepositoryItem item)
         {
             base.Assign(item);
-            if (item is RepositoryItemDateEdit d) { MinValue = d.MinValue; MaxValue = d.MaxValue; ShowClear = d.ShowClear; VistaEditTime = d.VistaEditTime; }
+            if (item is RepositoryItemDateEdit d) { ShowClear = d.ShowClear; VistaEditTime = d.VistaEditTime; }
         }
     }
 
@@ -434,7 +414,6 @@ namespace DevExpress.XtraEditors.Repository
     {
         public RepositoryItemRadioGroup() { Items.CollectionChanged += (s, e) => OnPropertiesChanged(); }
         public RadioGroupItemCollection Items { get; } = new RadioGroupItemCollection();
-        public int Columns { get; set; }
         public override string EditorTypeName => "RadioGroup";
         protected override BaseEdit CreateEditorCore() => new RadioGroup();
     }
@@ -457,7 +436,6 @@ namespace DevExpress.XtraEditors.Repository
 
     public class RepositoryItemMarqueeProgressBar : RepositoryItemBaseProgressBar
     {
-        public int MarqueeAnimationSpeed { get; set; } = 100;
         public override string EditorTypeName => "MarqueeProgressBarControl";
         protected override BaseEdit CreateEditorCore() => new MarqueeProgressBarControl();
     }
@@ -475,10 +453,7 @@ namespace DevExpress.XtraEditors.Repository
         int minimum, maximum = 10;
         public int Minimum { get => minimum; set { minimum = value; OnPropertiesChanged(); } }
         public int Maximum { get => maximum; set { maximum = value; OnPropertiesChanged(); } }
-        public int SmallChange { get; set; } = 1;
-        public int LargeChange { get; set; } = 5;
         public int TickFrequency { get; set; } = 1;
-        public Orientation Orientation { get; set; }
         public override string EditorTypeName => "TrackBarControl";
         protected override BaseEdit CreateEditorCore() => new TrackBarControl();
     }

@@ -17,7 +17,6 @@ namespace DevExpress.XtraEditors
     public enum HighlightStyle { Default, Standard, Skinned }
     public enum ImageLocation { Default, TopCenter, TopLeft, TopRight, MiddleCenter, MiddleLeft, MiddleRight, BottomCenter, BottomLeft, BottomRight }
     public enum SplitCollapsePanel { None, Panel1, Panel2 }
-    public enum LabelAutoSizeMode { Default, None, Horizontal, Vertical }
 
     /// <summary>A control that can open as a drop-down under a button (popup menus implement it).</summary>
     public interface IDXDropDownControl
@@ -28,14 +27,11 @@ namespace DevExpress.XtraEditors
     public class XtraForm : Form, ISupportLookAndFeel
     {
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
-        public bool IgnoreChildren => false;
-        public bool AllowFormSkin { get; set; } = true;
     }
 
     public class XtraUserControl : UserControl, ISupportLookAndFeel
     {
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
-        public bool IgnoreChildren => false;
     }
 
     /// <summary>A real message box; returns the button the user pressed.</summary>
@@ -58,7 +54,6 @@ namespace DevExpress.XtraEditors
     public class BaseControl : Control, ISupportLookAndFeel
     {
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
-        public bool IgnoreChildren => false;
         /// <summary>The layout control whose style the control takes (not painted here).</summary>
         public object StyleController { get; set; }
         public string ToolTip { get; set; }
@@ -121,8 +116,6 @@ namespace DevExpress.XtraEditors
         [Bindable(true)]
         public virtual object EditValue { get => editValue; set => SetEditValue(value, true); }
 
-        public virtual object OldEditValue { get; private set; }
-        public bool IsModified { get; set; }
 
         /// <summary>Takes a new value: EditValueChanging may refuse or change it, then the display
         /// follows and EditValueChanged is raised.</summary>
@@ -132,7 +125,6 @@ namespace DevExpress.XtraEditors
             var e = new ChangingEventArgs(editValue, value);
             properties.RaiseEditValueChanging(this, e);
             if (e.Cancel) { UpdateDisplay(); return false; }
-            OldEditValue = editValue;
             editValue = e.NewValue;
             if (updateDisplay || !Equals(e.NewValue, value)) UpdateDisplay();
             OnEditValueChanged();
@@ -141,7 +133,6 @@ namespace DevExpress.XtraEditors
 
         protected virtual void OnEditValueChanged()
         {
-            IsModified = true;
             properties.RaiseEditValueChanged(this);
         }
 
@@ -173,12 +164,8 @@ namespace DevExpress.XtraEditors
             set => EditValue = value;
         }
 
-        public bool ReadOnly { get => properties.ReadOnly; set => properties.ReadOnly = value; }
-
-        public virtual void Reset() { EditValue = null; }
         /// <summary>Where the editor's parts are, in its own coordinates.</summary>
         public virtual ViewInfo.BaseEditViewInfo GetViewInfo() => new ViewInfo.BaseEditViewInfo(this);
-        public virtual void SelectAll() { }
 
         protected override void OnGotFocus(EventArgs e)
         {
@@ -282,7 +269,6 @@ namespace DevExpress.XtraEditors
             if (TextBox is TextBox tb)
             {
                 tb.PasswordChar = Properties.PasswordChar;
-                tb.CharacterCasing = Properties.CharacterCasing;
             }
             if (TextBox != null)
             {
@@ -296,10 +282,6 @@ namespace DevExpress.XtraEditors
             get => TextBox?.SelectedText ?? "";
             set { if (TextBox != null) TextBox.SelectedText = value; }
         }
-        public int SelectionStart { get => TextBox?.SelectionStart ?? 0; set { if (TextBox != null) TextBox.SelectionStart = value; } }
-        public int SelectionLength { get => TextBox?.SelectionLength ?? 0; set { if (TextBox != null) TextBox.SelectionLength = value; } }
-        public override void SelectAll() { TextBox?.SelectAll(); }
-        public void Select(int start, int length) { TextBox?.Select(start, length); }
     }
 
     public class MemoEdit : TextEdit
@@ -326,10 +308,9 @@ namespace DevExpress.XtraEditors
 
         public new RepositoryItemButtonEdit Properties => (RepositoryItemButtonEdit)base.Properties;
         public event ButtonPressedEventHandler ButtonClick { add => Properties.ButtonClick += value; remove => Properties.ButtonClick -= value; }
-        public event ButtonPressedEventHandler ButtonPressed { add => Properties.ButtonPressed += value; remove => Properties.ButtonPressed -= value; }
         public BorderStyles BorderStyle { get => Properties.BorderStyle; set => Properties.BorderStyle = value; }
 
-        /// <summary>Presses a button: ButtonPressed and ButtonClick are raised with it.</summary>
+        /// <summary>Presses a button: ButtonClick is raised with it.</summary>
         public void PerformClick(EditorButton button)
         {
             if (button == null || !button.Enabled) return;
@@ -436,12 +417,10 @@ namespace DevExpress.XtraEditors
         protected override Control CreateEditorControl() => new ComboBox { DropDownStyle = ComboBoxStyle.DropDown };
         protected ComboBox Combo => (ComboBox)EditorControl;
         public event EventHandler SelectedIndexChanged;
-        public event EventHandler SelectedValueChanged;
 
         protected virtual void OnSelectedIndexChanged()
         {
             SelectedIndexChanged?.Invoke(this, EventArgs.Empty);
-            SelectedValueChanged?.Invoke(this, EventArgs.Empty);
         }
 
         protected virtual void OnComboSelected()
@@ -461,8 +440,6 @@ namespace DevExpress.XtraEditors
             get => Combo.SelectedIndex;
             set => EditValue = value >= 0 && value < Properties.Items.Count ? Properties.Items[value] : null;
         }
-
-        public object SelectedItem { get => SelectedIndex >= 0 ? Properties.Items[SelectedIndex] : null; set => EditValue = value; }
 
         protected virtual void FillItems()
         {
@@ -811,16 +788,14 @@ namespace DevExpress.XtraEditors
         public new RepositoryItemCheckEdit Properties => (RepositoryItemCheckEdit)base.Properties;
         CheckBox Box => (CheckBox)EditorControl;
         public event EventHandler CheckedChanged { add => Properties.CheckedChanged += value; remove => Properties.CheckedChanged -= value; }
-        public event EventHandler CheckStateChanged;
 
         public bool Checked { get => CheckState == CheckState.Checked; set => CheckState = value ? CheckState.Checked : CheckState.Unchecked; }
-        public CheckState CheckState { get => Properties.GetCheckState(EditValue); set => EditValue = Properties.GetValue(value); }
+        CheckState CheckState { get => Properties.GetCheckState(EditValue); set => EditValue = Properties.GetValue(value); }
 
         protected override void OnEditValueChanged()
         {
             base.OnEditValueChanged();
             Properties.RaiseCheckedChanged(this);
-            CheckStateChanged?.Invoke(this, EventArgs.Empty);
         }
 
         protected override void ShowValue(object value)
@@ -848,7 +823,6 @@ namespace DevExpress.XtraEditors
 
         public new RepositoryItemPictureEdit Properties => (RepositoryItemPictureEdit)base.Properties;
         PictureBox Box => (PictureBox)EditorControl;
-        public Image Image { get => Box.Image; set => EditValue = value; }
 
         protected override void ShowValue(object value)
         {
@@ -875,7 +849,7 @@ namespace DevExpress.XtraEditors
         public new RepositoryItemColorEdit Properties => (RepositoryItemColorEdit)base.Properties;
         protected override bool IsBuiltIn(EditorButton b) => false;
 
-        public Color Color
+        Color Color
         {
             get => EditValue is Color c ? c : EditValue is int i ? Color.FromArgb(i) : Color.Empty;
             set => EditValue = Properties.StoreColorAsInteger ? (object)value.ToArgb() : value;
@@ -1097,7 +1071,6 @@ namespace DevExpress.XtraEditors
             Appearance.Changed += (s, e) => Appearance.ApplyTo(this);
         }
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
-        public bool IgnoreChildren => false;
         public AppearanceObject Appearance { get; } = new AppearanceObject();
         public object StyleController { get; set; }
         public ImageLocation ImageLocation
@@ -1117,7 +1090,6 @@ namespace DevExpress.XtraEditors
         }
         ImageLocation imageLocation;
         public string ToolTip { get; set; }
-        public bool AllowFocus { get => TabStop; set => TabStop = value; }
     }
 
     /// <summary>A button that opens its DropDownControl (a popup menu) under itself.</summary>
@@ -1141,10 +1113,6 @@ namespace DevExpress.XtraEditors
             Appearance.Changed += (s, e) => ApplyAppearance();
         }
         public AppearanceObject Appearance { get; } = new AppearanceObject();
-        public object StyleController { get; set; }
-        public LabelAutoSizeMode AutoSizeMode { get => autoSizeMode; set { autoSizeMode = value; AutoSize = value != LabelAutoSizeMode.None; } }
-        LabelAutoSizeMode autoSizeMode;
-        public bool AllowHtmlString { get; set; }
 
         void ApplyAppearance()
         {
@@ -1154,12 +1122,8 @@ namespace DevExpress.XtraEditors
         }
     }
 
-    public class PanelControl : Panel, ISupportLookAndFeel
+    public class PanelControl : Panel
     {
-        public PanelControl() { Appearance.Changed += (s, e) => Appearance.ApplyTo(this); }
-        public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
-        public bool IgnoreChildren => false;
-        public AppearanceObject Appearance { get; } = new AppearanceObject();
         public new BorderStyles BorderStyle
         {
             get => borderStyle;
@@ -1213,14 +1177,11 @@ namespace DevExpress.XtraEditors
                 if (filling) return;
                 if (!Items[e.Index].Enabled) { e.NewValue = e.CurrentValue; return; }
                 filling = true; Items[e.Index].CheckState = e.NewValue; filling = false;
-                ItemCheck?.Invoke(this, e);
             };
         }
         public CheckedListBoxItemCollection Items { get; } = new CheckedListBoxItemCollection();
         public bool CheckOnClick { get => list.CheckOnClick; set => list.CheckOnClick = value; }
         public HighlightStyle HighlightedItemStyle { get; set; }
-        public event ItemCheckEventHandler ItemCheck;
-        public int SelectedIndex { get => list.SelectedIndex; set => list.SelectedIndex = value; }
         public override ContextMenuStrip ContextMenuStrip { get => list.ContextMenuStrip; set => list.ContextMenuStrip = value; }
 
         void Fill()
