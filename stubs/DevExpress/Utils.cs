@@ -128,6 +128,7 @@ namespace DevExpress.Utils
     }
 
     /// <summary>Image data of an ImageCollection as designers store it.</summary>
+    [Serializable]
     public class ImageCollectionStreamer
     {
         public ImageCollectionStreamer(IEnumerable<Image> images) { Images = new List<Image>(images); }

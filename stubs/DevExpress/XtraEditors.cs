@@ -84,6 +84,8 @@ namespace DevExpress.XtraEditors
             properties.OwnerEdit = this;
             properties.PropertiesChanged += (s, e) => OnPropertiesChanged();
             Size = new Size(100, 20);
+            // The hosted control takes the tab stop; focusing the editor focuses it.
+            TabStop = false;
         }
 
         [Browsable(false)]
