@@ -111,8 +111,10 @@ namespace DevExpress.XtraEditors.DXErrorProvider
     }
 
     /// <summary>Shows an error icon with its text beside controls.</summary>
-    public class DXErrorProvider : Component
+    public class DXErrorProvider : Component, ISupportInitialize
     {
+        public void BeginInit() { }
+        public void EndInit() { }
         readonly ErrorProvider provider = new ErrorProvider { BlinkStyle = ErrorBlinkStyle.NeverBlink };
         readonly Dictionary<Control, string> errors = new Dictionary<Control, string>();
         public DXErrorProvider() { }
@@ -137,8 +139,10 @@ namespace DevExpress.XtraEditors.DXErrorProvider
 
     /// <summary>Holds a rule per control; Validate runs them, lists the controls that fail and
     /// shows each failing rule's ErrorText beside its control.</summary>
-    public class DXValidationProvider : Component
+    public class DXValidationProvider : Component, ISupportInitialize
     {
+        public void BeginInit() { }
+        public void EndInit() { }
         readonly Dictionary<Control, ValidationRuleBase> rules = new Dictionary<Control, ValidationRuleBase>();
         readonly List<Control> invalid = new List<Control>();
         readonly ErrorProvider provider = new ErrorProvider { BlinkStyle = ErrorBlinkStyle.NeverBlink };

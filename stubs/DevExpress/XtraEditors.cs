@@ -51,8 +51,10 @@ namespace DevExpress.XtraEditors
     }
 
     /// <summary>Base of the editors: look and feel, tooltips and style controller.</summary>
-    public class BaseControl : Control, ISupportLookAndFeel
+    public class BaseControl : Control, ISupportLookAndFeel, ISupportInitialize
     {
+        public void BeginInit() { }
+        public void EndInit() { }
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
         /// <summary>The layout control whose style the control takes (not painted here).</summary>
         public object StyleController { get; set; }
@@ -1124,8 +1126,10 @@ namespace DevExpress.XtraEditors
         }
     }
 
-    public class PanelControl : Panel
+    public class PanelControl : Panel, ISupportInitialize
     {
+        public void BeginInit() { }
+        public void EndInit() { }
         public new BorderStyles BorderStyle
         {
             get => borderStyle;
