@@ -28,7 +28,7 @@ namespace DevExpress.XtraEditors.Controls
         Image image;
         public event EventHandler Changed;
 
-        public EditorButton() { }
+        public EditorButton() : this(ButtonPredefines.Ellipsis) { }
         public EditorButton(ButtonPredefines kind) { this.kind = kind; }
         public EditorButton(ButtonPredefines kind, string caption, int width, bool enabled, bool visible, bool isLeft,
             ImageLocation imageLocation, Image image, KeyShortcut shortcut, AppearanceObject appearance, string toolTip,

@@ -318,6 +318,11 @@ namespace DevExpress.XtraEditors
         public void PerformClick(EditorButton button)
         {
             if (button == null || !button.Enabled) return;
+            OnButtonPressed(button);
+        }
+
+        protected virtual void OnButtonPressed(EditorButton button)
+        {
             Properties.RaiseButtonClick(this, new ButtonPressedEventArgs(button));
         }
 
@@ -394,6 +399,13 @@ namespace DevExpress.XtraEditors
 
         protected override bool IsBuiltIn(EditorButton b)
             => (b.Kind == ButtonPredefines.Combo || b.Kind == ButtonPredefines.DropDown) && !(EditorControl is TextBoxBase);
+
+        /// <summary>A drop-down button opens the popup; the others raise ButtonClick.</summary>
+        protected override void OnButtonPressed(EditorButton button)
+        {
+            if (button.Kind == ButtonPredefines.Combo || button.Kind == ButtonPredefines.DropDown) ShowPopup();
+            else base.OnButtonPressed(button);
+        }
 
         public virtual bool IsPopupOpen => EditorControl is ComboBox cb && cb.DroppedDown;
         public virtual void ShowPopup() { if (EditorControl is ComboBox cb) cb.DroppedDown = true; }
@@ -691,7 +703,8 @@ namespace DevExpress.XtraEditors
         protected BaseSpinEdit(RepositoryItemBaseSpinEdit properties) : base(properties) { }
         public new RepositoryItemBaseSpinEdit Properties => (RepositoryItemBaseSpinEdit)base.Properties;
         protected override void OnEditorTextChanged() { }
-        protected override bool IsBuiltIn(EditorButton b) => b.Kind == ButtonPredefines.Combo || b.Kind == ButtonPredefines.SpinUp || b.Kind == ButtonPredefines.SpinDown;
+        /// <summary>The spin buttons are the hosted control's; buttons the program tags are shown.</summary>
+        protected override bool IsBuiltIn(EditorButton b) => b.Tag == null;
     }
 
     /// <summary>A time spinner; EditValue and Time are a DateTime.</summary>
