@@ -24,12 +24,13 @@ namespace DevExpress.Utils
         public string FormatString { get; set; } = "";
         public IFormatProvider Format { get; set; }
 
+        /// <summary>The value as text: through Format (a custom formatter) and FormatString.</summary>
         public virtual string GetDisplayText(object value)
         {
             if (value == null || value is DBNull) return "";
-            if (FormatType != FormatType.None && !string.IsNullOrEmpty(FormatString) && value is IFormattable f)
-                return FormatString.Contains("{") ? string.Format(Format, FormatString, value) : f.ToString(FormatString, Format);
-            return Convert.ToString(value);
+            if (FormatType == FormatType.None) return Convert.ToString(value);
+            var fs = FormatString ?? "";
+            return string.Format(Format, fs.Contains("{") ? fs : fs.Length == 0 ? "{0}" : "{0:" + fs + "}", value);
         }
     }
 
