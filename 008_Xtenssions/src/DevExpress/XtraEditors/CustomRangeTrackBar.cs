@@ -2,7 +2,6 @@ using System;
 using System.Collections.Generic;
 using DevExpress.XtraEditors.ViewInfo;
 using DevExpress.Skins;
-using DevExpress.Utils.Text;
 using DevExpress.Utils.Drawing;
 using DevExpress.XtraEditors.Drawing;
 using DevExpress.XtraEditors.Repository;
