@@ -55,11 +55,15 @@ namespace DevExpress.XtraEditors.Repository
         public void BeginInit() { }
         public void EndInit() { OnPropertiesChanged(); }
 
-        /// <summary>A new editor using a copy of these settings, as grids and bars host them.</summary>
+        /// <summary>A new editor using a copy of these settings, as grids and bars host them; it
+        /// takes them again when they change, and raises this item's events.</summary>
         public BaseEdit CreateEditor()
         {
             var ed = CreateEditorCore();
             ed.Properties.Assign(this);
+            EventHandler follow = null;
+            follow = (s, e) => { if (ed.IsDisposed) PropertiesChanged -= follow; else ed.Properties.AssignSettings(this); };
+            PropertiesChanged += follow;
             return ed;
         }
 
@@ -69,10 +73,21 @@ namespace DevExpress.XtraEditors.Repository
         public virtual void Assign(RepositoryItem item)
         {
             if (item == null || item == this) return;
+            AssignSettings(item);
+            ForwardEvents(item);
+        }
+
+        protected internal virtual void AssignSettings(RepositoryItem item)
+        {
             Name = item.Name; Tag = item.Tag; readOnly = item.readOnly; AutoHeight = item.AutoHeight; BorderStyle = item.BorderStyle;
             AllowFocused = item.AllowFocused; NullValuePrompt = item.NullValuePrompt;
             CopyFormat(item.DisplayFormat, DisplayFormat); CopyFormat(item.EditFormat, EditFormat);
             LookAndFeel.Assign(item.LookAndFeel);
+        }
+
+        /// <summary>Events raised here are raised on the other item too.</summary>
+        protected virtual void ForwardEvents(RepositoryItem item)
+        {
             EditValueChanged += (s, e) => item.EditValueChanged?.Invoke(s, e);
             EditValueChanging += (s, e) => item.EditValueChanging?.Invoke(s, e);
             Validating += (s, e) => item.Validating?.Invoke(s, e);
@@ -106,9 +121,9 @@ namespace DevExpress.XtraEditors.Repository
         public override string EditorTypeName => "TextEdit";
         protected override BaseEdit CreateEditorCore() => new TextEdit();
 
-        public override void Assign(RepositoryItem item)
+        protected internal override void AssignSettings(RepositoryItem item)
         {
-            base.Assign(item);
+            base.AssignSettings(item);
             if (item is RepositoryItemTextEdit t)
             {
                 passwordChar = t.passwordChar; maxLength = t.maxLength; ValidateOnEnterKey = t.ValidateOnEnterKey;
@@ -138,17 +153,22 @@ namespace DevExpress.XtraEditors.Repository
             ButtonClick?.Invoke(sender, e);
         }
 
-        public override void Assign(RepositoryItem item)
+        protected internal override void AssignSettings(RepositoryItem item)
         {
-            base.Assign(item);
+            base.AssignSettings(item);
             if (item is RepositoryItemButtonEdit b)
             {
                 textEditStyle = b.textEditStyle;
                 Buttons.Clear();
                 // The buttons themselves are shared, so a Tag lookup finds the same objects.
                 foreach (var btn in b.Buttons) { Buttons.Add(btn); btn.Collection = b.Buttons; }
-                ButtonClick += (s, e) => b.ButtonClick?.Invoke(s, e);
             }
+        }
+
+        protected override void ForwardEvents(RepositoryItem item)
+        {
+            base.ForwardEvents(item);
+            if (item is RepositoryItemButtonEdit b) ButtonClick += (s, e) => b.ButtonClick?.Invoke(s, e);
         }
     }
 
@@ -177,9 +197,9 @@ namespace DevExpress.XtraEditors.Repository
         public override string EditorTypeName => "ComboBoxEdit";
         protected override BaseEdit CreateEditorCore() => new ComboBoxEdit();
 
-        public override void Assign(RepositoryItem item)
+        protected internal override void AssignSettings(RepositoryItem item)
         {
-            base.Assign(item);
+            base.AssignSettings(item);
             if (item is RepositoryItemComboBox c && c.ItemsCore.GetType() == ItemsCore.GetType())
             { ItemsCore.Clear(); foreach (var i in c.ItemsCore) ItemsCore.Add(i); DropDownRows = c.DropDownRows; }
         }
@@ -214,9 +234,9 @@ namespace DevExpress.XtraEditors.Repository
         public bool ShowHeader { get; set; } = true;
         public int DropDownRows { get; set; } = 7;
 
-        public override void Assign(RepositoryItem item)
+        protected internal override void AssignSettings(RepositoryItem item)
         {
-            base.Assign(item);
+            base.AssignSettings(item);
             if (item is RepositoryItemLookUpEditBase l)
             { dataSource = l.dataSource; displayMember = l.displayMember; valueMember = l.valueMember; NullText = l.NullText; DropDownRows = l.DropDownRows; }
         }
@@ -314,9 +334,9 @@ namespace DevExpress.XtraEditors.Repository
         public override string EditorTypeName => "DateEdit";
         protected override BaseEdit CreateEditorCore() => new DateEdit();
 
-        public override void Assign(RepositoryItem item)
+        protected internal override void AssignSettings(RepositoryItem item)
         {
-            base.Assign(item);
+            base.AssignSettings(item);
             if (item is RepositoryItemDateEdit d) { ShowClear = d.ShowClear; VistaEditTime = d.VistaEditTime; }
         }
     }
@@ -333,9 +353,9 @@ namespace DevExpress.XtraEditors.Repository
         public override string EditorTypeName => "SpinEdit";
         protected override BaseEdit CreateEditorCore() => new SpinEdit();
 
-        public override void Assign(RepositoryItem item)
+        protected internal override void AssignSettings(RepositoryItem item)
         {
-            base.Assign(item);
+            base.AssignSettings(item);
             if (item is RepositoryItemSpinEdit s) { minValue = s.minValue; maxValue = s.maxValue; Increment = s.Increment; IsFloatValue = s.IsFloatValue; }
         }
     }
@@ -389,15 +409,20 @@ namespace DevExpress.XtraEditors.Repository
             return (s == CheckState.Checked ? DisplayValueChecked : s == CheckState.Unchecked ? DisplayValueUnchecked : DisplayValueGrayed) ?? "";
         }
 
-        public override void Assign(RepositoryItem item)
+        protected internal override void AssignSettings(RepositoryItem item)
         {
-            base.Assign(item);
+            base.AssignSettings(item);
             if (item is RepositoryItemCheckEdit c)
             {
                 caption = c.caption; valueChecked = c.valueChecked; valueUnchecked = c.valueUnchecked; valueGrayed = c.valueGrayed;
                 NullStyle = c.NullStyle; AllowGrayed = c.AllowGrayed; CheckStyle = c.CheckStyle;
-                CheckedChanged += (s, e) => c.CheckedChanged?.Invoke(s, e);
             }
+        }
+
+        protected override void ForwardEvents(RepositoryItem item)
+        {
+            base.ForwardEvents(item);
+            if (item is RepositoryItemCheckEdit c) CheckedChanged += (s, e) => c.CheckedChanged?.Invoke(s, e);
         }
     }
 
