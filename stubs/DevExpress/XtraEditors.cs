@@ -153,11 +153,7 @@ namespace DevExpress.XtraEditors
         protected bool IsUpdating => updating > 0;
         protected virtual void ShowValue(object value) { }
 
-        protected virtual void OnPropertiesChanged()
-        {
-            if (editorControl != null) editorControl.Enabled = Enabled;
-            UpdateDisplay();
-        }
+        protected virtual void OnPropertiesChanged() { UpdateDisplay(); }
 
         /// <summary>The value as it reads in the editor.</summary>
         public virtual string DisplayText => properties.GetDisplayText(editValue);
@@ -181,18 +177,6 @@ namespace DevExpress.XtraEditors
         {
             properties.RaiseValidating(this, e);
             base.OnValidating(e);
-        }
-
-        protected override void OnEnabledChanged(EventArgs e)
-        {
-            base.OnEnabledChanged(e);
-            if (editorControl != null) editorControl.Enabled = Enabled;
-        }
-
-        protected override void OnFontChanged(EventArgs e)
-        {
-            base.OnFontChanged(e);
-            if (editorControl != null) editorControl.Font = Font;
         }
 
         internal static bool IsNull(object v) => v == null || v is DBNull;
@@ -361,7 +345,7 @@ namespace DevExpress.XtraEditors
                 if (!b.Visible || IsBuiltIn(b)) continue;
                 var btn = new Button
                 {
-                    Text = b.DisplayText, Image = b.Image, Tag = b, Enabled = b.Enabled && Enabled, TabStop = false,
+                    Text = b.DisplayText, Image = b.Image, Tag = b, Enabled = b.Enabled, TabStop = false,
                     Width = b.Width > 0 ? b.Width : (b.Image != null ? b.Image.Width + 8 : 22),
                     Dock = DockStyle.Left, FlatStyle = FlatStyle.System,
                 };
@@ -376,7 +360,6 @@ namespace DevExpress.XtraEditors
 
         static int Sum(Panel p) { int w = 0; foreach (Control c in p.Controls) w += c.Width; return w; }
 
-        protected override void OnEnabledChanged(EventArgs e) { base.OnEnabledChanged(e); CreateButtons(); }
 
         protected override void OnKeyDown(KeyEventArgs e)
         {
@@ -481,7 +464,7 @@ namespace DevExpress.XtraEditors
             base.ApplyProperties();
             if (Combo == null) return;
             Combo.DropDownStyle = Properties.TextEditStyle == TextEditStyles.Standard && AllowTyping ? ComboBoxStyle.DropDown : ComboBoxStyle.DropDownList;
-            Combo.Enabled = Enabled && !Properties.ReadOnly;
+            Combo.Enabled = !Properties.ReadOnly;
             Combo.MaxDropDownItems = Math.Max(1, Math.Min(100, Properties.DropDownRows));
         }
 
@@ -581,7 +564,7 @@ namespace DevExpress.XtraEditors
         protected override void ApplyProperties()
         {
             base.ApplyProperties();
-            if (Combo != null) Combo.Enabled = Enabled && !Properties.ReadOnly;
+            if (Combo != null) Combo.Enabled = !Properties.ReadOnly;
         }
 
         public override string Text { get => Properties.GetDisplayText(EditValue); set { } }
@@ -688,7 +671,7 @@ namespace DevExpress.XtraEditors
         protected override void ApplyProperties()
         {
             base.ApplyProperties();
-            if (EditorControl is DateTimePicker p) p.Enabled = Enabled && !Properties.ReadOnly;
+            if (EditorControl is DateTimePicker p) p.Enabled = !Properties.ReadOnly;
         }
 
         protected override object ParseText(string text) => DateTime.TryParse(text, out var d) ? (object)d : null;
@@ -733,7 +716,7 @@ namespace DevExpress.XtraEditors
         protected override void ApplyProperties()
         {
             base.ApplyProperties();
-            if (EditorControl is DateTimePicker p) p.Enabled = Enabled && !Properties.ReadOnly;
+            if (EditorControl is DateTimePicker p) p.Enabled = !Properties.ReadOnly;
         }
     }
 
