@@ -31,7 +31,9 @@ namespace DevExpress.XtraEditors.Mask
                 case MaskType.Numeric:
                     var nf = CultureInfo.CurrentCulture.NumberFormat;
                     if (text == nf.NegativeSign) return true;
-                    return decimal.TryParse(text, NumberStyles.Number, CultureInfo.CurrentCulture, out _);
+                    // A "d" mask takes whole numbers only.
+                    var whole = (EditMask ?? "").StartsWith("d", StringComparison.OrdinalIgnoreCase);
+                    return decimal.TryParse(text, whole ? NumberStyles.Integer : NumberStyles.Number, CultureInfo.CurrentCulture, out _);
                 case MaskType.RegEx:
                     return string.IsNullOrEmpty(EditMask) || Regex.IsMatch(text, "^(?:" + EditMask + ")$");
                 default:
