@@ -11,9 +11,6 @@ namespace DevExpress.Utils
 {
     public enum DefaultBoolean { True, False, Default }
     public enum HorzAlignment { Default, Near, Center, Far }
-    public enum VertAlignment { Default, Top, Center, Bottom }
-    public enum WordWrap { Default, NoWrap, Wrap }
-    public enum Trimming { Default, None, Character, Word, EllipsisCharacter, EllipsisWord, EllipsisPath }
     public enum FormatType { None, Numeric, DateTime, Custom }
     public enum Locations { Default, Top, Bottom, Left, Right }
     public enum EditorShowMode { Default, MouseDown, MouseUp, Click, MouseDownFocused }
@@ -27,12 +24,13 @@ namespace DevExpress.Utils
         public string FormatString { get; set; } = "";
         public IFormatProvider Format { get; set; }
 
+        /// <summary>The value as text: through Format (a custom formatter) and FormatString.</summary>
         public virtual string GetDisplayText(object value)
         {
             if (value == null || value is DBNull) return "";
-            if (FormatType != FormatType.None && !string.IsNullOrEmpty(FormatString) && value is IFormattable f)
-                return FormatString.Contains("{") ? string.Format(Format, FormatString, value) : f.ToString(FormatString, Format);
-            return Convert.ToString(value);
+            if (FormatType == FormatType.None) return Convert.ToString(value);
+            var fs = FormatString ?? "";
+            return string.Format(Format, fs.Contains("{") ? fs : fs.Length == 0 ? "{0}" : "{0:" + fs + "}", value);
         }
     }
 
@@ -41,7 +39,6 @@ namespace DevExpress.Utils
         public bool UseFont { get; set; }
         public bool UseForeColor { get; set; }
         public bool UseBackColor { get; set; }
-        public bool UseBorderColor { get; set; }
         public bool UseTextOptions { get; set; }
         public bool UseImage { get; set; }
     }
@@ -49,9 +46,6 @@ namespace DevExpress.Utils
     public class TextOptions
     {
         public HorzAlignment HAlignment { get; set; }
-        public VertAlignment VAlignment { get; set; }
-        public WordWrap WordWrap { get; set; }
-        public Trimming Trimming { get; set; }
     }
 
     /// <summary>Colours, font and text options of a painted element.</summary>
@@ -65,8 +59,6 @@ namespace DevExpress.Utils
         public Font Font { get => font ?? Control.DefaultFont; set { font = value; Options.UseFont = value != null; OnChanged(); } }
         public Color ForeColor { get => foreColor; set { foreColor = value; Options.UseForeColor = !value.IsEmpty; OnChanged(); } }
         public Color BackColor { get => backColor; set { backColor = value; Options.UseBackColor = !value.IsEmpty; OnChanged(); } }
-        public Color BackColor2 { get; set; }
-        public Color BorderColor { get; set; }
         public LinearGradientMode GradientMode { get; set; }
         public Image Image { get; set; }
 
@@ -77,9 +69,7 @@ namespace DevExpress.Utils
             var sf = new StringFormat();
             sf.Alignment = TextOptions.HAlignment == HorzAlignment.Center ? StringAlignment.Center
                 : TextOptions.HAlignment == HorzAlignment.Far ? StringAlignment.Far : StringAlignment.Near;
-            sf.LineAlignment = TextOptions.VAlignment == VertAlignment.Top ? StringAlignment.Near
-                : TextOptions.VAlignment == VertAlignment.Bottom ? StringAlignment.Far : StringAlignment.Center;
-            if (TextOptions.WordWrap != WordWrap.Wrap) sf.FormatFlags |= StringFormatFlags.NoWrap;
+            sf.LineAlignment = StringAlignment.Center;
             return sf;
         }
 
@@ -139,6 +129,7 @@ namespace DevExpress.Utils
     }
 
     /// <summary>Image data of an ImageCollection as designers store it.</summary>
+    [Serializable]
     public class ImageCollectionStreamer
     {
         public ImageCollectionStreamer(IEnumerable<Image> images) { Images = new List<Image>(images); }
@@ -151,7 +142,6 @@ namespace DevExpress.Utils
         public ImageCollection(IContainer container) : this() { container?.Add(this); }
         public ImageList ImageList { get; } = new ImageList { ColorDepth = ColorDepth.Depth32Bit };
         public Images Images { get; }
-        public Size ImageSize { get => ImageList.ImageSize; set => ImageList.ImageSize = value; }
         public ImageCollectionStreamer ImageStream
         {
             get { var l = new List<Image>(); for (int i = 0; i < Images.Count; i++) l.Add(Images[i]); return new ImageCollectionStreamer(l); }
@@ -164,7 +154,6 @@ namespace DevExpress.Utils
     public class DXMouseEventArgs : MouseEventArgs
     {
         public DXMouseEventArgs(MouseButtons buttons, int clicks, int x, int y, int delta) : base(buttons, clicks, x, y, delta) { }
-        public bool Handled { get; set; }
         /// <summary>The mouse arguments of an event, or the mouse position over the control.</summary>
         public static DXMouseEventArgs GetMouseArgs(Control control, EventArgs e)
         {
@@ -189,13 +178,12 @@ namespace DevExpress.Utils.Menu
         public object Tag { get; set; }
         public bool BeginGroup { get; set; }
         public bool Enabled { get; set; } = true;
-        public bool Visible { get; set; } = true;
         public event EventHandler Click;
         public void PerformClick() { Click?.Invoke(this, EventArgs.Empty); }
 
         public virtual ToolStripItem CreateToolStripItem()
         {
-            var t = new ToolStripMenuItem(Caption, Image) { Enabled = Enabled, Visible = Visible, Tag = this };
+            var t = new ToolStripMenuItem(Caption, Image) { Enabled = Enabled, Tag = this };
             t.Click += (s, e) => PerformClick();
             return t;
         }
@@ -208,8 +196,6 @@ namespace DevExpress.Utils.Menu
         public DXSubMenuItem() { }
         public DXSubMenuItem(string caption) : base(caption) { }
         public DXMenuItemCollection Items { get; } = new DXMenuItemCollection();
-        public event EventHandler BeforePopup;
-        protected void OnBeforePopup() { BeforePopup?.Invoke(this, EventArgs.Empty); }
 
         public override ToolStripItem CreateToolStripItem()
         {
@@ -233,7 +219,6 @@ namespace DevExpress.Utils.Menu
 
         public ContextMenuStrip CreateContextMenu()
         {
-            OnBeforePopup();
             var m = new ContextMenuStrip();
             foreach (var i in Items) AddTo(m.Items, i);
             return m;
