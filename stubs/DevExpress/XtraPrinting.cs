@@ -1,0 +1,357 @@
+// Stand-in for DevExpress.XtraPrinting: a printing system holds a document made of tables (a title,
+// column captions, rows of cell text) built from a grid or a report; it previews and prints it through
+// System.Drawing.Printing and exports it to xls/xlsx through NPOI and to pdf through PDFsharp.
+// The print preview ribbon items keep their command for the bars part to run.
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Drawing;
+using System.Drawing.Printing;
+using System.IO;
+using System.Linq;
+using System.Windows.Forms;
+using DevExpress.XtraPrinting.Control;
+using DevExpress.XtraPrinting.Preview;
+using NPOI.HSSF.UserModel;
+using NPOI.SS.UserModel;
+using NPOI.XSSF.UserModel;
+using PdfSharp.Drawing;
+using PdfSharp.Fonts;
+using PdfSharp.Pdf;
+
+namespace DevExpress.XtraPrinting
+{
+    /// <summary>What a link can print: a grid control implements it (its rows are read from the DataGridView it is or holds).</summary>
+    public interface IPrintable { }
+
+    public enum PrintingSystemCommand
+    {
+        None, DocumentMap, Parameters, Find, Customize, Open, Save, Print, PrintDirect, PageSetup, EditPageHF, Scale,
+        Pointer, HandTool, Magnifier, ZoomOut, ZoomIn, Zoom, ShowFirstPage, ShowPrevPage, ShowNextPage, ShowLastPage,
+        MultiplePages, FillBackground, Watermark, PageMargins, PageOrientation, PaperSize, ExportFile, ExportPdf, ExportHtm,
+        ExportMht, ExportRtf, ExportXls, ExportXlsx, ExportCsv, ExportTxt, ExportGraphic, SendFile, SendPdf, SendMht,
+        SendRtf, SendXls, SendXlsx, SendCsv, SendTxt, SendGraphic, StopPageBuilding
+    }
+
+    /// <summary>One table of a document: an optional title line, the column captions and the rows.</summary>
+    internal class PrintSection
+    {
+        public string Title;
+        public string[] Header = new string[0];
+        public List<string[]> Rows = new List<string[]>();
+
+        /// <summary>The visible columns and rows of a grid, as it shows them.</summary>
+        public static PrintSection FromGrid(DataGridView g)
+        {
+            var cols = g.Columns.Cast<DataGridViewColumn>().Where(c => c.Visible).OrderBy(c => c.DisplayIndex).ToArray();
+            return new PrintSection
+            {
+                Header = cols.Select(c => c.HeaderText).ToArray(),
+                Rows = g.Rows.Cast<DataGridViewRow>().Where(r => !r.IsNewRow && r.Visible)
+                    .Select(r => cols.Select(c => Convert.ToString(r.Cells[c.Index].FormattedValue)).ToArray()).ToList()
+            };
+        }
+    }
+
+    public class PrintingSystem : Component
+    {
+        internal readonly List<PrintSection> Sections = new List<PrintSection>();
+        internal readonly PrintDocument Document = new PrintDocument();
+        internal PrintControl View;
+        PrintPreviewFormEx preview;
+
+        /// <summary>Asks where an export goes (the extension is given); null cancels it.</summary>
+        public static Func<string, string> AskFileName = ext =>
+        {
+            using (var d = new SaveFileDialog { Filter = ext.ToUpperInvariant() + "|*." + ext, DefaultExt = ext })
+                return d.ShowDialog() == DialogResult.OK ? d.FileName : null;
+        };
+
+        public PrintingSystem()
+        {
+            int page = 0;
+            Document.BeginPrint += (s, e) => page = 0;
+            Document.PrintPage += (s, e) =>
+            {
+                const float line = 16;
+                var m = e.MarginBounds;
+                var pages = Layout(m.Width, m.Height, line);
+                using (var f = new Font("Arial", 9))
+                using (var b = new Font(f, FontStyle.Bold))
+                    foreach (var c in pages[page])
+                        e.Graphics.DrawString(c.Text, c.Bold ? b : f, Brushes.Black, new RectangleF(m.Left + c.X, m.Top + c.Y, c.Width, line));
+                e.HasMorePages = ++page < pages.Count;
+            };
+        }
+
+        public PrintPreviewFormEx PreviewFormEx => preview ?? (preview = new PrintPreviewFormEx { Document = Document });
+
+        internal void SetDocument(IEnumerable<PrintSection> sections)
+        {
+            Sections.Clear();
+            Sections.AddRange(sections);
+            View?.InvalidatePreview();
+        }
+
+        public void ExecCommand(PrintingSystemCommand command)
+        {
+            switch (command)
+            {
+                case PrintingSystemCommand.ExportXls:
+                case PrintingSystemCommand.ExportXlsx:
+                case PrintingSystemCommand.ExportPdf:
+                    var ext = command.ToString().Substring(6).ToLowerInvariant();
+                    var file = AskFileName(ext);
+                    if (file == null) break;
+                    if (ext == "pdf") ExportPdf(file); else ExportXls(file, ext == "xls");
+                    break;
+                case PrintingSystemCommand.Print:
+                    using (var d = new PrintDialog { Document = Document, UseEXDialog = true })
+                        if (d.ShowDialog() == DialogResult.OK) Document.Print();
+                    break;
+                case PrintingSystemCommand.PrintDirect:
+                    Document.Print();
+                    break;
+                case PrintingSystemCommand.PageSetup:
+                case PrintingSystemCommand.PageMargins:
+                case PrintingSystemCommand.PageOrientation:
+                case PrintingSystemCommand.PaperSize:
+                    using (var d = new PageSetupDialog { Document = Document }) d.ShowDialog();
+                    View?.InvalidatePreview();
+                    break;
+                case PrintingSystemCommand.ZoomIn: if (View != null) View.Zoom *= 1.25; break;
+                case PrintingSystemCommand.ZoomOut: if (View != null) View.Zoom /= 1.25; break;
+                case PrintingSystemCommand.ShowFirstPage: if (View != null) View.StartPage = 0; break;
+                case PrintingSystemCommand.ShowPrevPage: if (View != null && View.StartPage > 0) View.StartPage--; break;
+                case PrintingSystemCommand.ShowNextPage: if (View != null) View.StartPage++; break;
+                case PrintingSystemCommand.ShowLastPage: if (View != null) View.StartPage = int.MaxValue; break;
+                case PrintingSystemCommand.MultiplePages: if (View != null) View.Columns = View.Columns == 1 ? 2 : 1; break;
+            }
+        }
+
+        // Lays the tables out on pages of width x height: each line is lineHeight high, the captions
+        // start each table and each page, and columns share the width by the length of their longest text.
+        internal List<List<(float X, float Y, float Width, string Text, bool Bold)>> Layout(float width, float height, float lineHeight)
+        {
+            var pages = new List<List<(float, float, float, string, bool)>>();
+            float y = height;
+            bool NewPage()
+            {
+                if (y + lineHeight <= height) return false;
+                pages.Add(new List<(float, float, float, string, bool)>());
+                y = 0;
+                return true;
+            }
+            foreach (var s in Sections)
+            {
+                var w = s.Header.Select((h, i) => (float)Math.Max(4, s.Rows.Select(r => (r[i] ?? "").Length).Concat(new[] { h.Length }).Max())).ToArray();
+                float sum = w.Sum();
+                void Put(string[] cells, bool bold)
+                {
+                    float x = 0;
+                    for (int i = 0; i < cells.Length; i++, x += w[i - 1] * width / sum)
+                        pages[pages.Count - 1].Add((x, y, cells.Length == 1 && bold ? width : w[i] * width / sum, cells[i], bold));
+                    y += lineHeight;
+                }
+                NewPage();
+                if (s.Title != null) Put(new[] { s.Title }, true);
+                Put(s.Header, true);
+                foreach (var r in s.Rows)
+                {
+                    if (NewPage()) Put(s.Header, true);
+                    Put(r, false);
+                }
+                y += lineHeight;
+            }
+            if (pages.Count == 0) pages.Add(new List<(float, float, float, string, bool)>());
+            return pages;
+        }
+
+        void ExportXls(string file, bool xls)
+        {
+            IWorkbook wb = xls ? (IWorkbook)new HSSFWorkbook() : new XSSFWorkbook();
+            var sheet = wb.CreateSheet("Sheet1");
+            var bold = wb.CreateCellStyle();
+            var font = wb.CreateFont();
+            font.IsBold = true;
+            bold.SetFont(font);
+            int n = 0;
+            void Put(string[] cells, ICellStyle style)
+            {
+                var row = sheet.CreateRow(n++);
+                for (int i = 0; i < cells.Length; i++)
+                {
+                    var c = row.CreateCell(i);
+                    c.SetCellValue(cells[i]);
+                    if (style != null) c.CellStyle = style;
+                }
+            }
+            foreach (var s in Sections)
+            {
+                if (s.Title != null) Put(new[] { s.Title }, bold);
+                Put(s.Header, bold);
+                foreach (var r in s.Rows) Put(r, null);
+                n++;
+            }
+            using (var fs = File.Create(file)) wb.Write(fs);
+        }
+
+        void ExportPdf(string file)
+        {
+            // PDFsharp finds no fonts of the system on Linux by itself: its fail-safe resolver has fonts of its own.
+            if (GlobalFontSettings.FontResolver == null) GlobalFontSettings.FontResolver = new PdfSharp.Snippets.Font.FailsafeFontResolver();
+            const double margin = 40, line = 12, width = 595, height = 842; // A4 in points, PDFsharp's default page
+            var doc = new PdfDocument();
+            var f = new XFont("Arial", 8);
+            var b = new XFont("Arial", 8, XFontStyleEx.Bold);
+            foreach (var p in Layout((float)(width - 2 * margin), (float)(height - 2 * margin), (float)line))
+                using (var g = XGraphics.FromPdfPage(doc.AddPage()))
+                    foreach (var c in p)
+                    {
+                        var r = new XRect(margin + c.X, margin + c.Y, c.Width, line);
+                        g.Save();
+                        g.IntersectClip(r);
+                        g.DrawString(c.Text ?? "", c.Bold ? b : f, XBrushes.Black, r, XStringFormats.TopLeft);
+                        g.Restore();
+                    }
+            doc.Save(file);
+        }
+    }
+
+    public class Link : Component
+    {
+        public PrintingSystem PrintingSystem { get; protected set; }
+        public virtual void CreateDocument() { }
+    }
+
+    public class PrintableComponentLink : Link
+    {
+        public PrintableComponentLink(PrintingSystem ps) { PrintingSystem = ps; }
+        public IPrintable Component { get; set; }
+
+        public override void CreateDocument()
+        {
+            var g = Grid(Component);
+            PrintingSystem.SetDocument(g == null ? new PrintSection[0] : new[] { PrintSection.FromGrid(g) });
+        }
+
+        static DataGridView Grid(object c) =>
+            c as DataGridView ?? (c as System.Windows.Forms.Control)?.Controls.Cast<System.Windows.Forms.Control>().Select(Grid).FirstOrDefault(g => g != null);
+    }
+}
+
+namespace DevExpress.XtraPrinting.BarCode // 008 names the namespace
+{
+    public enum BarCodeOrientation { Normal, UpsideDown, RotateLeft, RotateRight }
+}
+
+namespace DevExpress.XtraPrinting.Control
+{
+    /// <summary>Shows the pages of its printing system's document.</summary>
+    public class PrintControl : PrintPreviewControl
+    {
+        PrintingSystem ps;
+        public PrintingSystem PrintingSystem
+        {
+            get => ps;
+            set
+            {
+                ps = value;
+                if (value != null) value.View = this;
+                Document = value?.Document;
+            }
+        }
+    }
+}
+
+namespace DevExpress.XtraPrinting.Preview
+{
+    public enum PrintPreviewRibbonPageGroupKind { Print, PageSetup, Navigation, Zoom, Background, Export, Document, Close }
+
+    public class PrintPreviewFormEx : PrintPreviewDialog { }
+
+    /// <summary>Joins the print preview ribbon items (ContextSpecifier) to the PrintControl whose document they act on.</summary>
+    public class PrintRibbonController : Component
+    {
+        public PrintRibbonController(IContainer container) { container?.Add(this); }
+        public PrintControl PrintControl { get; set; }
+        public object RibbonControl { get; set; }
+        public object RibbonStatusBar { get; set; }
+    }
+
+    // The ribbon items of the print preview: the bars part gives them their bar item bases.
+    public class PrintPreviewBarItem : Component
+    {
+        public PrintingSystemCommand Command { get; set; }
+        public object ContextSpecifier { get; set; }
+    }
+
+    public class PrintPreviewStaticItem : Component
+    {
+        public string Type { get; set; }
+    }
+
+    public class ProgressBarEditItem : Component
+    {
+        public object ContextSpecifier { get; set; }
+    }
+
+    public class ZoomTrackBarEditItem : Component
+    {
+        public object ContextSpecifier { get; set; }
+    }
+
+    public class PrintPreviewRibbonPage : Component
+    {
+        public object ContextSpecifier { get; set; }
+    }
+
+    public class PrintPreviewRibbonPageGroup : Component
+    {
+        public object ContextSpecifier { get; set; }
+        public PrintPreviewRibbonPageGroupKind Kind { get; set; }
+    }
+
+    /// <summary>The print preview glyphs: blank (cosmetic).</summary>
+    public static class PrintRibbonControllerResources
+    {
+        public static readonly Image RibbonPrintPreview_Document, RibbonPrintPreview_ExportFile, RibbonPrintPreview_Find,
+            RibbonPrintPreview_PageMargins, RibbonPrintPreview_PageSetupDialog, RibbonPrintPreview_PrintDirect,
+            RibbonPrintPreview_Watermark, RibbonPrintPreview_Zoom;
+    }
+}
+
+/// <summary>The print preview item glyphs the designer reads from the global namespace: blank (cosmetic).</summary>
+public static class PrintRibbonControllerResources
+{
+    public static readonly Image
+        RibbonPrintPreview_Customize, RibbonPrintPreview_CustomizeLarge, RibbonPrintPreview_DocumentMap,
+        RibbonPrintPreview_DocumentMapLarge, RibbonPrintPreview_EditPageHF,
+        RibbonPrintPreview_EditPageHFLarge, RibbonPrintPreview_ExportCsv, RibbonPrintPreview_ExportCsvLarge,
+        RibbonPrintPreview_ExportGraphic, RibbonPrintPreview_ExportGraphicLarge, RibbonPrintPreview_ExportHtm,
+        RibbonPrintPreview_ExportHtmLarge, RibbonPrintPreview_ExportMht, RibbonPrintPreview_ExportMhtLarge,
+        RibbonPrintPreview_ExportPdf, RibbonPrintPreview_ExportPdfLarge, RibbonPrintPreview_ExportRtf,
+        RibbonPrintPreview_ExportRtfLarge, RibbonPrintPreview_ExportTxt, RibbonPrintPreview_ExportTxtLarge,
+        RibbonPrintPreview_ExportXls, RibbonPrintPreview_ExportXlsLarge, RibbonPrintPreview_ExportXlsx,
+        RibbonPrintPreview_ExportXlsxLarge, RibbonPrintPreview_FillBackground,
+        RibbonPrintPreview_FillBackgroundLarge, RibbonPrintPreview_Find, RibbonPrintPreview_FindLarge,
+        RibbonPrintPreview_HandTool, RibbonPrintPreview_Magnifier, RibbonPrintPreview_MultiplePages,
+        RibbonPrintPreview_MultiplePagesLarge, RibbonPrintPreview_Open, RibbonPrintPreview_OpenLarge,
+        RibbonPrintPreview_PageMargins, RibbonPrintPreview_PageMarginsLarge,
+        RibbonPrintPreview_PageOrientation, RibbonPrintPreview_PageOrientationLarge,
+        RibbonPrintPreview_PaperSize, RibbonPrintPreview_PaperSizeLarge, RibbonPrintPreview_Parameters,
+        RibbonPrintPreview_ParametersLarge, RibbonPrintPreview_Pointer, RibbonPrintPreview_Print,
+        RibbonPrintPreview_PrintDirect, RibbonPrintPreview_PrintDirectLarge, RibbonPrintPreview_PrintLarge,
+        RibbonPrintPreview_Save, RibbonPrintPreview_SaveLarge, RibbonPrintPreview_Scale,
+        RibbonPrintPreview_ScaleLarge, RibbonPrintPreview_SendCsv, RibbonPrintPreview_SendCsvLarge,
+        RibbonPrintPreview_SendGraphic, RibbonPrintPreview_SendGraphicLarge, RibbonPrintPreview_SendMht,
+        RibbonPrintPreview_SendMhtLarge, RibbonPrintPreview_SendPdf, RibbonPrintPreview_SendPdfLarge,
+        RibbonPrintPreview_SendRtf, RibbonPrintPreview_SendRtfLarge, RibbonPrintPreview_SendTxt,
+        RibbonPrintPreview_SendTxtLarge, RibbonPrintPreview_SendXls, RibbonPrintPreview_SendXlsLarge,
+        RibbonPrintPreview_SendXlsx, RibbonPrintPreview_SendXlsxLarge, RibbonPrintPreview_ShowFirstPage,
+        RibbonPrintPreview_ShowFirstPageLarge, RibbonPrintPreview_ShowLastPage,
+        RibbonPrintPreview_ShowLastPageLarge, RibbonPrintPreview_ShowNextPage,
+        RibbonPrintPreview_ShowNextPageLarge, RibbonPrintPreview_ShowPrevPage,
+        RibbonPrintPreview_ShowPrevPageLarge, RibbonPrintPreview_Watermark, RibbonPrintPreview_WatermarkLarge,
+        RibbonPrintPreview_Zoom, RibbonPrintPreview_ZoomIn, RibbonPrintPreview_ZoomInLarge,
+        RibbonPrintPreview_ZoomLarge, RibbonPrintPreview_ZoomOut, RibbonPrintPreview_ZoomOutLarge;}
