@@ -86,9 +86,12 @@ namespace DevExpress.XtraCharts
                 var l = s.Label as PointSeriesLabel;
                 var f = l?.Font ?? Font;
                 var points = new PointPairList();
-                foreach (var p in s.Points)
+                for (int i = 0; i < s.Points.Count; i++)
                 {
-                    double x = Convert.ToDouble(p.Argument, CultureInfo.CurrentCulture), y = p.Values.Length > 0 ? p.Values[0] : PointPairBase.Missing;
+                    // A qualitative argument (a name) stands at its place in the series.
+                    var p = s.Points[i];
+                    double x = p.Argument is string || p.Argument == null ? i + 1 : Convert.ToDouble(p.Argument, CultureInfo.CurrentCulture);
+                    double y = p.Values.Length > 0 ? p.Values[0] : PointPairBase.Missing;
                     points.Add(x, y);
                     if (p.Values.Length == 0) continue;
                     var e = new CustomDrawSeriesPointEventArgs(p, y.ToString(CultureInfo.CurrentCulture));
