@@ -1,6 +1,7 @@
 // Stand-in for DevExpress.XtraPrinting: a printing system holds a document made of tables (a title,
-// column captions, rows of cell text) built from a grid or a report; it previews and prints it through
-// System.Drawing.Printing and exports it to xls/xlsx through NPOI and to pdf through PDFsharp.
+// column captions, rows of cell text) built from a grid or a report; it lays them out on A4 pages,
+// shows them in its own preview (page images: Mono's print preview needs an installed printer), prints
+// them through System.Drawing.Printing and exports them to xls/xlsx through NPOI and to pdf through PDFsharp.
 // The print preview ribbon items keep their command for the bars part to run.
 using System;
 using System.Collections.Generic;
@@ -71,20 +72,35 @@ namespace DevExpress.XtraPrinting
         {
             int page = 0;
             Document.BeginPrint += (s, e) => page = 0;
-            Document.PrintPage += (s, e) =>
-            {
-                const float line = 16;
-                var m = e.MarginBounds;
-                var pages = Layout(m.Width, m.Height, line);
-                using (var f = new Font("Arial", 9))
-                using (var b = new Font(f, FontStyle.Bold))
-                    foreach (var c in pages[page])
-                        e.Graphics.DrawString(c.Text, c.Bold ? b : f, Brushes.Black, new RectangleF(m.Left + c.X, m.Top + c.Y, c.Width, line));
-                e.HasMorePages = ++page < pages.Count;
-            };
+            Document.PrintPage += (s, e) => e.HasMorePages = DrawPage(e.Graphics, e.MarginBounds, page++);
         }
 
-        public PrintPreviewFormEx PreviewFormEx => preview ?? (preview = new PrintPreviewFormEx { Document = Document });
+        public PrintPreviewFormEx PreviewFormEx => preview ?? (preview = new PrintPreviewFormEx(this));
+
+        // Draws page number page in the margins (units of 1/100 inch); true while more pages follow.
+        internal bool DrawPage(Graphics g, Rectangle m, int page)
+        {
+            const float line = 16;
+            var pages = Layout(m.Width, m.Height, line);
+            using (var f = new Font("Arial", 9))
+            using (var b = new Font(f, FontStyle.Bold))
+                foreach (var c in pages[page])
+                    g.DrawString(c.Text, c.Bold ? b : f, Brushes.Black, new RectangleF(m.Left + c.X, m.Top + c.Y, c.Width, line));
+            return page + 1 < pages.Count;
+        }
+
+        void Print(bool ask)
+        {
+            try
+            {
+                using (var d = new PrintDialog { Document = Document, UseEXDialog = true })
+                    if (!ask || d.ShowDialog() == DialogResult.OK) Document.Print();
+            }
+            catch (InvalidPrinterException e)
+            {
+                MessageBox.Show(e.Message);
+            }
+        }
 
         internal void SetDocument(IEnumerable<PrintSection> sections)
         {
@@ -106,11 +122,8 @@ namespace DevExpress.XtraPrinting
                     if (ext == "pdf") ExportPdf(file); else ExportXls(file, ext == "xls");
                     break;
                 case PrintingSystemCommand.Print:
-                    using (var d = new PrintDialog { Document = Document, UseEXDialog = true })
-                        if (d.ShowDialog() == DialogResult.OK) Document.Print();
-                    break;
                 case PrintingSystemCommand.PrintDirect:
-                    Document.Print();
+                    Print(command == PrintingSystemCommand.Print);
                     break;
                 case PrintingSystemCommand.PageSetup:
                 case PrintingSystemCommand.PageMargins:
@@ -125,7 +138,7 @@ namespace DevExpress.XtraPrinting
                 case PrintingSystemCommand.ShowPrevPage: if (View != null && View.StartPage > 0) View.StartPage--; break;
                 case PrintingSystemCommand.ShowNextPage: if (View != null) View.StartPage++; break;
                 case PrintingSystemCommand.ShowLastPage: if (View != null) View.StartPage = int.MaxValue; break;
-                case PrintingSystemCommand.MultiplePages: if (View != null) View.Columns = View.Columns == 1 ? 2 : 1; break;
+                case PrintingSystemCommand.MultiplePages: if (View != null) View.WrapContents = !View.WrapContents; break;
             }
         }
 
@@ -247,10 +260,21 @@ namespace DevExpress.XtraPrinting.BarCode // 008 names the namespace
 
 namespace DevExpress.XtraPrinting.Control
 {
-    /// <summary>Shows the pages of its printing system's document.</summary>
-    public class PrintControl : PrintPreviewControl
+    /// <summary>Shows the pages of its printing system's document, one under the other (side by side
+    /// when WrapContents), as images of A4 pages with one inch margins.</summary>
+    public class PrintControl : FlowLayoutPanel
     {
         PrintingSystem ps;
+        double zoom = 1;
+        int start;
+
+        public PrintControl()
+        {
+            AutoScroll = true;
+            BackColor = Color.Gray;
+            WrapContents = false;
+        }
+
         public PrintingSystem PrintingSystem
         {
             get => ps;
@@ -258,7 +282,40 @@ namespace DevExpress.XtraPrinting.Control
             {
                 ps = value;
                 if (value != null) value.View = this;
-                Document = value?.Document;
+                InvalidatePreview();
+            }
+        }
+
+        internal double Zoom
+        {
+            get => zoom;
+            set { zoom = value; InvalidatePreview(); }
+        }
+
+        internal int StartPage
+        {
+            get => start;
+            set
+            {
+                start = Math.Max(0, Math.Min(value, Controls.Count - 1));
+                if (Controls.Count > 0) ScrollControlIntoView(Controls[start]);
+            }
+        }
+
+        internal void InvalidatePreview()
+        {
+            foreach (var c in Controls.Cast<System.Windows.Forms.Control>().ToArray()) c.Dispose();
+            var more = ps != null;
+            for (int i = 0; more; i++)
+            {
+                var bmp = new Bitmap((int)(827 * zoom), (int)(1169 * zoom));
+                using (var g = Graphics.FromImage(bmp))
+                {
+                    g.Clear(Color.White);
+                    g.ScaleTransform((float)zoom, (float)zoom);
+                    more = ps.DrawPage(g, new Rectangle(100, 100, 627, 969), i);
+                }
+                Controls.Add(new PictureBox { Image = bmp, SizeMode = PictureBoxSizeMode.AutoSize, Margin = new Padding(10) });
             }
         }
     }
@@ -268,7 +325,20 @@ namespace DevExpress.XtraPrinting.Preview
 {
     public enum PrintPreviewRibbonPageGroupKind { Print, PageSetup, Navigation, Zoom, Background, Export, Document, Close }
 
-    public class PrintPreviewFormEx : PrintPreviewDialog { }
+    /// <summary>The preview window: the pages, with print, export and zoom buttons.</summary>
+    public class PrintPreviewFormEx : Form
+    {
+        public PrintPreviewFormEx(PrintingSystem ps)
+        {
+            Text = "Aperçu";
+            Size = new Size(900, 700);
+            Controls.Add(new PrintControl { Dock = DockStyle.Fill, PrintingSystem = ps });
+            var bar = new ToolStrip();
+            foreach (var c in new[] { PrintingSystemCommand.Print, PrintingSystemCommand.ExportPdf, PrintingSystemCommand.ExportXls, PrintingSystemCommand.ExportXlsx, PrintingSystemCommand.ZoomIn, PrintingSystemCommand.ZoomOut })
+                bar.Items.Add(c.ToString(), null, (s, e) => ps.ExecCommand(c));
+            Controls.Add(bar);
+        }
+    }
 
     /// <summary>Joins the print preview ribbon items (ContextSpecifier) to the PrintControl whose document they act on.</summary>
     public class PrintRibbonController : Component
