@@ -89,19 +89,6 @@ namespace DevExpress.XtraPrinting
             return page + 1 < pages.Count;
         }
 
-        void Print(bool ask)
-        {
-            try
-            {
-                using (var d = new PrintDialog { Document = Document, UseEXDialog = true })
-                    if (!ask || d.ShowDialog() == DialogResult.OK) Document.Print();
-            }
-            catch (InvalidPrinterException e)
-            {
-                MessageBox.Show(e.Message);
-            }
-        }
-
         internal void SetDocument(IEnumerable<PrintSection> sections)
         {
             Sections.Clear();
@@ -110,6 +97,12 @@ namespace DevExpress.XtraPrinting
         }
 
         public void ExecCommand(PrintingSystemCommand command)
+        {
+            try { Exec(command); }
+            catch (InvalidPrinterException e) { MessageBox.Show(e.Message); }
+        }
+
+        void Exec(PrintingSystemCommand command)
         {
             switch (command)
             {
@@ -123,14 +116,14 @@ namespace DevExpress.XtraPrinting
                     break;
                 case PrintingSystemCommand.Print:
                 case PrintingSystemCommand.PrintDirect:
-                    Print(command == PrintingSystemCommand.Print);
+                    using (var d = new PrintDialog { Document = Document, UseEXDialog = true })
+                        if (command == PrintingSystemCommand.PrintDirect || d.ShowDialog() == DialogResult.OK) Document.Print();
                     break;
                 case PrintingSystemCommand.PageSetup:
                 case PrintingSystemCommand.PageMargins:
                 case PrintingSystemCommand.PageOrientation:
                 case PrintingSystemCommand.PaperSize:
                     using (var d = new PageSetupDialog { Document = Document }) d.ShowDialog();
-                    View?.InvalidatePreview();
                     break;
                 case PrintingSystemCommand.ZoomIn: if (View != null) View.Zoom *= 1.25; break;
                 case PrintingSystemCommand.ZoomOut: if (View != null) View.Zoom /= 1.25; break;
@@ -261,7 +254,7 @@ namespace DevExpress.XtraPrinting.BarCode // 008 names the namespace
 namespace DevExpress.XtraPrinting.Control
 {
     /// <summary>Shows the pages of its printing system's document, one under the other (side by side
-    /// when WrapContents), as images of A4 pages with one inch margins.</summary>
+    /// when WrapContents), as images of A4 pages with one inch margins (page setup acts on printing).</summary>
     public class PrintControl : FlowLayoutPanel
     {
         PrintingSystem ps;
