@@ -362,6 +362,7 @@ namespace DevExpress.XtraPrinting.Preview
     public class ZoomTrackBarEditItem : Component
     {
         public object ContextSpecifier { get; set; }
+        public int[] Range { get; set; }
     }
 
     public class PrintPreviewRibbonPage : Component
