@@ -1,0 +1,253 @@
+// Stand-in for DevExpress.XtraBars.Ribbon (ribbon form, ribbon control, pages, page groups, application
+// menu, status bar, galleries): the ribbon shows its pages as tabs, each page group as a captioned box
+// holding a tool strip of its item links; the status bar is a StatusStrip of its links.
+using System;
+using System.Collections.ObjectModel;
+using System.ComponentModel;
+using System.Drawing;
+using System.Windows.Forms;
+using DevExpress.XtraBars.Ribbon;
+using DevExpress.XtraEditors;
+using DevExpress.XtraEditors.Repository;
+
+namespace DevExpress.XtraBars.Ribbon
+{
+    [Flags] public enum RibbonItemStyles { Default = 0, Large = 1, SmallWithText = 2, SmallWithoutText = 4, All = 7 }
+    public enum RibbonQuickAccessToolbarLocation { Default, Above, Below, Hidden }
+
+    public class RibbonForm : XtraForm { }
+
+    public class RibbonPageGroup : Component
+    {
+        bool visible = true;
+        internal RibbonPage Page;
+        public RibbonPageGroup() { ItemLinks.Changed += (s, e) => Page?.Build(); }
+        public string Name { get; set; }
+        public string Text { get; set; }
+        public bool AllowMinimize { get; set; }
+        public bool AllowTextClipping { get; set; }
+        public bool ShowCaptionButton { get; set; }
+        public BarItemLinkCollection ItemLinks { get; } = new BarItemLinkCollection();
+        public bool Visible { get => visible; set { visible = value; Page?.Build(); } }
+    }
+
+    public class RibbonPageGroupCollection : Collection<RibbonPageGroup>
+    {
+        readonly RibbonPage page;
+        internal RibbonPageGroupCollection(RibbonPage page) { this.page = page; }
+        public void AddRange(RibbonPageGroup[] groups) { foreach (var g in groups) Add(g); }
+        protected override void InsertItem(int index, RibbonPageGroup item) { base.InsertItem(index, item); item.Page = page; page.Build(); }
+    }
+
+    public class RibbonPage : Component
+    {
+        internal TabPage Tab;
+        public RibbonPage() { Groups = new RibbonPageGroupCollection(this); }
+        public string Name { get; set; }
+        public string Text { get; set; }
+        public RibbonPageGroupCollection Groups { get; }
+
+        internal void Build()
+        {
+            if (Tab == null) return;
+            Tab.Text = Text;
+            Tab.SuspendLayout();
+            foreach (Control c in Tab.Controls) c.Dispose();
+            Tab.Controls.Clear();
+            int x = 2;
+            foreach (var g in Groups)
+            {
+                if (!g.Visible) continue;
+                var strip = new ToolStrip { Dock = DockStyle.Fill, GripStyle = ToolStripGripStyle.Hidden, CanOverflow = false, ImageScalingSize = new Size(32, 32) };
+                BarItem.Fill(strip.Items, g.ItemLinks);
+                var box = new GroupBox { Text = g.Text, Name = g.Name, Location = new Point(x, 0), Size = new Size(Math.Max(strip.PreferredSize.Width, TextRenderer.MeasureText(g.Text ?? "", Tab.Font).Width) + 12, Tab.ClientSize.Height) };
+                box.Controls.Add(strip);
+                Tab.Controls.Add(box);
+                x += box.Width + 2;
+            }
+            Tab.ResumeLayout();
+        }
+    }
+
+    public class RibbonPageCollection : Collection<RibbonPage>
+    {
+        public void AddRange(RibbonPage[] pages) { foreach (var p in pages) Add(p); }
+    }
+
+    public class RibbonControl : Control
+    {
+        readonly TabControl tabs = new TabControl { Dock = DockStyle.Fill };
+        readonly ToolStrip header = new ToolStrip { Dock = DockStyle.Top, GripStyle = ToolStripGripStyle.Hidden };
+        bool built;
+
+        public RibbonControl()
+        {
+            Items = new BarItems(null);
+            Dock = DockStyle.Top;
+            Controls.Add(tabs);
+            Controls.Add(header);
+            Items.Add(ExpandCollapseItem);
+        }
+
+        public BarItems Items { get; }
+        public RibbonPageCollection Pages { get; } = new RibbonPageCollection();
+        public BarItemLinkCollection PageHeaderItemLinks { get; } = new BarItemLinkCollection();
+        public RepositoryItemCollection RepositoryItems { get; } = new RepositoryItemCollection();
+        public BarButtonItem ExpandCollapseItem { get; } = new BarButtonItem { Visibility = BarItemVisibility.Never };
+        public PopupMenu ApplicationButtonDropDownControl { get; set; }
+        public string ApplicationButtonText { get; set; }
+        public Image ApplicationIcon { get; set; }
+        public bool AutoSizeItems { get; set; }
+        public int MaxItemId { get; set; }
+        public RibbonStatusBar StatusBar { get; set; }
+        public RibbonQuickAccessToolbarLocation ToolbarLocation { get; set; }
+        public bool TransparentEditors { get; set; }
+
+        public RibbonPage SelectedPage
+        {
+            get { foreach (var p in Pages) if (p.Tab != null && p.Tab == tabs.SelectedTab) return p; return null; }
+            set { ForceInitialize(); if (value?.Tab != null) tabs.SelectedTab = value.Tab; }
+        }
+
+        public void ForceInitialize()
+        {
+            if (built) return;
+            built = true;
+            if (ApplicationButtonDropDownControl != null)
+            {
+                var app = new ToolStripDropDownButton(ApplicationButtonText ?? "", ApplicationIcon) { ShowDropDownArrow = false };
+                app.DropDownItems.Add(new ToolStripSeparator());
+                app.DropDownOpening += (s, e) => ApplicationButtonDropDownControl.FillMenu(app.DropDownItems);
+                header.Items.Add(app);
+            }
+            BarItem.Fill(header.Items, PageHeaderItemLinks);
+            foreach (var p in Pages)
+            {
+                p.Tab = new TabPage(p.Text ?? "") { Name = p.Name };
+                tabs.TabPages.Add(p.Tab);
+                p.Build();
+            }
+            StatusBar?.ShowLinks();
+        }
+
+        protected override void OnHandleCreated(EventArgs e) { base.OnHandleCreated(e); ForceInitialize(); }
+    }
+
+    public class ApplicationMenu : PopupMenu
+    {
+        public ApplicationMenu(IContainer container) : base(container) { }
+        public MenuDrawMode MenuDrawMode { get; set; }
+    }
+
+    public class RibbonStatusBar : StatusStrip
+    {
+        public BarItemLinkCollection ItemLinks { get; } = new BarItemLinkCollection();
+        public RibbonControl Ribbon { get; set; }
+        internal void ShowLinks() { Items.Clear(); BarItem.Fill(Items, ItemLinks); }
+        protected override void OnHandleCreated(EventArgs e) { base.OnHandleCreated(e); if (Items.Count == 0) ShowLinks(); }
+    }
+
+    public class GalleryItem
+    {
+        public string Caption { get; set; }
+        public string Description { get; set; }
+        public string Hint { get; set; }
+        public Image Image { get; set; }
+        public Image HoverImage { get; set; }
+        public object Tag { get; set; }
+        internal GalleryItem Copy() => (GalleryItem)MemberwiseClone();
+    }
+
+    public class GalleryItemCollection : Collection<GalleryItem> { }
+
+    public class GalleryItemGroup
+    {
+        public string Caption { get; set; }
+        public bool Visible { get; set; } = true;
+        public GalleryItemCollection Items { get; } = new GalleryItemCollection();
+    }
+
+    public class GalleryItemGroupCollection : Collection<GalleryItemGroup>
+    {
+        public void AddRange(GalleryItemGroup[] groups) { foreach (var g in groups) Add(g); }
+    }
+
+    public class GalleryItemClickEventArgs : EventArgs
+    {
+        public GalleryItemClickEventArgs(GalleryItem item) { Item = item; }
+        public GalleryItem Item { get; }
+    }
+
+    public delegate void GalleryItemClickEventHandler(object sender, GalleryItemClickEventArgs e);
+
+    public class BaseGallery
+    {
+        public GalleryItemGroupCollection Groups { get; } = new GalleryItemGroupCollection();
+        public bool AllowFilter { get; set; }
+        public bool AllowHoverImages { get; set; }
+        public bool ShowGroupCaption { get; set; }
+        public bool ShowItemText { get; set; }
+        public int ColumnCount { get; set; }
+        public Size ImageSize { get; set; }
+
+        public void CreateFrom(BaseGallery gallery)
+        {
+            Groups.Clear();
+            foreach (var g in gallery.Groups)
+            {
+                var c = new GalleryItemGroup { Caption = g.Caption, Visible = g.Visible };
+                foreach (var i in g.Items) c.Items.Add(i.Copy());
+                Groups.Add(c);
+            }
+        }
+    }
+
+    public class InRibbonGallery : BaseGallery
+    {
+        public bool DrawImageBackground { get; set; }
+        public bool FixedHoverImageSize { get; set; }
+        public int RowCount { get; set; }
+    }
+
+    public class InplaceGalleryEventArgs : EventArgs
+    {
+        public BaseGallery PopupGallery { get; } = new BaseGallery();
+    }
+
+    public delegate void InplaceGalleryEventHandler(object sender, InplaceGalleryEventArgs e);
+}
+
+namespace DevExpress.XtraBars
+{
+    public class RibbonGalleryBarItem : BarItem
+    {
+        public InRibbonGallery Gallery { get; } = new InRibbonGallery();
+        public new event GalleryItemClickEventHandler ItemClick;
+        public event InplaceGalleryEventHandler GalleryInitDropDownGallery;
+
+        public void PerformClick(GalleryItem item) { ItemClick?.Invoke(this, new GalleryItemClickEventArgs(item)); }
+
+        protected override ToolStripItem CreateView(BarItemLink link)
+        {
+            var v = new ToolStripDropDownButton { TextImageRelation = TextImageRelation.ImageAboveText };
+            v.DropDownItems.Add(new ToolStripSeparator());
+            v.DropDownOpening += (s, e) =>
+            {
+                BaseGallery gallery = Gallery;
+                if (GalleryInitDropDownGallery != null) { var a = new InplaceGalleryEventArgs(); GalleryInitDropDownGallery(this, a); gallery = a.PopupGallery; }
+                v.DropDownItems.Clear();
+                foreach (var g in gallery.Groups)
+                {
+                    if (!g.Visible) continue;
+                    if (gallery.ShowGroupCaption) v.DropDownItems.Add(new ToolStripLabel(g.Caption));
+                    foreach (var i in g.Items)
+                    {
+                        var item = i;
+                        v.DropDownItems.Add(new ToolStripMenuItem(i.Caption, i.Image, (o, a) => PerformClick(item)) { ToolTipText = i.Hint ?? i.Description });
+                    }
+                }
+            };
+            return v;
+        }
+    }
+}

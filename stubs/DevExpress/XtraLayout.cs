@@ -1,0 +1,268 @@
+// Stand-in for DevExpress.XtraLayout: a LayoutControl (a Panel) that places each item's control at the
+// item's designer bounds inside its groups, paints captions and group frames, hides items that are
+// not visible, and shows only the selected page of a tabbed group. No resizing or customization.
+using System;
+using System.Collections.ObjectModel;
+using System.ComponentModel;
+using System.Drawing;
+using System.Windows.Forms;
+using DevExpress.Utils;
+using DevExpress.XtraLayout.Utils;
+
+namespace DevExpress.XtraLayout.Utils
+{
+    public enum LayoutVisibility { Always, Never, OnlyInCustomization, OnlyInRuntime }
+
+    public struct Padding
+    {
+        public Padding(int left, int right, int top, int bottom) { Left = left; Right = right; Top = top; Bottom = bottom; }
+        public int Left { get; set; }
+        public int Right { get; set; }
+        public int Top { get; set; }
+        public int Bottom { get; set; }
+    }
+}
+
+namespace DevExpress.XtraLayout
+{
+    public enum SizeConstraintsType { Default, SupportHorzAlignment, Custom }
+    public enum TextAlignModeItem { UseParentOptions, AutoSize, CustomSize, AutoSizeInLayoutControl }
+
+    public class BaseLayoutItem : Component, ISupportInitialize
+    {
+        LayoutVisibility visibility;
+        string text;
+        internal LayoutGroup Parent;
+        public string Name { get; set; }
+        public virtual string Text { get => text; set { text = value; Owner?.Invalidate(); } }
+        public string CustomizationFormText { get; set; }
+        public Point Location { get; set; }
+        public Size Size { get; set; }
+        public Size MinSize { get; set; }
+        public Size MaxSize { get; set; }
+        public Size TextSize { get; set; }
+        public virtual bool TextVisible { get; set; } = true;
+        public Locations TextLocation { get; set; }
+        public int TextToControlDistance { get; set; } = 5;
+        public TextAlignModeItem TextAlignMode { get; set; }
+        public SizeConstraintsType SizeConstraintsType { get; set; }
+        public Utils.Padding Padding { get; set; } = new Utils.Padding(2, 2, 2, 2);
+        public Utils.Padding Spacing { get; set; }
+        public bool AllowHotTrack { get; set; }
+        public Image Image { get; set; }
+        public AppearanceObject AppearanceItemCaption { get; } = new AppearanceObject();
+        public LayoutVisibility Visibility { get => visibility; set { visibility = value; Owner?.PerformLayout(); } }
+        public virtual LayoutControl Owner => Parent?.Owner;
+        public void BeginInit() { }
+        public void EndInit() { Owner?.PerformLayout(); }
+        internal bool Shown => visibility != LayoutVisibility.Never && visibility != LayoutVisibility.OnlyInCustomization;
+
+        internal virtual void Arrange(Rectangle r, bool shown, Graphics g)
+        {
+            if (!shown || !TextVisible || string.IsNullOrEmpty(Text) && Image == null) return;
+            var cap = CaptionBounds(r);
+            if (Image != null) { g.DrawImage(Image, cap.X, cap.Y + (cap.Height - Image.Height) / 2); cap.X += Image.Width + 2; cap.Width -= Image.Width + 2; }
+            using (var b = new SolidBrush(AppearanceItemCaption.Options.UseForeColor ? AppearanceItemCaption.ForeColor : Owner.ForeColor))
+            using (var sf = AppearanceItemCaption.GetStringFormat())
+                g.DrawString(Text, AppearanceItemCaption.Options.UseFont ? AppearanceItemCaption.Font : Owner.Font, b, cap, sf);
+        }
+
+        internal virtual Rectangle CaptionBounds(Rectangle r)
+        {
+            r = new Rectangle(r.X + Padding.Left, r.Y + Padding.Top, r.Width - Padding.Left - Padding.Right, r.Height - Padding.Top - Padding.Bottom);
+            return TextLocation == Locations.Top ? new Rectangle(r.X, r.Y, r.Width, TextSize.Height) : new Rectangle(r.X, r.Y, Math.Max(TextSize.Width, r.Width), r.Height);
+        }
+    }
+
+    public class EmptySpaceItem : BaseLayoutItem
+    {
+        public EmptySpaceItem() { TextVisible = false; }
+    }
+
+    public class SplitterItem : BaseLayoutItem
+    {
+        public SplitterItem() { TextVisible = false; }
+    }
+
+    public class LayoutControlItem : BaseLayoutItem
+    {
+        Control control;
+        bool contentVisible = true;
+        public bool ContentVisible { get => contentVisible; set { contentVisible = value; Owner?.PerformLayout(); } }
+
+        public Control Control
+        {
+            get => control;
+            set
+            {
+                var old = control;
+                control = value;
+                if (value != null && old != null && value.Parent == null) { value.Bounds = old.Bounds; old.Parent?.Controls.Add(value); }
+                if (value != null && value.Parent == null) Owner?.Controls.Add(value);
+                Owner?.PerformLayout();
+            }
+        }
+
+        internal override Rectangle CaptionBounds(Rectangle r)
+        {
+            var c = base.CaptionBounds(r);
+            if (TextLocation != Locations.Top) c.Width = TextSize.Width;
+            return c;
+        }
+
+        internal override void Arrange(Rectangle r, bool shown, Graphics g)
+        {
+            shown &= contentVisible;
+            if (g != null) { base.Arrange(r, shown, g); return; }
+            if (control == null) return;
+            control.Visible = shown;
+            var c = new Rectangle(r.X + Padding.Left, r.Y + Padding.Top, r.Width - Padding.Left - Padding.Right, r.Height - Padding.Top - Padding.Bottom);
+            if (TextVisible && TextLocation == Locations.Top) { c.Y += TextSize.Height + TextToControlDistance; c.Height -= TextSize.Height + TextToControlDistance; }
+            else if (TextVisible && TextSize.Width > 0) { c.X += TextSize.Width + TextToControlDistance; c.Width -= TextSize.Width + TextToControlDistance; }
+            control.Bounds = c;
+        }
+    }
+
+    public class LayoutGroupItemCollection : Collection<BaseLayoutItem>
+    {
+        readonly LayoutGroup owner;
+        internal LayoutGroupItemCollection(LayoutGroup owner) { this.owner = owner; }
+        public void AddRange(BaseLayoutItem[] items) { foreach (var i in items) Add(i); }
+        protected override void InsertItem(int index, BaseLayoutItem item) { base.InsertItem(index, item); item.Parent = owner; owner.Owner?.PerformLayout(); }
+    }
+
+    public class OptionsItemText
+    {
+        public int TextToControlDistance { get; set; }
+    }
+
+    public class LayoutGroup : BaseLayoutItem
+    {
+        internal LayoutControl RootOwner;
+        public LayoutGroup() { Items = new LayoutGroupItemCollection(this); }
+        public LayoutGroupItemCollection Items { get; }
+        public override LayoutControl Owner => RootOwner ?? base.Owner;
+        public bool GroupBordersVisible { get; set; } = true;
+        public DefaultBoolean EnableIndentsWithoutBorders { get; set; }
+        public AppearanceObject AppearanceGroup { get; } = new AppearanceObject();
+        public bool ExpandButtonVisible { get; set; }
+        public Image CaptionImage { get; set; }
+        public GroupElementLocation CaptionImageLocation { get; set; }
+        public OptionsItemText OptionsItemText { get; } = new OptionsItemText();
+
+        internal virtual Rectangle Client(Rectangle r)
+        {
+            int right = 0, bottom = 0;
+            foreach (var i in Items) { right = Math.Max(right, i.Location.X + i.Size.Width); bottom = Math.Max(bottom, i.Location.Y + i.Size.Height); }
+            int left = Math.Max(0, (Size.Width - right) / 2);
+            return new Rectangle(r.X + left, r.Y + Math.Max(0, Size.Height - bottom - left), right, bottom);
+        }
+
+        internal override void Arrange(Rectangle r, bool shown, Graphics g)
+        {
+            if (g != null && shown && GroupBordersVisible)
+            {
+                var c = Client(r);
+                ControlPaint.DrawBorder(g, r, SystemColors.ControlDark, ButtonBorderStyle.Solid);
+                if (TextVisible && c.Y - r.Y > 6)
+                {
+                    var cap = new Rectangle(r.X + 1, r.Y + 1, r.Width - 2, c.Y - r.Y - 2);
+                    g.FillRectangle(SystemBrushes.ControlLight, cap);
+                    g.DrawString(Text, AppearanceGroup.Options.UseFont ? AppearanceGroup.Font : Owner.Font, SystemBrushes.ControlText, cap, new StringFormat { LineAlignment = StringAlignment.Center });
+                }
+            }
+            ArrangeItems(Client(r), shown, g);
+        }
+
+        internal virtual void ArrangeItems(Rectangle c, bool shown, Graphics g)
+        {
+            foreach (var i in Items) i.Arrange(new Rectangle(c.X + i.Location.X, c.Y + i.Location.Y, i.Size.Width, i.Size.Height), shown && i.Shown, g);
+        }
+    }
+
+    public class LayoutControlGroup : LayoutGroup { }
+
+    public class TabbedGroup : LayoutGroup
+    {
+        LayoutGroup selected;
+        public LayoutGroupItemCollection TabPages => Items;
+        public DefaultBoolean ShowTabHeader { get; set; }
+        public LayoutGroup SelectedTabPage { get => selected ?? (Items.Count > 0 ? (LayoutGroup)Items[0] : null); set { selected = value; Owner?.PerformLayout(); } }
+        public int SelectedTabPageIndex { get => Items.IndexOf(SelectedTabPage); set => SelectedTabPage = (LayoutGroup)Items[value]; }
+        int HeaderHeight => ShowTabHeader == DefaultBoolean.False ? 0 : 22;
+
+        internal override Rectangle Client(Rectangle r) => new Rectangle(r.X, r.Y + HeaderHeight, r.Width, r.Height - HeaderHeight);
+
+        internal override void ArrangeItems(Rectangle c, bool shown, Graphics g)
+        {
+            int x = c.X;
+            foreach (LayoutGroup p in Items)
+            {
+                if (g != null && shown && HeaderHeight > 0)
+                {
+                    var w = TextRenderer.MeasureText(p.Text ?? "", Owner.Font).Width + 12;
+                    var h = new Rectangle(x, c.Y - HeaderHeight, w, HeaderHeight);
+                    Owner.TabHeaders[h] = p;
+                    g.FillRectangle(p == SelectedTabPage ? SystemBrushes.Window : SystemBrushes.ControlLight, h);
+                    g.DrawRectangle(SystemPens.ControlDark, h);
+                    TextRenderer.DrawText(g, p.Text, Owner.Font, h, SystemColors.ControlText);
+                    x += w;
+                }
+                p.ArrangeItems(new Rectangle(c.X, c.Y, c.Width, c.Height), shown && p.Shown && p == SelectedTabPage, g);
+            }
+        }
+    }
+
+    public class TabbedControlGroup : TabbedGroup { }
+
+    public class LayoutAppearanceCollection
+    {
+        public AppearanceObject DisabledLayoutGroupCaption { get; } = new AppearanceObject();
+        public AppearanceObject DisabledLayoutItem { get; } = new AppearanceObject();
+    }
+
+    public class OptionsCustomizationForm
+    {
+        public Rectangle DesignTimeCustomizationFormPositionAndSize { get; set; }
+    }
+
+    public class LayoutControl : Panel, ISupportInitialize
+    {
+        LayoutControlGroup root;
+        bool arranging;
+        internal readonly System.Collections.Generic.Dictionary<Rectangle, LayoutGroup> TabHeaders = new System.Collections.Generic.Dictionary<Rectangle, LayoutGroup>();
+        public LayoutAppearanceCollection Appearance { get; } = new LayoutAppearanceCollection();
+        public OptionsCustomizationForm OptionsCustomizationForm { get; } = new OptionsCustomizationForm();
+        public bool AllowCustomizationMenu { get; set; }
+        public LayoutControlGroup Root { get => root; set { root = value; if (value != null) value.RootOwner = this; PerformLayout(); } }
+        public void BeginUpdate() { SuspendLayout(); }
+        public void EndUpdate() { ResumeLayout(true); }
+        public void BeginInit() { }
+        public void EndInit() { PerformLayout(); }
+
+        Rectangle RootBounds => new Rectangle(root.Location, root.Size);
+
+        protected override void OnLayout(LayoutEventArgs e)
+        {
+            base.OnLayout(e);
+            if (root == null || arranging) return;
+            arranging = true;
+            try { root.Arrange(RootBounds, root.Shown, null); } finally { arranging = false; }
+            Invalidate();
+        }
+
+        protected override void OnPaint(PaintEventArgs e)
+        {
+            base.OnPaint(e);
+            TabHeaders.Clear();
+            root?.Arrange(RootBounds, root.Shown, e.Graphics);
+        }
+
+        protected override void OnMouseClick(MouseEventArgs e)
+        {
+            base.OnMouseClick(e);
+            foreach (var h in TabHeaders)
+                if (h.Key.Contains(e.Location) && h.Value.Parent is TabbedGroup t) t.SelectedTabPage = h.Value;
+        }
+    }
+}
