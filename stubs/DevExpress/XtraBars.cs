@@ -167,7 +167,9 @@ namespace DevExpress.XtraBars
             ed.Width = Width > 0 ? Width : 100;
             ed.EditValue = editValue;
             ed.EditValueChanged += (s, e) => EditValue = ed.EditValue;
-            return new ToolStripControlHost(ed);
+            var v = new ToolStripControlHost(ed);
+            GC.SuppressFinalize(v);
+            return v;
         }
 
         protected override void Show(ToolStripItem v)

@@ -62,9 +62,9 @@ namespace DevExpress.XtraLayout
             if (!shown || !TextVisible || string.IsNullOrEmpty(Text) && Image == null) return;
             var cap = CaptionBounds(r);
             if (Image != null) { g.DrawImage(Image, cap.X, cap.Y + (cap.Height - Image.Height) / 2); cap.X += Image.Width + 2; cap.Width -= Image.Width + 2; }
-            using (var b = new SolidBrush(AppearanceItemCaption.Options.UseForeColor ? AppearanceItemCaption.ForeColor : Owner.ForeColor))
-            using (var sf = AppearanceItemCaption.GetStringFormat())
-                g.DrawString(Text, AppearanceItemCaption.Options.UseFont ? AppearanceItemCaption.Font : Owner.Font, b, cap, sf);
+            var a = AppearanceItemCaption;
+            var h = a.TextOptions.HAlignment == HorzAlignment.Far ? TextFormatFlags.Right : a.TextOptions.HAlignment == HorzAlignment.Center ? TextFormatFlags.HorizontalCenter : TextFormatFlags.Left;
+            TextRenderer.DrawText(g, Text, a.Options.UseFont ? a.Font : Owner.Font, cap, a.Options.UseForeColor ? a.ForeColor : Owner.ForeColor, h | TextFormatFlags.SingleLine | TextFormatFlags.VerticalCenter | TextFormatFlags.NoClipping);
         }
 
         internal virtual Rectangle CaptionBounds(Rectangle r)
@@ -155,23 +155,24 @@ namespace DevExpress.XtraLayout
             int right = 0, bottom = 0;
             foreach (var i in Items) { right = Math.Max(right, i.Location.X + i.Size.Width); bottom = Math.Max(bottom, i.Location.Y + i.Size.Height); }
             int left = Math.Max(0, (Size.Width - right) / 2);
-            return new Rectangle(r.X + left, r.Y + Math.Max(0, Size.Height - bottom - left), right, bottom);
+            int top = GroupBordersVisible && !(Parent is TabbedGroup) ? Size.Height - bottom - left : left;
+            return new Rectangle(r.X + left, r.Y + Math.Max(0, top), right, bottom);
         }
 
         internal override void Arrange(Rectangle r, bool shown, Graphics g)
         {
-            if (g != null && shown && GroupBordersVisible)
+            var c = Client(r);
+            if (g != null && shown && GroupBordersVisible && c.X > r.X)
             {
-                var c = Client(r);
                 ControlPaint.DrawBorder(g, r, SystemColors.ControlDark, ButtonBorderStyle.Solid);
                 if (TextVisible && c.Y - r.Y > 6)
                 {
                     var cap = new Rectangle(r.X + 1, r.Y + 1, r.Width - 2, c.Y - r.Y - 2);
                     g.FillRectangle(SystemBrushes.ControlLight, cap);
-                    g.DrawString(Text, AppearanceGroup.Options.UseFont ? AppearanceGroup.Font : Owner.Font, SystemBrushes.ControlText, cap, new StringFormat { LineAlignment = StringAlignment.Center });
+                    TextRenderer.DrawText(g, Text, AppearanceGroup.Options.UseFont ? AppearanceGroup.Font : Owner.Font, cap, SystemColors.ControlText, TextFormatFlags.VerticalCenter | TextFormatFlags.SingleLine);
                 }
             }
-            ArrangeItems(Client(r), shown, g);
+            ArrangeItems(c, shown, g);
         }
 
         internal virtual void ArrangeItems(Rectangle c, bool shown, Graphics g)
@@ -185,13 +186,20 @@ namespace DevExpress.XtraLayout
     public class TabbedGroup : LayoutGroup
     {
         LayoutGroup selected;
+        public TabbedGroup() { TextVisible = false; }
         public LayoutGroupItemCollection TabPages => Items;
         public DefaultBoolean ShowTabHeader { get; set; }
         public LayoutGroup SelectedTabPage { get => selected ?? (Items.Count > 0 ? (LayoutGroup)Items[0] : null); set { selected = value; Owner?.PerformLayout(); } }
         public int SelectedTabPageIndex { get => Items.IndexOf(SelectedTabPage); set => SelectedTabPage = (LayoutGroup)Items[value]; }
-        int HeaderHeight => ShowTabHeader == DefaultBoolean.False ? 0 : 22;
+        int HeaderHeight => ShowTabHeader == DefaultBoolean.False ? 0 : 20;
 
-        internal override Rectangle Client(Rectangle r) => new Rectangle(r.X, r.Y + HeaderHeight, r.Width, r.Height - HeaderHeight);
+        internal override Rectangle Client(Rectangle r)
+        {
+            var p = SelectedTabPage;
+            if (p == null) return r;
+            int left = Math.Max(0, (Size.Width - p.Size.Width) / 2);
+            return new Rectangle(r.X + left, r.Y + Math.Max(HeaderHeight, Size.Height - p.Size.Height - left), p.Size.Width, p.Size.Height);
+        }
 
         internal override void ArrangeItems(Rectangle c, bool shown, Graphics g)
         {
@@ -200,15 +208,14 @@ namespace DevExpress.XtraLayout
             {
                 if (g != null && shown && HeaderHeight > 0)
                 {
-                    var w = TextRenderer.MeasureText(p.Text ?? "", Owner.Font).Width + 12;
-                    var h = new Rectangle(x, c.Y - HeaderHeight, w, HeaderHeight);
+                    var h = new Rectangle(x, c.Y - HeaderHeight, TextRenderer.MeasureText(p.Text ?? "", Owner.Font).Width + 12, HeaderHeight);
                     Owner.TabHeaders[h] = p;
                     g.FillRectangle(p == SelectedTabPage ? SystemBrushes.Window : SystemBrushes.ControlLight, h);
                     g.DrawRectangle(SystemPens.ControlDark, h);
                     TextRenderer.DrawText(g, p.Text, Owner.Font, h, SystemColors.ControlText);
-                    x += w;
+                    x += h.Width;
                 }
-                p.ArrangeItems(new Rectangle(c.X, c.Y, c.Width, c.Height), shown && p.Shown && p == SelectedTabPage, g);
+                p.ArrangeItems(p.Client(c), shown && p.Shown && p == SelectedTabPage, g);
             }
         }
     }

@@ -48,7 +48,7 @@ namespace DevExpress.XtraTab
         public new XtraTabPageCollection TabPages { get; }
         public event TabPageChangedEventHandler SelectedPageChanged;
         public TabHeaderLocation HeaderLocation { get => (TabHeaderLocation)Alignment; set => Alignment = (TabAlignment)value; }
-        public XtraTabPage SelectedTabPage { get => SelectedTab as XtraTabPage; set => SelectedTab = value; }
+        public XtraTabPage SelectedTabPage { get => SelectedTab as XtraTabPage; set { SelectedTab = value; RaiseChanged(); } }
         public int SelectedTabPageIndex { get => TabPages.IndexOf(SelectedTabPage); set => SelectedTabPage = TabPages[value]; }
 
         internal void ShowPages()
@@ -60,16 +60,18 @@ namespace DevExpress.XtraTab
                 if (!base.TabPages.Contains(p)) base.TabPages.Insert(i, p);
                 i++;
             }
+            RaiseChanged();
         }
 
-        protected override void OnSelectedIndexChanged(EventArgs e)
+        protected override void OnSelectedIndexChanged(EventArgs e) { base.OnSelectedIndexChanged(e); RaiseChanged(); }
+
+        void RaiseChanged()
         {
-            base.OnSelectedIndexChanged(e);
             var page = SelectedTabPage;
             if (page == prev) return;
             var old = prev;
             prev = page;
-            SelectedPageChanged?.Invoke(this, new TabPageChangedEventArgs(old, page));
+            if (old != null) SelectedPageChanged?.Invoke(this, new TabPageChangedEventArgs(old, page));
         }
     }
 }
