@@ -154,7 +154,8 @@ namespace DevExpress.XtraTreeList
         IList rows;
         PropertyDescriptorCollection props;
         TreeListNode focused;
-        bool checking;
+        bool checking, dirty;
+        readonly TreeListNodes nodes = new TreeListNodes();
 
         public TreeList()
         {
@@ -167,7 +168,7 @@ namespace DevExpress.XtraTreeList
         }
 
         public TreeListColumnCollection Columns { get; } = new TreeListColumnCollection();
-        public TreeListNodes Nodes { get; } = new TreeListNodes();
+        public TreeListNodes Nodes { get { PopulateNodes(); return nodes; } }
         public TreeListOptionsBehavior OptionsBehavior { get; } = new TreeListOptionsBehavior();
         public TreeListOptionsView OptionsView { get; } = new TreeListOptionsView();
         public TreeListNodesIterator NodesIterator { get; }
@@ -193,16 +194,15 @@ namespace DevExpress.XtraTreeList
                 dataSource = value;
                 rows = value == null ? null : ListBindingHelper.GetList(value) as IList;
                 if (rows is IBindingList bl) bl.ListChanged += OnListChanged;
-                props = rows == null ? null : ListBindingHelper.GetListItemProperties(rows);
-                PopulateNodes();
+                dirty = true;
             }
         }
 
-        public TreeListNode FocusedNode { get => focused; set => SetFocusedNode(value); }
+        public TreeListNode FocusedNode { get { PopulateNodes(); return focused; } set => SetFocusedNode(value); }
         public void SetFocusedNode(TreeListNode node) { view.SelectedNode = node?.View; FocusNode(node); }
-        public void ExpandAll() { view.ExpandAll(); }
+        public void ExpandAll() { PopulateNodes(); view.ExpandAll(); }
         public void BeginInit() { }
-        public void EndInit() { PopulateNodes(); }
+        public void EndInit() { dirty = true; }
 
         public TreeListNode FindNodeByFieldValue(string fieldName, object value)
         {
@@ -212,6 +212,7 @@ namespace DevExpress.XtraTreeList
 
         public TreeListHitInfo CalcHitInfo(Point pt)
         {
+            PopulateNodes();
             var h = view.HitTest(pt);
             var type = h.Node == null ? HitInfoType.None
                 : h.Location == TreeViewHitTestLocations.StateImage ? HitInfoType.CheckBox
@@ -254,13 +255,22 @@ namespace DevExpress.XtraTreeList
             }
         }
 
-        void OnListChanged(object sender, ListChangedEventArgs e) { PopulateNodes(); }
+        void OnListChanged(object sender, ListChangedEventArgs e)
+        {
+            dirty = true;
+            if (IsHandleCreated) BeginInvoke((MethodInvoker)PopulateNodes);
+        }
+
+        protected override void OnHandleCreated(EventArgs e) { base.OnHandleCreated(e); PopulateNodes(); }
 
         void PopulateNodes()
         {
+            if (!dirty) return;
+            dirty = false;
+            props = rows == null ? null : ListBindingHelper.GetListItemProperties(rows);
             view.BeginUpdate();
             view.Nodes.Clear();
-            Nodes.Clear();
+            nodes.Clear();
             focused = null;
             if (rows != null && props != null)
             {
@@ -285,7 +295,7 @@ namespace DevExpress.XtraTreeList
                     byKey.TryGetValue(Convert.ToString(n.GetValue(ParentFieldName)), out var p);
                     if (p == n) p = null;
                     n.ParentNode = p;
-                    (p?.Nodes ?? Nodes).Add(n);
+                    (p?.Nodes ?? nodes).Add(n);
                     (p?.View.Nodes ?? view.Nodes).Add(n.View);
                 }
             }
