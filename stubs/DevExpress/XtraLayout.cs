@@ -70,7 +70,7 @@ namespace DevExpress.XtraLayout
         internal virtual Rectangle CaptionBounds(Rectangle r)
         {
             r = new Rectangle(r.X + Padding.Left, r.Y + Padding.Top, r.Width - Padding.Left - Padding.Right, r.Height - Padding.Top - Padding.Bottom);
-            return TextLocation == Locations.Top ? new Rectangle(r.X, r.Y, r.Width, TextSize.Height) : new Rectangle(r.X, r.Y, Math.Max(TextSize.Width, r.Width), r.Height);
+            return TextLocation == Locations.Top ? new Rectangle(r.X, r.Y, r.Width, TextSize.Height) : r;
         }
     }
 

@@ -286,7 +286,7 @@ namespace DevExpress.XtraTreeList
                     var text = new List<string>();
                     foreach (var c in shown) text.Add(Convert.ToString(n.GetValue(c.FieldName)));
                     n.View.Text = string.Join("  ", text);
-                    if (!string.IsNullOrEmpty(ImageIndexFieldName)) n.View.ImageIndex = n.View.SelectedImageIndex = Convert.ToInt32(n.GetValue(ImageIndexFieldName));
+                    if (!string.IsNullOrEmpty(ImageIndexFieldName)) n.View.ImageIndex = n.View.SelectedImageIndex = int.TryParse(Convert.ToString(n.GetValue(ImageIndexFieldName)), out var img) ? img : 0;
                     byKey[Convert.ToString(n.GetValue(KeyFieldName))] = n;
                     all.Add(n);
                 }
