@@ -225,9 +225,7 @@ namespace DevExpress.XtraBars
         public new event GalleryItemClickEventHandler ItemClick;
         public event InplaceGalleryEventHandler GalleryInitDropDownGallery;
 
-        public void PerformClick(GalleryItem item) { ItemClick?.Invoke(this, new GalleryItemClickEventArgs(item)); }
-
-        protected override ToolStripItem CreateView(BarItemLink link)
+        protected override ToolStripItem CreateView()
         {
             var v = new ToolStripDropDownButton { TextImageRelation = TextImageRelation.ImageAboveText };
             v.DropDownItems.Add(new ToolStripSeparator());
@@ -243,7 +241,7 @@ namespace DevExpress.XtraBars
                     foreach (var i in g.Items)
                     {
                         var item = i;
-                        v.DropDownItems.Add(new ToolStripMenuItem(i.Caption, i.Image, (o, a) => PerformClick(item)) { ToolTipText = i.Hint ?? i.Description });
+                        v.DropDownItems.Add(new ToolStripMenuItem(i.Caption, i.Image, (o, a) => ItemClick?.Invoke(this, new GalleryItemClickEventArgs(item))) { ToolTipText = i.Hint ?? i.Description });
                     }
                 }
             };

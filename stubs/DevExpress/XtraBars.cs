@@ -23,9 +23,8 @@ namespace DevExpress.XtraBars
 
     public class ItemClickEventArgs : EventArgs
     {
-        public ItemClickEventArgs(BarItem item, BarItemLink link) { Item = item; Link = link; }
+        public ItemClickEventArgs(BarItem item) { Item = item; }
         public BarItem Item { get; }
-        public BarItemLink Link { get; }
     }
 
     public delegate void ItemClickEventHandler(object sender, ItemClickEventArgs e);
@@ -59,19 +58,18 @@ namespace DevExpress.XtraBars
         public bool Enabled { get => enabled; set { enabled = value; Update(); } }
         public BarItemVisibility Visibility { get => visibility; set { visibility = value; Update(); } }
 
-        public virtual void PerformClick(BarItemLink link = null) { if (enabled) ItemClick?.Invoke(this, new ItemClickEventArgs(this, link)); }
+        internal virtual void PerformClick() { if (enabled) ItemClick?.Invoke(this, new ItemClickEventArgs(this)); }
 
-        protected virtual ToolStripItem CreateView(BarItemLink link)
+        protected virtual ToolStripItem CreateView()
         {
             var v = new ToolStripMenuItem { TextImageRelation = TextImageRelation.ImageAboveText };
-            v.Click += (s, e) => PerformClick(link);
+            v.Click += (s, e) => PerformClick();
             return v;
         }
 
-        internal virtual void AddViews(ToolStripItemCollection target, BarItemLink link)
+        internal virtual void AddViews(ToolStripItemCollection target)
         {
-            var v = CreateView(link);
-            v.Tag = link;
+            var v = CreateView();
             views.Add(v);
             Show(v);
             target.Add(v);
@@ -95,7 +93,7 @@ namespace DevExpress.XtraBars
             foreach (var l in links)
             {
                 if (l.BeginGroup && target.Count > 0) target.Add(new ToolStripSeparator());
-                l.Item.AddViews(target, l);
+                l.Item.AddViews(target);
             }
         }
     }
@@ -110,13 +108,13 @@ namespace DevExpress.XtraBars
         public PopupMenu DropDownControl { get; set; }
         public bool ActAsDropDown { get; set; }
 
-        protected override ToolStripItem CreateView(BarItemLink link)
+        protected override ToolStripItem CreateView()
         {
-            if (ButtonStyle != BarButtonStyle.DropDown || DropDownControl == null) return base.CreateView(link);
+            if (ButtonStyle != BarButtonStyle.DropDown || DropDownControl == null) return base.CreateView();
             var v = new ToolStripSplitButton { TextImageRelation = TextImageRelation.ImageAboveText };
             v.DropDownItems.Add(new ToolStripSeparator());
             v.DropDownOpening += (s, e) => DropDownControl.FillMenu(v.DropDownItems);
-            v.ButtonClick += (s, e) => { if (ActAsDropDown) v.ShowDropDown(); else PerformClick(link); };
+            v.ButtonClick += (s, e) => { if (ActAsDropDown) v.ShowDropDown(); else PerformClick(); };
             return v;
         }
     }
@@ -125,8 +123,8 @@ namespace DevExpress.XtraBars
     {
         bool isChecked;
         public event ItemClickEventHandler CheckedChanged;
-        public bool Checked { get => isChecked; set { if (isChecked == value) return; isChecked = value; Update(); CheckedChanged?.Invoke(this, new ItemClickEventArgs(this, null)); } }
-        public override void PerformClick(BarItemLink link = null) { if (Enabled) Checked = !Checked; base.PerformClick(link); }
+        public bool Checked { get => isChecked; set { if (isChecked == value) return; isChecked = value; Update(); CheckedChanged?.Invoke(this, new ItemClickEventArgs(this)); } }
+        internal override void PerformClick() { if (Enabled) Checked = !Checked; base.PerformClick(); }
         protected override void Show(ToolStripItem v) { base.Show(v); ((ToolStripMenuItem)v).Checked = isChecked; }
     }
 
@@ -134,7 +132,7 @@ namespace DevExpress.XtraBars
     {
         public StringAlignment TextAlignment { get; set; }
         public BarStaticItemSize AutoSize { get; set; }
-        protected override ToolStripItem CreateView(BarItemLink link) => new ToolStripLabel();
+        protected override ToolStripItem CreateView() => new ToolStripLabel();
     }
 
     public class BarEditItem : BarItem
@@ -155,13 +153,13 @@ namespace DevExpress.XtraBars
             }
         }
 
-        internal override void AddViews(ToolStripItemCollection target, BarItemLink link)
+        internal override void AddViews(ToolStripItemCollection target)
         {
             if (!string.IsNullOrEmpty(Caption)) target.Add(new ToolStripLabel(Caption));
-            base.AddViews(target, link);
+            base.AddViews(target);
         }
 
-        protected override ToolStripItem CreateView(BarItemLink link)
+        protected override ToolStripItem CreateView()
         {
             var ed = Edit?.CreateEditor() ?? new TextEdit();
             ed.Width = Width > 0 ? Width : 100;
@@ -190,7 +188,7 @@ namespace DevExpress.XtraBars
     {
         public event EventHandler Popup;
 
-        protected override ToolStripItem CreateView(BarItemLink link)
+        protected override ToolStripItem CreateView()
         {
             var v = new ToolStripMenuItem { TextImageRelation = TextImageRelation.ImageAboveText };
             v.DropDownItems.Add(new ToolStripSeparator());

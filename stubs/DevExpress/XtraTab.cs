@@ -17,8 +17,7 @@ namespace DevExpress.XtraTab
 
     public class TabPageChangedEventArgs : EventArgs
     {
-        public TabPageChangedEventArgs(XtraTabPage prevPage, XtraTabPage page) { PrevPage = prevPage; Page = page; }
-        public XtraTabPage PrevPage { get; }
+        public TabPageChangedEventArgs(XtraTabPage page) { Page = page; }
         public XtraTabPage Page { get; }
     }
 
@@ -71,7 +70,7 @@ namespace DevExpress.XtraTab
             if (page == prev) return;
             var old = prev;
             prev = page;
-            if (old != null) SelectedPageChanged?.Invoke(this, new TabPageChangedEventArgs(old, page));
+            if (old != null) SelectedPageChanged?.Invoke(this, new TabPageChangedEventArgs(page));
         }
     }
 }

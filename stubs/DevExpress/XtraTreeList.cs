@@ -114,15 +114,13 @@ namespace DevExpress.XtraTreeList
         public CheckNodeEventArgs(TreeListNode node, CheckState prevState, CheckState state) : base(node) { PrevState = prevState; State = state; }
         public CheckState PrevState { get; }
         public CheckState State { get; set; }
-        public bool CanCheck { get; set; } = true;
     }
 
     public delegate void CheckNodeEventHandler(object sender, CheckNodeEventArgs e);
 
     public class FocusedNodeChangedEventArgs : NodeEventArgs
     {
-        public FocusedNodeChangedEventArgs(TreeListNode oldNode, TreeListNode node) : base(node) { OldNode = oldNode; }
-        public TreeListNode OldNode { get; }
+        public FocusedNodeChangedEventArgs(TreeListNode node) : base(node) { }
     }
 
     public delegate void FocusedNodeChangedEventHandler(object sender, FocusedNodeChangedEventArgs e);
@@ -168,7 +166,7 @@ namespace DevExpress.XtraTreeList
         }
 
         public TreeListColumnCollection Columns { get; } = new TreeListColumnCollection();
-        public TreeListNodes Nodes { get { PopulateNodes(); return nodes; } }
+        internal TreeListNodes Nodes { get { PopulateNodes(); return nodes; } }
         public TreeListOptionsBehavior OptionsBehavior { get; } = new TreeListOptionsBehavior();
         public TreeListOptionsView OptionsView { get; } = new TreeListOptionsView();
         public TreeListNodesIterator NodesIterator { get; }
@@ -233,7 +231,6 @@ namespace DevExpress.XtraTreeList
         {
             var e = new CheckNodeEventArgs(n, n.CheckState, n.CheckState == CheckState.Checked ? CheckState.Unchecked : CheckState.Checked);
             BeforeCheckNode?.Invoke(this, e);
-            if (!e.CanCheck) return;
             n.CheckState = e.State;
             AfterCheckNode?.Invoke(this, new NodeEventArgs(n));
         }
@@ -241,9 +238,8 @@ namespace DevExpress.XtraTreeList
         void FocusNode(TreeListNode node)
         {
             if (node == focused) return;
-            var old = focused;
             focused = node;
-            FocusedNodeChanged?.Invoke(this, new FocusedNodeChangedEventArgs(old, node));
+            FocusedNodeChanged?.Invoke(this, new FocusedNodeChangedEventArgs(node));
         }
 
         static IEnumerable<TreeListNode> AllNodes(TreeListNodes nodes)
