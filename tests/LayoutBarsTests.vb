@@ -11,9 +11,14 @@ Public Class LayoutBarsTests
         Using frm As New TaltaTix.frm_affect_option()
             frm.Show()
             Dim ctl = Function(name As String) frm.Controls.Find(name, True).Single()
-            ' The choice fills the "Définir comme :" frame under its caption; the buttons share the last row.
-            Assert.Equal(New Rectangle(5, 25, 387, 129), ctl("rg").Bounds)
-            Assert.Equal(New Rectangle(275, 161, 45, 22), ctl("btn_valid").Bounds)
+            ' The choice fills the "Définir comme :" frame under its caption; the buttons share the last
+            ' row. The 397 x 185 design stretches to the size the layout control has on this screen.
+            Dim lc = ctl("LayoutControl1")
+            Dim sx = lc.ClientSize.Width / 397, sy = lc.ClientSize.Height / 185
+            Dim place = Function(x As Integer, y As Integer, w As Integer, h As Integer) Rectangle.FromLTRB(
+                CInt(Math.Round(x * sx)), CInt(Math.Round(y * sy)), CInt(Math.Round((x + w) * sx)), CInt(Math.Round((y + h) * sy)))
+            Assert.Equal(place(5, 25, 387, 129), ctl("rg").Bounds)
+            Assert.Equal(place(275, 161, 45, 22), ctl("btn_valid").Bounds)
 
             ' The user confirms the first option, a checkpoint.
             CType(ctl("btn_valid"), SimpleButton).PerformClick()

@@ -60,7 +60,7 @@ namespace DevExpress.XtraLayout
         internal virtual void Arrange(Rectangle r, bool shown, Graphics g)
         {
             if (!shown || !TextVisible || string.IsNullOrEmpty(Text) && Image == null) return;
-            var cap = CaptionBounds(r);
+            var cap = Owner.Map(CaptionBounds(r));
             if (Image != null) { g.DrawImage(Image, cap.X, cap.Y + (cap.Height - Image.Height) / 2); cap.X += Image.Width + 2; cap.Width -= Image.Width + 2; }
             var a = AppearanceItemCaption;
             var h = a.TextOptions.HAlignment == HorzAlignment.Far ? TextFormatFlags.Right : a.TextOptions.HAlignment == HorzAlignment.Center ? TextFormatFlags.HorizontalCenter : TextFormatFlags.Left;
@@ -119,7 +119,7 @@ namespace DevExpress.XtraLayout
             var c = new Rectangle(r.X + Padding.Left, r.Y + Padding.Top, r.Width - Padding.Left - Padding.Right, r.Height - Padding.Top - Padding.Bottom);
             if (TextVisible && TextLocation == Locations.Top) { c.Y += TextSize.Height + TextToControlDistance; c.Height -= TextSize.Height + TextToControlDistance; }
             else if (TextVisible && TextSize.Width > 0) { c.X += TextSize.Width + TextToControlDistance; c.Width -= TextSize.Width + TextToControlDistance; }
-            control.Bounds = c;
+            control.Bounds = Owner.Map(c);
         }
     }
 
@@ -164,10 +164,11 @@ namespace DevExpress.XtraLayout
             var c = Client(r);
             if (g != null && shown && GroupBordersVisible && c.X > r.X)
             {
-                ControlPaint.DrawBorder(g, r, SystemColors.ControlDark, ButtonBorderStyle.Solid);
+                var m = Owner.Map(r);
+                ControlPaint.DrawBorder(g, m, SystemColors.ControlDark, ButtonBorderStyle.Solid);
                 if (TextVisible && c.Y - r.Y > 6)
                 {
-                    var cap = new Rectangle(r.X + 1, r.Y + 1, r.Width - 2, c.Y - r.Y - 2);
+                    var cap = new Rectangle(m.X + 1, m.Y + 1, m.Width - 2, Owner.Map(c).Y - m.Y - 2);
                     g.FillRectangle(SystemBrushes.ControlLight, cap);
                     TextRenderer.DrawText(g, Text, AppearanceGroup.Options.UseFont ? AppearanceGroup.Font : Owner.Font, cap, SystemColors.ControlText, TextFormatFlags.VerticalCenter | TextFormatFlags.SingleLine);
                 }
@@ -208,12 +209,13 @@ namespace DevExpress.XtraLayout
             {
                 if (g != null && shown && HeaderHeight > 0)
                 {
-                    var h = new Rectangle(x, c.Y - HeaderHeight, TextRenderer.MeasureText(p.Text ?? "", Owner.Font).Width + 12, HeaderHeight);
+                    var w = TextRenderer.MeasureText(p.Text ?? "", Owner.Font).Width + 12;
+                    var h = Owner.Map(new Rectangle(x, c.Y - HeaderHeight, w, HeaderHeight));
                     Owner.TabHeaders[h] = p;
                     g.FillRectangle(p == SelectedTabPage ? SystemBrushes.Window : SystemBrushes.ControlLight, h);
                     g.DrawRectangle(SystemPens.ControlDark, h);
                     TextRenderer.DrawText(g, p.Text, Owner.Font, h, SystemColors.ControlText);
-                    x += h.Width;
+                    x += w;
                 }
                 p.ArrangeItems(p.Client(c), shown && p.Shown && p == SelectedTabPage, g);
             }
@@ -248,6 +250,14 @@ namespace DevExpress.XtraLayout
         public void EndInit() { PerformLayout(); }
 
         Rectangle RootBounds => new Rectangle(root.Location, root.Size);
+
+        internal Rectangle Map(Rectangle r)
+        {
+            if (root.Size.Width == 0 || root.Size.Height == 0) return r;
+            double sx = ClientSize.Width / (double)root.Size.Width, sy = ClientSize.Height / (double)root.Size.Height;
+            int x = (int)Math.Round(r.X * sx), y = (int)Math.Round(r.Y * sy);
+            return new Rectangle(x, y, (int)Math.Round(r.Right * sx) - x, (int)Math.Round(r.Bottom * sy) - y);
+        }
 
         protected override void OnLayout(LayoutEventArgs e)
         {
