@@ -54,16 +54,15 @@ namespace DevExpress.XtraBars.Ribbon
             Tab.SuspendLayout();
             foreach (Control c in Tab.Controls) c.Dispose();
             Tab.Controls.Clear();
-            int x = 2;
             foreach (var g in Groups)
             {
                 if (!g.Visible) continue;
-                var strip = new ToolStrip { Dock = DockStyle.Fill, GripStyle = ToolStripGripStyle.Hidden, CanOverflow = false, ImageScalingSize = new Size(32, 32) };
+                var strip = new ToolStrip { Dock = DockStyle.Fill, GripStyle = ToolStripGripStyle.Hidden, CanOverflow = false };
                 BarItem.Fill(strip.Items, g.ItemLinks);
-                var box = new GroupBox { Text = g.Text, Name = g.Name, Location = new Point(x, 0), Size = new Size(Math.Max(strip.PreferredSize.Width, TextRenderer.MeasureText(g.Text ?? "", Tab.Font).Width) + 12, Tab.ClientSize.Height) };
+                var box = new GroupBox { Text = g.Text, Name = g.Name, Dock = DockStyle.Left, Width = Math.Max(strip.PreferredSize.Width, TextRenderer.MeasureText(g.Text ?? "", Tab.Font).Width) + 12 };
                 box.Controls.Add(strip);
                 Tab.Controls.Add(box);
-                x += box.Width + 2;
+                box.BringToFront();
             }
             Tab.ResumeLayout();
         }

@@ -83,7 +83,7 @@ namespace DevExpress.XtraBars
 
         protected virtual void Show(ToolStripItem v)
         {
-            if (!(v is ToolStripControlHost)) { v.Text = caption; v.Image = glyph ?? largeGlyph; }
+            if (!(v is ToolStripControlHost)) { v.Text = caption; v.Image = (RibbonStyle & Ribbon.RibbonItemStyles.Large) != 0 ? largeGlyph ?? glyph : glyph ?? largeGlyph; v.ImageScaling = ToolStripItemImageScaling.None; }
             v.Enabled = enabled;
             v.Visible = visibility != BarItemVisibility.Never && visibility != BarItemVisibility.OnlyInCustomizing;
         }
