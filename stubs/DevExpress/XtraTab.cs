@@ -42,12 +42,16 @@ namespace DevExpress.XtraTab
 
     public class XtraTabControl : TabControl
     {
-        XtraTabPage prev;
+        XtraTabPage prev, pending;
         public XtraTabControl() { TabPages = new XtraTabPageCollection(this); }
         public new XtraTabPageCollection TabPages { get; }
         public event TabPageChangedEventHandler SelectedPageChanged;
         public TabHeaderLocation HeaderLocation { get => (TabHeaderLocation)Alignment; set => Alignment = (TabAlignment)value; }
-        public XtraTabPage SelectedTabPage { get => SelectedTab as XtraTabPage; set { SelectedTab = value; RaiseChanged(); } }
+        public XtraTabPage SelectedTabPage
+        {
+            get => SelectedTab as XtraTabPage;
+            set { if (base.TabPages.Contains(value)) { SelectedTab = value; RaiseChanged(); } else pending = value; }
+        }
         public int SelectedTabPageIndex { get => TabPages.IndexOf(SelectedTabPage); set => SelectedTabPage = TabPages[value]; }
 
         internal void ShowPages()
@@ -59,6 +63,7 @@ namespace DevExpress.XtraTab
                 if (!base.TabPages.Contains(p)) base.TabPages.Insert(i, p);
                 i++;
             }
+            if (pending != null && base.TabPages.Contains(pending)) { prev = pending; SelectedTab = pending; pending = null; }
             RaiseChanged();
         }
 
