@@ -112,14 +112,14 @@ namespace DevExpress.XtraBars.Ribbon
         {
             if (built) return;
             built = true;
+            BarItem.Fill(header.Items, PageHeaderItemLinks);
             if (ApplicationButtonDropDownControl != null)
             {
                 var app = new ToolStripDropDownButton(ApplicationButtonText ?? "", ApplicationIcon) { ShowDropDownArrow = false };
                 app.DropDownItems.Add(new ToolStripSeparator());
                 app.DropDownOpening += (s, e) => ApplicationButtonDropDownControl.FillMenu(app.DropDownItems);
-                header.Items.Add(app);
+                header.Items.Insert(0, app);
             }
-            BarItem.Fill(header.Items, PageHeaderItemLinks);
             foreach (var p in Pages)
             {
                 p.Tab = new TabPage(p.Text ?? "") { Name = p.Name };
@@ -142,7 +142,7 @@ namespace DevExpress.XtraBars.Ribbon
     {
         public BarItemLinkCollection ItemLinks { get; } = new BarItemLinkCollection();
         public RibbonControl Ribbon { get; set; }
-        internal void ShowLinks() { Items.Clear(); BarItem.Fill(Items, ItemLinks); }
+        internal void ShowLinks() { BarItem.Fill(Items, ItemLinks); }
         protected override void OnHandleCreated(EventArgs e) { base.OnHandleCreated(e); if (Items.Count == 0) ShowLinks(); }
     }
 

@@ -90,6 +90,7 @@ namespace DevExpress.XtraBars
 
         internal static void Fill(ToolStripItemCollection target, IEnumerable<BarItemLink> links)
         {
+            for (int i = target.Count - 1; i >= 0; i--) target[i].Dispose();
             foreach (var l in links)
             {
                 if (l.BeginGroup && target.Count > 0) target.Add(new ToolStripSeparator());
@@ -195,7 +196,6 @@ namespace DevExpress.XtraBars
             v.DropDownOpening += (s, e) =>
             {
                 Popup?.Invoke(this, EventArgs.Empty);
-                v.DropDownItems.Clear();
                 Fill(v.DropDownItems, ItemLinks);
             };
             return v;
@@ -315,7 +315,7 @@ namespace DevExpress.XtraBars
         public LinksInfo LinksPersistInfo { get; }
         public BarItemLink AddItem(BarItem item) => ItemLinks.Add(item);
 
-        internal void FillMenu(ToolStripItemCollection target) { target.Clear(); BarItem.Fill(target, ItemLinks); }
+        internal void FillMenu(ToolStripItemCollection target) { BarItem.Fill(target, ItemLinks); }
 
         ContextMenuStrip CreateMenu() { var m = new ContextMenuStrip(); FillMenu(m.Items); return m; }
         public void ShowPopup(Point screenPoint) { CreateMenu().Show(screenPoint); }
