@@ -2,9 +2,6 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraTreeList
 Imports Xunit
 
-' The forms under test share one WinForms and GDI+ runtime, which takes one test at a time.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 Public Class LayoutBarsTests
     <Fact>
     Public Sub Option_form_places_its_choice_in_the_captioned_frame_and_closes_with_the_option()

@@ -111,14 +111,15 @@ namespace DevExpress.XtraEditors.DXErrorProvider
     }
 
     /// <summary>Shows an error icon with its text beside controls.</summary>
-    public class DXErrorProvider : Component
+    public class DXErrorProvider : Component, ISupportInitialize
     {
+        public void BeginInit() { }
+        public void EndInit() { }
         readonly ErrorProvider provider = new ErrorProvider { BlinkStyle = ErrorBlinkStyle.NeverBlink };
         readonly Dictionary<Control, string> errors = new Dictionary<Control, string>();
         public DXErrorProvider() { }
         public DXErrorProvider(IContainer container) { container?.Add(this); }
         public ContainerControl ContainerControl { get => provider.ContainerControl; set => provider.ContainerControl = value; }
-        public bool HasErrors => errors.Count > 0;
 
         public void SetError(Control control, string errorText) { SetError(control, errorText, ErrorType.Default); }
         public void SetError(Control control, string errorText, ErrorType errorType)
@@ -126,7 +127,6 @@ namespace DevExpress.XtraEditors.DXErrorProvider
             if (string.IsNullOrEmpty(errorText)) errors.Remove(control); else errors[control] = errorText;
             provider.SetError(control, errorText ?? "");
         }
-        public string GetError(Control control) => errors.TryGetValue(control, out var t) ? t : "";
 
         public void ClearErrors()
         {
@@ -139,8 +139,10 @@ namespace DevExpress.XtraEditors.DXErrorProvider
 
     /// <summary>Holds a rule per control; Validate runs them, lists the controls that fail and
     /// shows each failing rule's ErrorText beside its control.</summary>
-    public class DXValidationProvider : Component
+    public class DXValidationProvider : Component, ISupportInitialize
     {
+        public void BeginInit() { }
+        public void EndInit() { }
         readonly Dictionary<Control, ValidationRuleBase> rules = new Dictionary<Control, ValidationRuleBase>();
         readonly List<Control> invalid = new List<Control>();
         readonly ErrorProvider provider = new ErrorProvider { BlinkStyle = ErrorBlinkStyle.NeverBlink };

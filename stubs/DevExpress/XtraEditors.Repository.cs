@@ -34,9 +34,6 @@ namespace DevExpress.XtraEditors.Repository
         public string Name { get; set; }
         public object Tag { get; set; }
         public AppearanceObject Appearance { get; } = new AppearanceObject();
-        public AppearanceObject AppearanceDisabled { get; } = new AppearanceObject();
-        public AppearanceObject AppearanceFocused { get; } = new AppearanceObject();
-        public AppearanceObject AppearanceReadOnly { get; } = new AppearanceObject();
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
         public bool AutoHeight { get; set; } = true;
         public BorderStyles BorderStyle { get; set; }
@@ -54,16 +51,19 @@ namespace DevExpress.XtraEditors.Repository
 
         /// <summary>The editor these settings belong to (null for a stand-alone item).</summary>
         public BaseEdit OwnerEdit { get; internal set; }
-        public bool IsDesignMode => DesignMode;
 
         public void BeginInit() { }
         public void EndInit() { OnPropertiesChanged(); }
 
-        /// <summary>A new editor using a copy of these settings, as grids and bars host them.</summary>
+        /// <summary>A new editor using a copy of these settings, as grids and bars host them; it
+        /// takes them again when they change, and raises this item's events.</summary>
         public BaseEdit CreateEditor()
         {
             var ed = CreateEditorCore();
             ed.Properties.Assign(this);
+            EventHandler follow = null;
+            follow = (s, e) => { if (ed.IsDisposed) PropertiesChanged -= follow; else ed.Properties.AssignSettings(this); };
+            PropertiesChanged += follow;
             return ed;
         }
 
@@ -73,10 +73,21 @@ namespace DevExpress.XtraEditors.Repository
         public virtual void Assign(RepositoryItem item)
         {
             if (item == null || item == this) return;
+            AssignSettings(item);
+            ForwardEvents(item);
+        }
+
+        protected internal virtual void AssignSettings(RepositoryItem item)
+        {
             Name = item.Name; Tag = item.Tag; readOnly = item.readOnly; AutoHeight = item.AutoHeight; BorderStyle = item.BorderStyle;
             AllowFocused = item.AllowFocused; NullValuePrompt = item.NullValuePrompt;
             CopyFormat(item.DisplayFormat, DisplayFormat); CopyFormat(item.EditFormat, EditFormat);
             LookAndFeel.Assign(item.LookAndFeel);
+        }
+
+        /// <summary>Events raised here are raised on the other item too.</summary>
+        protected virtual void ForwardEvents(RepositoryItem item)
+        {
             EditValueChanged += (s, e) => item.EditValueChanged?.Invoke(s, e);
             EditValueChanging += (s, e) => item.EditValueChanging?.Invoke(s, e);
             Validating += (s, e) => item.Validating?.Invoke(s, e);
@@ -106,17 +117,16 @@ namespace DevExpress.XtraEditors.Repository
         public MaskProperties Mask { get; } = new MaskProperties();
         public char PasswordChar { get => passwordChar; set { passwordChar = value; OnPropertiesChanged(); } }
         public int MaxLength { get => maxLength; set { maxLength = value; OnPropertiesChanged(); } }
-        public CharacterCasing CharacterCasing { get; set; }
         public bool ValidateOnEnterKey { get; set; }
         public override string EditorTypeName => "TextEdit";
         protected override BaseEdit CreateEditorCore() => new TextEdit();
 
-        public override void Assign(RepositoryItem item)
+        protected internal override void AssignSettings(RepositoryItem item)
         {
-            base.Assign(item);
+            base.AssignSettings(item);
             if (item is RepositoryItemTextEdit t)
             {
-                passwordChar = t.passwordChar; maxLength = t.maxLength; CharacterCasing = t.CharacterCasing; ValidateOnEnterKey = t.ValidateOnEnterKey;
+                passwordChar = t.passwordChar; maxLength = t.maxLength; ValidateOnEnterKey = t.ValidateOnEnterKey;
                 Mask.EditMask = t.Mask.EditMask; Mask.MaskType = t.Mask.MaskType; Mask.UseMaskAsDisplayFormat = t.Mask.UseMaskAsDisplayFormat;
             }
         }
@@ -124,8 +134,6 @@ namespace DevExpress.XtraEditors.Repository
 
     public class RepositoryItemMemoEdit : RepositoryItemTextEdit
     {
-        public ScrollBars ScrollBars { get; set; } = ScrollBars.Vertical;
-        public bool WordWrap { get; set; } = true;
         public override string EditorTypeName => "MemoEdit";
         protected override BaseEdit CreateEditorCore() => new MemoEdit();
     }
@@ -137,35 +145,35 @@ namespace DevExpress.XtraEditors.Repository
         public EditorButtonCollection Buttons { get; } = new EditorButtonCollection();
         public TextEditStyles TextEditStyle { get => textEditStyle; set { textEditStyle = value; OnPropertiesChanged(); } }
         public event ButtonPressedEventHandler ButtonClick;
-        public event ButtonPressedEventHandler ButtonPressed;
         public override string EditorTypeName => "ButtonEdit";
         protected override BaseEdit CreateEditorCore() => new ButtonEdit();
 
         protected internal void RaiseButtonClick(object sender, ButtonPressedEventArgs e)
         {
-            ButtonPressed?.Invoke(sender, e);
             ButtonClick?.Invoke(sender, e);
         }
 
-        public override void Assign(RepositoryItem item)
+        protected internal override void AssignSettings(RepositoryItem item)
         {
-            base.Assign(item);
+            base.AssignSettings(item);
             if (item is RepositoryItemButtonEdit b)
             {
                 textEditStyle = b.textEditStyle;
                 Buttons.Clear();
                 // The buttons themselves are shared, so a Tag lookup finds the same objects.
                 foreach (var btn in b.Buttons) { Buttons.Add(btn); btn.Collection = b.Buttons; }
-                ButtonClick += (s, e) => b.ButtonClick?.Invoke(s, e);
-                ButtonPressed += (s, e) => b.ButtonPressed?.Invoke(s, e);
             }
+        }
+
+        protected override void ForwardEvents(RepositoryItem item)
+        {
+            base.ForwardEvents(item);
+            if (item is RepositoryItemButtonEdit b) ButtonClick += (s, e) => b.ButtonClick?.Invoke(s, e);
         }
     }
 
     public class RepositoryItemPopupBase : RepositoryItemButtonEdit
     {
-        public bool ShowDropDown { get; set; } = true;
-        public int PopupFormMinSize { get; set; }
         public event CloseUpEventHandler CloseUp;
         public event EventHandler Popup;
         public event EventHandler QueryPopUp;
@@ -186,13 +194,12 @@ namespace DevExpress.XtraEditors.Repository
         internal ComboBoxItemCollection ItemsCore { get; }
         public ComboBoxItemCollection Items => ItemsCore;
         public int DropDownRows { get; set; } = 7;
-        public bool Sorted { get; set; }
         public override string EditorTypeName => "ComboBoxEdit";
         protected override BaseEdit CreateEditorCore() => new ComboBoxEdit();
 
-        public override void Assign(RepositoryItem item)
+        protected internal override void AssignSettings(RepositoryItem item)
         {
-            base.Assign(item);
+            base.AssignSettings(item);
             if (item is RepositoryItemComboBox c && c.ItemsCore.GetType() == ItemsCore.GetType())
             { ItemsCore.Clear(); foreach (var i in c.ItemsCore) ItemsCore.Add(i); DropDownRows = c.DropDownRows; }
         }
@@ -203,7 +210,6 @@ namespace DevExpress.XtraEditors.Repository
         public RepositoryItemImageComboBox() : base(new ImageComboBoxItemCollection()) { }
         public new ImageComboBoxItemCollection Items => (ImageComboBoxItemCollection)ItemsCore;
         public object SmallImages { get; set; }
-        public object LargeImages { get; set; }
         public HorzAlignment GlyphAlignment { get; set; }
         public override string EditorTypeName => "ImageComboBoxEdit";
         protected override BaseEdit CreateEditorCore() => new ImageComboBoxEdit();
@@ -227,11 +233,10 @@ namespace DevExpress.XtraEditors.Repository
         public bool ShowFooter { get; set; } = true;
         public bool ShowHeader { get; set; } = true;
         public int DropDownRows { get; set; } = 7;
-        public bool ImmediatePopup { get; set; }
 
-        public override void Assign(RepositoryItem item)
+        protected internal override void AssignSettings(RepositoryItem item)
         {
-            base.Assign(item);
+            base.AssignSettings(item);
             if (item is RepositoryItemLookUpEditBase l)
             { dataSource = l.dataSource; displayMember = l.displayMember; valueMember = l.valueMember; NullText = l.NullText; DropDownRows = l.DropDownRows; }
         }
@@ -303,7 +308,6 @@ namespace DevExpress.XtraEditors.Repository
     {
         public LookUpColumnInfoCollection Columns { get; } = new LookUpColumnInfoCollection();
         public HighlightStyle HighlightedItemStyle { get; set; }
-        public bool AutoSearchColumnIndex { get; set; }
         public override string EditorTypeName => "LookUpEdit";
         protected override BaseEdit CreateEditorCore() => new LookUpEdit();
     }
@@ -326,18 +330,14 @@ namespace DevExpress.XtraEditors.Repository
         public RepositoryItemTimeEdit VistaTimeProperties { get; } = new RepositoryItemTimeEdit();
         public DefaultBoolean VistaDisplayMode { get; set; }
         public bool VistaEditTime { get; set; }
-        public DefaultBoolean VistaEditTimeMode { get; set; }
         public bool ShowClear { get; set; } = true;
-        public bool ShowToday { get; set; } = true;
-        public DateTime MinValue { get; set; } = DateTime.MinValue;
-        public DateTime MaxValue { get; set; } = DateTime.MaxValue;
         public override string EditorTypeName => "DateEdit";
         protected override BaseEdit CreateEditorCore() => new DateEdit();
 
-        public override void Assign(RepositoryItem item)
+        protected internal override void AssignSettings(RepositoryItem item)
         {
-            base.Assign(item);
-            if (item is RepositoryItemDateEdit d) { MinValue = d.MinValue; MaxValue = d.MaxValue; ShowClear = d.ShowClear; VistaEditTime = d.VistaEditTime; }
+            base.AssignSettings(item);
+            if (item is RepositoryItemDateEdit d) { ShowClear = d.ShowClear; VistaEditTime = d.VistaEditTime; }
         }
     }
 
@@ -353,9 +353,9 @@ namespace DevExpress.XtraEditors.Repository
         public override string EditorTypeName => "SpinEdit";
         protected override BaseEdit CreateEditorCore() => new SpinEdit();
 
-        public override void Assign(RepositoryItem item)
+        protected internal override void AssignSettings(RepositoryItem item)
         {
-            base.Assign(item);
+            base.AssignSettings(item);
             if (item is RepositoryItemSpinEdit s) { minValue = s.minValue; maxValue = s.maxValue; Increment = s.Increment; IsFloatValue = s.IsFloatValue; }
         }
     }
@@ -409,15 +409,20 @@ namespace DevExpress.XtraEditors.Repository
             return (s == CheckState.Checked ? DisplayValueChecked : s == CheckState.Unchecked ? DisplayValueUnchecked : DisplayValueGrayed) ?? "";
         }
 
-        public override void Assign(RepositoryItem item)
+        protected internal override void AssignSettings(RepositoryItem item)
         {
-            base.Assign(item);
+            base.AssignSettings(item);
             if (item is RepositoryItemCheckEdit c)
             {
                 caption = c.caption; valueChecked = c.valueChecked; valueUnchecked = c.valueUnchecked; valueGrayed = c.valueGrayed;
                 NullStyle = c.NullStyle; AllowGrayed = c.AllowGrayed; CheckStyle = c.CheckStyle;
-                CheckedChanged += (s, e) => c.CheckedChanged?.Invoke(s, e);
             }
+        }
+
+        protected override void ForwardEvents(RepositoryItem item)
+        {
+            base.ForwardEvents(item);
+            if (item is RepositoryItemCheckEdit c) CheckedChanged += (s, e) => c.CheckedChanged?.Invoke(s, e);
         }
     }
 
@@ -434,7 +439,6 @@ namespace DevExpress.XtraEditors.Repository
     {
         public RepositoryItemRadioGroup() { Items.CollectionChanged += (s, e) => OnPropertiesChanged(); }
         public RadioGroupItemCollection Items { get; } = new RadioGroupItemCollection();
-        public int Columns { get; set; }
         public override string EditorTypeName => "RadioGroup";
         protected override BaseEdit CreateEditorCore() => new RadioGroup();
     }
@@ -457,7 +461,6 @@ namespace DevExpress.XtraEditors.Repository
 
     public class RepositoryItemMarqueeProgressBar : RepositoryItemBaseProgressBar
     {
-        public int MarqueeAnimationSpeed { get; set; } = 100;
         public override string EditorTypeName => "MarqueeProgressBarControl";
         protected override BaseEdit CreateEditorCore() => new MarqueeProgressBarControl();
     }
@@ -475,10 +478,7 @@ namespace DevExpress.XtraEditors.Repository
         int minimum, maximum = 10;
         public int Minimum { get => minimum; set { minimum = value; OnPropertiesChanged(); } }
         public int Maximum { get => maximum; set { maximum = value; OnPropertiesChanged(); } }
-        public int SmallChange { get; set; } = 1;
-        public int LargeChange { get; set; } = 5;
         public int TickFrequency { get; set; } = 1;
-        public Orientation Orientation { get; set; }
         public override string EditorTypeName => "TrackBarControl";
         protected override BaseEdit CreateEditorCore() => new TrackBarControl();
     }
