@@ -17,6 +17,7 @@ using System.Security;
 using System.Security.Cryptography;
 using System.Windows.Forms;
 using Microsoft.Win32;
+using Xtenssions;
 
 
 
@@ -614,6 +615,40 @@ using Microsoft.Win32;
             }
 
             return sum;
+        }
+
+        /// <summary>
+        /// The value as T through its type converter (strings, read in the invariant culture) or
+        /// Convert.ChangeType; defaultValue where it doesn't convert (null, text that isn't a T).
+        /// </summary>
+        public static T xConvertTo<T>(this object value, T defaultValue = default(T))
+        {
+            try
+            {
+                return value is string ? (T)TypeDescriptor.GetConverter(typeof(T)).ConvertFromInvariantString((string)value) : (T)Convert.ChangeType(value, typeof(T), CultureInfo.InvariantCulture);
+            }
+            catch
+            {
+                return defaultValue;
+            }
+        }
+
+        /// <summary>
+        /// Wraps a value for the converters taking an IConverter (xToInt32).
+        /// </summary>
+        public static IConverter<T> xConvert<T>(this T value)
+        {
+            return new Converter<T> { Value = value };
+        }
+
+        class Converter<T> : IConverter<T>
+        {
+            public T Value { get; set; }
+        }
+
+        public static string xJoin(this IEnumerable<string> values, string separator)
+        {
+            return string.Join(separator, values);
         }
 
         public static int xToInt32(this string value)

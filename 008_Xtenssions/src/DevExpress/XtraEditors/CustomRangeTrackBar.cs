@@ -98,6 +98,31 @@ namespace DevExpress.XtraEditors.ViewInfo
 namespace DevExpress.XtraEditors.Repository
 {
     /// <summary>
+    /// The settings of CustomRangeTrackBar, as its painter reads them: a caption and a full line
+    /// every DisplayFrequency ticks, special values drawn as coloured lines, the range's ends shown
+    /// when ShowValue is set. Before each caption is drawn, TickDisplayText holds the value and
+    /// DrawingTick lets a handler change or clear it.
+    /// </summary>
+    public class RepositoryItemCustomRangeTrackBar : RepositoryItemRangeTrackBar
+    {
+        public static void RegisterCustomRangeTrackBar() { }
+        public override string EditorTypeName { get { return "CustomRangeTrackBar"; } }
+        protected override BaseEdit CreateEditorCore() { return new CustomRangeTrackBar(); }
+        public int DisplayFrequency { get; set; } = 1;
+        public Color FrequencyColor { get; set; } = Color.Black;
+        public Color ValueColor { get; set; } = Color.Blue;
+        public bool ShowValue { get; set; }
+        public Dictionary<double, Color> SpecialValues { get; set; }
+        public string TickDisplayText { get; set; }
+        public event EventHandler<DrawingTickEventArgs> DrawingTick;
+        public virtual void OnDrawingTick(DrawingTickEventArgs e)
+        {
+            TickDisplayText = e.TickCount < 0 ? e.KeyValue.Key.ToString() : (Minimum + e.TickCount * TickFrequency).ToString();
+            if (DrawingTick != null) DrawingTick(this, e);
+        }
+    }
+
+    /// <summary>
     /// Carries either a tick index or a special value, never both.
     /// </summary>
     public class DrawingTickEventArgs : EventArgs
