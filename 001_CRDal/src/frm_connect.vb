@@ -27,7 +27,7 @@ Public Class frm_connect
     Public Property ConnectionString As String
 
     Private Sub frm_connect_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        _ExportFileBrowser = xFile.xFilePath(ed_mdb_file, "Mdb File|*.mdb", XFileBrowse.FileType.Open, True)
+        _ExportFileBrowser = xFile.xFilePath(ed_mdb_file, "Mdb File|*.mdb", 0, True)
         _ExportFileBrowser.SetValidationRule(vp)
 
         vp_test.xSetValidationRule(ed_sqls_server,
@@ -185,7 +185,7 @@ Public Class frm_connect
             Loop
             reader = Nothing
             If spDbs.Length > 0 Then spDbs = spDbs.Substring(1)
-            ed_sqls_dbs.xSimple(spDbs, "#"c, ";"c, True)
+            ed_sqls_dbs.xSimple(Of String)(spDbs, "#"c, ";"c, True)
             ret = True
 
         Catch ex As Exception
