@@ -2,8 +2,7 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraTreeList
 Imports Xunit
 
-' The forms under test share one WinForms and GDI+ runtime, which takes one test at a time.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+' One test at a time: the assembly attribute stands in GridTests.vb.
 
 Public Class LayoutBarsTests
     <Fact>

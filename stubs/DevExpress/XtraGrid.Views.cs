@@ -47,9 +47,10 @@ namespace DevExpress.XtraGrid.Views.Base
         public event FocusedRowChangedEventHandler FocusedRowChanged;
         public event CustomColumnDisplayTextEventHandler CustomColumnDisplayText;
         public event UnboundExpressionEditorEventHandler UnboundExpressionEditorCreated;
+        public event CustomColumnDataEventHandler CustomUnboundColumnData;
 
         internal List<GridColumn> VisibleColumns => Columns.Where(c => c.Order >= 0).OrderBy(c => c.Order).ToList();
-        bool Locked => locks > 0 || (GridControl?.Locks ?? 0) > 0;
+        internal bool Locked => locks > 0 || (GridControl?.Locks ?? 0) > 0;
         internal bool IsRow(int rowHandle) => rowHandle >= 0 && rowHandle < Rows.Count;
 
         public void BeginUpdate() { locks++; }
@@ -59,9 +60,8 @@ namespace DevExpress.XtraGrid.Views.Base
         public void BeginInit() { BeginUpdate(); }
         public void EndInit() { EndUpdate(); }
 
-        internal void Bind()
+        internal void Bind(CurrencyManager m)
         {
-            var m = GridControl?.Manager;
             if (m != cm)
             {
                 if (list != null) list.ListChanged -= OnListChanged;
@@ -178,7 +178,7 @@ namespace DevExpress.XtraGrid.Views.Base
                 try { cm.Position = i; } finally { syncing = false; }
             }
             FocusedRowChanged?.Invoke(this, new FocusedRowChangedEventArgs(prev, focused));
-            GridControl?.EmbeddedNavigator.Build();
+            GridControl?.EmbeddedNavigator.UpdateCounter();
         }
 
         public int RowCount => Rows.Count;
@@ -200,7 +200,8 @@ namespace DevExpress.XtraGrid.Views.Base
 
         internal object GetValue(object row, GridColumn column)
         {
-            if (column.UnboundType == UnboundColumnType.Bound || column.UnboundExpression.Length == 0) return Property(column.FieldName)?.GetValue(row);
+            if (column.UnboundType == UnboundColumnType.Bound) return Property(column.FieldName)?.GetValue(row);
+            if (column.UnboundExpression.Length == 0) return UnboundData(row, column, true, null);
             if (!(row is DataRowView v)) return null;
             try
             {
@@ -212,15 +213,23 @@ namespace DevExpress.XtraGrid.Views.Base
             catch (DataException) { return null; }
         }
 
+        object UnboundData(object row, GridColumn column, bool get, object value)
+        {
+            var e = new CustomColumnDataEventArgs(column, cm?.List.IndexOf(row) ?? -1, row, get, value);
+            CustomUnboundColumnData?.Invoke(this, e);
+            return e.Value;
+        }
+
         public object GetRowCellValue(int rowHandle, string fieldName)
             => !IsRow(rowHandle) ? null : Columns[fieldName] is GridColumn c ? GetValue(Rows[rowHandle], c) : Property(fieldName)?.GetValue(Rows[rowHandle]);
-        public object GetRowCellValue(int rowHandle, GridColumn column) => IsRow(rowHandle) ? GetValue(Rows[rowHandle], column) : null;
         public object GetFocusedRowCellValue(string fieldName) => GetRowCellValue(focused, fieldName);
 
         public void SetRowCellValue(int rowHandle, string fieldName, object value)
         {
             if (!IsRow(rowHandle)) return;
             var row = Rows[rowHandle];
+            var c = Columns[fieldName];
+            if (c != null && c.UnboundType != UnboundColumnType.Bound) { UnboundData(row, c, false, value); Invalidate(); return; }
             var p = Property(fieldName);
             if (value == null || value is string s && s.Length == 0 && p?.PropertyType != typeof(string)) value = DBNull.Value;
             try
@@ -310,6 +319,20 @@ namespace DevExpress.XtraGrid.Views.Base
     }
 
     public delegate void UnboundExpressionEditorEventHandler(object sender, UnboundExpressionEditorEventArgs e);
+
+    public class CustomColumnDataEventArgs : EventArgs
+    {
+        public CustomColumnDataEventArgs(GridColumn column, int listSourceRowIndex, object row, bool isGetData, object value)
+        { Column = column; ListSourceRowIndex = listSourceRowIndex; Row = row; IsGetData = isGetData; Value = value; }
+        public GridColumn Column { get; }
+        public int ListSourceRowIndex { get; }
+        public object Row { get; }
+        public bool IsGetData { get; }
+        public bool IsSetData => !IsGetData;
+        public object Value { get; set; }
+    }
+
+    public delegate void CustomColumnDataEventHandler(object sender, CustomColumnDataEventArgs e);
 }
 
 namespace DevExpress.XtraGrid.Views.Grid
@@ -409,18 +432,12 @@ namespace DevExpress.XtraGrid.Views.Grid
             try
             {
                 g.RowCount = g.ColumnCount > 0 ? Rows.Count : 0;
-                if (CalcRowHeight != null)
-                    for (int h = 0; h < g.RowCount; h++)
-                    {
-                        var e = new RowHeightEventArgs(h, g.RowTemplate.Height);
-                        CalcRowHeight(this, e);
-                        if (e.RowHeight > 0) g.Rows[h].Height = e.RowHeight;
-                    }
+                RowHeights();
             }
             finally { moving = false; }
             OnFocusMoved();
             g.Invalidate();
-            GridControl.EmbeddedNavigator.Build();
+            GridControl.EmbeddedNavigator.UpdateCounter();
         }
 
         internal override void OnFocusMoved()
@@ -432,9 +449,25 @@ namespace DevExpress.XtraGrid.Views.Grid
             finally { moving = false; }
         }
 
+        void RowHeights()
+        {
+            var g = Grid;
+            if (CalcRowHeight != null)
+                for (int h = 0; h < g.RowCount; h++)
+                {
+                    var e = new RowHeightEventArgs(h, g.RowTemplate.Height);
+                    CalcRowHeight(this, e);
+                    g.Rows[h].Height = e.RowHeight > 0 ? e.RowHeight : g.RowTemplate.Height;
+                }
+        }
+
         internal override void Invalidate() { Grid?.Invalidate(); }
         internal void CurrentCellChanged() { var g = Grid; if (!moving && g?.CurrentCell != null) FocusedRowHandle = g.CurrentCell.RowIndex; }
-        internal void RaiseMouse(int kind, MouseEventArgs e) { (kind == 0 ? MouseDown : kind == 1 ? MouseUp : MouseMove)?.Invoke(this, e); }
+        internal void RaiseMouse(int kind, MouseEventArgs e)
+        {
+            (kind == 0 ? MouseDown : kind == 1 ? MouseUp : MouseMove)?.Invoke(this, e);
+            if (kind == 1) RowHeights();
+        }
         internal void RaiseDoubleClick(EventArgs e) { DoubleClick?.Invoke(this, e); }
 
         internal void CellValueNeeded(DataGridViewCellValueEventArgs e)

@@ -24,7 +24,7 @@ namespace DevExpress.XtraGrid
     public enum ColumnGroupInterval { Default, Value, Date, DateMonth, DateYear, DateRange, Alphabetical, DisplayText }
     public enum ColumnSortMode { Default, Value, DisplayText, Custom }
 
-    public class GridControl : Control, ISupportInitialize
+    public partial class GridControl : Control, ISupportInitialize
     {
         public const int InvalidRowHandle = int.MinValue;
         BaseView mainView;
@@ -81,6 +81,7 @@ namespace DevExpress.XtraGrid
             get => mainView;
             set
             {
+                (mainView as ColumnView)?.Bind(null);
                 mainView = value;
                 if (value != null && value.GridControl != this) value.GridControl = this;
                 Rebind();
@@ -97,9 +98,15 @@ namespace DevExpress.XtraGrid
             }
         }
 
-        internal void Rebind() { if (Locks == 0) (mainView as ColumnView)?.Bind(); }
+        internal void Rebind() { if (Locks == 0) (mainView as ColumnView)?.Bind(Manager); }
 
         protected override void OnBindingContextChanged(EventArgs e) { base.OnBindingContextChanged(e); Rebind(); }
+
+        protected override void OnControlAdded(ControlEventArgs e)
+        {
+            base.OnControlAdded(e);
+            if (e.Control != Grid && e.Control != Footer && e.Control != EmbeddedNavigator) e.Control.BringToFront();
+        }
 
         public void BeginUpdate() { Locks++; }
         public void EndUpdate() { if (--Locks <= 0) { Locks = 0; Rebind(); EmbeddedNavigator.Build(); } }
@@ -115,8 +122,8 @@ namespace DevExpress.XtraGrid
             switch (type)
             {
                 case NavigatorButtonType.First: v.FocusedRowHandle = 0; break;
-                case NavigatorButtonType.PrevPage: v.FocusedRowHandle = Math.Max(0, h - page); break;
-                case NavigatorButtonType.Prev: v.FocusedRowHandle = Math.Max(0, h - 1); break;
+                case NavigatorButtonType.PrevPage: v.FocusedRowHandle = h - page; break;
+                case NavigatorButtonType.Prev: v.FocusedRowHandle = h - 1; break;
                 case NavigatorButtonType.Next: v.FocusedRowHandle = h + 1; break;
                 case NavigatorButtonType.NextPage: v.FocusedRowHandle = h + page; break;
                 case NavigatorButtonType.Last: v.FocusedRowHandle = v.RowCount - 1; break;
@@ -164,11 +171,7 @@ namespace DevExpress.XtraGrid
         public string GetDisplayText() => string.Format(string.IsNullOrEmpty(DisplayFormat) ? "{0}" : DisplayFormat, SummaryValue);
     }
 
-    public class GridColumnSummaryItem : GridSummaryItem
-    {
-        public GridColumnSummaryItem() { }
-        public GridColumnSummaryItem(SummaryItemType summaryType, string fieldName, string displayFormat) : base(summaryType, fieldName, displayFormat) { }
-    }
+    public class GridColumnSummaryItem : GridSummaryItem { }
 
     public class GridColumnSummaryItemCollection : Collection<GridSummaryItem>
     {
@@ -185,8 +188,7 @@ namespace DevExpress.XtraGrid.Columns
     {
         public ColumnFilterInfo() { }
         public ColumnFilterInfo(string filterString) : this(ColumnFilterType.Custom, filterString) { }
-        public ColumnFilterInfo(ColumnFilterType type, object value) { Type = type; FilterString = Convert.ToString(value); }
-        public ColumnFilterType Type { get; }
+        public ColumnFilterInfo(ColumnFilterType type, object value) { FilterString = Convert.ToString(value); }
         public string FilterString { get; } = "";
     }
 
@@ -267,7 +269,11 @@ namespace DevExpress.XtraGrid.Columns
             set
             {
                 if (value >= 0 && View != null)
-                    foreach (var c in View.Columns) if (c != this && c.visibleIndex >= value) c.visibleIndex = c.VisibleIndex + 1;
+                {
+                    int i = 0;
+                    if (!View.Locked) foreach (var c in View.VisibleColumns) c.visibleIndex = i++;
+                    foreach (var c in View.Columns) if (c != this && c.visibleIndex >= value && c.visibleIndex < int.MaxValue) c.visibleIndex++;
+                }
                 visibleIndex = value < 0 ? -1 : value;
                 Changed();
             }
@@ -380,7 +386,6 @@ namespace DevExpress.XtraGrid.Registrator
 {
     public class GridInfoRegistrator
     {
-        public virtual string ViewName => "GridView";
         public virtual BaseView CreateView(GridControl grid) => new GridView { GridControl = grid };
     }
 }
