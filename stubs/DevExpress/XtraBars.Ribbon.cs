@@ -54,16 +54,15 @@ namespace DevExpress.XtraBars.Ribbon
             Tab.SuspendLayout();
             foreach (Control c in Tab.Controls) c.Dispose();
             Tab.Controls.Clear();
-            int x = 2;
             foreach (var g in Groups)
             {
                 if (!g.Visible) continue;
-                var strip = new ToolStrip { Dock = DockStyle.Fill, GripStyle = ToolStripGripStyle.Hidden, CanOverflow = false, ImageScalingSize = new Size(32, 32) };
+                var strip = new ToolStrip { Dock = DockStyle.Fill, GripStyle = ToolStripGripStyle.Hidden, CanOverflow = false };
                 BarItem.Fill(strip.Items, g.ItemLinks);
-                var box = new GroupBox { Text = g.Text, Name = g.Name, Location = new Point(x, 0), Size = new Size(Math.Max(strip.PreferredSize.Width, TextRenderer.MeasureText(g.Text ?? "", Tab.Font).Width) + 12, Tab.ClientSize.Height) };
+                var box = new GroupBox { Text = g.Text, Name = g.Name, Dock = DockStyle.Left, Width = Math.Max(strip.PreferredSize.Width, TextRenderer.MeasureText(g.Text ?? "", Tab.Font).Width) + 12 };
                 box.Controls.Add(strip);
                 Tab.Controls.Add(box);
-                x += box.Width + 2;
+                box.BringToFront();
             }
             Tab.ResumeLayout();
         }
@@ -113,14 +112,14 @@ namespace DevExpress.XtraBars.Ribbon
         {
             if (built) return;
             built = true;
+            BarItem.Fill(header.Items, PageHeaderItemLinks);
             if (ApplicationButtonDropDownControl != null)
             {
                 var app = new ToolStripDropDownButton(ApplicationButtonText ?? "", ApplicationIcon) { ShowDropDownArrow = false };
                 app.DropDownItems.Add(new ToolStripSeparator());
                 app.DropDownOpening += (s, e) => ApplicationButtonDropDownControl.FillMenu(app.DropDownItems);
-                header.Items.Add(app);
+                header.Items.Insert(0, app);
             }
-            BarItem.Fill(header.Items, PageHeaderItemLinks);
             foreach (var p in Pages)
             {
                 p.Tab = new TabPage(p.Text ?? "") { Name = p.Name };
@@ -143,7 +142,7 @@ namespace DevExpress.XtraBars.Ribbon
     {
         public BarItemLinkCollection ItemLinks { get; } = new BarItemLinkCollection();
         public RibbonControl Ribbon { get; set; }
-        internal void ShowLinks() { Items.Clear(); BarItem.Fill(Items, ItemLinks); }
+        internal void ShowLinks() { BarItem.Fill(Items, ItemLinks); }
         protected override void OnHandleCreated(EventArgs e) { base.OnHandleCreated(e); if (Items.Count == 0) ShowLinks(); }
     }
 
@@ -225,9 +224,7 @@ namespace DevExpress.XtraBars
         public new event GalleryItemClickEventHandler ItemClick;
         public event InplaceGalleryEventHandler GalleryInitDropDownGallery;
 
-        public void PerformClick(GalleryItem item) { ItemClick?.Invoke(this, new GalleryItemClickEventArgs(item)); }
-
-        protected override ToolStripItem CreateView(BarItemLink link)
+        protected override ToolStripItem CreateView()
         {
             var v = new ToolStripDropDownButton { TextImageRelation = TextImageRelation.ImageAboveText };
             v.DropDownItems.Add(new ToolStripSeparator());
@@ -243,7 +240,7 @@ namespace DevExpress.XtraBars
                     foreach (var i in g.Items)
                     {
                         var item = i;
-                        v.DropDownItems.Add(new ToolStripMenuItem(i.Caption, i.Image, (o, a) => PerformClick(item)) { ToolTipText = i.Hint ?? i.Description });
+                        v.DropDownItems.Add(new ToolStripMenuItem(i.Caption, i.Image, (o, a) => ItemClick?.Invoke(this, new GalleryItemClickEventArgs(item))) { ToolTipText = i.Hint ?? i.Description });
                     }
                 }
             };
