@@ -26,8 +26,8 @@ Public Class GridQuickMenuTests
 
     <Fact>
     Public Sub Column_options_retitle_a_column_and_a_saved_layout_brings_it_back()
-        Dim dir = Path.Combine(Path.GetTempPath(), "orders")
-        If Directory.Exists(dir) Then Directory.Delete(dir, True)
+        Dim tmp = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Dim dir = Path.Combine(tmp, "orders")
         Dim dt As New DataTable()
         dt.Columns.Add("name") : dt.Columns.Add("qty", GetType(Integer))
         dt.Rows.Add("bolts", 40)
@@ -65,6 +65,6 @@ Public Class GridQuickMenuTests
             qm.FullLoadGridData(Path.Combine(dir, "std.glt"))
             Assert.Equal("Article", gv.Columns("name").Caption)
         End Using
-        Directory.Delete(dir, True)
+        Directory.Delete(tmp, True)
     End Sub
 End Class
