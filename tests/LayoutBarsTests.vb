@@ -2,6 +2,8 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraTreeList
 Imports Xunit
 
+' One test at a time: the assembly attribute stands in GridTests.vb.
+
 Public Class LayoutBarsTests
     <Fact>
     Public Sub Option_form_places_its_choice_in_the_captioned_frame_and_closes_with_the_option()
