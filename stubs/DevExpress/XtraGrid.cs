@@ -1,6 +1,7 @@
 // Stand-in for DevExpress.XtraGrid: the GridControl (a DataGridView that its main view fills,
 // with an embedded navigator and a footer of summaries), grid columns and their options, sort and
-// filter settings, summaries, the column menu, and the printing and registration parts 008 names.
+// filter settings, summaries, the column menu, and the registration and printing namespaces 008
+// names. The grid is printable: the printing part reads the rows its DataGridView shows.
 using System;
 using System.Collections.Generic;
 using System.Collections.ObjectModel;
@@ -24,7 +25,7 @@ namespace DevExpress.XtraGrid
     public enum ColumnGroupInterval { Default, Value, Date, DateMonth, DateYear, DateRange, Alphabetical, DisplayText }
     public enum ColumnSortMode { Default, Value, DisplayText, Custom }
 
-    public partial class GridControl : Control, ISupportInitialize
+    public partial class GridControl : Control, ISupportInitialize, XtraPrinting.IPrintable
     {
         public const int InvalidRowHandle = int.MinValue;
         BaseView mainView;
@@ -392,15 +393,6 @@ namespace DevExpress.XtraGrid.Registrator
 
 namespace DevExpress.XtraGrid.Views.Printing
 {
-    public class GridViewPrintInfo
-    {
-        public GridViewPrintInfo(GridView view)
-        {
-            var cols = view.VisibleColumns;
-            Captions = cols.Select(c => c.GetCaption()).ToArray();
-            for (int h = 0; h < view.RowCount; h++) { int r = h; Rows.Add(cols.Select(c => view.GetRowDisplayText(r, c)).ToArray()); }
-        }
-        public string[] Captions { get; }
-        public List<string[]> Rows { get; } = new List<string[]>();
-    }
+    // 008 imports this namespace; a grid prints through the DataGridView it holds (XtraPrinting).
+    public class GridViewPrintInfo { }
 }
