@@ -2,9 +2,6 @@ Imports DevExpress.XtraGrid
 Imports DevExpress.XtraGrid.Views.Grid
 Imports Xunit
 
-' Mono's GDI+ is not thread-safe: test classes that draw forms must not run in parallel.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 Public Class GridTests
     ' uc_tags shows its tags through bs_tags and modifies or deletes the row at bs_tags.Position;
     ' frmMain hides the edit buttons of its grids' navigators with xHasEditButtons, and 008's
