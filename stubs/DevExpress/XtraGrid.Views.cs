@@ -39,7 +39,7 @@ namespace DevExpress.XtraGrid.Views.Base
         CurrencyManager cm;
         IBindingList list;
         int focused = GridControl.InvalidRowHandle, locks;
-        bool syncing;
+        bool syncing, pending;
 
         public ColumnView() { Columns = new GridColumnCollection(this); SortInfo = new GridColumnSortInfoCollection(this); }
         public GridColumnCollection Columns { get; }
@@ -138,8 +138,17 @@ namespace DevExpress.XtraGrid.Views.Base
         static object Key(object row) => (row as DataRowView)?.Row ?? row;
         int HandleOf(object row) { var k = Key(row); return Rows.FindIndex(r => Equals(Key(r), k)); }
 
+        bool OffThread()
+        {
+            var g = GridControl;
+            if (g == null || !g.IsHandleCreated || !g.InvokeRequired) return false;
+            if (!pending) { pending = true; g.BeginInvoke(new Action(() => { pending = false; RefreshData(); })); }
+            return true;
+        }
+
         void OnListChanged(object sender, ListChangedEventArgs e)
         {
+            if (OffThread()) return;
             if (e.ListChangedType != ListChangedType.ItemChanged) { RefreshData(); return; }
             Summaries();
             Invalidate();
@@ -147,7 +156,7 @@ namespace DevExpress.XtraGrid.Views.Base
 
         void OnPositionChanged(object sender, EventArgs e)
         {
-            if (syncing || cm.Position < 0 || cm.Position >= cm.Count) return;
+            if (OffThread() || syncing || cm.Position < 0 || cm.Position >= cm.Count) return;
             int h = HandleOf(cm.List[cm.Position]);
             syncing = true;
             try { if (h >= 0) FocusedRowHandle = h; } finally { syncing = false; }
