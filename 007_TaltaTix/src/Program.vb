@@ -24,7 +24,7 @@ Friend Class Program
     Dim cnStr As String = GetIniConfigValue("DBConnection", "Options", "")
     ' AndAlso means the login dialog is shown only when the connection check succeeds.
     If (CRDal.AppClass.ConnIsOk(cnStr) AndAlso frm_u.ShowDialog() = System.Windows.Forms.DialogResult.OK) Then
-      Dim mf As New frmMain
+      Dim mf As New frm_main
       Dim ID As Int32 = CType(frm_u.ed_u_id.EditValue, Int32)
       Dim u As New UserManagementClass(ID, frm_u.ds)
       mf.ds_users = frm_u.ds

@@ -1,12 +1,9 @@
-Partial Class frmMain
+Partial Class frm_main
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
     Friend WithEvents rpg_planning As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Friend WithEvents bbtn_dte_p As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents bed_sdate_p As DevExpress.XtraBars.BarEditItem
-    Friend WithEvents RepositoryItemDateEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
-    Friend WithEvents bed_edate As DevExpress.XtraBars.BarEditItem
-    Friend WithEvents RepositoryItemDateEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
     Friend WithEvents bbtn_show_pln As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents rpg_affect_p As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Friend WithEvents rg As DevExpress.XtraBars.RibbonGalleryBarItem
@@ -15,7 +12,6 @@ Partial Class frmMain
     Friend WithEvents ta_pln As CRDal.ds_plnTableAdapters.plsTableAdapter
     Friend WithEvents ta_dts As CRDal.ds_plnTableAdapters.dtsTableAdapter
     Friend WithEvents ta_emppln As CRDal.ds_plnTableAdapters.empsTableAdapter
-    Friend WithEvents Ds_dtype As PrireNo.ds_dtype2
     Friend WithEvents ta_p2tags As CRDal.ds_pathsTableAdapters.path2tags2TableAdapter
     Friend WithEvents Ds_paths As PrireNo.ds_paths
     Public WithEvents ta_paths As CRDal.ds_pathsTableAdapters.pathsTableAdapter
@@ -31,7 +27,6 @@ Partial Class frmMain
     Friend WithEvents lcg_rondier As DevExpress.XtraLayout.LayoutControlGroup
     Friend WithEvents lcg_pln As DevExpress.XtraLayout.LayoutControlGroup
     Friend WithEvents LayoutControlGroup3 As DevExpress.XtraLayout.LayoutControlGroup
-    Friend WithEvents LayoutControlItem1 As DevExpress.XtraLayout.LayoutControlItem
     Friend WithEvents lcg_calc As DevExpress.XtraLayout.LayoutControlGroup
     Friend WithEvents gc_recs As DevExpress.XtraGrid.GridControl
     Friend WithEvents gv_recs As DevExpress.XtraGrid.Views.Grid.GridView
@@ -44,10 +39,6 @@ Partial Class frmMain
     Friend WithEvents clm_do_add As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents red_do_add As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
     Friend WithEvents red_ro As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
-    Friend WithEvents LayoutControlGroup2 As DevExpress.XtraLayout.LayoutControlGroup
-    Friend WithEvents LayoutControlItem2 As DevExpress.XtraLayout.LayoutControlItem
-    Friend WithEvents NavBarGroupControlContainer1 As DevExpress.XtraNavBar.NavBarGroupControlContainer
-    Friend WithEvents LayoutControl2 As DevExpress.XtraLayout.LayoutControl
     Friend WithEvents ed_r_hrd_prod_date As DevExpress.XtraEditors.DateEdit
     Friend WithEvents ed_r_mem_rec_count As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ed_r_hrd_ver_firm As DevExpress.XtraEditors.TextEdit

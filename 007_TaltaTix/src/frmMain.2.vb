@@ -8,20 +8,20 @@ Imports ExpSettings
 Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraSplashScreen
 
-Partial Public Class frmMain
+Partial Public Class frm_main
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
     Public WithEvents rgb As DevExpress.XtraBars.RibbonGalleryBarItem
     Public WithEvents rpg_report As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Public WithEvents rp As DevExpress.XtraBars.Ribbon.RibbonPage
 
-    Private Sub OnPaintStyleClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OnPaintStyleClickSave(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         ' Saves whatever skin is current when this runs, so the constructor can restore it on the
         ' next start.
         My.Settings.Item("SkinName") = DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName
         My.Settings.Save()
     End Sub
-    Private Sub iPaintStyle_Popup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bbsi_skins.Popup
+    Private Sub iPaintStyle_PopupSave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bbsi_skins.Popup
         ' The skin menu holds skin buttons directly and also sub-menus of skins. Both levels are
         ' collected so every skin item gets the save handler.
         Dim menuItems As List(Of BarButtonItem) = (From pl As BarItemLink In bbsi_skins.ItemLinks Where TypeOf pl.Item Is BarButtonItem Select CType(pl.Item, BarButtonItem)).ToList()
@@ -35,17 +35,21 @@ Partial Public Class frmMain
                 ' Popup fires every time the skin menu opens. Removing the handler before adding
                 ' it keeps exactly one subscription per item, so a click saves the setting once
                 ' and not once per earlier opening.
-                RemoveHandler bi.ItemClick, AddressOf OnPaintStyleClick
-                AddHandler bi.ItemClick, AddressOf OnPaintStyleClick
+                RemoveHandler bi.ItemClick, AddressOf OnPaintStyleClickSave
+                AddHandler bi.ItemClick, AddressOf OnPaintStyleClickSave
             Next bl
         Next bs
         For Each bi As BarButtonItem In menuItems
-            RemoveHandler bi.ItemClick, AddressOf OnPaintStyleClick
-            AddHandler bi.ItemClick, AddressOf OnPaintStyleClick
+            RemoveHandler bi.ItemClick, AddressOf OnPaintStyleClickSave
+            AddHandler bi.ItemClick, AddressOf OnPaintStyleClickSave
         Next bi
 
     End Sub
-    Public Sub New()
+    ''' <summary>
+    ''' The start splash, in the ini language; frm_main's constructor shows it before it builds the
+    ''' window, and DoLoad closes it.
+    ''' </summary>
+    Private Sub ShowSplash()
         Dim _language As String = GetIniConfigValue("language", "Options", "en-GB")
         ' The match is exact and case-sensitive. Any other value, including the "en-GB" default
         ' for a missing key, gets the English splash.
@@ -55,12 +59,14 @@ Partial Public Class frmMain
         Else
             SplashScreenManager.ShowForm(GetType(SplashLoad_Eng))
         End If
-        InitializeComponent()
-        ' Restores the skin saved by OnPaintStyleClick.
-        lf.LookAndFeel.SkinName = My.Settings.SkinName
-        lf.LookAndFeel.SetSkinStyle(My.Settings.SkinName)
-        ' Fills the skin menu whose Popup event attaches the save handler.
-        SkinHelper.InitSkinPopupMenu(CType(bbsi_skins, DevExpress.XtraBars.BarLinksHolder))
+    End Sub
+
+    ''' <summary>
+    ''' Sets up the grids, editors and menus that came from frmMain, once InitializeComponent has
+    ''' built them. The skin is restored and the skin menu filled by frm_main's constructor
+    ''' (LoadSkins), whose Popup handler casts every link of bbsi_skins to BarCheckItem.
+    ''' </summary>
+    Private Sub InitViews()
         xColorColumn(gv_pln.Columns("dt_color"))
         xHasEditButtons(gc_pln, False)
         ' The list uses '#' between entries and ';' between value and text, matching the two
@@ -89,7 +95,7 @@ Partial Public Class frmMain
         frm.ShowDialog()
     End Sub
 
-    Private Sub bbtn_dtype_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_dtype.ItemClick
+    Private Sub bbtn_dtype_dplanning_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_dtype.ItemClick
         Dim frm As New frm_dplanning()
         frm.ShowDialog()
     End Sub

@@ -1,4 +1,4 @@
-Partial Class frmMain
+Partial Class frm_main
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
     Friend WithEvents EmptySpaceItem1 As DevExpress.XtraLayout.EmptySpaceItem
@@ -56,7 +56,6 @@ Partial Class frmMain
     Friend WithEvents ta_pdtype As CRDal.ds_dtype2TableAdapters.pathsTableAdapter
     Friend WithEvents ta_dpaths As CRDal.ds_dtype2TableAdapters.pathsTableAdapter
     Friend WithEvents ta_dtype As CRDal.ds_dtype2TableAdapters.dayTypeTableAdapter
-    Friend WithEvents Ds_tags As PrireNo.ds_tags
     Friend WithEvents ta_tags As CRDal.ds_tagsTableAdapters.tagsTableAdapter
     Friend WithEvents ta_rlx_cac As CRDal.ds_plnTableAdapters.rlxTableAdapter
     Friend WithEvents coli_id As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn

@@ -1,4 +1,4 @@
-Partial Class frmMain
+Partial Class frm_main
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
     'Form overrides dispose to clean up the component list.
@@ -9,8 +9,5 @@ Partial Class frmMain
         End If
         MyBase.Dispose(disposing)
     End Sub
-
-    'Required by the Windows Form Designer
-    Private components As System.ComponentModel.IContainer
 
 End Class

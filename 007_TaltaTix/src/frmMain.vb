@@ -9,8 +9,7 @@ Imports DevExpress.XtraTreeList.Nodes
 Imports DevExpress.XtraReports.UI
 Imports Xtenssions
 
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Public Class frmMain
+Partial Public Class frm_main
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
     ''' <summary>
@@ -18,55 +17,15 @@ Partial Public Class frmMain
     ''' a new object moves those handlers to it, and setting the field to Nothing detaches them.
     ''' Friend access lets other types in the assembly reach these controls.
     ''' </summary>
-    Friend WithEvents RibbonControl As DevExpress.XtraBars.Ribbon.RibbonControl
     Friend WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents RibbonStatusBar As DevExpress.XtraBars.Ribbon.RibbonStatusBar
     Friend WithEvents bbtn_tags As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents bbtn_path As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents bbtn_dtype As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents nb As DevExpress.XtraNavBar.NavBarControl
-    Friend WithEvents nb_reports As DevExpress.XtraNavBar.NavBarGroup
-    Friend WithEvents NavBarItem6 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents NavBarItem7 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents NavBarItem8 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents NavBarItem9 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents NavBarItem10 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents NavBarItem11 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents NavBarItem12 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents NavBarItem13 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents NavBarItem14 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents NavBarItem15 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents NavBarItem16 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents NavBarItem17 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents NavBarItem18 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents NavBarItem19 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents NavBarItem20 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents NavBarItem21 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents NavBarItem22 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents NavBarItem23 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents NavBarItem24 As DevExpress.XtraNavBar.NavBarItem
-    Friend WithEvents LayoutControl1 As DevExpress.XtraLayout.LayoutControl
-    Friend WithEvents LayoutControlGroup1 As DevExpress.XtraLayout.LayoutControlGroup
     Friend WithEvents bbtn_add_site As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents bbtn_deps_modif As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents bbtn_deps_del As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents bbtn_add_emps As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents bbtn_edit_emps As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents bbtn_del_emps As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents rpg_site As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Friend WithEvents rpg_guard As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Friend WithEvents nb_randier As DevExpress.XtraNavBar.NavBarGroup
-    Friend WithEvents nb_planning As DevExpress.XtraNavBar.NavBarGroup
-    Friend WithEvents ta_info As CRDal.ds_empsTableAdapters.infoTableAdapter
-    Friend WithEvents bs_info As System.Windows.Forms.BindingSource
-    Friend WithEvents ic_tree As DevExpress.Utils.ImageCollection
-    Friend WithEvents Ds_emps As PrireNo.ds_emps
     Friend WithEvents nb_container As DevExpress.XtraNavBar.NavBarGroupControlContainer
     Friend WithEvents nb_report_container As DevExpress.XtraNavBar.NavBarGroupControlContainer
-    Friend WithEvents ta_deps As CRDal.ds_empsTableAdapters.depsTableAdapter
-    Friend WithEvents ta_emps As CRDal.ds_empsTableAdapters.empsTableAdapter
-    Friend WithEvents tr_deps As DevExpress.XtraTreeList.TreeList
-    Friend WithEvents collib As DevExpress.XtraTreeList.Columns.TreeListColumn
     Friend WithEvents gc_pln As DevExpress.XtraGrid.GridControl
     Friend WithEvents gv_pln As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents colpl_date As DevExpress.XtraGrid.Columns.GridColumn
@@ -85,7 +44,6 @@ Partial Public Class frmMain
     Friend WithEvents bbtn_view_report As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents pm_rpt As DevExpress.XtraBars.PopupMenu
     Friend WithEvents bbtn_refresh_report As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
     ''' <summary>
     ''' A check item only keeps its Checked state. Code that builds the view must read the state
     ''' each time, because toggling the item raises its own event and nothing is recomputed
@@ -114,18 +72,10 @@ Partial Public Class frmMain
     ''' name. Mixing them up fails at compile time where a typed table is passed.
     ''' </summary>
     Friend WithEvents ta_tag_calc As CRDal.ds_plnTableAdapters.tags1TableAdapter
-    ''' <summary>
-    ''' The type name is unqualified and is resolved through the project namespace and the Imports
-    ''' above. Removing or renaming one of those imports can leave ds_su unresolved.
-    ''' </summary>
-    Friend WithEvents ds_users As ds_su
     Friend WithEvents rpg_register As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Friend WithEvents bbtn_register As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents bbsi_skins As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents lf As DevExpress.LookAndFeel.DefaultLookAndFeel
     Friend WithEvents bes_export As DevExpress.XtraBars.BarSubItem
     Friend WithEvents rpg_export As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-    Friend WithEvents ApplicationMenu1 As DevExpress.XtraBars.Ribbon.ApplicationMenu
     Friend WithEvents bbtn_excel_2003 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents bbtn_excel_2007 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents bbtn_pdf As DevExpress.XtraBars.BarButtonItem
@@ -143,13 +93,6 @@ Partial Public Class frmMain
     Public xsec As XSecure
 
 #Region "Declarations"
-    ''' <summary>
-    ''' These hold nodes of a tree control and are Nothing until a node is stored. Check for Nothing
-    ''' before reading them, and do not assume a node stays attached after the tree reloads its
-    ''' data.
-    ''' </summary>
-    Private _node_emp As TreeListNode
-    Private _node_dep As TreeListNode
     ''' <summary>
     ''' Both fields start as Nothing until assigned, so any handler that reads them must run after
     ''' that assignment. The As clause covers both names, so splitting this line must keep the same

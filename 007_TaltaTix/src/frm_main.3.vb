@@ -44,6 +44,7 @@ Partial Public Class frm_main
 #End Region
 
     Public Sub New()
+        ShowSplash()
         ' Cet appel est requis par le concepteur.
         InitializeComponent()
 
@@ -52,6 +53,7 @@ Partial Public Class frm_main
         LoadSkins()
         fl.LookAndFeel.SkinName = My.Settings.SkinName
         fl.LookAndFeel.SetSkinStyle(My.Settings.SkinName)
+        InitViews()
     End Sub
     Private Sub frm_main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.RibbonControl.SelectedPage = rpg_main

@@ -62,6 +62,10 @@ Partial Public Class frm_main
         Modif = 1
         Del = 2
         add_from_unk = 3
+        ' frm_deps reads the department add, set as Add by frm_main, under the name Creat.
+        Creat = Add
+        ' frm_emps accepts it and does nothing with it.
+        rem_from_tag = 4
     End Enum
 
 End Class
