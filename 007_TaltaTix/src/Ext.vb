@@ -53,6 +53,15 @@ Module Ext
         cn.Close()
     End Sub
 
+    ''' <summary>
+    ''' True when the list holds the text, as frm_emps and frm_tags_edit check a badge or tag number
+    ''' against the numbers already used.
+    ''' </summary>
+    <Extension()> _
+    Public Function xIn(ByVal s As String, ByVal lst As IEnumerable(Of String)) As Boolean
+        Return lst.Contains(s)
+    End Function
+
     <Extension()> _
     Public Function xColorColumn(ByVal col As GridColumn) As xColorColumnClass
         Return New xColorColumnClass(col)
