@@ -150,7 +150,7 @@ Partial Public Class frm_main
     ''' A new department goes under the focused department, or under the department that holds the
     ''' focused employee. Otherwise ParentId 0 puts it at the top level.
     ''' </summary>
-    Private Sub bbtn_deps_add_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_deps_add.ItemClick
+    Private Sub bbtn_deps_add_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_deps_add.ItemClick, bbtn_add_site.ItemClick
         Dim frm As New frm_deps
         frm.EditMode = EdMode.Add
         If tr_deps.FocusedNode IsNot Nothing Then
