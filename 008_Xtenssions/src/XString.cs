@@ -17,6 +17,7 @@ using System.Security;
 using System.Security.Cryptography;
 using System.Windows.Forms;
 using Microsoft.Win32;
+using Xtenssions;
 
 
 
