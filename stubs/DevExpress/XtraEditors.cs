@@ -76,8 +76,15 @@ namespace DevExpress.XtraEditors
         Control editorControl;
 
         public BaseEdit() : this(new RepositoryItem()) { }
+        /// <summary>Without settings given, those named RepositoryItem(EditorTypeName) where the
+        /// editor class is are taken, else CreateDefaultRepositoryItem's.</summary>
         protected BaseEdit(RepositoryItem properties)
         {
+            if (properties == null)
+            {
+                var t = GetType().Assembly.GetType("DevExpress.XtraEditors.Repository.RepositoryItem" + EditorTypeName);
+                properties = t != null ? (RepositoryItem)Activator.CreateInstance(t) : CreateDefaultRepositoryItem();
+            }
             this.properties = properties;
             properties.OwnerEdit = this;
             properties.PropertiesChanged += (s, e) => OnPropertiesChanged();
@@ -86,7 +93,8 @@ namespace DevExpress.XtraEditors
 
         [Browsable(false)]
         public RepositoryItem Properties => properties;
-        public virtual string EditorTypeName => properties.EditorTypeName;
+        public virtual string EditorTypeName => properties?.EditorTypeName ?? "BaseEdit";
+        protected virtual RepositoryItem CreateDefaultRepositoryItem() => new RepositoryItem();
 
         /// <summary>The WinForms control that shows the value.</summary>
         protected Control EditorControl => editorControl;
@@ -168,6 +176,8 @@ namespace DevExpress.XtraEditors
         public bool ReadOnly { get => properties.ReadOnly; set => properties.ReadOnly = value; }
 
         public virtual void Reset() { EditValue = null; }
+        /// <summary>Where the editor's parts are, in its own coordinates.</summary>
+        public virtual ViewInfo.BaseEditViewInfo GetViewInfo() => new ViewInfo.BaseEditViewInfo(this);
         public virtual void SelectAll() { }
 
         protected override void OnGotFocus(EventArgs e)
@@ -208,6 +218,9 @@ namespace DevExpress.XtraEditors
             SetEditorControl(c);
             c.TextChanged += (s, e) => OnEditorTextChanged();
             c.Validating += (s, e) => OnEditorValidating(e);
+            // The edit format shows while the editor has focus, the display format after.
+            c.Enter += (s, e) => { if (Properties.DisplayFormat.FormatType != FormatType.None) UpdateDisplay(); };
+            c.Leave += (s, e) => { if (Properties.DisplayFormat.FormatType != FormatType.None) UpdateDisplay(); };
             ApplyProperties();
         }
 
@@ -256,7 +269,7 @@ namespace DevExpress.XtraEditors
         protected virtual string FormatEdit(object value)
             => Properties.EditFormat.FormatType != FormatType.None ? Properties.EditFormat.GetDisplayText(value) : IsNull(value) ? "" : Convert.ToString(value);
 
-        public override string Text { get => EditorText; set => EditValue = value; }
+        public override string Text { get => EditorText; set => EditValue = ParseText(value); }
 
         protected override void OnPropertiesChanged()
         {
@@ -338,6 +351,16 @@ namespace DevExpress.XtraEditors
             if (EditorControl is TextBoxBase tb)
                 tb.ReadOnly = Properties.ReadOnly || Properties.TextEditStyle != TextEditStyles.Standard;
         }
+
+        /// <summary>The control that shows an editor button (null when hidden).</summary>
+        internal Control ButtonControl(EditorButton button)
+        {
+            foreach (var p in new[] { leftButtons, rightButtons })
+                foreach (Control c in p.Controls) if (c.Tag == button) return c;
+            return null;
+        }
+
+        public override ViewInfo.BaseEditViewInfo GetViewInfo() => new ViewInfo.ButtonEditViewInfo(this);
 
         void CreateButtons()
         {
@@ -514,14 +537,37 @@ namespace DevExpress.XtraEditors
         protected ComboBox Combo => (ComboBox)EditorControl;
         protected override void OnEditorTextChanged() { }
 
+        IBindingList watched;
+
         void FillRows()
         {
             if (Combo == null) return;
+            // The list is read again when the rows of the data source change (a Fill, an edit).
+            var list = Properties.GetDataList() as IBindingList;
+            if (list != watched)
+            {
+                if (watched != null) watched.ListChanged -= OnListChanged;
+                watched = list;
+                if (watched != null) watched.ListChanged += OnListChanged;
+            }
             rows = Properties.GetRows();
             Combo.BeginUpdate();
             Combo.Items.Clear();
             foreach (var r in rows) Combo.Items.Add(r.Text);
             Combo.EndUpdate();
+        }
+
+        protected override void Dispose(bool disposing)
+        {
+            if (disposing && watched != null) { watched.ListChanged -= OnListChanged; watched = null; }
+            base.Dispose(disposing);
+        }
+
+        void OnListChanged(object sender, ListChangedEventArgs e)
+        {
+            if (e.ListChangedType == ListChangedType.ItemMoved) return;
+            FillRows();
+            UpdateDisplay();
         }
 
         protected override void ShowValue(object value)
@@ -591,13 +637,22 @@ namespace DevExpress.XtraEditors
             }
         }
 
+        /// <summary>The date a value stands for (a DateTime, a time of day or a date text).</summary>
+        internal static DateTime? AsDate(object value)
+        {
+            if (value is DateTime d) return d;
+            if (value is TimeSpan t) return DateTime.Today + t;
+            if (value is string s && DateTime.TryParse(s, out var p)) return p;
+            return null;
+        }
+
         internal static void Show(DateTimePicker p, object value, string format)
         {
-            var has = value is DateTime;
+            var date = AsDate(value);
             p.Format = DateTimePickerFormat.Custom;
-            p.CustomFormat = has ? ToCustomFormat(format) : " ";
-            if (!has) return;
-            var d = (DateTime)value;
+            p.CustomFormat = date.HasValue ? ToCustomFormat(format) : " ";
+            if (!date.HasValue) return;
+            var d = date.Value;
             if (d < p.MinDate) d = p.MinDate;
             if (d > p.MaxDate) d = p.MaxDate;
             p.Value = d;
@@ -628,7 +683,7 @@ namespace DevExpress.XtraEditors
 
         public DateTime DateTime
         {
-            get => EditValue is DateTime d ? d : DateTime.MinValue;
+            get => Picker.AsDate(EditValue) ?? DateTime.MinValue;
             set => EditValue = value;
         }
 
@@ -676,7 +731,7 @@ namespace DevExpress.XtraEditors
         protected override Control CreateEditorControl() => new DateTimePicker { ShowUpDown = true };
         protected DateTimePicker TimePicker => (DateTimePicker)EditorControl;
         string TimeFormat => !string.IsNullOrEmpty(Properties.Mask.EditMask) ? Properties.Mask.EditMask : "t";
-        public DateTime Time { get => EditValue is DateTime d ? d : DateTime.MinValue; set => EditValue = value; }
+        public DateTime Time { get => Picker.AsDate(EditValue) ?? DateTime.MinValue; set => EditValue = value; }
         protected override void ShowValue(object value) { Picker.Show(TimePicker, value, TimeFormat); }
         protected override object ParseText(string text) => DateTime.TryParse(text, out var d) ? (object)d : null;
         public override string Text { get => IsNull(EditValue) ? "" : Properties.GetDisplayText(EditValue); set => EditValue = ParseText(value); }
@@ -946,31 +1001,93 @@ namespace DevExpress.XtraEditors
         public TrackBarControl() : this(new RepositoryItemTrackBar()) { }
         protected TrackBarControl(RepositoryItemTrackBar properties) : base(properties)
         {
-            SetEditorControl(new TrackBar());
-            Track.ValueChanged += (s, e) => { if (!IsUpdating) OnEditorValueChanged(Track.Value); };
+            SetEditorControl(CreateTrack());
+            if (EditorControl is TrackBar t) t.ValueChanged += (s, e) => { if (!IsUpdating) OnEditorValueChanged(t.Value); };
+            OnPropertiesChanged();
         }
         public new RepositoryItemTrackBar Properties => (RepositoryItemTrackBar)base.Properties;
-        protected TrackBar Track => (TrackBar)EditorControl;
+        protected virtual Control CreateTrack() => new TrackBar();
         public int Value { get => EditValue == null ? 0 : Convert.ToInt32(EditValue); set => EditValue = value; }
 
         protected override void ShowValue(object value)
         {
-            if (value is int v) Track.Value = Math.Max(Track.Minimum, Math.Min(Track.Maximum, v));
+            if (EditorControl is TrackBar t && value is int v) t.Value = Math.Max(t.Minimum, Math.Min(t.Maximum, v));
         }
 
         protected override void OnPropertiesChanged()
         {
-            if (Track != null) { Track.Minimum = Properties.Minimum; Track.Maximum = Math.Max(Properties.Minimum, Properties.Maximum); }
+            if (EditorControl is TrackBar t)
+            {
+                t.Minimum = Properties.Minimum; t.Maximum = Math.Max(Properties.Minimum, Properties.Maximum);
+                t.TickFrequency = Math.Max(1, Properties.TickFrequency);
+            }
             base.OnPropertiesChanged();
         }
     }
 
+    /// <summary>A track bar with two thumbs; EditValue is the chosen TrackBarRange. It is drawn by
+    /// the painter of its view info (a subclass finds its own view info by its editor name).</summary>
     public class RangeTrackBarControl : TrackBarControl
     {
-        public RangeTrackBarControl() : base(new RepositoryItemRangeTrackBar()) { }
+        int dragging = -1;
+        public RangeTrackBarControl() : base(null) { }
         public new RepositoryItemRangeTrackBar Properties => (RepositoryItemRangeTrackBar)base.Properties;
-        public new TrackBarRange Value { get => EditValue is TrackBarRange r ? r : default(TrackBarRange); set => EditValue = value; }
-        protected override void ShowValue(object value) { }
+        public override string EditorTypeName => "RangeTrackBarControl";
+        public new TrackBarRange Value { get => EditValue is TrackBarRange r ? r : new TrackBarRange(Properties.Minimum, Properties.Minimum); set => EditValue = value; }
+        protected override RepositoryItem CreateDefaultRepositoryItem() => new RepositoryItemRangeTrackBar();
+
+        protected override Control CreateTrack()
+        {
+            var c = new DoubleBufferedControl();
+            c.Paint += (s, e) => PaintTrack(e.Graphics);
+            c.MouseDown += (s, e) => { dragging = NearestThumb(e.X); Drag(e.X); };
+            c.MouseMove += (s, e) => { if (e.Button == MouseButtons.Left) Drag(e.X); };
+            c.MouseUp += (s, e) => dragging = -1;
+            return c;
+        }
+
+        /// <summary>The view info of the editor's kind: ViewInfo.(EditorTypeName)ViewInfo where the
+        /// editor class is, else RangeTrackBarViewInfo.</summary>
+        ViewInfo.RangeTrackBarViewInfo CreateViewInfo()
+        {
+            var t = GetType().Assembly.GetType("DevExpress.XtraEditors.ViewInfo." + EditorTypeName + "ViewInfo");
+            var vi = t != null && typeof(ViewInfo.RangeTrackBarViewInfo).IsAssignableFrom(t)
+                ? (ViewInfo.RangeTrackBarViewInfo)Activator.CreateInstance(t, base.Properties)
+                : new ViewInfo.RangeTrackBarViewInfo(base.Properties);
+            vi.Bounds = EditorControl.ClientRectangle;
+            vi.Value = Value;
+            return vi;
+        }
+
+        void PaintTrack(Graphics g)
+        {
+            var vi = CreateViewInfo();
+            using (var cache = new Utils.Drawing.GraphicsCache(g))
+                vi.GetTrackPainter().DrawObject(new Drawing.TrackBarObjectInfoArgs(cache, vi, Properties.Appearance) { Bounds = vi.Bounds });
+        }
+
+        int NearestThumb(int x)
+        {
+            var vi = CreateViewInfo();
+            return Math.Abs(x - vi.MinThumbPos.X) <= Math.Abs(x - vi.MaxThumbPos.X) ? 0 : 1;
+        }
+
+        void Drag(int x)
+        {
+            if (dragging < 0) return;
+            var v = CreateViewInfo().ValueAt(x);
+            var r = Value;
+            r = dragging == 0 ? new TrackBarRange(Math.Min(v, r.Maximum), r.Maximum) : new TrackBarRange(r.Minimum, Math.Max(v, r.Minimum));
+            if (!r.Equals(Value)) OnEditorValueChanged(r);
+            EditorControl.Invalidate();
+        }
+
+        protected override void ShowValue(object value) { EditorControl?.Invalidate(); }
+
+        class DoubleBufferedControl : Control
+        {
+            public DoubleBufferedControl() { DoubleBuffered = true; SetStyle(ControlStyles.ResizeRedraw, true); }
+        }
     }
 
     public class SimpleButton : Button, ISupportLookAndFeel
