@@ -1891,10 +1891,6 @@ Partial Class frm_main
         '
         Me.ta_tag_calc.ClearBeforeFill = True
         '
-        'DockManager1
-        '
-        Me.DockManager1.Form = Me
-        '
         'frm_main
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -1904,8 +1900,6 @@ Partial Class frm_main
         Me.Controls.Add(Me.RibbonStatusBar)
         Me.Controls.Add(Me.RibbonControl)
         Me.Name = "frm_main"
-        Me.Ribbon = Me.RibbonControl
-        Me.StatusBar = Me.RibbonStatusBar
         Me.Text = "Controle de ronde 2010"
         CType(Me.ed_r_hrd_prod_date.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ed_r_mem_rec_count.Properties, System.ComponentModel.ISupportInitialize).EndInit()

@@ -33,6 +33,11 @@ using Xtenssions;
 
 
 
+        public static string xJoin(this IEnumerable<string> values, string separator)
+        {
+            return string.Join(separator, values);
+        }
+
         public static string xRow2String(this DataRow nr, string ColSeparator = "#", string EqSepator = ";")
         {
 
@@ -615,6 +620,18 @@ using Xtenssions;
             }
 
             return sum;
+        }
+
+        // The text as an IConverter, which the xToInt32 forms read.
+        public static IConverter<string> xConvert(this string value)
+        {
+            return new StringConverter(value);
+        }
+
+        class StringConverter : IConverter<string>
+        {
+            public StringConverter(string value) { Value = value; }
+            public string Value { get; private set; }
         }
 
         public static int xToInt32(this string value)
