@@ -791,7 +791,7 @@ Partial Class frm_main
         '
         Me.nb_randier.Caption = "Lecteur"
         Me.nb_randier.ControlContainer = Me.nb_container
-        Me.nb_randier.GroupClientHeight = 260
+        Me.nb_randier.GroupClientHeight = 290
         Me.nb_randier.GroupStyle = DevExpress.XtraNavBar.NavBarGroupStyle.ControlContainer
         Me.nb_randier.Name = "nb_randier"
         Me.nb_randier.SmallImage = My.Resources.Resources.mac24
@@ -800,7 +800,7 @@ Partial Class frm_main
         '
         Me.nb_container.Controls.Add(Me.tc_reader)
         Me.nb_container.Name = "nb_container"
-        Me.nb_container.Size = New System.Drawing.Size(250, 260)
+        Me.nb_container.Size = New System.Drawing.Size(250, 290)
         Me.nb_container.TabIndex = 1
         '
         'nb_reports
@@ -821,7 +821,7 @@ Partial Class frm_main
         Me.tc_reader.Location = New System.Drawing.Point(0, 0)
         Me.tc_reader.Name = "tc_reader"
         Me.tc_reader.SelectedTabPage = Me.XtraTabPage2
-        Me.tc_reader.Size = New System.Drawing.Size(250, 260)
+        Me.tc_reader.Size = New System.Drawing.Size(250, 290)
         Me.tc_reader.TabIndex = 0
         Me.tc_reader.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.XtraTabPage2})
         '
@@ -829,7 +829,7 @@ Partial Class frm_main
         '
         Me.XtraTabPage2.Controls.Add(Me.LayoutControl3)
         Me.XtraTabPage2.Name = "XtraTabPage2"
-        Me.XtraTabPage2.Size = New System.Drawing.Size(245, 231)
+        Me.XtraTabPage2.Size = New System.Drawing.Size(245, 262)
         Me.XtraTabPage2.Text = "Lecteur"
         '
         'LayoutControl3
@@ -846,7 +846,7 @@ Partial Class frm_main
         Me.LayoutControl3.Location = New System.Drawing.Point(0, 0)
         Me.LayoutControl3.Name = "LayoutControl3"
         Me.LayoutControl3.Root = Me.LayoutControlGroup5
-        Me.LayoutControl3.Size = New System.Drawing.Size(245, 231)
+        Me.LayoutControl3.Size = New System.Drawing.Size(245, 262)
         Me.LayoutControl3.TabIndex = 0
         Me.LayoutControl3.Text = "LayoutControl3"
         '
@@ -932,7 +932,7 @@ Partial Class frm_main
         Me.LayoutControlGroup5.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LayoutControlGroup6, Me.LayoutControlGroup8, Me.EmptySpaceItem1})
         Me.LayoutControlGroup5.Location = New System.Drawing.Point(0, 0)
         Me.LayoutControlGroup5.Name = "LayoutControlGroup5"
-        Me.LayoutControlGroup5.Size = New System.Drawing.Size(245, 231)
+        Me.LayoutControlGroup5.Size = New System.Drawing.Size(245, 262)
         Me.LayoutControlGroup5.Text = "LayoutControlGroup5"
         Me.LayoutControlGroup5.TextVisible = False
         '
@@ -942,7 +942,7 @@ Partial Class frm_main
         Me.LayoutControlGroup6.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LayoutControlItem5, Me.LayoutControlItem6, Me.LayoutControlItem3, Me.LayoutControlItem8, Me.lci_r_mem_rec_count})
         Me.LayoutControlGroup6.Location = New System.Drawing.Point(0, 0)
         Me.LayoutControlGroup6.Name = "LayoutControlGroup6"
-        Me.LayoutControlGroup6.Size = New System.Drawing.Size(235, 130)
+        Me.LayoutControlGroup6.Size = New System.Drawing.Size(235, 150)
         Me.LayoutControlGroup6.Text = "Matériel"
         '
         'LayoutControlItem5
@@ -999,9 +999,9 @@ Partial Class frm_main
         '
         Me.LayoutControlGroup8.CustomizationFormText = "Horloge"
         Me.LayoutControlGroup8.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LayoutControlItem11, Me.lci_r_mem_clock_delai, Me.LayoutControlItem7, Me.EmptySpaceItem2})
-        Me.LayoutControlGroup8.Location = New System.Drawing.Point(0, 130)
+        Me.LayoutControlGroup8.Location = New System.Drawing.Point(0, 150)
         Me.LayoutControlGroup8.Name = "LayoutControlGroup8"
-        Me.LayoutControlGroup8.Size = New System.Drawing.Size(235, 91)
+        Me.LayoutControlGroup8.Size = New System.Drawing.Size(235, 102)
         Me.LayoutControlGroup8.Text = "Horloge"
         '
         'LayoutControlItem11
@@ -1046,7 +1046,7 @@ Partial Class frm_main
         'EmptySpaceItem1
         '
         Me.EmptySpaceItem1.CustomizationFormText = "EmptySpaceItem1"
-        Me.EmptySpaceItem1.Location = New System.Drawing.Point(0, 221)
+        Me.EmptySpaceItem1.Location = New System.Drawing.Point(0, 252)
         Me.EmptySpaceItem1.Name = "EmptySpaceItem1"
         Me.EmptySpaceItem1.Size = New System.Drawing.Size(235, 0)
         Me.EmptySpaceItem1.Text = "EmptySpaceItem1"
