@@ -1054,7 +1054,6 @@ Partial Class frm_main
         '
         'LayoutControl4
         '
-        Me.LayoutControl4.Controls.Add(Me.ch_pourcent)
         Me.LayoutControl4.Dock = System.Windows.Forms.DockStyle.Fill
         Me.LayoutControl4.Location = New System.Drawing.Point(0, 0)
         Me.LayoutControl4.Name = "LayoutControl4"
@@ -1065,9 +1064,9 @@ Partial Class frm_main
         '
         'ch_pourcent
         '
-        Me.ch_pourcent.Location = New System.Drawing.Point(5, 24)
+        Me.ch_pourcent.Location = New System.Drawing.Point(595, 330)
         Me.ch_pourcent.Name = "ch_pourcent"
-        Me.ch_pourcent.Size = New System.Drawing.Size(240, 160)
+        Me.ch_pourcent.Size = New System.Drawing.Size(294, 174)
         Me.ch_pourcent.TabIndex = 0
         '
         'LayoutControlGroup9
@@ -1075,40 +1074,19 @@ Partial Class frm_main
         Me.LayoutControlGroup9.CustomizationFormText = "LayoutControlGroup9"
         Me.LayoutControlGroup9.EnableIndentsWithoutBorders = DevExpress.Utils.DefaultBoolean.[True]
         Me.LayoutControlGroup9.GroupBordersVisible = False
-        Me.LayoutControlGroup9.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LayoutControlGroup10, Me.EmptySpaceItem3})
+        Me.LayoutControlGroup9.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.EmptySpaceItem3})
         Me.LayoutControlGroup9.Location = New System.Drawing.Point(0, 0)
         Me.LayoutControlGroup9.Name = "LayoutControlGroup9"
         Me.LayoutControlGroup9.Size = New System.Drawing.Size(250, 200)
         Me.LayoutControlGroup9.Text = "LayoutControlGroup9"
         Me.LayoutControlGroup9.TextVisible = False
         '
-        'LayoutControlGroup10
-        '
-        Me.LayoutControlGroup10.CustomizationFormText = "Pourcentage réalisé"
-        Me.LayoutControlGroup10.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.lci_chart})
-        Me.LayoutControlGroup10.Location = New System.Drawing.Point(0, 0)
-        Me.LayoutControlGroup10.Name = "LayoutControlGroup10"
-        Me.LayoutControlGroup10.Size = New System.Drawing.Size(250, 190)
-        Me.LayoutControlGroup10.Text = "Pourcentage réalisé"
-        '
-        'lci_chart
-        '
-        Me.lci_chart.Control = Me.ch_pourcent
-        Me.lci_chart.CustomizationFormText = "lci_chart"
-        Me.lci_chart.Location = New System.Drawing.Point(0, 0)
-        Me.lci_chart.Name = "lci_chart"
-        Me.lci_chart.Size = New System.Drawing.Size(244, 164)
-        Me.lci_chart.Text = "lci_chart"
-        Me.lci_chart.TextSize = New System.Drawing.Size(0, 0)
-        Me.lci_chart.TextToControlDistance = 0
-        Me.lci_chart.TextVisible = False
-        '
         'EmptySpaceItem3
         '
         Me.EmptySpaceItem3.CustomizationFormText = "EmptySpaceItem3"
-        Me.EmptySpaceItem3.Location = New System.Drawing.Point(0, 190)
+        Me.EmptySpaceItem3.Location = New System.Drawing.Point(0, 0)
         Me.EmptySpaceItem3.Name = "EmptySpaceItem3"
-        Me.EmptySpaceItem3.Size = New System.Drawing.Size(250, 10)
+        Me.EmptySpaceItem3.Size = New System.Drawing.Size(250, 200)
         Me.EmptySpaceItem3.Text = "EmptySpaceItem3"
         Me.EmptySpaceItem3.TextSize = New System.Drawing.Size(0, 0)
         '
@@ -1118,6 +1096,7 @@ Partial Class frm_main
         Me.LayoutControl1.Controls.Add(Me.gc_pln)
         Me.LayoutControl1.Controls.Add(Me.gc_calc)
         Me.LayoutControl1.Controls.Add(Me.gc_report_real)
+        Me.LayoutControl1.Controls.Add(Me.ch_pourcent)
         '
         'SplitterItem1
         '
@@ -1133,7 +1112,6 @@ Partial Class frm_main
         Me.tcg.Location = New System.Drawing.Point(0, 305)
         Me.tcg.Name = "tcg"
         Me.tcg.SelectedTabPage = Me.lcg_rondier
-        Me.tcg.SelectedTabPageIndex = 0
         Me.tcg.Size = New System.Drawing.Size(896, 226)
         Me.tcg.TabPages.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.lcg_rondier, Me.lcg_pln, Me.lcg_calc, Me.lcg_report_real})
         Me.tcg.Text = "tcg"
@@ -1197,7 +1175,7 @@ Partial Class frm_main
         Me.LayoutControlGroup3.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LayoutControlItem4})
         Me.LayoutControlGroup3.Location = New System.Drawing.Point(0, 0)
         Me.LayoutControlGroup3.Name = "LayoutControlGroup3"
-        Me.LayoutControlGroup3.Size = New System.Drawing.Size(890, 200)
+        Me.LayoutControlGroup3.Size = New System.Drawing.Size(590, 200)
         Me.LayoutControlGroup3.Text = "LayoutControlGroup3"
         Me.LayoutControlGroup3.TextVisible = False
         '
@@ -1207,11 +1185,32 @@ Partial Class frm_main
         Me.LayoutControlItem4.CustomizationFormText = "LayoutControlItem4"
         Me.LayoutControlItem4.Location = New System.Drawing.Point(0, 0)
         Me.LayoutControlItem4.Name = "LayoutControlItem4"
-        Me.LayoutControlItem4.Size = New System.Drawing.Size(890, 200)
+        Me.LayoutControlItem4.Size = New System.Drawing.Size(590, 200)
         Me.LayoutControlItem4.Text = "LayoutControlItem4"
         Me.LayoutControlItem4.TextSize = New System.Drawing.Size(0, 0)
         Me.LayoutControlItem4.TextToControlDistance = 0
         Me.LayoutControlItem4.TextVisible = False
+        '
+        'LayoutControlGroup10
+        '
+        Me.LayoutControlGroup10.CustomizationFormText = "Pourcentage réalisé"
+        Me.LayoutControlGroup10.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.lci_chart})
+        Me.LayoutControlGroup10.Location = New System.Drawing.Point(590, 0)
+        Me.LayoutControlGroup10.Name = "LayoutControlGroup10"
+        Me.LayoutControlGroup10.Size = New System.Drawing.Size(300, 200)
+        Me.LayoutControlGroup10.Text = "Pourcentage réalisé"
+        '
+        'lci_chart
+        '
+        Me.lci_chart.Control = Me.ch_pourcent
+        Me.lci_chart.CustomizationFormText = "lci_chart"
+        Me.lci_chart.Location = New System.Drawing.Point(0, 0)
+        Me.lci_chart.Name = "lci_chart"
+        Me.lci_chart.Size = New System.Drawing.Size(294, 174)
+        Me.lci_chart.Text = "lci_chart"
+        Me.lci_chart.TextSize = New System.Drawing.Size(0, 0)
+        Me.lci_chart.TextToControlDistance = 0
+        Me.lci_chart.TextVisible = False
         '
         'lcg_report_real
         '
