@@ -50,7 +50,7 @@ namespace DevExpress.XtraGrid.Views.Base
         public event CustomColumnDataEventHandler CustomUnboundColumnData;
 
         internal List<GridColumn> VisibleColumns => Columns.Where(c => c.Order >= 0).OrderBy(c => c.Order).ToList();
-        bool Locked => locks > 0 || (GridControl?.Locks ?? 0) > 0;
+        internal bool Locked => locks > 0 || (GridControl?.Locks ?? 0) > 0;
         internal bool IsRow(int rowHandle) => rowHandle >= 0 && rowHandle < Rows.Count;
 
         public void BeginUpdate() { locks++; }
@@ -60,9 +60,8 @@ namespace DevExpress.XtraGrid.Views.Base
         public void BeginInit() { BeginUpdate(); }
         public void EndInit() { EndUpdate(); }
 
-        internal void Bind()
+        internal void Bind(CurrencyManager m)
         {
-            var m = GridControl?.Manager;
             if (m != cm)
             {
                 if (list != null) list.ListChanged -= OnListChanged;
@@ -223,7 +222,6 @@ namespace DevExpress.XtraGrid.Views.Base
 
         public object GetRowCellValue(int rowHandle, string fieldName)
             => !IsRow(rowHandle) ? null : Columns[fieldName] is GridColumn c ? GetValue(Rows[rowHandle], c) : Property(fieldName)?.GetValue(Rows[rowHandle]);
-        public object GetRowCellValue(int rowHandle, GridColumn column) => IsRow(rowHandle) ? GetValue(Rows[rowHandle], column) : null;
         public object GetFocusedRowCellValue(string fieldName) => GetRowCellValue(focused, fieldName);
 
         public void SetRowCellValue(int rowHandle, string fieldName, object value)
@@ -434,13 +432,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             try
             {
                 g.RowCount = g.ColumnCount > 0 ? Rows.Count : 0;
-                if (CalcRowHeight != null)
-                    for (int h = 0; h < g.RowCount; h++)
-                    {
-                        var e = new RowHeightEventArgs(h, g.RowTemplate.Height);
-                        CalcRowHeight(this, e);
-                        if (e.RowHeight > 0) g.Rows[h].Height = e.RowHeight;
-                    }
+                RowHeights();
             }
             finally { moving = false; }
             OnFocusMoved();
@@ -457,9 +449,25 @@ namespace DevExpress.XtraGrid.Views.Grid
             finally { moving = false; }
         }
 
+        void RowHeights()
+        {
+            var g = Grid;
+            if (CalcRowHeight != null)
+                for (int h = 0; h < g.RowCount; h++)
+                {
+                    var e = new RowHeightEventArgs(h, g.RowTemplate.Height);
+                    CalcRowHeight(this, e);
+                    g.Rows[h].Height = e.RowHeight > 0 ? e.RowHeight : g.RowTemplate.Height;
+                }
+        }
+
         internal override void Invalidate() { Grid?.Invalidate(); }
         internal void CurrentCellChanged() { var g = Grid; if (!moving && g?.CurrentCell != null) FocusedRowHandle = g.CurrentCell.RowIndex; }
-        internal void RaiseMouse(int kind, MouseEventArgs e) { (kind == 0 ? MouseDown : kind == 1 ? MouseUp : MouseMove)?.Invoke(this, e); }
+        internal void RaiseMouse(int kind, MouseEventArgs e)
+        {
+            (kind == 0 ? MouseDown : kind == 1 ? MouseUp : MouseMove)?.Invoke(this, e);
+            if (kind == 1) RowHeights();
+        }
         internal void RaiseDoubleClick(EventArgs e) { DoubleClick?.Invoke(this, e); }
 
         internal void CellValueNeeded(DataGridViewCellValueEventArgs e)
