@@ -95,6 +95,8 @@ Namespace Global.ExpSettings
     
             Private columnPrgSkin As Global.System.Data.DataColumn
     
+            Private columnPort As Global.System.Data.DataColumn
+    
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
              Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
             Public Sub New()
@@ -118,6 +120,14 @@ Namespace Global.ExpSettings
             Public ReadOnly Property PrgSkinColumn() As Global.System.Data.DataColumn
                 Get
                     Return Me.columnPrgSkin
+                End Get
+            End Property
+    
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+            Public ReadOnly Property PortColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnPort
                 End Get
             End Property
     
@@ -173,6 +183,7 @@ Namespace Global.ExpSettings
             Friend Sub InitVars()
                 Me.columnDbConn = MyBase.Columns("DbConn")
                 Me.columnPrgSkin = MyBase.Columns("PrgSkin")
+                Me.columnPort = MyBase.Columns("Port")
             End Sub
     
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -182,6 +193,8 @@ Namespace Global.ExpSettings
                 MyBase.Columns.Add(Me.columnDbConn)
                 Me.columnPrgSkin = New Global.System.Data.DataColumn("PrgSkin", GetType(String), Nothing, Global.System.Data.MappingType.Element)
                 MyBase.Columns.Add(Me.columnPrgSkin)
+                Me.columnPort = New Global.System.Data.DataColumn("Port", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPort)
             End Sub
     
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -247,6 +260,27 @@ Namespace Global.ExpSettings
                     Me(Me.tableDtParams.PrgSkinColumn) = value
                 End Set
             End Property
+    
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+            Public Property Port() As String
+                Get
+                    Try
+                        Return CType(Me(Me.tableDtParams.PortColumn),String)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'Port' in table 'DtParams' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableDtParams.PortColumn) = value
+                End Set
+            End Property
+    
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+            Public Function IsPortNull() As Boolean
+                Return Me.IsNull(Me.tableDtParams.PortColumn)
+            End Function
         End Class
     End Class
 End Namespace

@@ -557,6 +557,7 @@ Public Class cpn_comm
 
         Dim r = ds_recs.rlx.NewrlxRow()
         String2RowRlx(str, r)
+        r.r_type = "" ' not yet known: UpdateData reads it
         ds_recs.rlx.AddrlxRow(r)
         Dim ri = ds_recs.rec_info.Newrec_infoRow()
         ri.t_num = r.t_num

@@ -111,6 +111,8 @@ Public Class frm_collect_data
                 _Comm.SaveRlx()
                 Me.Invoke(_ThreadHasFinishedDelegate)
             End If
+        Catch ex As Threading.ThreadAbortException
+            ' FormClosing ends the worker once it has finished: no error.
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             ' Lets the user close the window; DialogResult is left unset.

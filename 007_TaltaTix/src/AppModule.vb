@@ -62,6 +62,7 @@ Module AppModule
             Dim dr = .NewDtParamsRow
             dr.DbConn = My.Settings.conn_User
             dr.PrgSkin = My.Settings.SkinName
+            dr.Port = My.Settings.port ' MacOper.exe drives the reader on this port
             .AddDtParamsRow(dr)
             .AcceptChanges()
         End With
