@@ -38,6 +38,8 @@ Public Class UsbDetect
                 End If
             Next
         Catch ex As ManagementException
+        Catch ex As NotImplementedException
+            ' Mono has no WMI: the query cannot run, as when it fails.
         End Try
         Return ""
     End Function
