@@ -33,11 +33,6 @@ using Xtenssions;
 
 
 
-        public static string xJoin(this IEnumerable<string> values, string separator)
-        {
-            return string.Join(separator, values);
-        }
-
         public static string xRow2String(this DataRow nr, string ColSeparator = "#", string EqSepator = ";")
         {
 
@@ -622,16 +617,38 @@ using Xtenssions;
             return sum;
         }
 
-        // The text as an IConverter, which the xToInt32 forms read.
-        public static IConverter<string> xConvert(this string value)
+        /// <summary>
+        /// The value as T through its type converter (strings, read in the invariant culture) or
+        /// Convert.ChangeType; defaultValue where it doesn't convert (null, text that isn't a T).
+        /// </summary>
+        public static T xConvertTo<T>(this object value, T defaultValue = default(T))
         {
-            return new StringConverter(value);
+            try
+            {
+                return value is string ? (T)TypeDescriptor.GetConverter(typeof(T)).ConvertFromInvariantString((string)value) : (T)Convert.ChangeType(value, typeof(T), CultureInfo.InvariantCulture);
+            }
+            catch
+            {
+                return defaultValue;
+            }
         }
 
-        class StringConverter : IConverter<string>
+        /// <summary>
+        /// Wraps a value for the converters taking an IConverter (xToInt32).
+        /// </summary>
+        public static IConverter<T> xConvert<T>(this T value)
         {
-            public StringConverter(string value) { Value = value; }
-            public string Value { get; private set; }
+            return new Converter<T> { Value = value };
+        }
+
+        class Converter<T> : IConverter<T>
+        {
+            public T Value { get; set; }
+        }
+
+        public static string xJoin(this IEnumerable<string> values, string separator)
+        {
+            return string.Join(separator, values);
         }
 
         public static int xToInt32(this string value)

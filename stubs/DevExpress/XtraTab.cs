@@ -17,8 +17,7 @@ namespace DevExpress.XtraTab
 
     public class TabPageChangedEventArgs : EventArgs
     {
-        public TabPageChangedEventArgs(XtraTabPage prevPage, XtraTabPage page) { PrevPage = prevPage; Page = page; }
-        public XtraTabPage PrevPage { get; }
+        public TabPageChangedEventArgs(XtraTabPage page) { Page = page; }
         public XtraTabPage Page { get; }
     }
 
@@ -43,12 +42,16 @@ namespace DevExpress.XtraTab
 
     public class XtraTabControl : TabControl
     {
-        XtraTabPage prev;
+        XtraTabPage prev, pending;
         public XtraTabControl() { TabPages = new XtraTabPageCollection(this); }
         public new XtraTabPageCollection TabPages { get; }
         public event TabPageChangedEventHandler SelectedPageChanged;
         public TabHeaderLocation HeaderLocation { get => (TabHeaderLocation)Alignment; set => Alignment = (TabAlignment)value; }
-        public XtraTabPage SelectedTabPage { get => SelectedTab as XtraTabPage; set => SelectedTab = value; }
+        public XtraTabPage SelectedTabPage
+        {
+            get => SelectedTab as XtraTabPage;
+            set { if (base.TabPages.Contains(value)) { SelectedTab = value; RaiseChanged(); } else pending = value; }
+        }
         public int SelectedTabPageIndex { get => TabPages.IndexOf(SelectedTabPage); set => SelectedTabPage = TabPages[value]; }
 
         internal void ShowPages()
@@ -60,16 +63,19 @@ namespace DevExpress.XtraTab
                 if (!base.TabPages.Contains(p)) base.TabPages.Insert(i, p);
                 i++;
             }
+            if (pending != null && base.TabPages.Contains(pending)) { prev = pending; SelectedTab = pending; pending = null; }
+            RaiseChanged();
         }
 
-        protected override void OnSelectedIndexChanged(EventArgs e)
+        protected override void OnSelectedIndexChanged(EventArgs e) { base.OnSelectedIndexChanged(e); RaiseChanged(); }
+
+        void RaiseChanged()
         {
-            base.OnSelectedIndexChanged(e);
             var page = SelectedTabPage;
             if (page == prev) return;
             var old = prev;
             prev = page;
-            SelectedPageChanged?.Invoke(this, new TabPageChangedEventArgs(old, page));
+            if (old != null) SelectedPageChanged?.Invoke(this, new TabPageChangedEventArgs(page));
         }
     }
 }

@@ -114,15 +114,13 @@ namespace DevExpress.XtraTreeList
         public CheckNodeEventArgs(TreeListNode node, CheckState prevState, CheckState state) : base(node) { PrevState = prevState; State = state; }
         public CheckState PrevState { get; }
         public CheckState State { get; set; }
-        public bool CanCheck { get; set; } = true;
     }
 
     public delegate void CheckNodeEventHandler(object sender, CheckNodeEventArgs e);
 
     public class FocusedNodeChangedEventArgs : NodeEventArgs
     {
-        public FocusedNodeChangedEventArgs(TreeListNode oldNode, TreeListNode node) : base(node) { OldNode = oldNode; }
-        public TreeListNode OldNode { get; }
+        public FocusedNodeChangedEventArgs(TreeListNode node) : base(node) { }
     }
 
     public delegate void FocusedNodeChangedEventHandler(object sender, FocusedNodeChangedEventArgs e);
@@ -154,7 +152,8 @@ namespace DevExpress.XtraTreeList
         IList rows;
         PropertyDescriptorCollection props;
         TreeListNode focused;
-        bool checking;
+        bool checking, dirty;
+        readonly TreeListNodes nodes = new TreeListNodes();
 
         public TreeList()
         {
@@ -167,7 +166,7 @@ namespace DevExpress.XtraTreeList
         }
 
         public TreeListColumnCollection Columns { get; } = new TreeListColumnCollection();
-        public TreeListNodes Nodes { get; } = new TreeListNodes();
+        internal TreeListNodes Nodes { get { PopulateNodes(); return nodes; } }
         public TreeListOptionsBehavior OptionsBehavior { get; } = new TreeListOptionsBehavior();
         public TreeListOptionsView OptionsView { get; } = new TreeListOptionsView();
         public TreeListNodesIterator NodesIterator { get; }
@@ -193,16 +192,15 @@ namespace DevExpress.XtraTreeList
                 dataSource = value;
                 rows = value == null ? null : ListBindingHelper.GetList(value) as IList;
                 if (rows is IBindingList bl) bl.ListChanged += OnListChanged;
-                props = rows == null ? null : ListBindingHelper.GetListItemProperties(rows);
-                PopulateNodes();
+                dirty = true;
             }
         }
 
-        public TreeListNode FocusedNode { get => focused; set => SetFocusedNode(value); }
+        public TreeListNode FocusedNode { get { PopulateNodes(); return focused; } set => SetFocusedNode(value); }
         public void SetFocusedNode(TreeListNode node) { view.SelectedNode = node?.View; FocusNode(node); }
-        public void ExpandAll() { view.ExpandAll(); }
+        public void ExpandAll() { PopulateNodes(); view.ExpandAll(); }
         public void BeginInit() { }
-        public void EndInit() { PopulateNodes(); }
+        public void EndInit() { dirty = true; }
 
         public TreeListNode FindNodeByFieldValue(string fieldName, object value)
         {
@@ -212,6 +210,7 @@ namespace DevExpress.XtraTreeList
 
         public TreeListHitInfo CalcHitInfo(Point pt)
         {
+            PopulateNodes();
             var h = view.HitTest(pt);
             var type = h.Node == null ? HitInfoType.None
                 : h.Location == TreeViewHitTestLocations.StateImage ? HitInfoType.CheckBox
@@ -232,7 +231,6 @@ namespace DevExpress.XtraTreeList
         {
             var e = new CheckNodeEventArgs(n, n.CheckState, n.CheckState == CheckState.Checked ? CheckState.Unchecked : CheckState.Checked);
             BeforeCheckNode?.Invoke(this, e);
-            if (!e.CanCheck) return;
             n.CheckState = e.State;
             AfterCheckNode?.Invoke(this, new NodeEventArgs(n));
         }
@@ -240,9 +238,8 @@ namespace DevExpress.XtraTreeList
         void FocusNode(TreeListNode node)
         {
             if (node == focused) return;
-            var old = focused;
             focused = node;
-            FocusedNodeChanged?.Invoke(this, new FocusedNodeChangedEventArgs(old, node));
+            FocusedNodeChanged?.Invoke(this, new FocusedNodeChangedEventArgs(node));
         }
 
         static IEnumerable<TreeListNode> AllNodes(TreeListNodes nodes)
@@ -254,13 +251,22 @@ namespace DevExpress.XtraTreeList
             }
         }
 
-        void OnListChanged(object sender, ListChangedEventArgs e) { PopulateNodes(); }
+        void OnListChanged(object sender, ListChangedEventArgs e)
+        {
+            dirty = true;
+            if (IsHandleCreated) BeginInvoke((MethodInvoker)PopulateNodes);
+        }
+
+        protected override void OnHandleCreated(EventArgs e) { base.OnHandleCreated(e); PopulateNodes(); }
 
         void PopulateNodes()
         {
+            if (!dirty) return;
+            dirty = false;
+            props = rows == null ? null : ListBindingHelper.GetListItemProperties(rows);
             view.BeginUpdate();
             view.Nodes.Clear();
-            Nodes.Clear();
+            nodes.Clear();
             focused = null;
             if (rows != null && props != null)
             {
@@ -276,7 +282,7 @@ namespace DevExpress.XtraTreeList
                     var text = new List<string>();
                     foreach (var c in shown) text.Add(Convert.ToString(n.GetValue(c.FieldName)));
                     n.View.Text = string.Join("  ", text);
-                    if (!string.IsNullOrEmpty(ImageIndexFieldName)) n.View.ImageIndex = n.View.SelectedImageIndex = Convert.ToInt32(n.GetValue(ImageIndexFieldName));
+                    if (!string.IsNullOrEmpty(ImageIndexFieldName)) n.View.ImageIndex = n.View.SelectedImageIndex = int.TryParse(Convert.ToString(n.GetValue(ImageIndexFieldName)), out var img) ? img : 0;
                     byKey[Convert.ToString(n.GetValue(KeyFieldName))] = n;
                     all.Add(n);
                 }
@@ -285,7 +291,7 @@ namespace DevExpress.XtraTreeList
                     byKey.TryGetValue(Convert.ToString(n.GetValue(ParentFieldName)), out var p);
                     if (p == n) p = null;
                     n.ParentNode = p;
-                    (p?.Nodes ?? Nodes).Add(n);
+                    (p?.Nodes ?? nodes).Add(n);
                     (p?.View.Nodes ?? view.Nodes).Add(n.View);
                 }
             }
