@@ -57,6 +57,15 @@ Namespace ds_dtype2TableAdapters
             tableMapping.ColumnMappings.Add("dt_desc", "dt_desc")
             tableMapping.ColumnMappings.Add("dt_color", "dt_color")
             Me._adapter.TableMappings.Add(tableMapping)
+            Me._adapter.InsertCommand = New OleDbCommand("INSERT INTO daytype (dt_libelle, dt_desc, dt_color) VALUES (?, ?, ?)", Me.Connection)
+            Me._adapter.InsertCommand.Parameters.Add("dt_libelle", OleDbType.WChar, 0, "dt_libelle")
+            Me._adapter.InsertCommand.Parameters.Add("dt_desc", OleDbType.WChar, 0, "dt_desc")
+            Me._adapter.InsertCommand.Parameters.Add("dt_color", OleDbType.[Integer], 0, "dt_color")
+            Me._adapter.UpdateCommand = New OleDbCommand("UPDATE daytype SET dt_libelle = ?, dt_desc = ?, dt_color = ? WHERE (dt_id = ?)", Me.Connection)
+            Me._adapter.UpdateCommand.Parameters.Add("dt_libelle", OleDbType.WChar, 0, "dt_libelle")
+            Me._adapter.UpdateCommand.Parameters.Add("dt_desc", OleDbType.WChar, 0, "dt_desc")
+            Me._adapter.UpdateCommand.Parameters.Add("dt_color", OleDbType.[Integer], 0, "dt_color")
+            Me._adapter.UpdateCommand.Parameters.Add("Original_dt_id", OleDbType.[Integer], 0, "dt_id").SourceVersion = Global.System.Data.DataRowVersion.Original
         End Sub
 
         Private Sub InitConnection()
@@ -64,14 +73,29 @@ Namespace ds_dtype2TableAdapters
         End Sub
 
         Private Sub InitCommandCollection()
-            Me._commandCollection = New OleDbCommand(0) {}
+            Me._commandCollection = New OleDbCommand(2) {}
             Me._commandCollection(0) = New OleDbCommand("SELECT dt_id, dt_libelle, dt_desc, dt_color FROM daytype", Me.Connection)
+            Me._commandCollection(1) = New OleDbCommand("DELETE FROM daytype WHERE (dt_id = ?)", Me.Connection)
+            Me._commandCollection(1).Parameters.Add("dt_id", OleDbType.[Integer], 0, "dt_id")
+            Me._commandCollection(2) = New OleDbCommand("SELECT MAX(dt_id) FROM daytype", Me.Connection)
         End Sub
 
         Public Overridable Overloads Function Fill(ByVal dataTable As Global.PrireNo.ds_dtype2.dayTypeDataTable) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             If (Me.ClearBeforeFill = True) Then dataTable.Clear()
             Return Me.Adapter.Fill(dataTable)
+        End Function
+
+        Public Overridable Overloads Function DoDel(ByVal dt_id As Integer) As Integer
+            Return TableAdapterQuery.NonQuery(Me.CommandCollection(1), dt_id)
+        End Function
+
+        Public Overridable Overloads Function getLast() As Global.System.Nullable(Of Integer)
+            Return TableAdapterQuery.Scalar(Me.CommandCollection(2))
+        End Function
+
+        Public Overridable Overloads Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(New Global.System.Data.DataRow() {dataRow})
         End Function
     End Class
 
@@ -212,14 +236,27 @@ Namespace ds_dtype2TableAdapters
         End Sub
 
         Private Sub InitCommandCollection()
-            Me._commandCollection = New OleDbCommand(0) {}
+            Me._commandCollection = New OleDbCommand(2) {}
             Me._commandCollection(0) = New OleDbCommand("SELECT COUNT(*) FROM dt2itinerary WHERE (dt_id = ?) AND (i_start = ?)", Me.Connection)
             Me._commandCollection(0).Parameters.Add("dt_id", OleDbType.[Integer], 0, "dt_id")
             Me._commandCollection(0).Parameters.Add("i_start", OleDbType.[Integer], 0, "i_start")
+            Me._commandCollection(1) = New OleDbCommand("DELETE FROM dt2itinerary WHERE (dt_id = ?)", Me.Connection)
+            Me._commandCollection(1).Parameters.Add("dt_id", OleDbType.[Integer], 0, "dt_id")
+            Me._commandCollection(2) = New OleDbCommand("DELETE FROM dt2itinerary WHERE (dt_id = ?) AND (i_start = ?)", Me.Connection)
+            Me._commandCollection(2).Parameters.Add("dt_id", OleDbType.[Integer], 0, "dt_id")
+            Me._commandCollection(2).Parameters.Add("i_start", OleDbType.[Integer], 0, "i_start")
         End Sub
 
         Public Overridable Overloads Function FinIstart(ByVal dt_id As Integer, ByVal i_start As Integer) As Global.System.Nullable(Of Integer)
             Return TableAdapterQuery.Scalar(Me.CommandCollection(0), dt_id, i_start)
+        End Function
+
+        Public Overridable Overloads Function DoDelDid(ByVal dt_id As Integer) As Integer
+            Return TableAdapterQuery.NonQuery(Me.CommandCollection(1), dt_id)
+        End Function
+
+        Public Overridable Overloads Function DeleteIstart(ByVal dt_id As Integer, ByVal i_start As Integer) As Integer
+            Return TableAdapterQuery.NonQuery(Me.CommandCollection(2), dt_id, i_start)
         End Function
 
         Public Overridable Overloads Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
