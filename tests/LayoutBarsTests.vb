@@ -4,23 +4,29 @@ Imports Xunit
 
 Public Class LayoutBarsTests
     <Fact>
-    Public Sub Option_form_places_its_choice_in_the_captioned_frame_and_closes_with_the_option()
-        Using frm As New TaltaTix.frm_affect_option()
+    Public Sub Path_form_places_its_editors_beside_their_captions_and_takes_the_typed_path()
+        Using frm As New TaltaTix.frm_path_edit()
             frm.Show()
             Dim ctl = Function(name As String) frm.Controls.Find(name, True).Single()
-            ' The choice fills the "Définir comme :" frame under its caption; the buttons share the last
-            ' row. The 397 x 185 design stretches to the size the layout control has on this screen.
+            ' Each editor fills its row right of its 60-pixel caption; the buttons share the last row.
+            ' The 289 x 74 design stretches to the size the layout control has on this screen.
             Dim lc = ctl("LayoutControl1")
-            Dim sx = lc.ClientSize.Width / 397, sy = lc.ClientSize.Height / 185
+            Dim sx = lc.ClientSize.Width / 289, sy = lc.ClientSize.Height / 74
             Dim place = Function(x As Integer, y As Integer, w As Integer, h As Integer) Rectangle.FromLTRB(
                 CInt(Math.Round(x * sx)), CInt(Math.Round(y * sy)), CInt(Math.Round((x + w) * sx)), CInt(Math.Round((y + h) * sy)))
-            Assert.Equal(place(5, 25, 387, 129), ctl("rg").Bounds)
-            Assert.Equal(place(275, 161, 45, 22), ctl("btn_valid").Bounds)
+            Assert.Equal(place(67, 2, 220, 20), ctl("ed_path_lib").Bounds)
+            Assert.Equal(place(67, 26, 220, 20), ctl("ed_path_desc").Bounds)
+            Assert.Equal(place(173, 50, 43, 22), ctl("btn_valid").Bounds)
 
-            ' The user confirms the first option, a checkpoint.
+            CType(ctl("ed_path_lib"), TextEdit).EditValue = "Ronde nord"
+            CType(ctl("ed_path_desc"), TextEdit).EditValue = "Parking et quais"
             CType(ctl("btn_valid"), SimpleButton).PerformClick()
-            Assert.Equal(0, frm.IsOption)
             Assert.Equal(DialogResult.OK, frm.DialogResult)
+
+            Dim row = New PrireNo.ds_paths().paths.NewpathsRow()
+            frm.Form2Row(row)
+            Assert.Equal("Ronde nord", row.p_lib)
+            Assert.Equal("Parking et quais", row.p_desc)
         End Using
     End Sub
 
