@@ -342,38 +342,49 @@ namespace DevExpress.XtraPrinting.Preview
         public object RibbonStatusBar { get; set; }
     }
 
-    // The ribbon items of the print preview: the bars part gives them their bar item bases.
-    public class PrintPreviewBarItem : Component
+    // The ribbon items of the print preview; a command item runs its command on the controller's document.
+    public class PrintPreviewBarItem : XtraBars.BarButtonItem
     {
         public PrintingSystemCommand Command { get; set; }
         public object ContextSpecifier { get; set; }
+        public string Description { get; set; }
+        public string Hint { get; set; }
+        public bool Down { get; set; }
+        public int GroupIndex { get; set; }
+        public Utils.SuperToolTip SuperTip { get; set; }
+        internal override void PerformClick() { base.PerformClick(); (ContextSpecifier as PrintRibbonController)?.PrintControl?.PrintingSystem?.ExecCommand(Command); }
     }
 
-    public class PrintPreviewStaticItem : Component
+    public class PrintPreviewStaticItem : XtraBars.BarStaticItem
     {
         public string Type { get; set; }
+        public int LeftIndent { get; set; }
+        public int RightIndent { get; set; }
     }
 
-    public class ProgressBarEditItem : Component
+    public class ProgressBarEditItem : XtraBars.BarEditItem
     {
         public object ContextSpecifier { get; set; }
+        public int EditHeight { get; set; }
     }
 
-    public class ZoomTrackBarEditItem : Component
+    public class ZoomTrackBarEditItem : XtraBars.BarEditItem
     {
         public object ContextSpecifier { get; set; }
         public int[] Range { get; set; }
     }
 
-    public class PrintPreviewRibbonPage : Component
+    public class PrintPreviewRibbonPage : XtraBars.Ribbon.RibbonPage
     {
         public object ContextSpecifier { get; set; }
     }
 
-    public class PrintPreviewRibbonPageGroup : Component
+    public class PrintPreviewRibbonPageGroup : XtraBars.Ribbon.RibbonPageGroup
     {
         public object ContextSpecifier { get; set; }
         public PrintPreviewRibbonPageGroupKind Kind { get; set; }
+        public Image Glyph { get; set; }
+        public Utils.SuperToolTip SuperTip { get; set; }
     }
 
     /// <summary>The print preview glyphs: blank (cosmetic).</summary>
