@@ -2,6 +2,8 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraTreeList
 Imports Xunit
 
+' One test at a time: the assembly attribute stands in GridTests.vb.
+
 Public Class LayoutBarsTests
     <Fact>
     Public Sub Path_form_places_its_editors_beside_their_captions_and_takes_the_typed_path()
