@@ -52,8 +52,7 @@ namespace DevExpress.XtraBars.Ribbon
             if (Tab == null) return;
             Tab.Text = Text;
             Tab.SuspendLayout();
-            foreach (Control c in Tab.Controls) c.Dispose();
-            Tab.Controls.Clear();
+            for (int i = Tab.Controls.Count - 1; i >= 0; i--) Tab.Controls[i].Dispose();
             foreach (var g in Groups)
             {
                 if (!g.Visible) continue;
