@@ -59,7 +59,7 @@ namespace DevExpress.XtraLayout
 
         internal virtual void Arrange(Rectangle r, bool shown, Graphics g)
         {
-            if (!shown || !TextVisible || string.IsNullOrEmpty(Text) && Image == null) return;
+            if (g == null || !shown || !TextVisible || string.IsNullOrEmpty(Text) && Image == null) return;
             var cap = Owner.Map(CaptionBounds(r));
             if (Image != null) { g.DrawImage(Image, cap.X, cap.Y + (cap.Height - Image.Height) / 2); cap.X += Image.Width + 2; cap.Width -= Image.Width + 2; }
             var a = AppearanceItemCaption;
