@@ -72,7 +72,7 @@ namespace DevExpress.XtraBars.Ribbon
         public void AddRange(RibbonPage[] pages) { foreach (var p in pages) Add(p); }
     }
 
-    public class RibbonControl : Control
+    public class RibbonControl : Control, ISupportInitialize
     {
         readonly TabControl tabs = new TabControl { Dock = DockStyle.Fill };
         readonly ToolStrip header = new ToolStrip { Dock = DockStyle.Top, GripStyle = ToolStripGripStyle.Hidden };
@@ -106,6 +106,9 @@ namespace DevExpress.XtraBars.Ribbon
             get { foreach (var p in Pages) if (p.Tab != null && p.Tab == tabs.SelectedTab) return p; return null; }
             set { ForceInitialize(); if (value?.Tab != null) tabs.SelectedTab = value.Tab; }
         }
+
+        public void BeginInit() { }
+        public void EndInit() { }
 
         public void ForceInitialize()
         {

@@ -303,7 +303,7 @@ namespace DevExpress.XtraBars
         }
     }
 
-    public class PopupMenu : Component, IDXDropDownControl
+    public class PopupMenu : Component, IDXDropDownControl, ISupportInitialize
     {
         public PopupMenu() { LinksPersistInfo = new LinksInfo(ItemLinks); }
         public PopupMenu(IContainer container) : this() { container?.Add(this); }
@@ -314,6 +314,8 @@ namespace DevExpress.XtraBars
         public BarItemLinkCollection ItemLinks { get; } = new BarItemLinkCollection();
         public LinksInfo LinksPersistInfo { get; }
         public BarItemLink AddItem(BarItem item) => ItemLinks.Add(item);
+        public void BeginInit() { }
+        public void EndInit() { }
 
         internal void FillMenu(ToolStripItemCollection target) { BarItem.Fill(target, ItemLinks); }
 

@@ -95,7 +95,7 @@ namespace DevExpress.XtraNavBar
         public int ExpandedWidth { get; set; }
     }
 
-    public class NavBarControl : Panel
+    public class NavBarControl : Panel, ISupportInitialize
     {
         readonly Panel content = new Panel { Dock = DockStyle.Fill, AutoScroll = true };
         NavBarGroup active;
@@ -110,6 +110,8 @@ namespace DevExpress.XtraNavBar
         public string ContentButtonHint { get; set; }
         public new BorderStyles BorderStyle { get; set; }
         public event NavBarGroupEventHandler ActiveGroupChanged;
+        public void BeginInit() { }
+        public void EndInit() { }
 
         public NavBarGroup ActiveGroup
         {
