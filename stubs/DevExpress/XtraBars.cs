@@ -327,9 +327,11 @@ namespace DevExpress.XtraBars
 
 namespace DevExpress.XtraBars.Docking
 {
-    public class DockManager : Component
+    public class DockManager : Component, ISupportInitialize
     {
         public DockManager(IContainer container) { container?.Add(this); }
+        public void BeginInit() { }
+        public void EndInit() { }
     }
 }
 
