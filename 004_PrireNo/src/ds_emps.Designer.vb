@@ -432,11 +432,11 @@ Partial Public Class ds_emps
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property e_tag() As String
             Get
-                Try
+                If Me.IsNull(Me.tableemps.e_tagColumn) Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tableemps.e_tagColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'e_tag' in table 'emps' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tableemps.e_tagColumn) = value

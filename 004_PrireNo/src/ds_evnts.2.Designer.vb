@@ -792,6 +792,7 @@ Partial Public Class ds_evnts
             MyBase.Columns.Add(Me.columnt_type)
             Me.columnt_evts_num = New Global.System.Data.DataColumn("t_evts_num", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnt_evts_num)
+            Me.columnt_evts_num.DefaultValue = CType("", String)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnt_evts_id}, true))
             Me.columnt_evts_id.AutoIncrement = true
             Me.columnt_evts_id.AutoIncrementSeed = -1

@@ -5,7 +5,7 @@
 CREATE TABLE tags (t_id INTEGER PRIMARY KEY AUTOINCREMENT, t_lib TEXT(255), t_num TEXT(255), t_desc TEXT(255));
 CREATE TABLE deps (d_id INTEGER PRIMARY KEY AUTOINCREMENT, d_pid INT, d_code TEXT(255), d_lib TEXT(255));
 CREATE TABLE emps (e_id INTEGER PRIMARY KEY AUTOINCREMENT, d_id INT, e_mat INT, e_lname TEXT(255), e_fname TEXT(255),
-  e_activ INT, e_tag TEXT(255), e_photo LONGBINARY);
+  e_activ INT, e_tag TEXT(255), e_photo OLEOBJECT);
 CREATE TABLE paths (p_id INTEGER PRIMARY KEY AUTOINCREMENT, p_lib TEXT(255), p_desc TEXT(255));
 CREATE TABLE path2tags (pt_id INTEGER PRIMARY KEY AUTOINCREMENT, p_id INT, t_id INT, pt_dtime INT, pt_tol INT,
   pt_order INT, pt_option TEXT(255));

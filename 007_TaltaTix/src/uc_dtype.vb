@@ -28,7 +28,7 @@ Public Class uc_dtype
             Dim rt As ds_dtype2.dayTypeRow = Me.Ds_dtype.dayType.Item(Me.bs_dtype.Position)
             With rt
                 frm_edit.ed_dtype_lib.EditValue = .dt_libelle
-                frm_edit.ed_dtype_desc.EditValue = .dt_desc
+                frm_edit.ed_dtype_desc.EditValue = .Item("dt_desc").ToString
                 frm_edit.ed_dt_color.EditValue = .dt_color
             End With
             If frm_edit.ShowDialog = Windows.Forms.DialogResult.OK Then

@@ -267,6 +267,8 @@ namespace DevExpress.XtraTreeList
             view.BeginUpdate();
             view.Nodes.Clear();
             nodes.Clear();
+            // The focused row keeps the focus when the data changes under it.
+            var focusedKey = focused == null ? null : Convert.ToString(focused.GetValue(KeyFieldName));
             focused = null;
             if (rows != null && props != null)
             {
@@ -293,6 +295,7 @@ namespace DevExpress.XtraTreeList
                     n.ParentNode = p;
                     (p?.Nodes ?? nodes).Add(n);
                     (p?.View.Nodes ?? view.Nodes).Add(n.View);
+                    if (focusedKey != null && Convert.ToString(n.GetValue(KeyFieldName)) == focusedKey) { focused = n; view.SelectedNode = n.View; }
                 }
             }
             view.EndUpdate();
