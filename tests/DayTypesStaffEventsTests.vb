@@ -1,0 +1,228 @@
+Imports System.IO
+Imports PrireNo
+Imports TaltaTix
+Imports Xunit
+
+''' <summary>Day types with their itineraries, departments, employees and events, through the program's
+''' own forms and controls, on a copy of the shipped database.</summary>
+<Collection("The program's settings")>
+Public Class DayTypesStaffEventsTests
+    Implements IDisposable
+
+    Private ReadOnly _db As String = Path.GetTempFileName()
+
+    Public Sub New()
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "db.mdb"), _db, True)
+        Global.My.MySettings.Default.Conn_User = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _db
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        File.Delete(_db)
+    End Sub
+
+    ''' <summary>Answers the modal dialogs the code opens, one step each in turn; a dialog left open
+    ''' after its step, or with no step left, is cancelled, so no test waits on one.</summary>
+    Private Shared Sub Answering(ByVal run As Action, ByVal ParamArray steps() As Action(Of Form))
+        Dim q As New Queue(Of Action(Of Form))(steps), seen As New List(Of Form), errors As New List(Of Exception)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               Dim f = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal)
+                               If f Is Nothing Then Return
+                               If seen.Contains(f) OrElse q.Count = 0 Then f.DialogResult = DialogResult.Cancel : Return
+                               seen.Add(f)
+                               Try
+                                   q.Dequeue()(f)
+                               Catch ex As Exception
+                                   errors.Add(ex)
+                                   f.DialogResult = DialogResult.Cancel
+                               End Try
+                           End Sub
+        t.Start()
+        Try
+            run()
+        Finally
+            t.Stop()
+        End Try
+        If errors.Count > 0 Then Throw errors(0)
+        Assert.Empty(q)
+    End Sub
+
+    Private Shared ReadOnly Confirm As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.OK
+
+    Private Shared Function EditDtype(ByVal lib_ As String, ByVal desc As String) As Action(Of Form)
+        Return Sub(f)
+                   With DirectCast(f, frm_edit_dtype)
+                       .ed_dtype_lib.EditValue = lib_
+                       .ed_dtype_desc.EditValue = desc
+                       .btn_valid.PerformClick()
+                   End With
+               End Sub
+    End Function
+
+    <Fact>
+    Public Sub Day_types_are_added_modified_given_itineraries_and_deleted_with_them()
+        ' An itinerary of one path of two checkpoints, 20 minutes long.
+        Dim dp As New ds_paths, di As New ds_itinerary, dt As New ds_tags
+        Dim ta_tags As New CRDal.ds_tagsTableAdapters.tagsTableAdapter
+        ta_tags.Update(dt.tags.AddtagsRow("A", "11", ""))
+        Dim ta_paths As New CRDal.ds_pathsTableAdapters.pathsTableAdapter
+        ta_paths.Update(dp.paths.AddpathsRow("Ronde", ""))
+        Dim pid As Integer = ta_paths.getLast()
+        Dim ta_p2t As New CRDal.ds_pathsTableAdapters.path2tagsTableAdapter
+        ta_p2t.Update(dp.path2tags.Addpath2tagsRow(pid, ta_tags.getLast(), 0, 5, 1, "op0"))
+        ta_p2t.Update(dp.path2tags.Addpath2tagsRow(pid, ta_tags.getLast(), 20, 5, 2, "op0"))
+        Dim ta_it As New CRDal.ds_itineraryTableAdapters.itineraryTableAdapter
+        ta_it.Update(di.itinerary.AdditineraryRow("Nuit", ""))
+        Dim ta_i2p As New CRDal.ds_itineraryTableAdapters.it2pathsTableAdapter
+        ta_i2p.Update(di.it2paths.Addit2pathsRow(ta_it.getLast(), pid, 0))
+
+        Dim show = Function()
+                       Dim frm As New Form
+                       Dim uc As New uc_dtype With {.Dock = DockStyle.Fill}
+                       ' As frm_main's day-type tab fills it.
+                       uc.ta_itinerary.Fill(uc.Ds_dtype.itinerary)
+                       uc.ta_dtype.Fill(uc.Ds_dtype.dayType)
+                       frm.Controls.Add(uc)
+                       frm.Show()
+                       Return uc
+                   End Function
+        Dim u = show()
+        Answering(Sub()
+                      u.DoAdd()
+                      u.DoAdd()
+                      u.bs_dtype.Position = 0
+                      u.DoModif()
+                  End Sub, EditDtype("Semaine", "lundi-vendredi"), EditDtype("Dimanche", Nothing), EditDtype("Semaine 5/7", "lundi-vendredi"))
+        ' Two runs of the itinerary from 08:00, 10 minutes apart.
+        Answering(Sub() u.btn_add_it.PerformClick(),
+                  Sub(f)
+                      With DirectCast(f, frm_affect_it)
+                          .bs_itinerary.Position = .Ds_dtype.itinerary.Count - 1
+                          .ed_start1.EditValue = Date.Today.AddHours(8)
+                          .ed_nb_rep1.EditValue = 2
+                          .ed_brk1.EditValue = Date.Today.AddMinutes(10)
+                          .SimpleButton2.PerformClick()
+                      End With
+                  End Sub)
+        Assert.Equal({"08:00 Nuit", "08:30 Nuit"}, u.Ds_dtype.dt2itinerary1.Select(Function(r) Date.Today.AddMinutes(r.i_start).ToString("HH:mm") & " " & r.i_lib))
+        Dim week As Integer = u.Ds_dtype.dayType(0).dt_id
+        u.FindForm.Close()
+
+        u = show()
+        Assert.Equal({"Semaine 5/7 lundi-vendredi", "Dimanche "}, u.Ds_dtype.dayType.Select(Function(r) r.dt_libelle & " " & r.Item("dt_desc").ToString))
+        Assert.Equal(2, u.Ds_dtype.dt2itinerary1.Count)
+        Answering(Sub() u.DoDel(), Confirm)
+        u.FindForm.Close()
+
+        u = show()
+        Assert.Equal({"Dimanche"}, u.Ds_dtype.dayType.Select(Function(r) r.dt_libelle))
+        Dim links As New ds_dtype2
+        Call New CRDal.ds_dtype2TableAdapters.dt2itinerary1TableAdapter().FillByDid(links.dt2itinerary1, week)
+        Assert.Empty(links.dt2itinerary1)
+        u.FindForm.Close()
+    End Sub
+
+    Private Shared Function Dep(ByVal mode As frm_main.EdMode, ByVal code As Object, ByVal lib_ As String, Optional ByVal parent As Integer = 0, Optional ByVal id As Integer = 0) As frm_deps
+        Dim frm As New frm_deps With {.EditMode = mode, .ParentId = parent, .CurrId = id}
+        frm.Show()
+        frm.ed_code.EditValue = code
+        frm.ed_lib.EditValue = lib_
+        frm.btn_valid.PerformClick()
+        Return frm
+    End Function
+
+    Private Shared Function Emp(ByVal mode As frm_main.EdMode, ByVal mat As Integer, ByVal lname As String, ByVal fname As String, Optional ByVal parent As String = "d0", Optional ByVal id As Integer = 0) As frm_emps
+        Dim frm As New frm_emps With {.EditMode = mode, .CurrId = id}
+        frm.GuessParent(parent)
+        frm.Show()
+        frm.ed_e_mat.EditValue = mat
+        frm.ed_lname.EditValue = lname
+        frm.ed_fname.EditValue = fname
+        frm.btn_valid.PerformClick()
+        Return frm
+    End Function
+
+    <Fact>
+    Public Sub Departments_and_employees_are_added_and_modified_and_the_rules_refuse_a_blank_name_and_a_used_matricule()
+        ' frm_main opens frm_deps with EdMode.Add to create a department.
+        Dim siege = Dep(frm_main.EdMode.Add, 1, "Siège")
+        Assert.Equal(DialogResult.OK, siege.DialogResult)
+        Dim accueil = Dep(frm_main.EdMode.Add, 2, "Accueil", siege.CurrId)
+        Assert.Equal(DialogResult.OK, Dep(frm_main.EdMode.Modif, 2, "Accueil nord", siege.CurrId, accueil.CurrId).DialogResult)
+        Assert.Equal(DialogResult.None, Dep(frm_main.EdMode.Add, 3, "").DialogResult)
+
+        Dim ali = Emp(frm_main.EdMode.Add, 15, "Alaoui", "Ali", "d" & accueil.CurrId)
+        Assert.Equal(DialogResult.OK, ali.DialogResult)
+        Dim sara = Emp(frm_main.EdMode.Add, 16, "Sara", "Benali", "e" & ali.CurrId)
+        Assert.Equal(DialogResult.OK, sara.DialogResult)
+        Assert.Equal(DialogResult.OK, Emp(frm_main.EdMode.Modif, 16, "Benali", "Sara", "e" & sara.CurrId, sara.CurrId).DialogResult)
+        ' A matricule already used, or 0, and a blank name are refused.
+        Assert.Equal(DialogResult.None, Emp(frm_main.EdMode.Add, 15, "Idrissi", "Omar").DialogResult)
+        Assert.Equal(DialogResult.None, Emp(frm_main.EdMode.Add, 0, "Idrissi", "Omar").DialogResult)
+        Assert.Equal(DialogResult.None, Emp(frm_main.EdMode.Add, 17, "", "Omar").DialogResult)
+        ' An employee keeps his own matricule on modification, but can't take another's.
+        Assert.Equal(DialogResult.None, Emp(frm_main.EdMode.Modif, 15, "Benali", "Sara", "e" & sara.CurrId, sara.CurrId).DialogResult)
+
+        Dim ds As New ds_emps
+        Call New CRDal.ds_empsTableAdapters.depsTableAdapter().Fill(ds.deps)
+        Assert.Equal({"1 Siège 0", "2 Accueil nord " & siege.CurrId}, ds.deps.Select(Function(r) r.d_code & " " & r.d_lib & " " & r.d_pid))
+        Call New CRDal.ds_empsTableAdapters.empsTableAdapter().Fill(ds.emps)
+        Assert.Equal({"15 Alaoui Ali " & accueil.CurrId, "16 Benali Sara " & accueil.CurrId}, ds.emps.Select(Function(r) r.e_mat & " " & r.e_lname & " " & r.e_fname & " " & r.d_id))
+        For Each f In Application.OpenForms.Cast(Of Form).ToList() : f.Close() : Next
+    End Sub
+
+    <Fact>
+    Public Sub Events_are_added_on_a_unique_tag_modified_and_deleted()
+        ' The unique event tags, from the events configuration.
+        Dim cfg As New frm_evts_config
+        cfg.Show()
+        For Each t In {New String() {"Incendie", "501"}, New String() {"Intrusion", "502"}}
+            Answering(Sub() cfg.btn_add_tag.PerformClick(),
+                      Sub(f)
+                          With DirectCast(f, frm_edit_tevts)
+                              .ed_tag_lib.EditValue = t(0)
+                              .ed_tag_num.EditValue = t(1)
+                              .btn_valid.PerformClick()
+                          End With
+                      End Sub)
+        Next
+        cfg.Close()
+
+        Dim show = Function()
+                       Dim frm As New Form
+                       Dim uc As New uc_events With {.Dock = DockStyle.Fill}
+                       frm.Controls.Add(uc)
+                       frm.Show()
+                       Return uc
+                   End Function
+        Dim evt = Function(name As String, tag As Integer) As Action(Of Form)
+                      Return Sub(f)
+                                 With DirectCast(f, frm_add_evt)
+                                     .ed_evt_lib.EditValue = name
+                                     .ed_evt_desc.EditValue = "ronde"
+                                     .bs_t_evts.Position = tag
+                                     .btn_valid.PerformClick()
+                                 End With
+                             End Sub
+                  End Function
+        Dim u = show()
+        Answering(Sub()
+                      u.add_evts()
+                      u.add_evts()
+                      u.bs_evnts.Position = 1
+                      u.DoModif()
+                  End Sub, evt("Feu", 0), evt("Porte", 1), Sub(f)
+                                                                  DirectCast(f, frm_add_evt).ed_evt_lib.EditValue = "Porte forcée"
+                                                                  DirectCast(f, frm_add_evt).bs_t_evts.Position = 1
+                                                                  DirectCast(f, frm_add_evt).btn_valid.PerformClick()
+                                                              End Sub)
+        u.FindForm.Close()
+        u = show()
+        Assert.Equal({"Feu Incendie 501 u", "Porte forcée Intrusion 502 u"}, u.Ds_evnts.evts.Select(Function(r) r.ev_name & " " & r.ev_comb & " " & r.ev_comb_num & " " & r.ev_type))
+        Answering(Sub() u.DoDel(), Confirm)
+        u.FindForm.Close()
+        u = show()
+        Assert.Equal({"Porte forcée"}, u.Ds_evnts.evts.Select(Function(r) r.ev_name))
+        u.FindForm.Close()
+    End Sub
+End Class
