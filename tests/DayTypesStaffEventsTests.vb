@@ -225,4 +225,18 @@ Public Class DayTypesStaffEventsTests
         Assert.Equal({"Porte forcée"}, u.Ds_evnts.evts.Select(Function(r) r.ev_name))
         u.FindForm.Close()
     End Sub
+    <Fact>
+    Public Sub Time_rules_refuse_a_blank_time_a_start_not_after_the_minimum_and_a_zero_break()
+        Dim at = Function(minutes As Integer, tag As Object)
+                     Return New DevExpress.XtraEditors.TimeEdit With {.EditValue = Date.Today.AddMinutes(minutes), .Tag = tag}
+                 End Function
+        ' frm_affect_it puts the minimum start in the editor's Tag: -1 lets midnight pass.
+        Assert.True(New ItineraryValidationRule(-1).Validate(at(0, -1), Nothing))
+        Assert.False(New ItineraryValidationRule(60).Validate(at(60, 60), Nothing))
+        Assert.True(New ItineraryValidationRule(60).Validate(at(61, 60), Nothing))
+        Assert.False(New ItineraryValidationRule(-1).Validate(New DevExpress.XtraEditors.TimeEdit With {.Tag = -1}, Nothing))
+        Assert.False(New BreaktValidationRule().Validate(at(0, Nothing), Nothing))
+        Assert.True(New BreaktValidationRule().Validate(at(10, Nothing), Nothing))
+        Assert.False(New BreaktValidationRule().Validate(New DevExpress.XtraEditors.TimeEdit, Nothing))
+    End Sub
 End Class
