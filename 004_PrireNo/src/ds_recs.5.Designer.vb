@@ -2359,6 +2359,7 @@ Partial Public Class ds_recs
             MyBase.Columns.Add(Me.columnr_type)
             Me.columnr_statut = New Global.System.Data.DataColumn("r_statut", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnr_statut)
+            Me.columnr_statut.DefaultValue = CType("",String)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnrl_id}, true))
             Me.columnrl_id.AutoIncrement = true
             Me.columnrl_id.AutoIncrementSeed = -1

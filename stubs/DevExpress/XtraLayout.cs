@@ -74,7 +74,7 @@ namespace DevExpress.XtraLayout
         }
     }
 
-    public class EmptySpaceItem : BaseLayoutItem
+    public class EmptySpaceItem : LayoutControlItem // the program hands one where a LayoutControlItem is asked (frm_calc_prgs.ChangeText)
     {
         public EmptySpaceItem() { TextVisible = false; }
     }

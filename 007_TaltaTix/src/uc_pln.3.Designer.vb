@@ -1,4 +1,0 @@
-Partial Class uc_pln
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
