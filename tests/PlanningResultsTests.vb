@@ -84,6 +84,7 @@ Public Class PlanningResultsTests
             Assert.Equal("raté 08:18", res("04 2"))
             Assert.Equal("non", res("04 3"))
             Assert.Equal({"non"}, res.Where(Function(r) r.Key.StartsWith("05")).Select(Function(r) r.Value).Distinct())
+            Assert.Equal(6, uc.gv_calc.RowCount)
 
             Dim xlsx As String = Path.GetTempFileName() & ".xlsx"
             uc.ViewReport(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "rpts", "Résultats des rondes.repx"))

@@ -425,7 +425,7 @@ Public Class frm_calc_prgs
         ' A time filter is applied only when the range covers more than one day and the formatted
         ' end time is not 00:00:00. Otherwise any existing filter is cleared. Both bounds are
         ' inclusive.
-        If (Me._D1.Date <> Me._D2.Date) AndAlso XString.xFormat(Me._D2.ToString(), "HH:mm:ss") <> "00:00:00" Then
+        If (Me._D1.Date <> Me._D2.Date) AndAlso Me._D2.ToString("HH:mm:ss") <> "00:00:00" Then
             Me._uc_calc.gv_calc.Columns("t_time").FilterInfo = _
              New DevExpress.XtraGrid.Columns.ColumnFilterInfo _
                  (String.Format("[t_time] >= #{0:yyyy-MM-dd HH:mm:ss}# " & _

@@ -23,6 +23,7 @@ Public Class uc_pln
         _Ids = ids
         _e_ids = String.Join(",", ids.Where(Function(id) Long.TryParse(id, Nothing)).ToArray())
         ed_cylcle_type.Properties.DataSource = KeyValues("Semaine", "Mois", "Cycle")
+        ed_cylcle_type.Properties.DisplayMember = "v" : ed_cylcle_type.Properties.ValueMember = "k"
         ed_fdw.Properties.DataSource = KeyValues((From d In Enumerable.Range(0, 7) Select Globalization.CultureInfo.CurrentCulture.DateTimeFormat.DayNames(d)).ToArray())
         ed_pl_upd_mthd.Properties.DataSource = KeyValues("Remplacer le planning existant", "Compléter les dates libres")
         ed_cylcle_type.EditValue = 0 : ed_fdw.EditValue = 1 : ed_pl_upd_mthd.EditValue = 0 : ed_cylcle_tot.EditValue = 7
@@ -67,11 +68,13 @@ Public Class uc_pln
             For Each it As DevExpress.XtraEditors.Controls.CheckedListBoxItem In frm.checked_days
                 If it.CheckState = CheckState.Checked Then ds.dt_days.First(Function(r) r.d_num = CInt(it.Value)).dt_id = frm.dt_id
             Next
+            _go_preview = False
         End Using
     End Sub
 
     Private Sub btn_clear_dtype_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_clear_dtype.Click
         For Each row As dt_daysRow In ds.dt_days : row.dt_id = 0 : Next
+        _go_preview = False
     End Sub
 
     Private Sub btn3_next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn3_next.Click
