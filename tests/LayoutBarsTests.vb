@@ -2,8 +2,7 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraTreeList
 Imports Xunit
 
-' One test at a time: the assembly attribute stands in GridTests.vb.
-
+<Collection("The program's settings")>
 Public Class LayoutBarsTests
     <Fact>
     Public Sub Path_form_places_its_editors_beside_their_captions_and_takes_the_typed_path()
@@ -30,6 +29,23 @@ Public Class LayoutBarsTests
             Assert.Equal("Ronde nord", row.p_lib)
             Assert.Equal("Parking et quais", row.p_desc)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub Itinerary_form_plans_by_date_while_its_date_tab_is_shown()
+        ' The form reads its itineraries from a copy of the shipped database.
+        Dim db = IO.Path.GetTempFileName()
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "db.mdb"), db, True)
+        Global.My.MySettings.Default.Conn_User = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & db
+        Using frm As New TaltaTix.frm_affect_it()
+            frm.Show()
+            Dim tc = CType(frm.Controls.Find("XtraTabControl2", True).Single(), DevExpress.XtraTab.XtraTabControl)
+            tc.SelectedTabPage = tc.TabPages(1)
+            Assert.True(frm.isOption2)
+            tc.SelectedTabPageIndex = 0
+            Assert.False(frm.isOption2)
+        End Using
+        IO.File.Delete(db)
     End Sub
 
     <Fact>
