@@ -199,6 +199,8 @@ namespace DevExpress.XtraEditors
             ApplyProperties();
         }
 
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+
         public new RepositoryItemTextEdit Properties => (RepositoryItemTextEdit)base.Properties;
         protected virtual Control CreateEditorControl() => new TextBox();
         TextBoxBase TextBox => EditorControl as TextBoxBase;
@@ -275,6 +277,7 @@ namespace DevExpress.XtraEditors
     public class MemoEdit : TextEdit
     {
         public MemoEdit() : base(new RepositoryItemMemoEdit()) { }
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
         public new RepositoryItemMemoEdit Properties => (RepositoryItemMemoEdit)base.Properties;
         protected override Control CreateEditorControl() => new TextBox { Multiline = true, ScrollBars = ScrollBars.Vertical, AcceptsReturn = true };
     }
@@ -293,6 +296,8 @@ namespace DevExpress.XtraEditors
             EditorControl.BringToFront();
             CreateButtons();
         }
+
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
 
         public new RepositoryItemButtonEdit Properties => (RepositoryItemButtonEdit)base.Properties;
         public event ButtonPressedEventHandler ButtonClick { add => Properties.ButtonClick += value; remove => Properties.ButtonClick -= value; }
@@ -375,6 +380,7 @@ namespace DevExpress.XtraEditors
     {
         public PopupBaseEdit() : this(new RepositoryItemPopupBase()) { }
         protected PopupBaseEdit(RepositoryItemPopupBase properties) : base(properties) { }
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
         public new RepositoryItemPopupBase Properties => (RepositoryItemPopupBase)base.Properties;
         public event CloseUpEventHandler CloseUp { add => Properties.CloseUp += value; remove => Properties.CloseUp -= value; }
         public event EventHandler Popup { add => Properties.Popup += value; remove => Properties.Popup -= value; }
@@ -411,6 +417,8 @@ namespace DevExpress.XtraEditors
             cb.DropDownClosed += (s, e) => RaiseCloseUp();
             FillItems();
         }
+
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
 
         public new RepositoryItemComboBox Properties => (RepositoryItemComboBox)base.Properties;
         protected override Control CreateEditorControl() => new ComboBox { DropDownStyle = ComboBoxStyle.DropDown };
@@ -482,6 +490,7 @@ namespace DevExpress.XtraEditors
     public class ImageComboBoxEdit : ComboBoxEdit
     {
         public ImageComboBoxEdit() : base(new RepositoryItemImageComboBox()) { }
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
         public new RepositoryItemImageComboBox Properties => (RepositoryItemImageComboBox)base.Properties;
         protected override bool AllowTyping => false;
         protected override string ItemText(object item) => ((ImageComboBoxItem)item).Description;
@@ -507,6 +516,8 @@ namespace DevExpress.XtraEditors
             cb.DropDownClosed += (s, e) => RaiseCloseUp();
             FillRows();
         }
+
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
 
         public new RepositoryItemLookUpEditBase Properties => (RepositoryItemLookUpEditBase)base.Properties;
         protected override Control CreateEditorControl() => new ComboBox { DropDownStyle = ComboBoxStyle.DropDownList };
@@ -567,7 +578,7 @@ namespace DevExpress.XtraEditors
             if (Combo != null) Combo.Enabled = !Properties.ReadOnly;
         }
 
-        public override string Text { get => Properties.GetDisplayText(EditValue); set { } }
+        public override string Text { get => Properties.GetDisplayText(EditValue) ?? ""; set { } }
 
         /// <summary>The data source row of the current value.</summary>
         public object GetSelectedDataRow() => Properties.GetDataSourceRowByKeyValue(EditValue);
@@ -586,12 +597,14 @@ namespace DevExpress.XtraEditors
     public class LookUpEdit : LookUpEditBase
     {
         public LookUpEdit() : base(new RepositoryItemLookUpEdit()) { }
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
         public new RepositoryItemLookUpEdit Properties => (RepositoryItemLookUpEdit)base.Properties;
     }
 
     public class GridLookUpEdit : LookUpEditBase
     {
         public GridLookUpEdit() : base(new RepositoryItemGridLookUpEdit()) { }
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
         public new RepositoryItemGridLookUpEdit Properties => (RepositoryItemGridLookUpEdit)base.Properties;
     }
 
@@ -651,6 +664,8 @@ namespace DevExpress.XtraEditors
             UpdateDisplay();
         }
 
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+
         public new RepositoryItemDateEdit Properties => (RepositoryItemDateEdit)base.Properties;
         protected override Control CreateEditorControl() => new DateTimePicker();
         protected DateTimePicker DatePicker => (DateTimePicker)EditorControl;
@@ -684,6 +699,7 @@ namespace DevExpress.XtraEditors
     public class BaseSpinEdit : ButtonEdit
     {
         protected BaseSpinEdit(RepositoryItemBaseSpinEdit properties) : base(properties) { }
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
         public new RepositoryItemBaseSpinEdit Properties => (RepositoryItemBaseSpinEdit)base.Properties;
         protected override void OnEditorTextChanged() { }
         /// <summary>The spin buttons are the hosted control's; buttons the program tags are shown.</summary>
@@ -703,6 +719,8 @@ namespace DevExpress.XtraEditors
             };
             UpdateDisplay();
         }
+
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
 
         public new RepositoryItemTimeEdit Properties => (RepositoryItemTimeEdit)base.Properties;
         protected override Control CreateEditorControl() => new DateTimePicker { ShowUpDown = true };
@@ -728,6 +746,8 @@ namespace DevExpress.XtraEditors
             Spinner.ValueChanged += (s, e) => { if (!IsUpdating) OnEditorValueChanged(Spinner.Value); };
             EditValue = 0m;
         }
+
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
 
         public new RepositoryItemSpinEdit Properties => (RepositoryItemSpinEdit)base.Properties;
         protected override Control CreateEditorControl() => new NumericUpDown { Minimum = decimal.MinValue, Maximum = decimal.MaxValue };
@@ -785,6 +805,8 @@ namespace DevExpress.XtraEditors
             EditValue = false;
         }
 
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+
         public new RepositoryItemCheckEdit Properties => (RepositoryItemCheckEdit)base.Properties;
         CheckBox Box => (CheckBox)EditorControl;
         public event EventHandler CheckedChanged { add => Properties.CheckedChanged += value; remove => Properties.CheckedChanged -= value; }
@@ -821,6 +843,8 @@ namespace DevExpress.XtraEditors
             SetEditorControl(new PictureBox { SizeMode = PictureBoxSizeMode.Zoom });
         }
 
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+
         public new RepositoryItemPictureEdit Properties => (RepositoryItemPictureEdit)base.Properties;
         PictureBox Box => (PictureBox)EditorControl;
 
@@ -845,6 +869,8 @@ namespace DevExpress.XtraEditors
             Properties.TextEditStyle = TextEditStyles.DisableTextEditor;
             EditorControl.Click += (s, e) => ShowPopup();
         }
+
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
 
         public new RepositoryItemColorEdit Properties => (RepositoryItemColorEdit)base.Properties;
         protected override bool IsBuiltIn(EditorButton b) => false;
@@ -881,13 +907,29 @@ namespace DevExpress.XtraEditors
             Build();
         }
 
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+
         public new RepositoryItemRadioGroup Properties => (RepositoryItemRadioGroup)base.Properties;
         public event EventHandler SelectedIndexChanged;
+        int picked = -1; // the item chosen last, told apart from items of the same value
 
         public int SelectedIndex
         {
-            get { for (int i = 0; i < Properties.Items.Count; i++) if (Equals(Properties.Items[i].Value, EditValue)) return i; return -1; }
-            set => EditValue = value >= 0 && value < Properties.Items.Count ? Properties.Items[value].Value : null;
+            get
+            {
+                if (picked >= 0 && picked < Properties.Items.Count && Equals(Properties.Items[picked].Value, EditValue)) return picked;
+                for (int i = 0; i < Properties.Items.Count; i++) if (Equals(Properties.Items[i].Value, EditValue)) return i;
+                return -1;
+            }
+            set { Pick(value, value >= 0 && value < Properties.Items.Count ? Properties.Items[value].Value : null); }
+        }
+
+        void Pick(int index, object value)
+        {
+            bool same = Equals(value, EditValue) && index != picked;
+            picked = index;
+            EditValue = value;
+            if (same) { UpdateDisplay(); SelectedIndexChanged?.Invoke(this, EventArgs.Empty); }
         }
 
         void Build()
@@ -896,8 +938,9 @@ namespace DevExpress.XtraEditors
             for (int i = 0; i < Properties.Items.Count; i++)
             {
                 var item = Properties.Items[i];
+                int index = i;
                 var rb = new RadioButton { Text = item.Description, AutoSize = true, Enabled = item.Enabled, Tag = item };
-                rb.CheckedChanged += (s, e) => { if (rb.Checked && !IsUpdating) OnEditorValueChanged(item.Value); };
+                rb.CheckedChanged += (s, e) => { if (rb.Checked && !IsUpdating) Pick(index, item.Value); };
                 panel.Controls.Add(rb);
             }
             UpdateDisplay();
@@ -928,6 +971,7 @@ namespace DevExpress.XtraEditors
         {
             SetEditorControl(new ProgressBar());
         }
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
         public new RepositoryItemBaseProgressBar Properties => (RepositoryItemBaseProgressBar)base.Properties;
         protected ProgressBar Bar => (ProgressBar)EditorControl;
 
@@ -942,6 +986,7 @@ namespace DevExpress.XtraEditors
     public class ProgressBarControl : ProgressBarBaseControl
     {
         public ProgressBarControl() : base(new RepositoryItemProgressBar()) { EditValue = 0; }
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
         public new RepositoryItemProgressBar Properties => (RepositoryItemProgressBar)base.Properties;
 
         public int Position
@@ -966,6 +1011,7 @@ namespace DevExpress.XtraEditors
         {
             Bar.Style = ProgressBarStyle.Marquee;
         }
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
         public new RepositoryItemMarqueeProgressBar Properties => (RepositoryItemMarqueeProgressBar)base.Properties;
     }
 
@@ -979,6 +1025,7 @@ namespace DevExpress.XtraEditors
             if (EditorControl is TrackBar t) t.ValueChanged += (s, e) => { if (!IsUpdating) OnEditorValueChanged(t.Value); };
             OnPropertiesChanged();
         }
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
         public new RepositoryItemTrackBar Properties => (RepositoryItemTrackBar)base.Properties;
         protected virtual Control CreateTrack() => new TrackBar();
         public int Value { get => EditValue == null ? 0 : Convert.ToInt32(EditValue); set => EditValue = value; }
@@ -1005,6 +1052,7 @@ namespace DevExpress.XtraEditors
     {
         int dragging = -1;
         public RangeTrackBarControl() : base(null) { }
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
         public new RepositoryItemRangeTrackBar Properties => (RepositoryItemRangeTrackBar)base.Properties;
         public override string EditorTypeName => "RangeTrackBarControl";
         public new TrackBarRange Value { get => EditValue is TrackBarRange r ? r : new TrackBarRange(Properties.Minimum, Properties.Minimum); set => EditValue = value; }
