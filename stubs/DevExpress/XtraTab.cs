@@ -43,11 +43,11 @@ namespace DevExpress.XtraTab
     public class XtraTabControl : TabControl, System.ComponentModel.ISupportInitialize
     {
         XtraTabPage prev, pending;
-        public void BeginInit() { }
-        public void EndInit() { }
         public XtraTabControl() { TabPages = new XtraTabPageCollection(this); }
         public new XtraTabPageCollection TabPages { get; }
         public event TabPageChangedEventHandler SelectedPageChanged;
+        public void BeginInit() { }
+        public void EndInit() { }
         public TabHeaderLocation HeaderLocation { get => (TabHeaderLocation)Alignment; set => Alignment = (TabAlignment)value; }
         public XtraTabPage SelectedTabPage
         {
