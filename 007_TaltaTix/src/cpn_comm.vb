@@ -685,6 +685,7 @@ Public Class cpn_comm
     Public Function AddRecords(ByVal str As String) As PrireNo.ds_recs.rlxRow
         Dim nRec As PrireNo.ds_recs.rlxRow = ds_recs.rlx.NewrlxRow
         String2RowRlx(str, nRec)
+        nRec.r_type = "" ' not yet known: UpdateData reads it
         ds_recs.rlx.AddrlxRow(nRec)
         'add info
         Dim ninfo As PrireNo.ds_recs.rec_infoRow = ds_recs.rec_info.Newrec_infoRow

@@ -73,9 +73,30 @@ Public Class frm_affect_auto
         End If
     End Sub
 
+    ''' <summary>
+    ''' Reads every record's tag number and adds the numbers not yet among the checkpoints (named by
+    ''' their number), then saves the checkpoints.
+    ''' </summary>
+    Private Sub DoAffect()
+        Me.Invoke(_SetProgressBarDelegate, New Object() {Me.prc, _Comm.rec_n})
+        For idx As Integer = 1 To _tot_recs
+            Dim valu As cpn_comm.RecData = _Comm.GetRecData(idx)
+            If Not valu.rIgnore Then
+                Dim num As String = _Comm.Str2Num(valu.rString).ToString()
+                If Not _Comm.ds_tags.tags.Any(Function(r) r.t_num = num) Then _Comm.ds_tags.tags.AddtagsRow(num, num, "")
+                Me.Invoke(_IncreaseProgressBarDelegate, New Object() {Me.prc, 1})
+            End If
+        Next
+        _Comm.UpdateTags()
+        Me.Invoke(_ThreadHasFinishedDelegate)
+    End Sub
+
+    ''' <summary>
+    ''' Invoke needs the window handle, so the worker starts once it exists.
+    ''' </summary>
     Private Sub _HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.HandleCreated
-
-
+        _CalcThread = New Thread(AddressOf DoAffect)
+        _CalcThread.Start()
     End Sub
 
     Private Sub frm_affect_auto_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
