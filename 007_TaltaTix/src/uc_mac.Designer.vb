@@ -44,6 +44,7 @@ Partial Class uc_mac
         Me.ta_tags = New CRDal.ds_tagsTableAdapters.tagsTableAdapter
         Me.ds_recs = New PrireNo.ds_recs
         Me.ta_rlx = New CRDal.ds_recsTableAdapters.rlxTableAdapter
+        Me.CpnComm = New TaltaTix.cpn_comm(Me.components)
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.bs_records, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Ds_mac, System.ComponentModel.ISupportInitialize).BeginInit()
