@@ -57,7 +57,7 @@ Public Class ReaderTests
     Public Sub Download_puts_the_records_into_the_database_and_temp_rlx_xml_once()
         Assert.Equal("done", MacOper("-downchks"))
         Assert.Equal("done", MacOper("-downchks"))
-        Assert.Equal({"10597059 05/03/2024 14:07", "258 05/03/2024 14:20"}, Rlx().Select(Function(r) r.t_num & " " & r.r_dte.ToString("dd/MM/yyyy HH:mm")))
+        Assert.Equal({"10597059 2024-03-05 14:07", "258 2024-03-05 14:20"}, Rlx().Select(Function(r) r.t_num & " " & r.r_dte.ToString("yyyy-MM-dd HH:mm")))
         ' Read back as the main window reads it.
         Dim ds As New DataSet
         ds.ReadXml(Path.Combine(_bin, "temp", "rlx.xml"), XmlReadMode.Auto)
@@ -71,7 +71,7 @@ Public Class ReaderTests
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
                                t.Stop()
-                               Application.OpenForms(0).DialogResult = DialogResult.OK
+                               Application.OpenForms(Application.OpenForms.Count - 1).DialogResult = DialogResult.OK ' the confirmation box
                            End Sub
         t.Start()
         ' The runner may run a shadow copy of MacOper: the reader library goes beside it.
