@@ -1,3 +1,4 @@
+Imports PrireNo
 Imports PrireNo.ds_paths
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraEditors

@@ -4,9 +4,6 @@ Imports CRDal
 
 Partial Public Class frm_affect_tags
     Private _isModif As Boolean = False
-    Private selection As GridCheckMarksSelection
-    Private selection2 As GridCheckMarksSelection
-    Private selection3 As GridCheckMarksSelection
 
     Private _position As Integer
     Private _t_id As Integer = 0

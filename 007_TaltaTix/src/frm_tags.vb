@@ -15,6 +15,19 @@ Public Class frm_tags
     Private Sub bbtn_add_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_add.ItemClick
         DoAdd()
     End Sub
+    Public Sub DoAdd()
+        Dim fr As New frm_tags_edit
+        ' Forbidden numbers are the employee tags plus every tag's number.
+        fr.lst_t = _lis_t.Union(From q In Ds_tags.tags Select q.t_num.Trim).ToList
+        If fr.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Dim hu As PrireNo.ds_tags.tagsRow = Ds_tags.tags.NewtagsRow()
+            fr.Form2Row(hu)
+            Ds_tags.tags.AddtagsRow(hu)
+            ta_tags.Update(hu)
+            hu.t_id = ta_tags.getLast()
+            Ds_tags.tags.AcceptChanges()
+        End If
+    End Sub
     Public Sub DoModif()
         If Ds_tags.tags.Count > 0 Then
             Dim fr As New frm_tags_edit

@@ -110,7 +110,7 @@ Public Class uc_tags
         ' The grid is detached while the comm component changes the tags table, then rebound.
         Me.GridControl1.DataSource = Nothing
         cpncomm.AffectAuto()
-        Me.GridControl1.DataSource = Me.Ds_tags.tags
+        Me.GridControl1.DataSource = Me.bs_tags
         cpncomm.DeleteRec()
     End Sub
 
