@@ -136,8 +136,9 @@ Public Class frm_affect_path
 
 #Region " SELECTED ROW "
     Private Sub bs_paths_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bs_paths.PositionChanged
-        ' The list position is used directly as an index into the paths table.
-        Me._p_id = Me.Ds_paths.paths(Me.bs_paths.Position).p_id
+        ' The list position is used directly as an index into the paths table (Mono also reports
+        ' the empty list's position, -1).
+        If Me.bs_paths.Position >= 0 Then Me._p_id = Me.Ds_paths.paths(Me.bs_paths.Position).p_id
     End Sub
 #End Region
 

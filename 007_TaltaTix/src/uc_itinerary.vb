@@ -116,7 +116,7 @@ Public Class uc_itinerary
     Public Sub AfficheItineraryPaths()
         Dim iid As Integer
         Dim rt As ds_itinerary.it2paths1Row
-        If Me.bs_itinerary.Current IsNot Nothing Then
+        If Me.bs_itinerary.Position >= 0 Then ' (Mono reports a refill's position -1 while the rows are in, where Current throws)
             ' When paths is empty, nothing is reloaded or redrawn.
             If Me.bs_paths.Current IsNot Nothing Then
                 If Me.bs_paths.Position <= Me.Ds_itinerary.paths.Count - 1 Then
@@ -156,7 +156,7 @@ Public Class uc_itinerary
             Me.ch_control.Series(0).Points.Clear()
             Me.ch_control.Series(1).Points.Clear()
 
-            If Me.bs_itinerary.Current IsNot Nothing Then
+            If Me.bs_itinerary.Position >= 0 Then
                 For i = 0 To Me.Ds_itinerary.it2paths1.Count - 1
                     Me.Ds_paths.path2tags1.Clear()
                     ' One query per assigned path, plus two getPathLength calls below.

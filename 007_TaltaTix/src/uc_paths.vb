@@ -102,7 +102,7 @@ Partial Public Class uc_paths
         Dim str As String = "SELECT path2tags.pt_id, path2tags.p_id, path2tags.t_id, path2tags.pt_dtime,path2tags.pt_tol,path2tags.pt_order,path2tags.pt_option ,tags.t_lib, tags.t_num  FROM path2tags INNER JOIN tags ON path2tags.t_id = tags.t_id Where path2tags.p_id = ? Order by path2tags.pt_dtime, path2tags.pt_order "
         Dim da As New System.Data.OleDb.OleDbDataAdapter(str, My.Settings.conn)
         With da.SelectCommand.Parameters
-            If Not bs_paths.Current Is Nothing Then
+            If bs_paths.Position >= 0 Then ' (Mono reports a refill's position -1 while the rows are in, where Current throws)
                 .Add("p4", Data.OleDb.OleDbType.Integer).Value = Ds_paths.paths(bs_paths.Position).p_id
             Else
                 ' With no current path the query still runs with 0, so dd, the grid and the chart
@@ -124,7 +124,7 @@ Partial Public Class uc_paths
     Private Sub DrawTags()
         Me.ch_control.Series(0).Points.Clear()
 
-        If Not bs_paths.Current Is Nothing Then
+        If bs_paths.Position >= 0 Then ' (Mono reports a refill's position -1 while the rows are in, where Current throws)
             For i As Integer = 0 To Ds_paths.dd.Count - 1
                 Dim dr As ds_paths.ddRow
                 dr = Ds_paths.dd(i)

@@ -1,0 +1,135 @@
+Imports System.IO
+Imports System.Reflection
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraGrid
+Imports DevExpress.XtraGrid.Views.Grid
+Imports PrireNo
+Imports TaltaTix
+Imports Xunit
+
+''' <summary>Checkpoints, paths and itineraries through the program's own panels and dialogs, on a
+''' copy of the shipped database; the dialogs they open are answered as a user would.</summary>
+<Collection("The program's settings")>
+Public Class TagsPathsTests
+    Implements IDisposable
+
+    Private ReadOnly _db As String = Path.GetTempFileName()
+    Private ReadOnly _host As New Form With {.Size = New Size(1000, 700)}
+
+    Public Sub New()
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "db.mdb"), _db, True)
+        Global.My.MySettings.Default.Conn_User = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _db
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _host.Dispose()
+        File.Delete(_db)
+    End Sub
+
+    ''' <summary>Runs act; each modal dialog it opens gets the next answer. A dialog still open 15 s
+    ''' later is cancelled, so no test waits on one.</summary>
+    Shared Sub Answering(act As Action, ParamArray answers As Action(Of Form)())
+        Dim q As New Queue(Of Action(Of Form))(answers)
+        Dim seen As New HashSet(Of Form)
+        Dim limit = Date.Now.AddSeconds(15)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                               If f Is Nothing Then Return
+                               If Date.Now > limit Then
+                                   f.DialogResult = DialogResult.Cancel
+                               ElseIf q.Count > 0 AndAlso seen.Add(f) Then
+                                   q.Dequeue()(f)
+                               End If
+                           End Sub
+        t.Start()
+        Try
+            act()
+        Finally
+            t.Dispose()
+        End Try
+        Assert.Empty(q)
+    End Sub
+
+    Shared ReadOnly OK As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.OK
+    Shared ReadOnly Yes As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.Yes
+
+    ''' <summary>Fills the dialog's editors (name, value, ...) and clicks the button named last.</summary>
+    Shared Function Fill(ParamArray nameValues() As Object) As Action(Of Form)
+        Return Sub(f)
+                   For i = 0 To nameValues.Length - 2 Step 2
+                       DirectCast(f.Controls.Find(CStr(nameValues(i)), True).Single(), BaseEdit).EditValue = nameValues(i + 1)
+                   Next
+                   DirectCast(f.Controls.Find(CStr(nameValues.Last), True).Single(), SimpleButton).PerformClick()
+               End Sub
+    End Function
+
+    Shared Function Texts(gv As GridView, ParamArray fields() As String) As String()
+        Return Enumerable.Range(0, gv.RowCount).Select(Function(h) String.Join(" ", fields.Select(Function(c) gv.GetRowCellValue(h, c)))).ToArray()
+    End Function
+
+    Function Show(Of T As Control)(uc As T) As T
+        _host.Controls.Clear()
+        _host.Controls.Add(uc)
+        uc.Dock = DockStyle.Fill
+        _host.Show()
+        Application.DoEvents()
+        Return uc
+    End Function
+
+    ''' <summary>Checkpoints and paths as the other jobs leave them (tag numbers 11, 22, 33...).</summary>
+    Shared Function Tags(ParamArray names() As String) As Integer()
+        Dim ds As New ds_tags, ta As New CRDal.ds_tagsTableAdapters.tagsTableAdapter
+        Return names.Select(Function(n, i)
+                                ta.Update(ds.tags.AddtagsRow(n, CStr(11 * (i + 1)), ""))
+                                Return CInt(ta.getLast())
+                            End Function).ToArray()
+    End Function
+
+    Shared Function PathWith(name As String, tids() As Integer, times() As Integer) As Integer
+        Dim ds As New ds_paths, ta As New CRDal.ds_pathsTableAdapters.pathsTableAdapter
+        ta.Update(ds.paths.AddpathsRow(name, ""))
+        Dim pid As Integer = ta.getLast()
+        Dim tp As New CRDal.ds_pathsTableAdapters.path2tagsTableAdapter
+        For i = 0 To tids.Length - 1
+            Dim r = ds.path2tags.Newpath2tagsRow
+            r.p_id = pid : r.t_id = tids(i) : r.pt_dtime = times(i) : r.pt_tol = 0 : r.pt_order = -1 : r.pt_option = "op0"
+            ds.path2tags.Addpath2tagsRow(r)
+            tp.Update(r)
+        Next
+        Return pid
+    End Function
+
+    <Fact>
+    Public Sub Itineraries_are_added_renamed_and_deleted_with_their_paths_and_start_offsets()
+        Dim t = Tags("Porte", "Quai", "Parking")
+        PathWith("Ronde nord", {t(0), t(1)}, {0, 40})
+        PathWith("Ronde sud", {t(2), t(1)}, {0, 25})
+        Dim uc = Show(New uc_itinerary)
+        For Each name In {"Nuit", "Jour"}
+            Answering(AddressOf uc.DoAdd, Fill("ed_itinerary_lib", name, "ed_itinerary_desc", "Semaine", "btn_valid"))
+        Next
+        Assert.Equal({"Nuit", "Jour"}, Texts(uc.GridView1, "i_lib"))
+
+        ' Night: the north round first (its start is fixed), then the south round; it may not
+        ' start before the north round (40 minutes) is over.
+        uc.bs_itinerary.Position = 0
+        Answering(AddressOf uc.btn_add_path.PerformClick, Fill("btn_valid"))
+        Answering(AddressOf uc.btn_add_path.PerformClick,
+                  Sub(f)
+                      DirectCast(f, frm_affect_path).bs_paths.Position = 1
+                      Fill("ed_pstart", New Date(2009, 11, 4, 0, 30, 0), "btn_valid")(f)
+                      Assert.Equal(DialogResult.None, f.DialogResult)
+                      Fill("ed_pstart", New Date(2009, 11, 4, 1, 0, 0), "btn_valid")(f)
+                  End Sub)
+        Assert.Equal({"Ronde nord 0", "Ronde sud 60"}, Texts(uc.GridView3, "p_lib", "p_start"))
+
+        Answering(AddressOf uc.DoModif, Fill("ed_itinerary_lib", "Nuit d'hiver", "btn_valid"))
+        uc.bs_itinerary.Position = 1
+        Answering(AddressOf uc.DoDel, OK)
+
+        uc = Show(New uc_itinerary)
+        Assert.Equal({"Nuit d'hiver"}, Texts(uc.GridView1, "i_lib"))
+        Assert.Equal({"Ronde nord 0", "Ronde sud 60"}, Texts(uc.GridView3, "p_lib", "p_start"))
+    End Sub
+End Class
