@@ -182,5 +182,14 @@ Namespace My
                 Me("nbre_tags_evts") = value
             End Set
         End Property
+
+        ' Mono's settings provider writes a setting still at its default as empty (the connection
+        ' among them): each one is set to its value first.
+        Protected Overrides Sub OnSettingsSaving(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CancelEventArgs)
+            For Each p As Global.System.Configuration.SettingsProperty In Properties
+                Me(p.Name) = Me(p.Name)
+            Next
+            MyBase.OnSettingsSaving(sender, e)
+        End Sub
     End Class
 End Namespace

@@ -17,7 +17,9 @@ Friend Class Program
     Application.SetCompatibleTextRenderingDefault(False)
     Dim frms As New frm_users
 
-    LunchProgSplash(frms)
+    ' The licence decides whether the login and the main window start (RunProgram2).
+    Dim sec As New SecurityMangement(frms, AddressOf LunchProgSplash)
+    sec.RunProgram2()
 
   End Sub
   Public Shared Function LunchProgSplash(ByVal frm_u As frm_users) As Boolean

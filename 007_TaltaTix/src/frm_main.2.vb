@@ -70,4 +70,15 @@ Partial Public Class frm_main
         End Select
     End Sub
 
+    ''' <summary>
+    ''' The export menu of the page Rondes: the grid of the view shown in tcg (reader readings,
+    ''' planning, calculation, report) to an Excel 97-2003, Excel 2007 or PDF file.
+    ''' </summary>
+    Private Sub bbtn_excel_pdf_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_excel_2003.ItemClick, bbtn_excel_2007.ItemClick, bbtn_pdf.ItemClick
+        Dim gc As DevExpress.XtraGrid.GridControl = {gc_recs, gc_pln, gc_calc, gc_report_real}(tcg.SelectedTabPageIndex)
+        Dim cmd = If(e.Item Is bbtn_pdf, DevExpress.XtraPrinting.PrintingSystemCommand.ExportPdf,
+                     If(e.Item Is bbtn_excel_2003, DevExpress.XtraPrinting.PrintingSystemCommand.ExportXls, DevExpress.XtraPrinting.PrintingSystemCommand.ExportXlsx))
+        Call New Xtenssions.IPrintableExportMenu(gc).Export2File(cmd)
+    End Sub
+
 End Class

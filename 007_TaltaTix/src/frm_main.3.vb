@@ -30,7 +30,7 @@ Partial Public Class frm_main
     Private _uc_report As New uc_rep_view
     Public Property UserRights As UserRightsClass
     Dim sec As New Securitel
-    Private _x As Integer = 1
+    Private _x As Integer = My.Settings.lic_eval ' -1 registered, else the evaluation days left (sec brings it up to date)
 #End Region
 #Region "PROPERTITES"
     Public Property x As Integer
@@ -89,8 +89,7 @@ Partial Public Class frm_main
         Me.Text = xFormat("{0} - [{1}]", Me.Text, ds_users.syrevan_user.Single(AddressOf ev).u_name)
         SetUserRights()
 
-        ' The events tab shows only when x is -1; x starts at 1, so it stays hidden unless set
-        ' before Load.
+        ' The events tab shows only when x is -1: a registered copy.
         tp_events.PageVisible = IIf(x = -1, True, False)
 
 

@@ -514,10 +514,8 @@ Partial Public Class frm_main
         Return d
     End Function
 
-    Private Sub BarButtonItem13_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_reg.ItemClick
-        ' Setting DialogResult closes the form when it was opened with ShowDialog. The caller then
-        ' receives OK.
-        Me.DialogResult = Windows.Forms.DialogResult.OK
+    Private Sub BarButtonItem13_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_reg.ItemClick, bbtn_register.ItemClick
+        Program.DoRegisterApp(sec)
     End Sub
 
     Private Sub btn_tags_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btn_tags.ItemClick
@@ -605,7 +603,7 @@ Partial Public Class frm_main
 
     End Sub
 
-    Private Sub bbtn_database_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_database.ItemClick
+    Private Sub bbtn_database_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_database.ItemClick, bbtn_db_connect.ItemClick
         Dim dlg As New CRDal.frm_connect
         dlg.SetConnection(CRDal.AppClass.GetConn)
 

@@ -586,6 +586,7 @@ namespace DevExpress.XtraEditors
     public class LookUpEdit : LookUpEditBase
     {
         public LookUpEdit() : base(new RepositoryItemLookUpEdit()) { }
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)] // lets VB's Handles name its events
         public new RepositoryItemLookUpEdit Properties => (RepositoryItemLookUpEdit)base.Properties;
     }
 

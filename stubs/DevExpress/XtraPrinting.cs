@@ -334,8 +334,10 @@ namespace DevExpress.XtraPrinting.Preview
     }
 
     /// <summary>Joins the print preview ribbon items (ContextSpecifier) to the PrintControl whose document they act on.</summary>
-    public class PrintRibbonController : Component
+    public class PrintRibbonController : Component, ISupportInitialize
     {
+        void ISupportInitialize.BeginInit() { }
+        void ISupportInitialize.EndInit() { }
         public PrintRibbonController(IContainer container) { container?.Add(this); }
         public PrintControl PrintControl { get; set; }
         public object RibbonControl { get; set; }
