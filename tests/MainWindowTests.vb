@@ -1,0 +1,138 @@
+Imports System.IO
+Imports TaltaTix
+Imports Xunit
+
+''' <summary>From the login to the main window, users, rights and passwords, through the program's
+''' own forms, on a copy of the shipped database (its one user: admin, password admin).</summary>
+<Collection("The program's settings")>
+Public Class MainWindowTests
+    Implements IDisposable
+
+    Private ReadOnly _db As String = Path.GetTempFileName()
+
+    Public Sub New()
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "db.mdb"), _db, True)
+        Global.My.MySettings.Default.Conn_User = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _db
+        Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(GetType(frm_main).Assembly.Location), "rpts")) ' as beside the program
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.Cast(Of Form).ToList() : f.Close() : f.Dispose() : Next
+        File.Delete(_db)
+    End Sub
+
+    ''' <summary>The login dialog filled in and its OK pressed.</summary>
+    Private Shared Function LogIn(ByVal name As String, ByVal psw As String) As frm_users
+        Dim f As New frm_users
+        f.Show()
+        f.ed_u_id.EditValue = f.ds.syrevan_user.Single(Function(u) u.u_name = name).u_id
+        f.ed_psw.EditValue = psw
+        f.btn_ok.PerformClick()
+        Return f
+    End Function
+
+    ''' <summary>What Program.LunchProgSplash does once the login says OK.</summary>
+    Private Shared Function MainWindow(ByVal login As frm_users) As frm_main
+        Assert.Equal(DialogResult.OK, login.DialogResult)
+        Dim mf As New frm_main
+        Dim u As New UserManagementClass(CType(login.ed_u_id.EditValue, Int32), login.ds)
+        mf.ds_users = login.ds
+        mf.DoLoad()
+        mf.Show()
+        Return mf
+    End Function
+
+    <Fact>
+    Public Sub The_administrator_logs_in_and_the_main_window_bears_his_name()
+        Dim mf = MainWindow(LogIn("admin", "admin"))
+        Assert.EndsWith("- [admin]", mf.Text)
+        Assert.True(Global.My.MySettings.Default.IsBoss)
+        Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, mf.bbtn_users_manger.Visibility)
+    End Sub
+
+    <Fact>
+    Public Sub A_wrong_password_is_refused()
+        Dim f = LogIn("admin", "nimda")
+        Assert.NotEqual(DialogResult.OK, f.DialogResult)
+        Assert.Contains(f.ed_psw, f.vp.GetInvalidControls())
+    End Sub
+
+    <Fact>
+    Public Sub A_new_user_with_limited_rights_sees_them_applied()
+        MainWindow(LogIn("admin", "admin")).Close()
+        Dim ur As New frm_userrights
+        ur.Show()
+        Dim add = Sub(f As Form)
+                      With DirectCast(f, frm_user_edit)
+                          .ed_user.EditValue = "garde"
+                          .ed_psw.EditValue = "ronde"
+                          .ed_psw_confirm.EditValue = "ronde"
+                          .btn_ok.PerformClick()
+                      End With
+                  End Sub
+        Answering(Sub() ur.ed_usr.PerformClick(XButtonEdit.xButtonFromTag(ur.ed_usr, "add")), add)
+        For Each r As ds_su.syrevan_intrfRow In ur.ds.syrevan_intrf ' the checkpoints seen, not edited; nothing else
+            r.cv = If(r.si_lib = "uc_tags", 1, 0) : r.ce = 0
+        Next
+        ur.ed_usr.PerformClick(XButtonEdit.xButtonFromTag(ur.ed_usr, "save"))
+
+        Dim mf = MainWindow(LogIn("garde", "ronde"))
+        Assert.EndsWith("- [garde]", mf.Text)
+        Assert.False(Global.My.MySettings.Default.IsBoss)
+        Assert.True(mf.tp_tags.PageVisible)
+        Assert.False(mf.bbtn_add_tag.Enabled)
+        Assert.False(mf.tp_paths.PageVisible)
+        Assert.False(mf.rpg_emps.Visible)
+        Assert.NotEqual(DevExpress.XtraBars.BarItemVisibility.Always, mf.bbtn_users_manger.Visibility)
+    End Sub
+
+    <Fact>
+    Public Sub A_changed_password_is_the_one_that_works_next_time()
+        MainWindow(LogIn("admin", "admin")).Close()
+        Dim f As New frm_chgpsw(Global.My.MySettings.Default.UserId, True)
+        f.Show()
+        f.ed_oldpass.EditValue = "admin"
+        f.ed_newpsw.EditValue = "Veille"
+        f.ed_pswvrf.EditValue = "Veille"
+        f.btn_ok.PerformClick()
+        Assert.Equal(DialogResult.OK, f.DialogResult)
+        Assert.NotEqual(DialogResult.OK, LogIn("admin", "admin").DialogResult)
+        Assert.Equal(DialogResult.OK, LogIn("admin", "veille").DialogResult)
+    End Sub
+
+    <Fact>
+    Public Sub The_export_menu_writes_the_grid_of_the_view_shown()
+        Dim mf = MainWindow(LogIn("admin", "admin"))
+        Dim file = Path.GetTempFileName(), ask = DevExpress.XtraPrinting.PrintingSystem.AskFileName
+        DevExpress.XtraPrinting.PrintingSystem.AskFileName = Function(ext) file
+        Try
+            mf.tcg.SelectedTabPageIndex = 1 ' the planning
+            For Each b In {mf.bbtn_excel_2003, mf.bbtn_pdf}
+                IO.File.Delete(file)
+                GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(b, Nothing)
+                Assert.True(IO.File.Exists(file))
+            Next
+            Assert.StartsWith("%PDF", IO.File.ReadAllText(file))
+        Finally
+            DevExpress.XtraPrinting.PrintingSystem.AskFileName = ask
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
+    ''' <summary>Runs run; the modal dialog it opens gets answer, any other is cancelled.</summary>
+    Private Shared Sub Answering(ByVal run As Action, ByVal answer As Action(Of Form))
+        Dim done = False, t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               Dim f = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal)
+                               If f Is Nothing Then Return
+                               If done Then f.DialogResult = DialogResult.Cancel Else done = True : answer(f)
+                           End Sub
+        t.Start()
+        Try
+            run()
+        Finally
+            t.Stop()
+        End Try
+        Assert.True(done)
+    End Sub
+End Class
