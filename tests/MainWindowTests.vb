@@ -101,6 +101,42 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub The_login_speaks_the_language_chosen()
+        Dim ui = Threading.Thread.CurrentThread.CurrentUICulture, f As New frm_users
+        f.Show()
+        Try
+            f.ed_lang.EditValue = "en-GB"
+            Assert.Equal("Log in", f.Text)
+            f.ed_lang.EditValue = "fr-FR"
+            Assert.Equal("Connexion", f.Text)
+        Finally
+            Threading.Thread.CurrentThread.CurrentUICulture = ui
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub A_skin_picked_in_the_skin_menu_is_applied_and_kept()
+        Dim mf = MainWindow(LogIn("admin", "admin"))
+        Dim skin = mf.bbsi_skins.ItemLinks.Cast(Of DevExpress.XtraBars.BarItemLink).Select(Function(l) l.Item).Last(Function(i) i.Caption <> mf.fl.LookAndFeel.ActiveSkinName)
+        Click(skin)
+        Assert.Equal(skin.Caption, mf.fl.LookAndFeel.ActiveSkinName)
+        Global.My.MySettings.Default.Reload()
+        Assert.Equal(skin.Caption, Global.My.MySettings.Default.SkinName)
+    End Sub
+
+    <Fact>
+    Public Sub Registering_from_the_main_window_refuses_a_serial_the_licence_does_not_accept()
+        Dim mf = MainWindow(LogIn("admin", "admin")), reg As frm_reg = Nothing
+        Answering(Sub() Click(mf.bbtn_register), Sub(f)
+                                                      reg = DirectCast(f, frm_reg)
+                                                      reg.ed_serial.EditValue = "0000-1111-2222"
+                                                      reg.btn_ok.PerformClick()
+                                                  End Sub)
+        Assert.NotEqual("", reg.lbl_msg.Text)
+        Assert.NotEqual(-1, Global.My.MySettings.Default.lic_eval)
+    End Sub
+
+    <Fact>
     Public Sub The_export_menu_writes_the_grid_of_the_view_shown()
         Dim mf = MainWindow(LogIn("admin", "admin"))
         Dim file = Path.GetTempFileName(), ask = DevExpress.XtraPrinting.PrintingSystem.AskFileName
@@ -109,7 +145,7 @@ Public Class MainWindowTests
             mf.tcg.SelectedTabPageIndex = 1 ' the planning
             For Each b In {mf.bbtn_excel_2003, mf.bbtn_pdf}
                 IO.File.Delete(file)
-                GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(b, Nothing)
+                Click(b)
                 Assert.True(IO.File.Exists(file))
             Next
             Assert.StartsWith("%PDF", IO.File.ReadAllText(file))
@@ -117,6 +153,11 @@ Public Class MainWindowTests
             DevExpress.XtraPrinting.PrintingSystem.AskFileName = ask
             IO.File.Delete(file)
         End Try
+    End Sub
+
+    ''' <summary>A ribbon or menu item clicked.</summary>
+    Private Shared Sub Click(ByVal item As DevExpress.XtraBars.BarItem)
+        GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, Nothing)
     End Sub
 
     ''' <summary>Runs run; the modal dialog it opens gets answer, any other is cancelled.</summary>
