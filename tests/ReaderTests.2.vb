@@ -22,3 +22,32 @@ Partial Public Class ReaderTests
         Assert.Equal({"10597059 unknown ", "258 tag Porte"}, Rlx().Select(Function(r) r.t_num & " " & r.r_type & " " & r("t_lib").ToString()))
     End Sub
 End Class
+
+' An unknown tag in the records identified as a checkpoint (frm_tag_identify, "Définir tag").
+Partial Public Class ReaderTests
+    Private Shared Function Find(Of T As Control)(ByVal f As Control, ByVal name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    <Fact>
+    Public Sub An_unknown_tag_is_defined_as_a_checkpoint_and_its_records_follow()
+        MacOper("-downchks")
+        Dim frm As New TaltaTix.frm_tag_identify
+        frm.AddTagUnk(258)
+        frm.Show()
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               t.Stop()
+                               Dim edit As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+                               Find(Of DevExpress.XtraEditors.BaseEdit)(edit, "ed_tag_lib").EditValue = "Porte"
+                               Find(Of DevExpress.XtraEditors.SimpleButton)(edit, "btn_valid").PerformClick()
+                           End Sub
+        t.Start()
+        Find(Of DevExpress.XtraEditors.SimpleButton)(frm, "SimpleButton1").PerformClick() ' Définir tag
+        frm.Close()
+        Dim tags As New PrireNo.ds_tags
+        Call New CRDal.ds_tagsTableAdapters.tagsTableAdapter().Fill(tags.tags)
+        Assert.Equal("Porte 258", tags.tags.Single().t_lib & " " & tags.tags.Single().t_num)
+        Assert.Equal({" ", "tag Porte"}, Rlx().Select(Function(r) r("r_type").ToString() & " " & r("t_lib").ToString()))
+    End Sub
+End Class
