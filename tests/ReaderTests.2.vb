@@ -51,3 +51,18 @@ Partial Public Class ReaderTests
         Assert.Equal({" ", "tag Porte"}, Rlx().Select(Function(r) r("r_type").ToString() & " " & r("t_lib").ToString()))
     End Sub
 End Class
+
+' The checkpoint editor's reader button reads the newest record's tag in-process (ReaderWarper).
+Partial Public Class ReaderTests
+    <Fact>
+    Public Sub The_tag_editors_reader_button_takes_the_newest_records_tag()
+        Dim driver As String = Path.Combine(Path.GetDirectoryName(GetType(Global.MacOper.cpn_comm).Assembly.Location), "libDLLK500.so")
+        If Not File.Exists(driver) Then File.Copy(Path.Combine(_bin, "libDLLK500.so"), driver)
+        Dim frm As New TaltaTix.frm_tags_edit
+        frm.Show()
+        Dim ed = Find(Of DevExpress.XtraEditors.ButtonEdit)(frm, "ed_tag_num")
+        ed.PerformClick(ed.Properties.Buttons(0))
+        Assert.Equal("258", ed.EditValue)
+        frm.Close()
+    End Sub
+End Class
