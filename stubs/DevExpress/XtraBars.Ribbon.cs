@@ -52,8 +52,7 @@ namespace DevExpress.XtraBars.Ribbon
             if (Tab == null) return;
             Tab.Text = Text;
             Tab.SuspendLayout();
-            foreach (Control c in Tab.Controls) c.Dispose();
-            Tab.Controls.Clear();
+            for (int i = Tab.Controls.Count - 1; i >= 0; i--) Tab.Controls[i].Dispose();
             foreach (var g in Groups)
             {
                 if (!g.Visible) continue;
@@ -73,7 +72,7 @@ namespace DevExpress.XtraBars.Ribbon
         public void AddRange(RibbonPage[] pages) { foreach (var p in pages) Add(p); }
     }
 
-    public class RibbonControl : Control
+    public class RibbonControl : Control, ISupportInitialize
     {
         readonly TabControl tabs = new TabControl { Dock = DockStyle.Fill };
         readonly ToolStrip header = new ToolStrip { Dock = DockStyle.Top, GripStyle = ToolStripGripStyle.Hidden };
@@ -107,6 +106,9 @@ namespace DevExpress.XtraBars.Ribbon
             get { foreach (var p in Pages) if (p.Tab != null && p.Tab == tabs.SelectedTab) return p; return null; }
             set { ForceInitialize(); if (value?.Tab != null) tabs.SelectedTab = value.Tab; }
         }
+
+        public void BeginInit() { }
+        public void EndInit() { }
 
         public void ForceInitialize()
         {
