@@ -39,7 +39,10 @@ Public Class TagsPathsTests
                                If Date.Now > limit Then
                                    f.DialogResult = DialogResult.Cancel
                                ElseIf q.Count > 0 AndAlso seen.Add(f) Then
-                                   q.Dequeue()(f)
+                                   ' Answered outside the timer's tick, so that the dialogs the answer
+                                   ' opens get theirs.
+                                   Dim a = q.Dequeue()
+                                   f.BeginInvoke(Sub() a(f))
                                End If
                            End Sub
         t.Start()
@@ -131,5 +134,60 @@ Public Class TagsPathsTests
         uc = Show(New uc_itinerary)
         Assert.Equal({"Nuit d'hiver"}, Texts(uc.GridView1, "i_lib"))
         Assert.Equal({"Ronde nord 0", "Ronde sud 60"}, Texts(uc.GridView3, "p_lib", "p_start"))
+    End Sub
+    ''' <summary>Ticks a row's check mark as a click on it does.</summary>
+    Shared Sub Tick(gv As GridView, ParamArray names() As String)
+        For Each n In names
+            Dim h = Enumerable.Range(0, gv.RowCount).Single(Function(i) CStr(gv.GetRowCellValue(i, "t_lib")) = n)
+            Dim dgv = gv.GridControl.Controls.OfType(Of DataGridView)().Single()
+            Dim c = dgv.Columns.Cast(Of DataGridViewColumn).Single(Function(x) x.HeaderText = " ").Index
+            Dim r = dgv.GetCellDisplayRectangle(c, h, False)
+            Dim e As New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0)
+            For Each m In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+                GetType(DataGridView).GetMethod(m, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dgv, {e})
+            Next
+        Next
+    End Sub
+
+    Function ShowPaths() As uc_paths
+        Dim uc = Show(New uc_paths)
+        ' As the main window's paths tab fills it.
+        uc.ta_paths.Fill(uc.Ds_paths.paths)
+        uc.ta_tags.Fill(uc.Ds_paths.tags)
+        Return uc
+    End Function
+
+    <Fact>
+    Public Sub Paths_are_added_renamed_and_deleted_with_their_checkpoints_and_times()
+        Tags("Porte", "Quai", "Parking")
+        Dim uc = ShowPaths()
+        For Each name In {"Ronde nord", "Ronde sud", "Ronde test"}
+            Answering(AddressOf uc.DoAdd, Fill("ed_path_lib", name, "ed_path_desc", "Bâtiment A", "btn_valid"))
+        Next
+        ' The north round: three checkpoints in order, the first at the start, the last 45 minutes
+        ' in, both within 5 minutes.
+        uc.bs_paths.Position = 0
+        Answering(AddressOf uc.btn_add_tag.PerformClick,
+                  Sub(f)
+                      Dim fa = DirectCast(f, frm_affect_tags)
+                      fa.tc.SelectedTabPage = fa.tp_ordre
+                      Tick(fa.gv_tags1, "Porte", "Parking", "Quai")
+                      fa.btn_affect.PerformClick()
+                      fa.ch_first_last.Checked = True
+                      fa.ed_etime.EditValue = New Date(2010, 1, 29, 0, 45, 0)
+                      fa.ed_tol2.EditValue = New Date(2010, 1, 29, 0, 5, 0)
+                      fa.SimpleButton6.PerformClick()
+                  End Sub, OK)
+        Dim rows = {"Porte 0 5 op3", "Parking 0 0 op3", "Quai 45 5 op3"}
+        Assert.Equal(rows, Texts(uc.gv_p2tags, "t_lib", "pt_dtime", "pt_tol", "pt_option"))
+
+        Answering(AddressOf uc.DoModif, Fill("ed_path_lib", "Ronde nord-est", "btn_valid"))
+        uc.bs_paths.Position = 2
+        Answering(AddressOf uc.DoDel, OK)
+
+        uc = ShowPaths()
+        Assert.Equal({"Ronde nord-est Bâtiment A", "Ronde sud Bâtiment A"}, Texts(uc.GridView1, "p_lib", "p_desc"))
+        uc.bs_paths.Position = 0
+        Assert.Equal(rows, Texts(uc.gv_p2tags, "t_lib", "pt_dtime", "pt_tol", "pt_option"))
     End Sub
 End Class

@@ -93,6 +93,7 @@ Partial Public Class uc_paths
 
     End Sub
     Public Sub AffichePathTag()
+        Path2tags()
     End Sub
     Public Sub Path2tags()
 

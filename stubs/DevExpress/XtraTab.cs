@@ -40,10 +40,12 @@ namespace DevExpress.XtraTab
         protected override void InsertItem(int index, XtraTabPage item) { base.InsertItem(index, item); item.Owner = owner; owner.ShowPages(); }
     }
 
-    public class XtraTabControl : TabControl
+    public class XtraTabControl : TabControl, System.ComponentModel.ISupportInitialize
     {
         XtraTabPage prev, pending;
         public XtraTabControl() { TabPages = new XtraTabPageCollection(this); }
+        public void BeginInit() { }
+        public void EndInit() { }
         public new XtraTabPageCollection TabPages { get; }
         public event TabPageChangedEventHandler SelectedPageChanged;
         public TabHeaderLocation HeaderLocation { get => (TabHeaderLocation)Alignment; set => Alignment = (TabAlignment)value; }
