@@ -32,6 +32,7 @@ Public Class TagsPathsTests
         Dim q As New Queue(Of Action(Of Form))(answers)
         Dim seen As New HashSet(Of Form)
         Dim limit = Date.Now.AddSeconds(15)
+        Dim failure As Exception = Nothing
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
                                Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
@@ -42,7 +43,14 @@ Public Class TagsPathsTests
                                    ' Answered outside the timer's tick, so that the dialogs the answer
                                    ' opens get theirs.
                                    Dim a = q.Dequeue()
-                                   f.BeginInvoke(Sub() a(f))
+                                   f.BeginInvoke(Sub()
+                                                     Try
+                                                         a(f)
+                                                     Catch ex As Exception
+                                                         failure = If(failure, ex)
+                                                         f.DialogResult = DialogResult.Cancel
+                                                     End Try
+                                                 End Sub)
                                End If
                            End Sub
         t.Start()
@@ -51,6 +59,7 @@ Public Class TagsPathsTests
         Finally
             t.Dispose()
         End Try
+        If failure IsNot Nothing Then Throw failure
         Assert.Empty(q)
     End Sub
 
@@ -189,5 +198,34 @@ Public Class TagsPathsTests
         Assert.Equal({"Ronde nord-est Bâtiment A", "Ronde sud Bâtiment A"}, Texts(uc.GridView1, "p_lib", "p_desc"))
         uc.bs_paths.Position = 0
         Assert.Equal(rows, Texts(uc.gv_p2tags, "t_lib", "pt_dtime", "pt_tol", "pt_option"))
+    End Sub
+    <Fact>
+    Public Sub Timed_checkpoints_take_distinct_times_and_a_removed_first_one_shifts_the_others()
+        Tags("Porte", "Quai", "Parking")
+        Dim uc = ShowPaths()
+        Answering(AddressOf uc.DoAdd, Fill("ed_path_lib", "Ronde sud", "btn_valid"))
+        ' Each checkpoint picked gets its pass time (the first one's is 0); a second checkpoint at
+        ' 20 minutes is refused.
+        Dim at = Function(m As Integer) New Date(2010, 1, 29, 0, m, 0)
+        Answering(AddressOf uc.btn_add_tag.PerformClick,
+                  Sub(f)
+                      Dim fa = DirectCast(f, frm_affect_tags)
+                      fa.tc.SelectedTabPage = fa.tp_time
+                      For Each name In {"Porte", "Quai", "Parking", "Porte"}
+                          fa.bs_tagss.Position = fa.Ds_tags.tags.ToList.FindIndex(Function(r) r.t_lib = name)
+                          fa.btn_affect_tags.PerformClick()
+                      Next
+                      Assert.Equal({0, 20, 35}, fa.Ds_paths.dd1.Select(Function(r) r.pt_dtime))
+                      fa.btn_valid.PerformClick()
+                  End Sub,
+                  Fill("ed_tol", at(0), "btn_valid"), Fill("ed_dtime", at(20), "ed_tol", at(0), "btn_valid"),
+                  Fill("ed_dtime", at(35), "ed_tol", at(5), "btn_valid"), Fill("ed_dtime", at(20), "ed_tol", at(0), "btn_valid"), OK, OK)
+        Assert.Equal({"Porte 0 op0", "Quai 20 op0", "Parking 35 op0"}, Texts(uc.gv_p2tags, "t_lib", "pt_dtime", "pt_option"))
+
+        ' The first checkpoint removed: the next one takes its time, the others keep their gaps.
+        uc.bs_dd.Position = 0
+        Answering(AddressOf uc.btn_del_tag.PerformClick, OK)
+        uc = ShowPaths()
+        Assert.Equal({"Quai 0 0", "Parking 15 5"}, Texts(uc.gv_p2tags, "t_lib", "pt_dtime", "pt_tol"))
     End Sub
 End Class
