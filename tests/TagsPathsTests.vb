@@ -228,4 +228,31 @@ Public Class TagsPathsTests
         uc = ShowPaths()
         Assert.Equal({"Quai 0 0", "Parking 15 5"}, Texts(uc.gv_p2tags, "t_lib", "pt_dtime", "pt_tol"))
     End Sub
+    <Fact>
+    Public Sub The_animation_shows_a_paths_checkpoints_in_pass_order()
+        Dim t = Tags("Porte", "Quai", "Parking")
+        PathWith("Ronde", {t(2), t(0), t(1)}, {30, 0, 15})
+        Dim uc = ShowPaths()
+        Answering(AddressOf uc.btn_show_anim.PerformClick,
+                  Sub(f)
+                      Dim texts = DirectCast(f, frm_animation_path).dg.Elements.Cast(Of Crainiate.ERM4.Shape).Select(Function(e) e.Text.Replace(vbCrLf, " "))
+                      Assert.Equal({"Porte 0 min", "Quai 15 min", "Parking 30 min", ""}, texts)
+                      f.Close()
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Importing_checkpoints_takes_the_ticked_ones_and_needs_one()
+        Tags("Porte", "Quai", "Parking")
+        Using f As New frm_t_import
+            f.Show()
+            Answering(AddressOf f.btn_valid.PerformClick, OK)
+            Assert.Equal(DialogResult.None, f.DialogResult)
+            Tick(f.gv_tags, "Quai", "Parking", "Quai")
+            f.btn_valid.PerformClick()
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+            Assert.Equal("Parking", DirectCast(f._selTag.GetSelectedRow(0), DataRowView)("t_lib"))
+            Assert.Equal(1, f._selTag.SelectedCount)
+        End Using
+    End Sub
 End Class
