@@ -173,7 +173,8 @@ Public Class DayTypesStaffEventsTests
 
     <Fact>
     Public Sub Events_are_added_on_a_unique_tag_modified_and_deleted()
-        ' The unique event tags, from the events configuration.
+        ' The unique event tags, from the events configuration (its keypad rows taken as made).
+        Global.My.MySettings.Default.is_created = True
         Dim cfg As New frm_evts_config
         cfg.Show()
         For Each t In {New String() {"Incendie", "501"}, New String() {"Intrusion", "502"}}
