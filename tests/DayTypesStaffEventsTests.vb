@@ -240,4 +240,58 @@ Public Class DayTypesStaffEventsTests
         Assert.True(New BreaktValidationRule().Validate(at(10, Nothing), Nothing))
         Assert.False(New BreaktValidationRule().Validate(New DevExpress.XtraEditors.TimeEdit, Nothing))
     End Sub
+    ''' <summary>The main window after the administrator's login, as Program starts it.</summary>
+    Private Shared Function MainWindow() As frm_main
+        Dim login As New frm_users
+        login.Show()
+        login.ed_u_id.EditValue = login.ds.syrevan_user.Single(Function(u) u.u_name = "admin").u_id
+        login.ed_psw.EditValue = "admin"
+        login.btn_ok.PerformClick()
+        Dim user As New UserManagementClass(CType(login.ed_u_id.EditValue, Int32), login.ds)
+        Dim mf As New frm_main With {.ds_users = login.ds}
+        mf.DoLoad()
+        mf.Show()
+        Return mf
+    End Function
+
+    Private Shared Sub Click(ByVal item As DevExpress.XtraBars.BarItem)
+        GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, Nothing)
+    End Sub
+
+    <Fact>
+    Public Sub Employees_are_added_modified_and_deleted_from_the_main_windows_tree()
+        Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(GetType(frm_main).Assembly.Location), "rpts"))
+        Dim emp = Function(lname As String, mat As Integer) As Action(Of Form)
+                      Return Sub(f)
+                                 With DirectCast(f, frm_emps)
+                                     .ed_e_mat.EditValue = mat
+                                     .ed_lname.EditValue = lname
+                                     .ed_fname.EditValue = "Ali"
+                                     .ed_tag.EditValue = CStr(100 + mat)
+                                     .btn_valid.PerformClick()
+                                 End With
+                             End Sub
+                  End Function
+        Dim mf = MainWindow()
+        Answering(Sub()
+                      Click(mf.bbtn_deps_add)
+                      Click(mf.bbtn_add_emps)
+                      Click(mf.bbtn_add_emps)
+                      Click(mf.bbtn_edit_emps)
+                  End Sub, Sub(f)
+                               With DirectCast(f, frm_deps)
+                                   .ed_code.EditValue = 1
+                                   .ed_lib.EditValue = "Siège"
+                                   .btn_valid.PerformClick()
+                               End With
+                           End Sub, emp("Alaoui", 15), emp("Idrissi", 16), emp("Idrissi-Benali", 16))
+        Assert.Equal({"Siège", "Ali Alaoui", "Ali Idrissi-Benali"}, mf.Ds_emps.info.Select(Function(r) r.lib))
+        Answering(Sub() Click(mf.bbtn_del_emps), Confirm)
+        mf.Close()
+
+        mf = MainWindow()
+        Assert.Equal({"Siège", "Ali Alaoui"}, mf.Ds_emps.info.Select(Function(r) r.lib))
+        Assert.Equal(mf.Ds_emps.info(0).id, mf.Ds_emps.info(1).pid)
+        mf.Close()
+    End Sub
 End Class

@@ -235,10 +235,14 @@ namespace DevExpress.XtraTreeList
             AfterCheckNode?.Invoke(this, new NodeEventArgs(n));
         }
 
+        string focusedKey;
+
         void FocusNode(TreeListNode node)
         {
             if (node == focused) return;
             focused = node;
+            // The focused row keeps the focus when the data changes under it.
+            focusedKey = node == null ? null : Convert.ToString(node.GetValue(KeyFieldName));
             FocusedNodeChanged?.Invoke(this, new FocusedNodeChangedEventArgs(node));
         }
 
@@ -267,8 +271,6 @@ namespace DevExpress.XtraTreeList
             view.BeginUpdate();
             view.Nodes.Clear();
             nodes.Clear();
-            // The focused row keeps the focus when the data changes under it.
-            var focusedKey = focused == null ? null : Convert.ToString(focused.GetValue(KeyFieldName));
             focused = null;
             if (rows != null && props != null)
             {
