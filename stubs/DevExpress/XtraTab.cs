@@ -48,8 +48,6 @@ namespace DevExpress.XtraTab
         public void EndInit() { }
         public new XtraTabPageCollection TabPages { get; }
         public event TabPageChangedEventHandler SelectedPageChanged;
-        public void BeginInit() { }
-        public void EndInit() { }
         public TabHeaderLocation HeaderLocation { get => (TabHeaderLocation)Alignment; set => Alignment = (TabAlignment)value; }
         public XtraTabPage SelectedTabPage
         {
