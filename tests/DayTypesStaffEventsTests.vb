@@ -242,6 +242,7 @@ Public Class DayTypesStaffEventsTests
     End Sub
     ''' <summary>The main window after the administrator's login, as Program starts it.</summary>
     Private Shared Function MainWindow() As frm_main
+        Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(GetType(frm_main).Assembly.Location), "rpts")) ' as beside the program
         Dim login As New frm_users
         login.Show()
         login.ed_u_id.EditValue = login.ds.syrevan_user.Single(Function(u) u.u_name = "admin").u_id
@@ -260,7 +261,6 @@ Public Class DayTypesStaffEventsTests
 
     <Fact>
     Public Sub Employees_are_added_modified_and_deleted_from_the_main_windows_tree()
-        Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(GetType(frm_main).Assembly.Location), "rpts"))
         Dim emp = Function(lname As String, mat As Integer) As Action(Of Form)
                       Return Sub(f)
                                  With DirectCast(f, frm_emps)
@@ -292,6 +292,15 @@ Public Class DayTypesStaffEventsTests
         mf = MainWindow()
         Assert.Equal({"Siège", "Ali Alaoui"}, mf.Ds_emps.info.Select(Function(r) r.lib))
         Assert.Equal(mf.Ds_emps.info(0).id, mf.Ds_emps.info(1).pid)
+        mf.Close()
+    End Sub
+
+    <Fact>
+    Public Sub An_unregistered_copy_offers_no_events_activation_and_hides_the_events_tab()
+        Dim mf = MainWindow()
+        Assert.NotEqual(-1, Global.My.MySettings.Default.lic_eval)
+        Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Never, mf.btn_actv_evt.Visibility)
+        Assert.False(mf.tp_events.PageVisible)
         mf.Close()
     End Sub
 End Class
