@@ -76,22 +76,20 @@ Public Class DayTypesStaffEventsTests
         Dim ta_i2p As New CRDal.ds_itineraryTableAdapters.it2pathsTableAdapter
         ta_i2p.Update(di.it2paths.Addit2pathsRow(ta_it.getLast(), pid, 0))
 
+        ' The main window's day-type tab, through its ribbon.
+        Dim mf As frm_main = Nothing
         Dim show = Function()
-                       Dim frm As New Form
-                       Dim uc As New uc_dtype With {.Dock = DockStyle.Fill}
-                       ' As frm_main's day-type tab fills it.
-                       uc.ta_itinerary.Fill(uc.Ds_dtype.itinerary)
-                       uc.ta_dtype.Fill(uc.Ds_dtype.dayType)
-                       frm.Controls.Add(uc)
-                       frm.Show()
-                       Return uc
+                       mf = MainWindow()
+                       ' The item also opens the day planning dialog of the joined window: cancelled.
+                       Answering(Sub() Click(mf.bbtn_dtype))
+                       Return mf.tp_dtype.Controls.OfType(Of uc_dtype)().Single()
                    End Function
         Dim u = show()
         Answering(Sub()
-                      u.DoAdd()
-                      u.DoAdd()
+                      Click(mf.bbtn_add_dtype)
+                      Click(mf.bbtn_add_dtype)
                       u.bs_dtype.Position = 0
-                      u.DoModif()
+                      Click(mf.bbtn_modif_dtype)
                   End Sub, EditDtype("Semaine", "lundi-vendredi"), EditDtype("Dimanche", Nothing), EditDtype("Semaine 5/7", "lundi-vendredi"))
         ' Two runs of the itinerary from 08:00, 10 minutes apart.
         Answering(Sub() u.btn_add_it.PerformClick(),
@@ -106,20 +104,20 @@ Public Class DayTypesStaffEventsTests
                   End Sub)
         Assert.Equal({"08:00 Nuit", "08:30 Nuit"}, u.Ds_dtype.dt2itinerary1.Select(Function(r) Date.Today.AddMinutes(r.i_start).ToString("HH:mm") & " " & r.i_lib))
         Dim week As Integer = u.Ds_dtype.dayType(0).dt_id
-        u.FindForm.Close()
+        mf.Close()
 
         u = show()
         Assert.Equal({"Semaine 5/7 lundi-vendredi", "Dimanche "}, u.Ds_dtype.dayType.Select(Function(r) r.dt_libelle & " " & r.Item("dt_desc").ToString))
         Assert.Equal(2, u.Ds_dtype.dt2itinerary1.Count)
-        Answering(Sub() u.DoDel(), Confirm)
-        u.FindForm.Close()
+        Answering(Sub() Click(mf.bbtn_del_dtype), Confirm)
+        mf.Close()
 
         u = show()
         Assert.Equal({"Dimanche"}, u.Ds_dtype.dayType.Select(Function(r) r.dt_libelle))
         Dim links As New ds_dtype2
         Call New CRDal.ds_dtype2TableAdapters.dt2itinerary1TableAdapter().FillByDid(links.dt2itinerary1, week)
         Assert.Empty(links.dt2itinerary1)
-        u.FindForm.Close()
+        mf.Close()
     End Sub
 
     Private Shared Function Dep(ByVal mode As frm_main.EdMode, ByVal code As Object, ByVal lib_ As String, Optional ByVal parent As Integer = 0, Optional ByVal id As Integer = 0) As frm_deps
