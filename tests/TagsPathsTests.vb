@@ -171,7 +171,12 @@ Public Class TagsPathsTests
         Tags("Porte", "Quai", "Parking")
         Dim uc = ShowPaths()
         For Each name In {"Ronde nord", "Ronde sud", "Ronde test"}
-            Answering(AddressOf uc.DoAdd, Fill("ed_path_lib", name, "ed_path_desc", "Bâtiment A", "btn_valid"))
+            Answering(AddressOf uc.DoAdd,
+                      Sub(f)
+                          Fill("btn_valid")(f)
+                          Assert.Equal(DialogResult.None, f.DialogResult) ' no name: refused
+                          Fill("ed_path_lib", name, "ed_path_desc", "Bâtiment A", "btn_valid")(f)
+                      End Sub)
         Next
         ' The north round: three checkpoints in order, the first at the start, the last 45 minutes
         ' in, both within 5 minutes.
