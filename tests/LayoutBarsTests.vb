@@ -2,28 +2,50 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraTreeList
 Imports Xunit
 
-' One test at a time: the assembly attribute stands in GridTests.vb.
-
+<Collection("The program's settings")>
 Public Class LayoutBarsTests
     <Fact>
-    Public Sub Option_form_places_its_choice_in_the_captioned_frame_and_closes_with_the_option()
-        Using frm As New TaltaTix.frm_affect_option()
+    Public Sub Path_form_places_its_editors_beside_their_captions_and_takes_the_typed_path()
+        Using frm As New TaltaTix.frm_path_edit()
             frm.Show()
             Dim ctl = Function(name As String) frm.Controls.Find(name, True).Single()
-            ' The choice fills the "Définir comme :" frame under its caption; the buttons share the last
-            ' row. The 397 x 185 design stretches to the size the layout control has on this screen.
+            ' Each editor fills its row right of its 60-pixel caption; the buttons share the last row.
+            ' The 289 x 74 design stretches to the size the layout control has on this screen.
             Dim lc = ctl("LayoutControl1")
-            Dim sx = lc.ClientSize.Width / 397, sy = lc.ClientSize.Height / 185
+            Dim sx = lc.ClientSize.Width / 289, sy = lc.ClientSize.Height / 74
             Dim place = Function(x As Integer, y As Integer, w As Integer, h As Integer) Rectangle.FromLTRB(
                 CInt(Math.Round(x * sx)), CInt(Math.Round(y * sy)), CInt(Math.Round((x + w) * sx)), CInt(Math.Round((y + h) * sy)))
-            Assert.Equal(place(5, 25, 387, 129), ctl("rg").Bounds)
-            Assert.Equal(place(275, 161, 45, 22), ctl("btn_valid").Bounds)
+            Assert.Equal(place(67, 2, 220, 20), ctl("ed_path_lib").Bounds)
+            Assert.Equal(place(67, 26, 220, 20), ctl("ed_path_desc").Bounds)
+            Assert.Equal(place(173, 50, 43, 22), ctl("btn_valid").Bounds)
 
-            ' The user confirms the first option, a checkpoint.
+            CType(ctl("ed_path_lib"), TextEdit).EditValue = "Ronde nord"
+            CType(ctl("ed_path_desc"), TextEdit).EditValue = "Parking et quais"
             CType(ctl("btn_valid"), SimpleButton).PerformClick()
-            Assert.Equal(0, frm.IsOption)
             Assert.Equal(DialogResult.OK, frm.DialogResult)
+
+            Dim row = New PrireNo.ds_paths().paths.NewpathsRow()
+            frm.Form2Row(row)
+            Assert.Equal("Ronde nord", row.p_lib)
+            Assert.Equal("Parking et quais", row.p_desc)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub Itinerary_form_plans_by_date_while_its_date_tab_is_shown()
+        ' The form reads its itineraries from a copy of the shipped database.
+        Dim db = IO.Path.GetTempFileName()
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "db.mdb"), db, True)
+        Global.My.MySettings.Default.Conn_User = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & db
+        Using frm As New TaltaTix.frm_affect_it()
+            frm.Show()
+            Dim tc = CType(frm.Controls.Find("XtraTabControl2", True).Single(), DevExpress.XtraTab.XtraTabControl)
+            tc.SelectedTabPage = tc.TabPages(1)
+            Assert.True(frm.isOption2)
+            tc.SelectedTabPageIndex = 0
+            Assert.False(frm.isOption2)
+        End Using
+        IO.File.Delete(db)
     End Sub
 
     <Fact>
