@@ -44,8 +44,6 @@ namespace DevExpress.XtraTab
     {
         XtraTabPage prev, pending;
         public XtraTabControl() { TabPages = new XtraTabPageCollection(this); }
-        public void BeginInit() { }
-        public void EndInit() { }
         public new XtraTabPageCollection TabPages { get; }
         public event TabPageChangedEventHandler SelectedPageChanged;
         public void BeginInit() { }
