@@ -302,4 +302,21 @@ Public Class TagsPathsTests
             Assert.Equal(1, f._selTag.SelectedCount)
         End Using
     End Sub
+    <Fact>
+    Public Sub A_path_imported_in_the_itinerary_dialog_becomes_an_itinerary_of_its_own()
+        Dim t = Tags("Porte", "Quai")
+        PathWith("Ronde nord", t, {0, 40})
+        PathWith("Ronde sud", t, {0, 25})
+        Using f As New frm_affect_it
+            f.Show()
+            Answering(AddressOf f.btn_add_paths.PerformClick,
+                      Sub(d)
+                          DirectCast(d, frm_import_paths).bs_paths.Position = 1
+                          Fill("btn_ok")(d)
+                      End Sub)
+        End Using
+        Dim uc = Show(New uc_itinerary)
+        Assert.Equal({"Ronde sud"}, Texts(uc.GridView1, "i_lib"))
+        Assert.Equal({"Ronde sud 0"}, Texts(uc.GridView3, "p_lib", "p_start"))
+    End Sub
 End Class

@@ -39,7 +39,8 @@ Public Class frm_import_paths
 
     Private Sub bs_paths_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bs_paths.PositionChanged
         ' Position indexes the table directly, so it names the shown row only while bs_paths has
-        ' no Sort or Filter.
+        ' no Sort or Filter (Mono also reports the empty list's position, -1).
+        If Me.bs_paths.Position < 0 Then Return
         _path_lib = Me.Ds_dtype.paths.Item(Me.bs_paths.Position).p_lib
         _path_desc = Me.Ds_dtype.paths.Item(Me.bs_paths.Position).p_desc
         _p_id = Me.Ds_dtype.paths.Item(Me.bs_paths.Position).p_id
