@@ -64,7 +64,6 @@ Public Class TagsPathsTests
     End Sub
 
     Shared ReadOnly OK As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.OK
-    Shared ReadOnly Yes As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.Yes
 
     ''' <summary>Fills the dialog's editors (name, value, ...) and clicks the button named last.</summary>
     Shared Function Fill(ParamArray nameValues() As Object) As Action(Of Form)

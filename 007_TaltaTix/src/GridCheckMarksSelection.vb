@@ -10,11 +10,12 @@ Imports DevExpress.XtraEditors.Repository
 Public Class GridCheckMarksSelection
     Private ReadOnly _view As GridView
     Private ReadOnly _selection As New ArrayList
-    Private _column As GridColumn
+    Private ReadOnly _column As GridColumn
 
     Public Sub New(ByVal view As GridView)
         _view = view
         _column = New GridColumn With {.FieldName = "CheckMarkSelection", .Caption = " ", .UnboundType = DevExpress.Data.UnboundColumnType.Boolean, .ColumnEdit = New RepositoryItemCheckEdit, .Width = 20}
+        ' The box is toggled on the view's cell click, so it works on read-only views too.
         _column.OptionsColumn.AllowEdit = False
         _view.Columns.Add(_column)
         _column.VisibleIndex = _view.Columns.Count
