@@ -20,6 +20,7 @@ Partial Public Class frm_main
             For Each Port As String In System.IO.Ports.SerialPort.GetPortNames
                 If Port <> "COM1" Then red_ports.Items.Add(Port)
             Next
+            bed_ports.Visibility = DevExpress.XtraBars.BarItemVisibility.Always ' no USB reader found: the port is picked from the list
         End If
         ta_info.Fill(Ds_emps.info)
         ta_emps.Fill(Ds_emps.emps)

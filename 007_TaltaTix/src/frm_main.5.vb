@@ -384,6 +384,7 @@ Partial Public Class frm_main
     Private Sub bed_ports_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bed_ports.EditValueChanged
         My.Settings.port = bed_ports.EditValue
         My.Settings.Save()
+        SaveXSettings() ' MacOper.exe reads the port from AppConfig.xml, for -sync and -last too
     End Sub
 
     Private Sub BarButtonItem3_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_sync_time.ItemClick
