@@ -25,12 +25,17 @@ Public Class ReaderTests
         dr.PrgSkin = "Black"
         dr.Port = Global.My.MySettings.Default.port
         xds.DtParams.AddDtParamsRow(dr)
-        xds.WriteXml(Path.Combine(_bin, "AppConfig.xml"), XmlWriteMode.WriteSchema)
+        ' MacOper run in-process reads it from the runner's folder.
+        For Each folder In {_bin, Application.StartupPath}
+            xds.WriteXml(Path.Combine(folder, "AppConfig.xml"), XmlWriteMode.WriteSchema)
+        Next
         Environment.SetEnvironmentVariable("DLLK500_STATE", _state)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        File.Delete(Path.Combine(_bin, "AppConfig.xml"))
+        For Each folder In {_bin, Application.StartupPath}
+            File.Delete(Path.Combine(folder, "AppConfig.xml"))
+        Next
         If Directory.Exists(Path.Combine(_bin, "temp")) Then Directory.Delete(Path.Combine(_bin, "temp"), True)
         Directory.Delete(_dir, True)
     End Sub
