@@ -290,8 +290,31 @@ Public Class DayTypesStaffEventsTests
         mf = MainWindow()
         Assert.Equal({"Siège", "Ali Alaoui"}, mf.Ds_emps.info.Select(Function(r) r.lib))
         Assert.Equal(mf.Ds_emps.info(0).id, mf.Ds_emps.info(1).pid)
+        Answering(Sub() Click(mf.bbtn_deps_add), Sub(f)
+                                                     With DirectCast(f, frm_deps)
+                                                         .ed_code.EditValue = 2
+                                                         .ed_lib.EditValue = "Annexe"
+                                                         .btn_valid.PerformClick()
+                                                     End With
+                                                 End Sub)
+        Dim dep As New FindNode With {.Lib = "Annexe"} ' a department with no one in it can go
+        mf.tr_deps.NodesIterator.DoOperation(dep)
+        mf.tr_deps.SetFocusedNode(dep.Found)
+        Answering(Sub() Click(mf.bbtn_deps_del), Confirm)
+        Assert.Equal({"Siège", "Ali Alaoui"}, mf.Ds_emps.info.Select(Function(r) r.lib))
+        Dim deps As New PrireNo.ds_emps.depsDataTable
+        Call New CRDal.ds_empsTableAdapters.depsTableAdapter().Fill(deps)
+        Assert.Equal({"Siège"}, deps.Select(Function(r) r.d_lib))
         mf.Close()
     End Sub
+
+    Private Class FindNode
+        Inherits DevExpress.XtraTreeList.Nodes.Operations.TreeListOperation
+        Public [Lib] As String, Found As DevExpress.XtraTreeList.Nodes.TreeListNode
+        Public Overrides Sub Execute(ByVal node As DevExpress.XtraTreeList.Nodes.TreeListNode)
+            If node.GetValue("lib").ToString() = [Lib] Then Found = node
+        End Sub
+    End Class
 
     <Fact>
     Public Sub An_unregistered_copy_offers_no_events_activation_and_hides_the_events_tab()

@@ -457,12 +457,12 @@ Partial Public Class frm_main
                 Dim upper_node = .PrevVisibleNode
                 Dim id_dep_str = .Item("id").ToString
                 ' For example, "d7" becomes 7 for the adapter. The untouched string is still
-                ' needed to match pid values in the dataset.
+                ' needed to match the id values in the dataset.
                 Dim id_dep = CInt(id_dep_str.Replace("d", ""))
 
 
 
-                Ds_emps.info.RemoveinfoRow((From C In Ds_emps.info Where C.pid = id_dep_str).Single)
+                Ds_emps.info.RemoveinfoRow((From C In Ds_emps.info Where C.id = id_dep_str).Single)
                 ta_deps.DoDelete(id_dep)
 
                 ' This accepts pending changes on the departments table after the database delete.
