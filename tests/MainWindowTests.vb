@@ -137,13 +137,24 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub The_paths_and_day_planning_buttons_open_their_windows_on_the_data()
+        Dim ta As New CRDal.ds_pathsTableAdapters.pathsTableAdapter, ds As New PrireNo.ds_paths
+        ta.Update(ds.paths.AddpathsRow("Ronde nord", ""))
+        Dim mf = MainWindow(LogIn("admin", "admin")), paths As String = Nothing, itins As Integer = -1
+        Answering(Sub() Click(mf.bbtn_path), Sub(f) paths = DirectCast(f, frm_path).Uc_paths1.Ds_paths.paths.Single().p_lib)
+        Answering(Sub() Click(mf.bbtn_dtype), Sub(f) itins = DirectCast(f, frm_dplanning).Uc_itinerary1.Ds_itinerary.paths.Count)
+        Assert.Equal("Ronde nord", paths)
+        Assert.Equal(1, itins)
+    End Sub
+
+    <Fact>
     Public Sub The_export_menu_writes_the_grid_of_the_view_shown()
         Dim mf = MainWindow(LogIn("admin", "admin"))
         Dim file = Path.GetTempFileName(), ask = DevExpress.XtraPrinting.PrintingSystem.AskFileName
         DevExpress.XtraPrinting.PrintingSystem.AskFileName = Function(ext) file
         Try
             mf.tcg.SelectedTabPageIndex = 1 ' the planning
-            For Each b In {mf.bbtn_excel_2003, mf.bbtn_pdf}
+            For Each b In {mf.bbtn_export_pln, mf.bbtn_excel_2003, mf.bbtn_pdf}
                 IO.File.Delete(file)
                 Click(b)
                 Assert.True(IO.File.Exists(file))
@@ -162,11 +173,17 @@ Public Class MainWindowTests
 
     ''' <summary>Runs run; the modal dialog it opens gets answer, any other is cancelled.</summary>
     Private Shared Sub Answering(ByVal run As Action, ByVal answer As Action(Of Form))
-        Dim done = False, t As New Timer With {.Interval = 50}
+        Dim done = False, err As Exception = Nothing, t As New Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
                                Dim f = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal)
                                If f Is Nothing Then Return
-                               If done Then f.DialogResult = DialogResult.Cancel Else done = True : answer(f)
+                               If done Then f.DialogResult = DialogResult.Cancel : Return
+                               done = True
+                               Try
+                                   answer(f)
+                               Catch ex As Exception
+                                   err = ex : f.DialogResult = DialogResult.Cancel
+                               End Try
                            End Sub
         t.Start()
         Try
@@ -174,6 +191,7 @@ Public Class MainWindowTests
         Finally
             t.Stop()
         End Try
+        If err IsNot Nothing Then Throw err
         Assert.True(done)
     End Sub
 End Class
