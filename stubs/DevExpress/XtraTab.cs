@@ -44,10 +44,10 @@ namespace DevExpress.XtraTab
     {
         XtraTabPage prev, pending;
         public XtraTabControl() { TabPages = new XtraTabPageCollection(this); }
-        public new XtraTabPageCollection TabPages { get; }
-        public event TabPageChangedEventHandler SelectedPageChanged;
         public void BeginInit() { }
         public void EndInit() { }
+        public new XtraTabPageCollection TabPages { get; }
+        public event TabPageChangedEventHandler SelectedPageChanged;
         public TabHeaderLocation HeaderLocation { get => (TabHeaderLocation)Alignment; set => Alignment = (TabAlignment)value; }
         public XtraTabPage SelectedTabPage
         {
