@@ -17,6 +17,7 @@ Public Class DayTypesStaffEventsTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        TaltaTix.My.MyProject.Forms.frm_affect_it = Nothing ' the day-type tab fills this default instance, whose adapter keeps its database
         File.Delete(_db)
     End Sub
 

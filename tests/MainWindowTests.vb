@@ -18,6 +18,7 @@ Public Class MainWindowTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f In Application.OpenForms.Cast(Of Form).ToList() : f.Close() : f.Dispose() : Next
+        TaltaTix.My.MyProject.Forms.frm_affect_it = Nothing ' the day-type tab fills this default instance, whose adapter keeps its database
         File.Delete(_db)
     End Sub
 
