@@ -75,8 +75,10 @@ Public Class ReaderTests
     Public Sub Delete_empties_the_reader_once_confirmed()
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
+                               Dim box As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+                               If box.GetType().Name <> "MessageBoxForm" Then Return ' until the confirmation box is up
                                t.Stop()
-                               Application.OpenForms(Application.OpenForms.Count - 1).DialogResult = DialogResult.OK ' the confirmation box
+                               box.DialogResult = DialogResult.OK
                            End Sub
         t.Start()
         ' The runner may run a shadow copy of MacOper: the reader library goes beside it.
