@@ -49,12 +49,15 @@ Public Class ChartsExportTests
         Using f As New Form With {.Size = New Size(1000, 600)}
             Dim u As New uc_draw_Dtype With {.Dock = DockStyle.Fill}
             f.Controls.Add(u)
-            f.Show()
-            u.AfficheDtypeItinerary(did)
             ' The labels of the time axis as the program writes them, each beside the minutes it stands for.
             Dim labels As New List(Of String)
             AddHandler u.ch_control.CustomDrawAxisLabel, Sub(s, e) labels.Add(Date.Today.AddMinutes(CDbl(e.Item.AxisValue)).ToString("HH:mm") & "=" & e.Item.Text)
-            u.ch_control.DrawToBitmap(New Bitmap(1000, 600), New Rectangle(0, 0, 1000, 600))
+            f.Show()
+            Settle()
+            ' Drawn on the chart already on screen, as when uc_dtype's day type changes.
+            labels.Clear()
+            u.AfficheDtypeItinerary(did)
+            Settle()
 
             ' Each line as drawn: its name, then its points at their time with the label written beside them.
             Dim pane = u.ch_control.GraphPane
@@ -106,6 +109,11 @@ Public Class ChartsExportTests
                 For Each ext In {"", ".xls", ".xlsx", ".pdf"} : IO.File.Delete(file & ext) : Next
             End Try
         End Using
+    End Sub
+
+    ''' <summary>Lets the windows shown paint what is pending.</summary>
+    Private Shared Sub Settle()
+        For i = 1 To 10 : Application.DoEvents() : Threading.Thread.Sleep(20) : Next
     End Sub
 
     ''' <summary>A ribbon or menu item clicked.</summary>

@@ -41,7 +41,11 @@ namespace DevExpress.XtraCharts
         public SeriesCollection Series { get; } = new SeriesCollection();
         public Series[] SeriesSerializable
         {
-            set { Series.AddRange(value); }
+            set
+            {
+                Series.AddRange(value);
+                foreach (var s in value) s.Points.Changed += (o, e) => Invalidate();
+            }
         }
         public Series SeriesTemplate { get; } = new Series();
         public Diagram Diagram { get; set; } = new XYDiagram();
@@ -139,7 +143,13 @@ namespace DevExpress.XtraCharts
         public object Tag { get; set; }
     }
 
-    public class SeriesPointCollection : List<SeriesPoint> { }
+    /// <summary>The points of a series; the chart is drawn again when they change.</summary>
+    public class SeriesPointCollection : System.Collections.ObjectModel.Collection<SeriesPoint>
+    {
+        internal event EventHandler Changed;
+        protected override void InsertItem(int index, SeriesPoint item) { base.InsertItem(index, item); Changed?.Invoke(this, EventArgs.Empty); }
+        protected override void ClearItems() { base.ClearItems(); Changed?.Invoke(this, EventArgs.Empty); }
+    }
 
     public class SeriesLabelBase : ChartElement { }
 
