@@ -14,6 +14,7 @@ Partial Public Class frm_main
     Public WithEvents rgb As DevExpress.XtraBars.RibbonGalleryBarItem
     Public WithEvents rpg_report As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Public WithEvents rp As DevExpress.XtraBars.Ribbon.RibbonPage
+    Private _uc_pourcent As New uc_pourcent
 
     Private Sub OnPaintStyleClickSave(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         ' Saves whatever skin is current when this runs, so the constructor can restore it on the
@@ -99,5 +100,154 @@ Partial Public Class frm_main
         Dim frm As New frm_dplanning()
         frm.ShowDialog()
     End Sub
+
+#Region "Lecteur"
+    ''' <summary>
+    ''' The ribbon's download: as bbtn_dow_chks (MacOper.exe -downchks), then the downloaded records,
+    ''' as the database holds them typed, in the readings view.
+    ''' </summary>
+    Private Sub btn_down_chks_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btn_down_chks.ItemClick
+        BarButtonItem4_ItemClick(sender, e)
+        ShowRecs()
+        ReadReader()
+    End Sub
+
+    Private Sub ShowRecs()
+        ta_rlx.Fill(ds_recs.rlx)
+        For Each r In ds_recs.rlx.Where(Function(x) Not _uc_recs_info.Ds_recs.rlx.Any(Function(d) d.t_num = x.t_num AndAlso d.r_dte = x.r_dte)).ToList()
+            r.Delete()
+        Next
+        ds_recs.rlx.AcceptChanges()
+        tcg.SelectedTabPage = lcg_rondier
+    End Sub
+
+    ''' <summary>The "Ajouter" button of an unknown record: its number identified as a checkpoint or a guard's badge.</summary>
+    Private Sub red_do_add_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles red_do_add.ButtonClick
+        Dim r = CType(gv_recs.GetFocusedDataRow(), PrireNo.ds_recs.rlxRow)
+        If r Is Nothing OrElse r.r_type <> "unknown" Then Exit Sub
+        _uc_recs_info.GetTagUnknown(r.t_num)
+        ShowRecs()
+    End Sub
+
+    ''' <summary>
+    ''' The reader panel read through cpn_comm: the record count (the driver gives no model, version
+    ''' or date); empty when no reader answers on the port.
+    ''' </summary>
+    Private Function ReadReader() As Boolean
+        Dim info As New cpn_comm.ConnectInfo
+        If cpn_comm.OpenCommPort(My.Settings.port) Then
+            info = cpn_comm.IsConnected()
+            cpn_comm.CloseCommPort()
+        End If
+        ed_r_mem_rec_count.EditValue = If(info.connected, CObj(info.tot_rec), Nothing)
+        Return info.connected
+    End Function
+
+    Private Sub bbtn_test_reader_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_test_reader.ItemClick
+        AlertControl.Show(Me, " Test du lecteur ", vbNewLine & If(ReadReader(), " Lecteur connecté ", " Veuillez connecter un controleur de ronde "))
+    End Sub
+
+    ''' <summary>The button of "Dernière synchro.": the reader's clock set to now (cpn_comm.SyncTime).</summary>
+    Private Sub ed_r_hrd_last_time_sync_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles ed_r_hrd_last_time_sync.ButtonClick
+        If cpn_comm.SyncTime() Then
+            ed_r_hrd_last_time_sync.EditValue = Date.Now
+        Else
+            AlertControl.Show(Me, " Syncronization de la machine ", vbNewLine & " Synchronisation échouée")
+        End If
+    End Sub
+
+    ''' <summary>"Réinitialiser": once confirmed, the reader emptied (cpn_comm.GetLastNum) and its clock set.</summary>
+    Private Sub bbtn_reset_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_reset.ItemClick
+        If XtraMessageBox.Show("Réinitialiser le lecteur? Ses données seront supprimées.", "Lecteur", MessageBoxButtons.OKCancel, MessageBoxIcon.Warning) <> DialogResult.OK Then Exit Sub
+        If cpn_comm.GetLastNum() <> 0 AndAlso cpn_comm.SyncTime() Then ed_r_hrd_last_time_sync.EditValue = Date.Now
+        ReadReader()
+    End Sub
+
+    ''' <summary>"Eteindre le lecteur": the reader's port closed, the panel emptied.</summary>
+    Private Sub bbtn_power_reader_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_power_reader.ItemClick
+        cpn_comm.CloseCommPort()
+        ed_r_mem_rec_count.EditValue = Nothing
+        ed_r_hrd_last_time_sync.EditValue = Nothing
+    End Sub
+#End Region
+
+#Region "Planning, calcul, rapports"
+    ''' <summary>The planning of the employees checked in the tree, from the planning tab's query (uc_pls.ShowPlanning).</summary>
+    Private Sub bbtn_show_pln_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_show_pln.ItemClick
+        _uc_pls.Ids = GetSelEmps()
+        _uc_pls.ShowPlanning(If(bed_sdate_p.EditValue, bed_sdate.EditValue), bed_edate.EditValue)
+        ds_pln.plx.Clear()
+        ds_pln.plx.Merge(_uc_pls.ds.plx)
+        bs_pln.DataMember = "plx"
+        bed_check_pln_CheckedChanged(sender, e)
+    End Sub
+
+    ''' <summary>"Avec le planning": the planned days with their day type (gv_pln), else the plain planning rows (GridView2).</summary>
+    Private Sub bed_check_pln_CheckedChanged(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bed_check_pln.CheckedChanged
+        gc_pln.MainView = If(bed_check_pln.Checked, CType(gv_pln, DevExpress.XtraGrid.Views.Base.BaseView), GridView2)
+        tcg.SelectedTabPage = lcg_pln
+    End Sub
+
+    ''' <summary>
+    ''' The results tab's calculation (frm_calc_prgs through uc_calc) over the calculation dates for
+    ''' the employees checked in the tree: the planned visits in gc_calc, the readings in
+    ''' gc_report_real and the share of each status in ch_pourcent.
+    ''' </summary>
+    Private Sub bed_calc_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bed_calc.ItemClick
+        If bed_sdate_calc.EditValue IsNot Nothing Then bed_sdate.EditValue = bed_sdate_calc.EditValue
+        If bed_edate_calc.EditValue IsNot Nothing Then bed_edate.EditValue = bed_edate_calc.EditValue
+        _uc_calc.FillPlnDatatable(GetSelEmps)
+        bbtn_refrech_ItemClick(sender, e)
+        ds_calc.calc_res.Clear()
+        ds_calc.calc_res.Merge(_uc_calc.ds_pls.pls_det, False, MissingSchemaAction.Ignore)
+        ds_recs.rlx_calc.Clear()
+        ds_recs.rlx_calc.Merge(_uc_calc.ds_recs.rlx_calc, False, MissingSchemaAction.Ignore)
+        Dim s As New DevExpress.XtraCharts.Series With {.Name = "Pourcentage réalisé"}
+        For Each g In ds_calc.calc_res.GroupBy(Function(r) r("p_statut").ToString())
+            s.Points.Add(New DevExpress.XtraCharts.SeriesPoint(g.Key, Math.Round(100 * g.Count / ds_calc.calc_res.Count, 1)) With {.Tag = CodeText(g.Key)})
+        Next
+        ch_pourcent.Series.Clear()
+        ch_pourcent.Series.Add(s)
+        ch_pourcent.Invalidate()
+        bed_check_only_CheckedChanged(sender, e)
+    End Sub
+
+    ''' <summary>"Pointages seulement": the readings of the calculation (gc_report_real), else the planned visits (gc_calc).</summary>
+    Private Sub bed_check_only_CheckedChanged(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bed_check_only.CheckedChanged
+        tcg.SelectedTabPage = If(bed_check_only.Checked, lcg_report_real, lcg_calc)
+    End Sub
+
+    ''' <summary>Each point of the percentage chart labelled with its status (uc_pourcent.DrawSeriesPoint).</summary>
+    Private Sub ch_pourcent_CustomDrawSeriesPoint(ByVal sender As Object, ByVal e As DevExpress.XtraCharts.CustomDrawSeriesPointEventArgs) Handles ch_pourcent.CustomDrawSeriesPoint
+        _uc_pourcent.DrawSeriesPoint(sender, e)
+    End Sub
+
+    ''' <summary>The report gallery filled again from the rpts folder.</summary>
+    Private Sub bbtn_refresh_report_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_refresh_report.ItemClick
+        rgb.Gallery.Groups(0).Items.Clear()
+        InitRptsGalery(rgb.Gallery.Groups(0), "")
+    End Sub
+
+    ''' <summary>
+    ''' The codes the program writes, as the grids show them: a record's type (uc_recs_info.SetTagType),
+    ''' a visit's status (frm_calc_prgs.CalcRes) and a reading's ("ok": taken by a visit).
+    ''' </summary>
+    Private Shared Function CodeText(ByVal code As String) As String
+        Select Case code
+            Case "tag" : Return "Point de contrôle"
+            Case "emp" : Return "Gardien"
+            Case "unknown" : Return "Inconnu"
+            Case "ok" : Return "Réalisé"
+            Case "raté" : Return "Hors délai"
+            Case "non" : Return "Non réalisé"
+            Case "pas encore" : Return "Pas encore"
+        End Select
+        Return code
+    End Function
+
+    Private Sub gv_codes_CustomColumnDisplayText(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDisplayTextEventArgs) Handles gv_recs.CustomColumnDisplayText, gv_calc.CustomColumnDisplayText, gv_report_real.CustomColumnDisplayText
+        If {"r_type", "p_statut", "r_statut"}.Contains(e.Column.FieldName) Then e.DisplayText = CodeText(e.DisplayText)
+    End Sub
+#End Region
 
 End Class

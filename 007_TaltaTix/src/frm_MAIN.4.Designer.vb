@@ -900,7 +900,7 @@ Partial Class frm_main
         '
         Me.ed_r_hrd_last_time_sync.Location = New System.Drawing.Point(118, 145)
         Me.ed_r_hrd_last_time_sync.Name = "ed_r_hrd_last_time_sync"
-        Me.ed_r_hrd_last_time_sync.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.ed_r_hrd_last_time_sync.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo), New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Redo)})
         Me.ed_r_hrd_last_time_sync.Size = New System.Drawing.Size(115, 20)
         Me.ed_r_hrd_last_time_sync.StyleController = Me.LayoutControl3
         Me.ed_r_hrd_last_time_sync.TabIndex = 5

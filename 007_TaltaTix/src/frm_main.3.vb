@@ -143,7 +143,7 @@ Partial Public Class frm_main
         Next
     End Sub
 
-    Private Sub rg_rpt_Gallery_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Ribbon.GalleryItemClickEventArgs) Handles rg_rpt.ItemClick
+    Private Sub rg_rpt_Gallery_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Ribbon.GalleryItemClickEventArgs) Handles rg_rpt.ItemClick, rgb.ItemClick
         ' The click goes to the calculation panel's ViewReport, not this form's.
         _uc_calc.ViewReport(e.Item.Tag)
     End Sub

@@ -575,7 +575,7 @@ Partial Public Class frm_main
         tc.SelectedTabPage = tp_mac
     End Sub
 
-    Private Sub bbtn_view_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub bbtn_view_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_view_report.ItemClick
         If _uc_calc IsNot Nothing Then
             _uc_calc.ViewReport()
         End If

@@ -52,12 +52,12 @@ Public Class uc_recs_info
     End Sub
 
     ''' <summary>
-    ''' Each unknown number shown is identified as a checkpoint (frm_tag_identify defines it) or a
+    ''' Each unknown number shown (or the one given) is identified as a checkpoint (frm_tag_identify defines it) or a
     ''' guard's badge (a new employee, frm_main.EmpAddFromUnk); the records are typed again.
     ''' </summary>
-    Public Sub GetTagUnknown()
+    Public Sub GetTagUnknown(Optional ByVal t_num As String = Nothing)
         Dim frm As New frm_tag_identify
-        For Each num In Ds_recs.rlx.Where(Function(r) r.r_type = "unknown").Select(Function(r) CInt(r.t_num)).Distinct().ToList()
+        For Each num In Ds_recs.rlx.Where(Function(r) r.r_type = "unknown" AndAlso (t_num Is Nothing OrElse r.t_num = t_num)).Select(Function(r) CInt(r.t_num)).Distinct().ToList()
             Dim ask As New frm_tag_identfy
             ask.Text &= " " & num
             If ask.ShowDialog() = DialogResult.OK Then
