@@ -418,7 +418,7 @@ Partial Public Class frm_main
 
     End Sub
 
-    Private Sub BarButtonItem5_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_clear_chks.ItemClick
+    Private Sub BarButtonItem5_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_clear_chks.ItemClick, bbtn_delete_recs.ItemClick
         Dim str_ports As String = My.Settings.port
         If str_ports = "" Then
             Exit Sub
