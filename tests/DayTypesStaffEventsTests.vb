@@ -17,6 +17,7 @@ Public Class DayTypesStaffEventsTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        TaltaTix.My.MyProject.Forms.frm_affect_it = Nothing ' the day-type tab fills this default instance, whose adapter keeps its database
         File.Delete(_db)
     End Sub
 
@@ -76,22 +77,20 @@ Public Class DayTypesStaffEventsTests
         Dim ta_i2p As New CRDal.ds_itineraryTableAdapters.it2pathsTableAdapter
         ta_i2p.Update(di.it2paths.Addit2pathsRow(ta_it.getLast(), pid, 0))
 
+        ' The main window's day-type tab, through its ribbon.
+        Dim mf As frm_main = Nothing
         Dim show = Function()
-                       Dim frm As New Form
-                       Dim uc As New uc_dtype With {.Dock = DockStyle.Fill}
-                       ' As frm_main's day-type tab fills it.
-                       uc.ta_itinerary.Fill(uc.Ds_dtype.itinerary)
-                       uc.ta_dtype.Fill(uc.Ds_dtype.dayType)
-                       frm.Controls.Add(uc)
-                       frm.Show()
-                       Return uc
+                       mf = MainWindow()
+                       ' The item also opens the day planning dialog of the joined window: cancelled.
+                       Answering(Sub() Click(mf.bbtn_dtype))
+                       Return mf.tp_dtype.Controls.OfType(Of uc_dtype)().Single()
                    End Function
         Dim u = show()
         Answering(Sub()
-                      u.DoAdd()
-                      u.DoAdd()
+                      Click(mf.bbtn_add_dtype)
+                      Click(mf.bbtn_add_dtype)
                       u.bs_dtype.Position = 0
-                      u.DoModif()
+                      Click(mf.bbtn_modif_dtype)
                   End Sub, EditDtype("Semaine", "lundi-vendredi"), EditDtype("Dimanche", Nothing), EditDtype("Semaine 5/7", "lundi-vendredi"))
         ' Two runs of the itinerary from 08:00, 10 minutes apart.
         Answering(Sub() u.btn_add_it.PerformClick(),
@@ -106,20 +105,20 @@ Public Class DayTypesStaffEventsTests
                   End Sub)
         Assert.Equal({"08:00 Nuit", "08:30 Nuit"}, u.Ds_dtype.dt2itinerary1.Select(Function(r) Date.Today.AddMinutes(r.i_start).ToString("HH:mm") & " " & r.i_lib))
         Dim week As Integer = u.Ds_dtype.dayType(0).dt_id
-        u.FindForm.Close()
+        mf.Close()
 
         u = show()
         Assert.Equal({"Semaine 5/7 lundi-vendredi", "Dimanche "}, u.Ds_dtype.dayType.Select(Function(r) r.dt_libelle & " " & r.Item("dt_desc").ToString))
         Assert.Equal(2, u.Ds_dtype.dt2itinerary1.Count)
-        Answering(Sub() u.DoDel(), Confirm)
-        u.FindForm.Close()
+        Answering(Sub() Click(mf.bbtn_del_dtype), Confirm)
+        mf.Close()
 
         u = show()
         Assert.Equal({"Dimanche"}, u.Ds_dtype.dayType.Select(Function(r) r.dt_libelle))
         Dim links As New ds_dtype2
         Call New CRDal.ds_dtype2TableAdapters.dt2itinerary1TableAdapter().FillByDid(links.dt2itinerary1, week)
         Assert.Empty(links.dt2itinerary1)
-        u.FindForm.Close()
+        mf.Close()
     End Sub
 
     Private Shared Function Dep(ByVal mode As frm_main.EdMode, ByVal code As Object, ByVal lib_ As String, Optional ByVal parent As Integer = 0, Optional ByVal id As Integer = 0) As frm_deps
@@ -173,7 +172,8 @@ Public Class DayTypesStaffEventsTests
 
     <Fact>
     Public Sub Events_are_added_on_a_unique_tag_modified_and_deleted()
-        ' The unique event tags, from the events configuration.
+        ' The unique event tags, from the events configuration (its keypad rows taken as made).
+        Global.My.MySettings.Default.is_created = True
         Dim cfg As New frm_evts_config
         cfg.Show()
         For Each t In {New String() {"Incendie", "501"}, New String() {"Intrusion", "502"}}
@@ -238,5 +238,91 @@ Public Class DayTypesStaffEventsTests
         Assert.False(New BreaktValidationRule().Validate(at(0, Nothing), Nothing))
         Assert.True(New BreaktValidationRule().Validate(at(10, Nothing), Nothing))
         Assert.False(New BreaktValidationRule().Validate(New DevExpress.XtraEditors.TimeEdit, Nothing))
+    End Sub
+    ''' <summary>The main window after the administrator's login, as Program starts it.</summary>
+    Private Shared Function MainWindow() As frm_main
+        Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(GetType(frm_main).Assembly.Location), "rpts")) ' as beside the program
+        Dim login As New frm_users
+        login.Show()
+        login.ed_u_id.EditValue = login.ds.syrevan_user.Single(Function(u) u.u_name = "admin").u_id
+        login.ed_psw.EditValue = "admin"
+        login.btn_ok.PerformClick()
+        Dim user As New UserManagementClass(CType(login.ed_u_id.EditValue, Int32), login.ds)
+        Dim mf As New frm_main With {.ds_users = login.ds}
+        mf.DoLoad()
+        mf.Show()
+        Return mf
+    End Function
+
+    Private Shared Sub Click(ByVal item As DevExpress.XtraBars.BarItem)
+        GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, Nothing)
+    End Sub
+
+    <Fact>
+    Public Sub Employees_are_added_modified_and_deleted_from_the_main_windows_tree()
+        Dim emp = Function(lname As String, mat As Integer) As Action(Of Form)
+                      Return Sub(f)
+                                 With DirectCast(f, frm_emps)
+                                     .ed_e_mat.EditValue = mat
+                                     .ed_lname.EditValue = lname
+                                     .ed_fname.EditValue = "Ali"
+                                     .ed_tag.EditValue = CStr(100 + mat)
+                                     .btn_valid.PerformClick()
+                                 End With
+                             End Sub
+                  End Function
+        Dim mf = MainWindow()
+        Answering(Sub()
+                      Click(mf.bbtn_deps_add)
+                      Click(mf.bbtn_add_emps)
+                      Click(mf.bbtn_add_emps)
+                      Click(mf.bbtn_edit_emps)
+                  End Sub, Sub(f)
+                               With DirectCast(f, frm_deps)
+                                   .ed_code.EditValue = 1
+                                   .ed_lib.EditValue = "Siège"
+                                   .btn_valid.PerformClick()
+                               End With
+                           End Sub, emp("Alaoui", 15), emp("Idrissi", 16), emp("Idrissi-Benali", 16))
+        Assert.Equal({"Siège", "Ali Alaoui", "Ali Idrissi-Benali"}, mf.Ds_emps.info.Select(Function(r) r.lib))
+        Answering(Sub() Click(mf.bbtn_del_emps), Confirm)
+        mf.Close()
+
+        mf = MainWindow()
+        Assert.Equal({"Siège", "Ali Alaoui"}, mf.Ds_emps.info.Select(Function(r) r.lib))
+        Assert.Equal(mf.Ds_emps.info(0).id, mf.Ds_emps.info(1).pid)
+        Answering(Sub() Click(mf.bbtn_deps_add), Sub(f)
+                                                     With DirectCast(f, frm_deps)
+                                                         .ed_code.EditValue = 2
+                                                         .ed_lib.EditValue = "Annexe"
+                                                         .btn_valid.PerformClick()
+                                                     End With
+                                                 End Sub)
+        Dim dep As New FindNode With {.Lib = "Annexe"} ' a department with no one in it can go
+        mf.tr_deps.NodesIterator.DoOperation(dep)
+        mf.tr_deps.SetFocusedNode(dep.Found)
+        Answering(Sub() Click(mf.bbtn_deps_del), Confirm)
+        Assert.Equal({"Siège", "Ali Alaoui"}, mf.Ds_emps.info.Select(Function(r) r.lib))
+        Dim deps As New PrireNo.ds_emps.depsDataTable
+        Call New CRDal.ds_empsTableAdapters.depsTableAdapter().Fill(deps)
+        Assert.Equal({"Siège"}, deps.Select(Function(r) r.d_lib))
+        mf.Close()
+    End Sub
+
+    Private Class FindNode
+        Inherits DevExpress.XtraTreeList.Nodes.Operations.TreeListOperation
+        Public [Lib] As String, Found As DevExpress.XtraTreeList.Nodes.TreeListNode
+        Public Overrides Sub Execute(ByVal node As DevExpress.XtraTreeList.Nodes.TreeListNode)
+            If node.GetValue("lib").ToString() = [Lib] Then Found = node
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub An_unregistered_copy_offers_no_events_activation_and_hides_the_events_tab()
+        Dim mf = MainWindow()
+        Assert.NotEqual(-1, Global.My.MySettings.Default.lic_eval)
+        Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Never, mf.btn_actv_evt.Visibility)
+        Assert.False(mf.tp_events.PageVisible)
+        mf.Close()
     End Sub
 End Class

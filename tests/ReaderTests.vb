@@ -25,12 +25,17 @@ Public Class ReaderTests
         dr.PrgSkin = "Black"
         dr.Port = Global.My.MySettings.Default.port
         xds.DtParams.AddDtParamsRow(dr)
-        xds.WriteXml(Path.Combine(_bin, "AppConfig.xml"), XmlWriteMode.WriteSchema)
+        ' MacOper run in-process reads it from the runner's folder.
+        For Each folder In {_bin, Application.StartupPath}
+            xds.WriteXml(Path.Combine(folder, "AppConfig.xml"), XmlWriteMode.WriteSchema)
+        Next
         Environment.SetEnvironmentVariable("DLLK500_STATE", _state)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        File.Delete(Path.Combine(_bin, "AppConfig.xml"))
+        For Each folder In {_bin, Application.StartupPath}
+            File.Delete(Path.Combine(folder, "AppConfig.xml"))
+        Next
         If Directory.Exists(Path.Combine(_bin, "temp")) Then Directory.Delete(Path.Combine(_bin, "temp"), True)
         Directory.Delete(_dir, True)
     End Sub
@@ -70,8 +75,10 @@ Public Class ReaderTests
     Public Sub Delete_empties_the_reader_once_confirmed()
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
+                               Dim box As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+                               If box.GetType().Name <> "MessageBoxForm" Then Return ' until the confirmation box is up
                                t.Stop()
-                               Application.OpenForms(Application.OpenForms.Count - 1).DialogResult = DialogResult.OK ' the confirmation box
+                               box.DialogResult = DialogResult.OK
                            End Sub
         t.Start()
         ' The runner may run a shadow copy of MacOper: the reader library goes beside it.

@@ -64,7 +64,6 @@ Public Class TagsPathsTests
     End Sub
 
     Shared ReadOnly OK As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.OK
-    Shared ReadOnly Yes As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.Yes
 
     ''' <summary>Fills the dialog's editors (name, value, ...) and clicks the button named last.</summary>
     Shared Function Fill(ParamArray nameValues() As Object) As Action(Of Form)
@@ -158,6 +157,48 @@ Public Class TagsPathsTests
         Next
     End Sub
 
+    Shared Function TagForm(name As String, num As String) As Action(Of Form)
+        Return Fill("ed_tag_lib", name, "ed_tag_num", num, "ed_tag_desc", "Bâtiment A", "btn_valid")
+    End Function
+
+    <Fact>
+    Public Sub Checkpoints_are_added_renamed_and_deleted_unless_a_path_holds_them()
+        Dim uc = Show(New uc_tags)
+        For Each t In {({"Porte", "1193046"}), ({"Quai", "42"}), ({"Parking", "7"})}
+            Answering(AddressOf uc.DoAdd, TagForm(t(0), t(1)))
+        Next
+        uc.bs_tags.Position = 0
+        Answering(AddressOf uc.DoModif, Fill("ed_tag_lib", "Porte nord", "btn_valid"))
+        ' A path holds the dock: it stays. The car park goes.
+        PathWith("Ronde", {uc.Ds_tags.tags(1).t_id}, {0})
+        uc.bs_tags.Position = 1
+        Answering(AddressOf uc.DoDel, OK)
+        uc.bs_tags.Position = 2
+        Answering(AddressOf uc.DoDel, OK)
+
+        uc = Show(New uc_tags)
+        Assert.Equal({"Porte nord 1193046 Bâtiment A", "Quai 42 Bâtiment A"}, Texts(uc.GridView1, "t_lib", "t_num", "t_desc"))
+    End Sub
+
+    <Fact>
+    Public Sub A_checkpoint_number_in_use_by_a_checkpoint_or_a_badge_is_refused()
+        Dim ds As New ds_emps
+        Call New CRDal.ds_empsTableAdapters.empsTableAdapter().Update(ds.emps.AddempsRow(0, 1, "Martin", "Paul", 1, "555", {0}))
+        Tags("Porte")
+        Using f As New frm_tags
+            f.Show()
+            Answering(AddressOf f.DoAdd,
+                      Sub(e)
+                          For Each used In {"11", "555"}
+                              TagForm("Quai", used)(e)
+                              Assert.Equal(DialogResult.None, e.DialogResult)
+                          Next
+                          TagForm("Quai", "42")(e)
+                      End Sub)
+            Assert.Equal({"Porte 11", "Quai 42"}, Texts(f.GridView1, "t_lib", "t_num"))
+        End Using
+    End Sub
+
     Function ShowPaths() As uc_paths
         Dim uc = Show(New uc_paths)
         ' As the main window's paths tab fills it.
@@ -171,7 +212,12 @@ Public Class TagsPathsTests
         Tags("Porte", "Quai", "Parking")
         Dim uc = ShowPaths()
         For Each name In {"Ronde nord", "Ronde sud", "Ronde test"}
-            Answering(AddressOf uc.DoAdd, Fill("ed_path_lib", name, "ed_path_desc", "Bâtiment A", "btn_valid"))
+            Answering(AddressOf uc.DoAdd,
+                      Sub(f)
+                          Fill("btn_valid")(f)
+                          Assert.Equal(DialogResult.None, f.DialogResult) ' no name: refused
+                          Fill("ed_path_lib", name, "ed_path_desc", "Bâtiment A", "btn_valid")(f)
+                      End Sub)
         Next
         ' The north round: three checkpoints in order, the first at the start, the last 45 minutes
         ' in, both within 5 minutes.
@@ -254,5 +300,22 @@ Public Class TagsPathsTests
             Assert.Equal("Parking", DirectCast(f._selTag.GetSelectedRow(0), DataRowView)("t_lib"))
             Assert.Equal(1, f._selTag.SelectedCount)
         End Using
+    End Sub
+    <Fact>
+    Public Sub A_path_imported_in_the_itinerary_dialog_becomes_an_itinerary_of_its_own()
+        Dim t = Tags("Porte", "Quai")
+        PathWith("Ronde nord", t, {0, 40})
+        PathWith("Ronde sud", t, {0, 25})
+        Using f As New frm_affect_it
+            f.Show()
+            Answering(AddressOf f.btn_add_paths.PerformClick,
+                      Sub(d)
+                          DirectCast(d, frm_import_paths).bs_paths.Position = 1
+                          Fill("btn_ok")(d)
+                      End Sub)
+        End Using
+        Dim uc = Show(New uc_itinerary)
+        Assert.Equal({"Ronde sud"}, Texts(uc.GridView1, "i_lib"))
+        Assert.Equal({"Ronde sud 0"}, Texts(uc.GridView3, "p_lib", "p_start"))
     End Sub
 End Class
