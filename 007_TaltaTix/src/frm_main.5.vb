@@ -419,7 +419,7 @@ Partial Public Class frm_main
 
     End Sub
 
-    Private Sub BarButtonItem5_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_clear_chks.ItemClick
+    Private Sub BarButtonItem5_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_clear_chks.ItemClick, bbtn_delete_recs.ItemClick
         Dim str_ports As String = My.Settings.port
         If str_ports = "" Then
             Exit Sub
@@ -576,7 +576,7 @@ Partial Public Class frm_main
         tc.SelectedTabPage = tp_mac
     End Sub
 
-    Private Sub bbtn_view_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub bbtn_view_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_view_report.ItemClick
         If _uc_calc IsNot Nothing Then
             _uc_calc.ViewReport()
         End If
