@@ -129,6 +129,8 @@ namespace DevExpress.XtraNavBar
 
         internal void ShowGroups()
         {
+            // A group outside the pane's groups (the designer may name one) can't be shown: the first group is.
+            if (!Groups.Contains(active) && Groups.Count > 0) active = Groups[0];
             if (!IsHandleCreated) return;
             SuspendLayout();
             for (int i = Controls.Count - 1; i >= 0; i--) if (Controls[i] is Button b) b.Dispose();
