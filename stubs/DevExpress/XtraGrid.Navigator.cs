@@ -108,7 +108,7 @@ namespace DevExpress.XtraEditors
         internal void UpdateCounter()
         {
             var view = Owner?.MainView as XtraGrid.Views.Base.ColumnView;
-            counter.Text = view == null ? "" : string.Format(textStringFormat, view.FocusedRowHandle + 1, view.RowCount);
+            counter.Text = view == null ? "" : string.Format(textStringFormat, view.IsRow(view.FocusedRowHandle) ? view.FocusedRowHandle + 1 : 0, view.RowCount);
         }
 
         void Add(NavigatorButton b, string text)
