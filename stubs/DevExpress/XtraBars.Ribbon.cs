@@ -15,7 +15,12 @@ namespace DevExpress.XtraBars.Ribbon
     [Flags] public enum RibbonItemStyles { Default = 0, Large = 1, SmallWithText = 2, SmallWithoutText = 4, All = 7 }
     public enum RibbonQuickAccessToolbarLocation { Default, Above, Below, Hidden }
 
-    public class RibbonForm : XtraForm { }
+    public class RibbonForm : XtraForm
+    {
+        // The main window keeps its designed size (its ribbon and panes are docked in it): Mono's wider
+        // stand-in font would scale it past the screen; the controls in it are scaled as usual.
+        protected override void ScaleControl(SizeF factor, BoundsSpecified specified) { base.ScaleControl(new SizeF(1, 1), specified); }
+    }
 
     public class RibbonPageGroup : Component
     {
