@@ -23,8 +23,7 @@ Partial Public Class XSecure
     End Sub
 
     ''' <summary>This machine: its activation code, which a serial is checked against.</summary>
-    Public ReadOnly Property PcId As String = String.Concat(Security.Cryptography.MD5.Create.ComputeHash(
-        Text.Encoding.UTF8.GetBytes(Environment.MachineName)).Take(8).Select(Function(b) b.ToString("X2")))
+    Public ReadOnly Property PcId As String = XString.xGetPcId("")
 
     Public ReadOnly Property canRun As Boolean
         Get
