@@ -377,10 +377,6 @@ Namespace Global.System.Data.OleDb
             Return Add(New OleDbParameter(parameterName, oleDbType, size, sourceColumn))
         End Function
 
-        Public Function AddWithValue(ByVal parameterName As String, ByVal value As Object) As OleDbParameter
-            Return Add(New OleDbParameter(parameterName, value))
-        End Function
-
         Default Public Shadows Property Item(ByVal index As Integer) As OleDbParameter
             Get
                 Return _list(index)
@@ -525,15 +521,6 @@ Namespace Global.System.Data.OleDb
             End Get
             Set(ByVal value As OleDbCommand)
                 MyBase.UpdateCommand = value
-            End Set
-        End Property
-
-        Public Shadows Property DeleteCommand As OleDbCommand
-            Get
-                Return CType(MyBase.DeleteCommand, OleDbCommand)
-            End Get
-            Set(ByVal value As OleDbCommand)
-                MyBase.DeleteCommand = value
             End Set
         End Property
     End Class
