@@ -5,6 +5,7 @@ using System;
 using System.Collections.ObjectModel;
 using System.ComponentModel;
 using System.Drawing;
+using System.Linq;
 using System.Windows.Forms;
 using DevExpress.XtraBars.Ribbon;
 using DevExpress.XtraEditors;
@@ -46,29 +47,55 @@ namespace DevExpress.XtraBars.Ribbon
 
     public class RibbonPage : Component
     {
-        internal TabPage Tab;
+        TabPage tab;
+        int builtWidth;
         public RibbonPage() { Groups = new RibbonPageGroupCollection(this); }
         public string Name { get; set; }
         public string Text { get; set; }
         public RibbonPageGroupCollection Groups { get; }
 
+        internal TabPage Tab
+        {
+            get => tab;
+            set { tab = value; tab.SizeChanged += (s, e) => { if (tab.ClientSize.Width != builtWidth) Build(); }; }
+        }
+
+        // A page too narrow for its groups shows them, from the last one back, each as one drop-down
+        // button of its caption that opens the group's items, as the ribbon collapses groups.
         internal void Build()
         {
             if (Tab == null) return;
             Tab.Text = Text;
+            builtWidth = Tab.ClientSize.Width;
             Tab.SuspendLayout();
             for (int i = Tab.Controls.Count - 1; i >= 0; i--) Tab.Controls[i].Dispose();
-            foreach (var g in Groups)
+            var boxes = Groups.Where(g => g.Visible).Select(g => MakeBox(g, false)).ToList();
+            for (int i = boxes.Count - 1; i >= 0 && builtWidth > 0 && boxes.Sum(b => b.Width) > builtWidth; i--)
             {
-                if (!g.Visible) continue;
-                var strip = new ToolStrip { Dock = DockStyle.Fill, GripStyle = ToolStripGripStyle.Hidden, CanOverflow = false };
-                BarItem.Fill(strip.Items, g.ItemLinks);
-                var box = new GroupBox { Text = g.Text, Name = g.Name, Dock = DockStyle.Left, Width = Math.Max(strip.PreferredSize.Width, TextRenderer.MeasureText(g.Text ?? "", Tab.Font).Width) + 12 };
-                box.Controls.Add(strip);
-                Tab.Controls.Add(box);
-                box.BringToFront();
+                var full = boxes[i];
+                boxes[i] = MakeBox((RibbonPageGroup)full.Tag, true);
+                full.Dispose();
             }
+            // Groups that still don't fit scroll, as the ribbon scrolls a page too narrow for its groups.
+            Tab.AutoScroll = builtWidth > 0 && boxes.Sum(b => b.Width) > builtWidth;
+            Tab.AutoScrollMinSize = new Size(Tab.AutoScroll ? boxes.Sum(b => b.Width) : 0, 0);
+            foreach (var box in boxes) { Tab.Controls.Add(box); box.BringToFront(); }
             Tab.ResumeLayout();
+        }
+
+        GroupBox MakeBox(RibbonPageGroup g, bool collapsed)
+        {
+            var strip = new ToolStrip { Dock = DockStyle.Fill, GripStyle = ToolStripGripStyle.Hidden, CanOverflow = false, Font = Tab.Font };
+            if (collapsed)
+            {
+                var button = new ToolStripDropDownButton(g.Text) { Name = g.Name, TextImageRelation = TextImageRelation.ImageAboveText };
+                BarItem.Fill(button.DropDownItems, g.ItemLinks);
+                strip.Items.Add(button);
+            }
+            else BarItem.Fill(strip.Items, g.ItemLinks);
+            var box = new GroupBox { Text = g.Text, Name = g.Name, Tag = g, Dock = DockStyle.Left, Width = Math.Max(strip.PreferredSize.Width, TextRenderer.MeasureText(g.Text ?? "", Tab.Font).Width) + 12 };
+            box.Controls.Add(strip);
+            return box;
         }
     }
 

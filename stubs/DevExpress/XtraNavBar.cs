@@ -134,7 +134,7 @@ namespace DevExpress.XtraNavBar
             if (!IsHandleCreated) return;
             SuspendLayout();
             for (int i = Controls.Count - 1; i >= 0; i--) if (Controls[i] is Button b) b.Dispose();
-            for (int i = content.Controls.Count - 1; i >= 0; i--) if (content.Controls[i] is LinkLabel l) l.Dispose();
+            for (int i = content.Controls.Count - 1; i >= 0; i--) if (content.Controls[i] is Button l) l.Dispose();
             foreach (var g in Groups)
             {
                 var group = g;
@@ -151,8 +151,10 @@ namespace DevExpress.XtraNavBar
                 for (int i = active.ItemLinks.Count - 1; i >= 0; i--)
                 {
                     var link = active.ItemLinks[i];
-                    var l = new LinkLabel { Text = link.Item.Caption, Image = link.Item.SmallImage, ImageAlign = ContentAlignment.MiddleLeft, Padding = new Padding(20, 0, 0, 0), Dock = DockStyle.Top, Height = 26, Name = link.Item.Name };
-                    l.LinkClicked += (s, e) => link.Item.RaiseLinkClicked(link);
+                    // A flat button, not a LinkLabel: Mono's LinkLabel cuts its text by the padding and draws the image over it.
+                    var l = new Button { Text = link.Item.Caption, Image = link.Item.SmallImage, FlatStyle = FlatStyle.Flat, ForeColor = Color.Blue, TextImageRelation = TextImageRelation.ImageBeforeText, ImageAlign = ContentAlignment.MiddleLeft, TextAlign = ContentAlignment.MiddleLeft, Padding = new Padding(20, 0, 0, 0), Dock = DockStyle.Top, Height = 26, Name = link.Item.Name };
+                    l.FlatAppearance.BorderSize = 0;
+                    l.Click += (s, e) => link.Item.RaiseLinkClicked(link);
                     content.Controls.Add(l);
                 }
             ResumeLayout();
