@@ -69,13 +69,14 @@ namespace DevExpress.XtraBars.Ribbon
             builtWidth = Tab.ClientSize.Width;
             Tab.SuspendLayout();
             for (int i = Tab.Controls.Count - 1; i >= 0; i--) Tab.Controls[i].Dispose();
-            var boxes = Groups.Where(g => g.Visible).Select(g => MakeBox(g, false)).ToList();
+            var full = Groups.Where(g => g.Visible).Select(g => MakeBox(g, false)).ToList();
+            var boxes = full.ToList();
             for (int i = boxes.Count - 1; i >= 0 && builtWidth > 0 && boxes.Sum(b => b.Width) > builtWidth; i--)
-            {
-                var full = boxes[i];
-                boxes[i] = MakeBox((RibbonPageGroup)full.Tag, true);
-                full.Dispose();
-            }
+                boxes[i] = MakeBox((RibbonPageGroup)full[i].Tag, true);
+            // A group collapsed before a wider one to its left was collapsed too opens again if it now fits.
+            for (int i = 0; i < boxes.Count; i++)
+                if (boxes[i] != full[i] && boxes.Sum(b => b.Width) - boxes[i].Width + full[i].Width <= builtWidth) { boxes[i].Dispose(); boxes[i] = full[i]; }
+            foreach (var box in full.Except(boxes)) box.Dispose();
             // Groups that still don't fit scroll, as the ribbon scrolls a page too narrow for its groups.
             Tab.AutoScroll = builtWidth > 0 && boxes.Sum(b => b.Width) > builtWidth;
             Tab.AutoScrollMinSize = new Size(Tab.AutoScroll ? boxes.Sum(b => b.Width) : 0, 0);
