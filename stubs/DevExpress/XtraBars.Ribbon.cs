@@ -1,6 +1,7 @@
 // Stand-in for DevExpress.XtraBars.Ribbon (ribbon form, ribbon control, pages, page groups, application
 // menu, status bar, galleries): the ribbon shows its pages as tabs, each page group as a captioned box
-// holding a tool strip of its item links; the status bar is a StatusStrip of its links.
+// holding a tool strip of its item links (collapsed into a drop-down button when the page is too narrow);
+// the status bar is a StatusStrip of its links.
 using System;
 using System.Collections.ObjectModel;
 using System.ComponentModel;
