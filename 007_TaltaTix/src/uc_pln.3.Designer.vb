@@ -1,0 +1,4 @@
+Partial Class uc_pln
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class
