@@ -1,5 +1,6 @@
 // Stand-in for DevExpress.XtraEditors.Popup and the popup editor BlobBaseEdit: a borderless window
-// that opens under its editor, with OK and close buttons, and closes on Escape/Enter or when left.
+// that opens under its editor, with OK and close buttons (their bar goes when both are hidden), and
+// closes on Escape/Enter, when left, or when disposed.
 using System;
 using System.Drawing;
 using System.Windows.Forms;
@@ -21,7 +22,8 @@ namespace DevExpress.XtraEditors.Popup
         }
 
         public PopupBaseEdit OwnerEdit { get; }
-        public bool AllowSizing { get => FormBorderStyle != FormBorderStyle.FixedToolWindow; set => FormBorderStyle = value ? FormBorderStyle.SizableToolWindow : FormBorderStyle.FixedToolWindow; }
+        // Not sizable: no frame at all, since Mono gives any tool window a title bar.
+        public bool AllowSizing { get => FormBorderStyle != FormBorderStyle.None; set => FormBorderStyle = value ? FormBorderStyle.SizableToolWindow : FormBorderStyle.None; }
         public void BeginControlUpdate() { SuspendLayout(); }
         public void EndControlUpdate() { ResumeLayout(true); }
 
@@ -49,13 +51,20 @@ namespace DevExpress.XtraEditors.Popup
             Close();
         }
 
+        /// <summary>A popup disposed by its content (not closed) is closed for its editor all the same.</summary>
+        protected override void Dispose(bool disposing)
+        {
+            if (disposing && !closing) { closing = true; (OwnerEdit as BlobBaseEdit)?.OnPopupClosed(PopupCloseMode.Immediate); }
+            base.Dispose(disposing);
+        }
+
         protected override void OnKeyDown(KeyEventArgs e) { ProcessKeyDown(e); if (!e.Handled) base.OnKeyDown(e); }
         protected override void OnDeactivate(EventArgs e) { base.OnDeactivate(e); if (Visible) ClosePopup(PopupCloseMode.Immediate); }
     }
 
     public class BlobBasePopupForm : PopupBaseForm
     {
-        readonly FlowLayoutPanel bottom = new FlowLayoutPanel { Dock = DockStyle.Bottom, FlowDirection = FlowDirection.RightToLeft, Height = 30 };
+        readonly FlowLayoutPanel bottom = new FlowLayoutPanel { Dock = DockStyle.Bottom, FlowDirection = FlowDirection.RightToLeft, AutoSize = true, AutoSizeMode = AutoSizeMode.GrowAndShrink };
         public BlobBasePopupForm(BlobBaseEdit ownerEdit) : base(ownerEdit)
         {
             OkButton = new SimpleButton { Text = "OK" };

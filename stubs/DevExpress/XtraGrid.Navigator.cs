@@ -98,6 +98,7 @@ namespace DevExpress.XtraEditors
         internal void Build()
         {
             if (Buttons == null) return;
+            strip.OverflowButton.HideDropDown(); // a button clicked in it may change the buttons
             strip.Items.Clear();
             foreach (var b in Buttons.Standard) Add(b, Texts[(int)b.ButtonType - 1]);
             foreach (var b in CustomButtons) Add(b, string.IsNullOrEmpty(b.Hint) ? Convert.ToString(b.Tag) : b.Hint);
