@@ -423,7 +423,7 @@ namespace DevExpress.XtraGrid.Views.Grid
                 d.Width = c.MaxWidth > 0 ? Math.Min(c.Width, c.MaxWidth) : c.Width;
                 d.SortMode = DataGridViewColumnSortMode.Programmatic;
                 d.Frozen = c.Fixed == FixedStyle.Left;
-                if (c.OptionsColumn.FixedWidth || c.MaxWidth > 0) d.AutoSizeMode = DataGridViewAutoSizeColumnMode.None;
+                if (c.OptionsColumn.FixedWidth || c.MaxWidth > 0 || d.Frozen) d.AutoSizeMode = DataGridViewAutoSizeColumnMode.None;
                 d.HeaderCell.SortGlyphDirection = c.SortOrder == ColumnSortOrder.Ascending ? SortOrder.Ascending : c.SortOrder == ColumnSortOrder.Descending ? SortOrder.Descending : SortOrder.None;
                 g.Columns.Add(d);
             }
@@ -619,8 +619,13 @@ namespace DevExpress.XtraGrid.Views.Grid
             var g = Grid;
             if (g == null) return;
             foreach (DataGridViewColumn d in g.Columns)
-                if (d.InheritedAutoSizeMode == DataGridViewAutoSizeColumnMode.Fill) d.FillWeight = d.GetPreferredWidth(DataGridViewAutoSizeColumnMode.AllCells, true);
-                else d.Width = d.GetPreferredWidth(DataGridViewAutoSizeColumnMode.AllCells, true);
+            {
+                // The widest of the caption and the rows' texts (Mono's GetPreferredWidth measures nothing).
+                int w = TextRenderer.MeasureText(d.HeaderText, g.Font).Width;
+                for (int h = 0; h < Rows.Count; h++) w = Math.Max(w, TextRenderer.MeasureText(GetRowDisplayText(h, Col(d.Index)), g.Font).Width);
+                if (d.InheritedAutoSizeMode == DataGridViewAutoSizeColumnMode.Fill) d.FillWeight = w + 12;
+                else d.Width = w + 12;
+            }
         }
     }
 
