@@ -1,6 +1,7 @@
 // Stand-in for DevExpress.XtraGrid: the GridControl (a DataGridView that its main view fills,
 // with an embedded navigator and a footer of summaries), grid columns and their options, sort and
-// filter settings, summaries, the column menu, and the registration and printing namespaces 008
+// filter settings, summaries, the column menu (sorting, and the expression of an unbound column that
+// shows its expression menu), and the registration and printing namespaces 008
 // names. The grid is printable: the printing part reads the rows its DataGridView shows.
 using System;
 using System.Collections.Generic;
@@ -363,10 +364,13 @@ namespace DevExpress.XtraGrid.Menu
         public GridViewColumnMenu(GridView view, GridColumn column) : base(view)
         {
             Column = column;
-            if (column.OptionsColumn.AllowSort == DefaultBoolean.False) return;
-            Items.Add(new DXMenuItem("Sort Ascending", (s, e) => Sort(ColumnSortOrder.Ascending)));
-            Items.Add(new DXMenuItem("Sort Descending", (s, e) => Sort(ColumnSortOrder.Descending)));
-            Items.Add(new DXMenuItem("Clear Sorting", (s, e) => Sort(ColumnSortOrder.None)));
+            if (column.OptionsColumn.AllowSort != DefaultBoolean.False)
+            {
+                Items.Add(new DXMenuItem("Sort Ascending", (s, e) => Sort(ColumnSortOrder.Ascending)));
+                Items.Add(new DXMenuItem("Sort Descending", (s, e) => Sort(ColumnSortOrder.Descending)));
+                Items.Add(new DXMenuItem("Clear Sorting", (s, e) => Sort(ColumnSortOrder.None)));
+            }
+            if (column.ShowUnboundExpressionMenu) Items.Add(new DXMenuItem("Expression Editor...", (s, e) => View.ShowUnboundExpressionEditor(column)));
         }
         public GridColumn Column { get; }
         void Sort(ColumnSortOrder order) { View.SortInfo.Clear(); Column.SortOrder = order; }
