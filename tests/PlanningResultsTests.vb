@@ -75,6 +75,19 @@ Public Class PlanningResultsTests
     End Sub
 
     <Fact>
+    Public Sub Two_days_ticked_in_the_planning_tab_are_deleted_and_the_others_stay()
+        For d = 4 To 7 : Sql(String.Format("INSERT INTO pls (e_id, dt_id, pl_date) VALUES (1, 1, '2024-03-0{0} 00:00:00')", d)) : Next
+        Using f As New Form
+            Dim pls As New uc_pls With {.Ids = _ids, .Dock = DockStyle.Fill}
+            f.Controls.Add(pls) : f.Show()
+            pls.ShowPlanning(#3/1/2024#, #3/31/2024#)
+            TagsPathsTests.Click(pls.gv_pls, "Sélection", 0) : TagsPathsTests.Click(pls.gv_pls, "Sélection", 2)
+            TagsPathsTests.Answering(AddressOf pls.DoDelSelection, Sub(d) d.DialogResult = DialogResult.Yes)
+            Assert.Equal({"05", "07"}, pls.ds.plx.Select(Function(r) r.pl_date.ToString("dd")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Results_show_visits_done_late_and_missed_and_a_report_lists_them()
         Checkpoint(1, 0, "op0") : Checkpoint(2, 10, "op0") : Checkpoint(3, 20, "op0")
         Read(1, "2024-03-04 08:02:00") : Read(2, "2024-03-04 08:18:00")

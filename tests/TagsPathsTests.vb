@@ -146,14 +146,18 @@ Public Class TagsPathsTests
     ''' <summary>Ticks a row's check mark as a click on it does.</summary>
     Shared Sub Tick(gv As GridView, ParamArray names() As String)
         For Each n In names
-            Dim h = Enumerable.Range(0, gv.RowCount).Single(Function(i) CStr(gv.GetRowCellValue(i, "t_lib")) = n)
-            Dim dgv = gv.GridControl.Controls.OfType(Of DataGridView)().Single()
-            Dim c = dgv.Columns.Cast(Of DataGridViewColumn).Single(Function(x) x.HeaderText = " ").Index
-            Dim r = dgv.GetCellDisplayRectangle(c, h, False)
-            Dim e As New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0)
-            For Each m In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
-                GetType(DataGridView).GetMethod(m, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dgv, {e})
-            Next
+            Click(gv, " ", Enumerable.Range(0, gv.RowCount).Single(Function(i) CStr(gv.GetRowCellValue(i, "t_lib")) = n))
+        Next
+    End Sub
+
+    ''' <summary>A left click in row h's cell of the column headed header.</summary>
+    Shared Sub Click(gv As GridView, header As String, h As Integer)
+        Dim dgv = gv.GridControl.Controls.OfType(Of DataGridView)().Single()
+        Dim c = dgv.Columns.Cast(Of DataGridViewColumn).Single(Function(x) x.HeaderText = header).Index
+        Dim r = dgv.GetCellDisplayRectangle(c, h, False)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0)
+        For Each m In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            GetType(DataGridView).GetMethod(m, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dgv, {e})
         Next
     End Sub
 

@@ -2723,6 +2723,7 @@ Partial Public Class ds_pln
             MyBase.Columns.Add(Me.columndt_color)
             Me.columnplx_check = New Global.System.Data.DataColumn("plx_check", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnplx_check)
+            Me.columnplx_check.DefaultValue = CType(false,Boolean)
         End Sub
     
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -17,7 +17,7 @@ Partial Class uc_pls
         Me.ds = New PrireNo.ds_pln()
         Me.gv_pls.GridControl = Me.gc_pls
         Me.gv_pls.OptionsView.ShowGroupPanel = False
-        Dim cols = {"plx_check|", "e_mat|Matricule", "e_lname|Nom", "e_fname|Prénom", "pl_date|Date", "dt_libelle|Type de journée"}
+        Dim cols = {"plx_check|Sélection", "e_mat|Matricule", "e_lname|Nom", "e_fname|Prénom", "pl_date|Date", "dt_libelle|Type de journée"}
         For i = 0 To cols.Length - 1
             Dim c As New DevExpress.XtraGrid.Columns.GridColumn With {.FieldName = cols(i).Split("|"c)(0), .Caption = cols(i).Split("|"c)(1), .Visible = True, .VisibleIndex = i}
             c.OptionsColumn.AllowEdit = (i = 0)

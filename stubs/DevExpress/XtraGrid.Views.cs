@@ -206,6 +206,9 @@ namespace DevExpress.XtraGrid.Views.Base
         }
 
         PropertyDescriptor Property(string fieldName) => cm == null || string.IsNullOrEmpty(fieldName) ? null : cm.GetItemProperties().Find(fieldName, true);
+        static readonly RepositoryItemCheckEdit BoolEdit = new RepositoryItemCheckEdit();
+        /// <summary>The column's editor; a Boolean field without one is shown and edited as a check box.</summary>
+        internal RepositoryItem RealColumnEdit(GridColumn c) => c.ColumnEdit ?? (Property(c.FieldName)?.PropertyType == typeof(bool) ? BoolEdit : null);
 
         internal object GetValue(object row, GridColumn column)
         {
@@ -416,7 +419,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             moving = false;
             foreach (var c in VisibleColumns)
             {
-                var d = c.ColumnEdit is RepositoryItemCheckEdit ? new DataGridViewCheckBoxColumn { ThreeState = true } : (DataGridViewColumn)new DataGridViewTextBoxColumn();
+                var d = RealColumnEdit(c) is RepositoryItemCheckEdit ? new DataGridViewCheckBoxColumn { ThreeState = true } : (DataGridViewColumn)new DataGridViewTextBoxColumn();
                 d.HeaderText = c.GetCaption();
                 d.Tag = c;
                 d.MinimumWidth = Math.Max(2, c.MinWidth);
@@ -483,7 +486,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         {
             if (!IsRow(e.RowIndex)) return;
             var c = Col(e.ColumnIndex);
-            e.Value = c.ColumnEdit is RepositoryItemCheckEdit k ? (object)k.GetCheckState(GetValue(Rows[e.RowIndex], c)) : GetRowDisplayText(e.RowIndex, c);
+            e.Value = RealColumnEdit(c) is RepositoryItemCheckEdit k ? (object)k.GetCheckState(GetValue(Rows[e.RowIndex], c)) : GetRowDisplayText(e.RowIndex, c);
         }
 
         internal void CellFormatting(DataGridViewCellFormattingEventArgs e)
@@ -526,7 +529,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             var v = GetValue(Rows[e.RowIndex], c);
             RowCellClick?.Invoke(this, new RowCellClickEventArgs(e.Button, e.Clicks, p, e.RowIndex, c, v));
             if (!CanEdit(c)) return;
-            if (c.ColumnEdit is RepositoryItemCheckEdit k)
+            if (RealColumnEdit(c) is RepositoryItemCheckEdit k)
                 SetRowCellValue(e.RowIndex, c.FieldName, k.GetValue(k.GetCheckState(v) == CheckState.Checked ? CheckState.Unchecked : CheckState.Checked));
             else { FocusedRowHandle = e.RowIndex; ShowEditor(e.ColumnIndex); }
         }
