@@ -137,7 +137,8 @@ Public Class MainWindowHandlersTests
         Assert.Equal(1, CType(mf.gc_pln.MainView, DevExpress.XtraGrid.Views.Grid.GridView).RowCount)
         mf.bed_check_pln.Checked = True
         Assert.Same(mf.gv_pln, mf.gc_pln.MainView)
-        Assert.Equal("Semaine", Text(mf.gv_pln, 0, "dt_libelle"))
+        Assert.Equal({"Semaine", "101 - Paul Martin", "08:00", "08:40", "0", "1", "Nuit"},
+                     {"dt_libelle", "e_fullname", "dt_start", "dt_end", "dt_nb_h", "dt_nb_i", "dt_ilib"}.Select(Function(f) Text(mf.gv_pln, 0, f)))
 
         mf.bed_sdate_calc.EditValue = #3/4/2024# : mf.bed_edate_calc.EditValue = #3/4/2024#
         Click(mf.bed_calc)

@@ -65,7 +65,14 @@ Namespace ds_plnTableAdapters
 
         Private Sub InitCommandCollection()
             Me._commandCollection = New OleDbCommand(0) {}
-            Me._commandCollection(0) = New OleDbCommand("SELECT dt_id, dt_libelle AS dt_lib, dt_desc, dt_color FROM daytype", Me.Connection)
+            ' A day type's itineraries: the first start and the last checkpoint's due time (minutes from
+            ' midnight), the hours between them, how many itineraries and the first one's name.
+            Me._commandCollection(0) = New OleDbCommand("SELECT dt_id, dt_lib, dt_desc, dt_color, dt_start, dt_end, (dt_end - dt_start) / 60 AS dt_nb_h, dt_nb_i, dt_ilib FROM " &
+                "(SELECT dt_id, dt_libelle AS dt_lib, dt_desc, dt_color, (SELECT MIN(i_start) FROM dt2itinerary WHERE dt2itinerary.dt_id = daytype.dt_id) AS dt_start, " &
+                "(SELECT MAX(dt2itinerary.i_start + it2paths.p_start + path2tags.pt_dtime) FROM (dt2itinerary INNER JOIN it2paths ON dt2itinerary.i_id = it2paths.i_id) " &
+                "INNER JOIN path2tags ON it2paths.p_id = path2tags.p_id WHERE dt2itinerary.dt_id = daytype.dt_id) AS dt_end, " &
+                "(SELECT COUNT(*) FROM dt2itinerary WHERE dt2itinerary.dt_id = daytype.dt_id) AS dt_nb_i, (SELECT MIN(itinerary.i_lib) FROM dt2itinerary " &
+                "INNER JOIN itinerary ON dt2itinerary.i_id = itinerary.i_id WHERE dt2itinerary.dt_id = daytype.dt_id) AS dt_ilib FROM daytype) AS d", Me.Connection)
         End Sub
 
         Public Overridable Overloads Function Fill(ByVal dataTable As Global.PrireNo.ds_pln.dtsDataTable) As Integer

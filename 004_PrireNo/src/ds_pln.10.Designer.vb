@@ -235,6 +235,13 @@ Partial Public Class ds_pln
         Me.plsF.e_lnameColumn.Expression = "Parent(e2pls).e_lname"
         Me.plsF.e_matColumn.Expression = "Parent(e2pls).e_mat"
         Me.plsF.e_fullnameColumn.Expression = "e_mat+' - ' +e_fname+' '+ e_lname"
+        Me.plsF.dt_libelleColumn.Expression = "Parent(dtype2pls).dt_lib"
+        Me.plsF.dt_colorColumn.Expression = "Parent(dtype2pls).dt_color"
+        Me.plsF.dt_startColumn.Expression = "Parent(dtype2pls).dt_start"
+        Me.plsF.dt_endColumn.Expression = "Parent(dtype2pls).dt_end"
+        Me.plsF.dt_nb_hColumn.Expression = "Parent(dtype2pls).dt_nb_h"
+        Me.plsF.dt_nb_iColumn.Expression = "Parent(dtype2pls).dt_nb_i"
+        Me.plsF.dt_ilibColumn.Expression = "Parent(dtype2pls).dt_ilib"
         Me.pls_det.dt_colorColumn.Expression = "Parent(d2pls).dt_color"
         Me.pls_det.t_numColumn.Expression = "Parent(t2pls).t_num"
         Me.pls_det.t_libColumn.Expression = "Parent(t2pls).t_lib"
@@ -511,6 +518,20 @@ Partial Public Class ds_pln
     
         Private columne_fullname As Global.System.Data.DataColumn
     
+        Private columndt_libelle As Global.System.Data.DataColumn
+    
+        Private columndt_color As Global.System.Data.DataColumn
+    
+        Private columndt_start As Global.System.Data.DataColumn
+    
+        Private columndt_end As Global.System.Data.DataColumn
+    
+        Private columndt_nb_h As Global.System.Data.DataColumn
+    
+        Private columndt_nb_i As Global.System.Data.DataColumn
+    
+        Private columndt_ilib As Global.System.Data.DataColumn
+    
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -613,6 +634,62 @@ Partial Public Class ds_pln
         End Property
     
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property dt_libelleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndt_libelle
+            End Get
+        End Property
+    
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property dt_colorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndt_color
+            End Get
+        End Property
+    
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property dt_startColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndt_start
+            End Get
+        End Property
+    
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property dt_endColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndt_end
+            End Get
+        End Property
+    
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property dt_nb_hColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndt_nb_h
+            End Get
+        End Property
+    
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property dt_nb_iColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndt_nb_i
+            End Get
+        End Property
+    
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property dt_ilibColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndt_ilib
+            End Get
+        End Property
+    
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -639,7 +716,7 @@ Partial Public Class ds_pln
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overloads Function AddplsFRow(ByVal parentempsRowBye2pls As empsRow, ByVal parentdtsRowBydtype2pls As dtsRow, ByVal pl_date As Date) As plsFRow
             Dim rowplsFRow As plsFRow = CType(Me.NewRow,plsFRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, Nothing, pl_date, Nothing, Nothing, Nothing, Nothing}
+            Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, Nothing, pl_date, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing}
             If (Not (parentempsRowBye2pls) Is Nothing) Then
                 columnValuesArray(1) = parentempsRowBye2pls(0)
             End If
@@ -676,6 +753,13 @@ Partial Public Class ds_pln
             Me.columne_lname = MyBase.Columns("e_lname")
             Me.columne_mat = MyBase.Columns("e_mat")
             Me.columne_fullname = MyBase.Columns("e_fullname")
+            Me.columndt_libelle = MyBase.Columns("dt_libelle")
+            Me.columndt_color = MyBase.Columns("dt_color")
+            Me.columndt_start = MyBase.Columns("dt_start")
+            Me.columndt_end = MyBase.Columns("dt_end")
+            Me.columndt_nb_h = MyBase.Columns("dt_nb_h")
+            Me.columndt_nb_i = MyBase.Columns("dt_nb_i")
+            Me.columndt_ilib = MyBase.Columns("dt_ilib")
         End Sub
     
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -697,6 +781,20 @@ Partial Public Class ds_pln
             MyBase.Columns.Add(Me.columne_mat)
             Me.columne_fullname = New Global.System.Data.DataColumn("e_fullname", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columne_fullname)
+            Me.columndt_libelle = New Global.System.Data.DataColumn("dt_libelle", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndt_libelle)
+            Me.columndt_color = New Global.System.Data.DataColumn("dt_color", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndt_color)
+            Me.columndt_start = New Global.System.Data.DataColumn("dt_start", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndt_start)
+            Me.columndt_end = New Global.System.Data.DataColumn("dt_end", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndt_end)
+            Me.columndt_nb_h = New Global.System.Data.DataColumn("dt_nb_h", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndt_nb_h)
+            Me.columndt_nb_i = New Global.System.Data.DataColumn("dt_nb_i", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndt_nb_i)
+            Me.columndt_ilib = New Global.System.Data.DataColumn("dt_ilib", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndt_ilib)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnpl_id}, true))
             Me.columnpl_id.AutoIncrement = true
             Me.columnpl_id.AutoIncrementSeed = -1
@@ -707,6 +805,13 @@ Partial Public Class ds_pln
             Me.columne_lname.ReadOnly = true
             Me.columne_mat.ReadOnly = true
             Me.columne_fullname.ReadOnly = true
+            Me.columndt_libelle.ReadOnly = true
+            Me.columndt_color.ReadOnly = true
+            Me.columndt_start.ReadOnly = true
+            Me.columndt_end.ReadOnly = true
+            Me.columndt_nb_h.ReadOnly = true
+            Me.columndt_nb_i.ReadOnly = true
+            Me.columndt_ilib.ReadOnly = true
         End Sub
     
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -734,6 +839,13 @@ Partial Public Class ds_pln
             Me.e_lnameColumn.Expression = "Parent(e2pls).e_lname"
             Me.e_matColumn.Expression = "Parent(e2pls).e_mat"
             Me.e_fullnameColumn.Expression = "e_mat+' - ' +e_fname+' '+ e_lname"
+            Me.dt_libelleColumn.Expression = "Parent(dtype2pls).dt_lib"
+            Me.dt_colorColumn.Expression = "Parent(dtype2pls).dt_color"
+            Me.dt_startColumn.Expression = "Parent(dtype2pls).dt_start"
+            Me.dt_endColumn.Expression = "Parent(dtype2pls).dt_end"
+            Me.dt_nb_hColumn.Expression = "Parent(dtype2pls).dt_nb_h"
+            Me.dt_nb_iColumn.Expression = "Parent(dtype2pls).dt_nb_i"
+            Me.dt_ilibColumn.Expression = "Parent(dtype2pls).dt_ilib"
         End Sub
     End Class
     

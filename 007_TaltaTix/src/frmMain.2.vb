@@ -172,13 +172,20 @@ Partial Public Class frm_main
 #End Region
 
 #Region "Planning, calcul, rapports"
-    ''' <summary>The planning of the employees checked in the tree, from the planning tab's query (uc_pls.ShowPlanning).</summary>
+    ''' <summary>
+    ''' The planned days of the employees checked in the tree, from the planning tab's query
+    ''' (uc_pls.ShowPlanning), as plsF shows them: each with its guard (emps) and its day type (dts).
+    ''' </summary>
     Private Sub bbtn_show_pln_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_show_pln.ItemClick
         _uc_pls.Ids = GetSelEmps()
         _uc_pls.ShowPlanning(If(bed_sdate_p.EditValue, bed_sdate.EditValue), bed_edate.EditValue)
-        ds_pln.plx.Clear()
-        ds_pln.plx.Merge(_uc_pls.ds.plx)
-        bs_pln.DataMember = "plx"
+        ds_pln.plsF.Clear()
+        ta_emppln.Fill(ds_pln.emps)
+        ta_dts.Fill(ds_pln.dts)
+        For Each r In _uc_pls.ds.plx
+            ds_pln.plsF.AddplsFRow(ds_pln.emps.FindBye_id(r.e_id), ds_pln.dts.FindBydt_id(r.dt_id), r.pl_date)
+        Next
+        bs_pln.DataMember = "plsF"
         bed_check_pln_CheckedChanged(sender, e)
     End Sub
 
@@ -247,6 +254,11 @@ Partial Public Class frm_main
 
     Private Sub gv_codes_CustomColumnDisplayText(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDisplayTextEventArgs) Handles gv_recs.CustomColumnDisplayText, gv_calc.CustomColumnDisplayText, gv_report_real.CustomColumnDisplayText
         If {"r_type", "p_statut", "r_statut"}.Contains(e.Column.FieldName) Then e.DisplayText = CodeText(e.DisplayText)
+    End Sub
+
+    ''' <summary>A day type's start and end, minutes from midnight, shown as times of day.</summary>
+    Private Sub gv_pln_CustomColumnDisplayText(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDisplayTextEventArgs) Handles gv_pln.CustomColumnDisplayText
+        If {"dt_start", "dt_end"}.Contains(e.Column.FieldName) AndAlso TypeOf e.Value Is Integer Then e.DisplayText = Date.MinValue.AddMinutes(CInt(e.Value)).ToString("HH:mm")
     End Sub
 #End Region
 
