@@ -1262,11 +1262,11 @@ Partial Public Class ds_dtype2
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property p_desc() As String
             Get
-                Try
+                If Me.IsNull(Me.tablepaths.p_descColumn) Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tablepaths.p_descColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'p_desc' in table 'paths' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tablepaths.p_descColumn) = value

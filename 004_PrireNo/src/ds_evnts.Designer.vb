@@ -119,11 +119,11 @@ Partial Public Class ds_evnts
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property ev_desc() As String
             Get
-                Try 
+                If Me.IsNull(Me.tableevts.ev_descColumn) Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tableevts.ev_descColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'ev_desc' dans la table 'evts' est DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tableevts.ev_descColumn) = value
@@ -134,11 +134,11 @@ Partial Public Class ds_evnts
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property ev_comb() As String
             Get
-                Try 
+                If Me.IsNull(Me.tableevts.ev_combColumn) Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tableevts.ev_combColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'ev_comb' dans la table 'evts' est DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tableevts.ev_combColumn) = value

@@ -325,11 +325,11 @@ Partial Public Class ds_itinerary
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property i_desc() As String
             Get
-                Try
+                If Me.IsNull(Me.tableitinerary.i_descColumn) Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tableitinerary.i_descColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'i_desc' in table 'itinerary' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tableitinerary.i_descColumn) = value

@@ -280,11 +280,11 @@ Partial Public Class ds_tags
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property t_num() As String
             Get
-                Try
+                If Me.IsNull(Me.tabletags.t_numColumn) Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletags.t_numColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 't_num' in table 'tags' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletags.t_numColumn) = value
@@ -295,11 +295,11 @@ Partial Public Class ds_tags
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property t_desc() As String
             Get
-                Try
+                If Me.IsNull(Me.tabletags.t_descColumn) Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tabletags.t_descColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 't_desc' in table 'tags' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tabletags.t_descColumn) = value
