@@ -318,4 +318,32 @@ Public Class TagsPathsTests
         Assert.Equal({"Ronde sud"}, Texts(uc.GridView1, "i_lib"))
         Assert.Equal({"Ronde sud 0"}, Texts(uc.GridView3, "p_lib", "p_start"))
     End Sub
+    <Fact>
+    Public Sub A_checkpoint_a_path_an_itinerary_and_an_event_saved_with_only_their_label_are_modified()
+        Dim tags = Show(New uc_tags)
+        Answering(AddressOf tags.DoAdd, Fill("ed_tag_lib", "Porte", "btn_valid"))
+        Answering(AddressOf tags.DoModif, Fill("ed_tag_lib", "Porte nord", "btn_valid"))
+        Dim paths = ShowPaths()
+        Answering(AddressOf paths.DoAdd, Fill("ed_path_lib", "Ronde", "btn_valid"))
+        ' Imported as an itinerary (the day types' dialog) while its description is still empty.
+        Using f As New frm_affect_it
+            f.Show()
+            Answering(AddressOf f.btn_add_paths.PerformClick, Fill("btn_ok"))
+        End Using
+        Answering(AddressOf paths.DoModif, Fill("ed_path_lib", "Ronde nord", "btn_valid"))
+        Dim its = Show(New uc_itinerary)
+        Answering(AddressOf its.DoAdd, Fill("ed_itinerary_lib", "Nuit", "btn_valid"))
+        its.bs_itinerary.Position = 1
+        Answering(AddressOf its.DoModif, Fill("ed_itinerary_lib", "Nuit d'hiver", "btn_valid"))
+        Dim evts = Show(New uc_events)
+        Answering(AddressOf evts.add_evts, Fill("ed_evt_lib", "Alarme", "btn_valid"))
+        Answering(AddressOf evts.DoModif, Fill("ed_evt_lib", "Alarme incendie", "btn_valid"))
+
+        Assert.Equal({"Porte nord"}, Texts(Show(New uc_tags).GridView1, "t_lib"))
+        Assert.Equal({"Ronde nord"}, Texts(ShowPaths().GridView1, "p_lib"))
+        its = Show(New uc_itinerary)
+        Assert.Equal({"Ronde", "Nuit d'hiver"}, Texts(its.GridView1, "i_lib"))
+        Assert.Equal({"Ronde nord"}, Texts(its.GridView3, "p_lib"))
+        Assert.Equal({"Alarme incendie"}, Show(New uc_events).Ds_evnts.evts.Select(Function(r) r.ev_name))
+    End Sub
 End Class
