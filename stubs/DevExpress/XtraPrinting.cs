@@ -2,7 +2,8 @@
 // column captions, rows of cell text) built from a grid or a report; it lays them out on A4 pages,
 // shows them in its own preview (page images: Mono's print preview needs an installed printer), prints
 // them through System.Drawing.Printing and exports them to xls/xlsx through NPOI and to pdf through PDFsharp.
-// The print preview ribbon items keep their command for the bars part to run.
+// The print preview ribbon items run their command on the document of their controller's PrintControl,
+// which enables those the stand-in can do.
 using System;
 using System.Collections.Generic;
 using System.ComponentModel;
@@ -265,6 +266,7 @@ namespace DevExpress.XtraPrinting.Control
         {
             AutoScroll = true;
             BackColor = Color.Gray;
+            FlowDirection = FlowDirection.TopDown;
             WrapContents = false;
         }
 
@@ -292,8 +294,12 @@ namespace DevExpress.XtraPrinting.Control
             {
                 start = Math.Max(0, Math.Min(value, Controls.Count - 1));
                 if (Controls.Count > 0) ScrollControlIntoView(Controls[start]);
+                Changed?.Invoke(this, EventArgs.Empty);
             }
         }
+
+        /// <summary>Raised when the document, its zoom or the page shown changes.</summary>
+        internal event EventHandler Changed;
 
         internal void InvalidatePreview()
         {
@@ -310,6 +316,7 @@ namespace DevExpress.XtraPrinting.Control
                 }
                 Controls.Add(new PictureBox { Image = bmp, SizeMode = PictureBoxSizeMode.AutoSize, Margin = new Padding(10) });
             }
+            StartPage = start;
         }
     }
 }
@@ -333,15 +340,59 @@ namespace DevExpress.XtraPrinting.Preview
         }
     }
 
-    /// <summary>Joins the print preview ribbon items (ContextSpecifier) to the PrintControl whose document they act on.</summary>
+    /// <summary>Joins the print preview ribbon items (ContextSpecifier) to the PrintControl whose document they act on:
+    /// while it shows a document, the commands the stand-in runs are enabled, the others stay disabled; the status
+    /// bar tells the page shown and the zoom. "Export To" drops down the export items.</summary>
     public class PrintRibbonController : Component, ISupportInitialize
     {
-        void ISupportInitialize.BeginInit() { }
-        void ISupportInitialize.EndInit() { }
+        static readonly PrintingSystemCommand[] Supported =
+        {
+            PrintingSystemCommand.Print, PrintingSystemCommand.PrintDirect, PrintingSystemCommand.ZoomIn, PrintingSystemCommand.ZoomOut,
+            PrintingSystemCommand.ShowFirstPage, PrintingSystemCommand.ShowPrevPage, PrintingSystemCommand.ShowNextPage, PrintingSystemCommand.ShowLastPage,
+            PrintingSystemCommand.ExportFile, PrintingSystemCommand.ExportPdf, PrintingSystemCommand.ExportXls, PrintingSystemCommand.ExportXlsx
+        };
+        PrintControl control;
+
         public PrintRibbonController(IContainer container) { container?.Add(this); }
-        public PrintControl PrintControl { get; set; }
         public object RibbonControl { get; set; }
         public object RibbonStatusBar { get; set; }
+
+        public PrintControl PrintControl
+        {
+            get => control;
+            set
+            {
+                if (control != null) control.Changed -= OnChanged;
+                control = value;
+                if (control != null) control.Changed += OnChanged;
+                OnChanged(this, EventArgs.Empty);
+            }
+        }
+
+        IEnumerable<XtraBars.BarItem> Items => (RibbonControl as XtraBars.Ribbon.RibbonControl)?.Items ?? Enumerable.Empty<XtraBars.BarItem>();
+
+        IEnumerable<PrintPreviewBarItem> CommandItems => Items.OfType<PrintPreviewBarItem>().Where(i => i.ContextSpecifier == this);
+
+        void ISupportInitialize.BeginInit() { }
+
+        void ISupportInitialize.EndInit()
+        {
+            var export = CommandItems.FirstOrDefault(i => i.Command == PrintingSystemCommand.ExportFile);
+            if (export == null) return;
+            export.DropDownControl = new XtraBars.PopupMenu();
+            export.ActAsDropDown = true;
+            foreach (var i in CommandItems.Where(i => i.Command.ToString().StartsWith("Export") && i != export)) export.DropDownControl.ItemLinks.Add(i);
+        }
+
+        void OnChanged(object sender, EventArgs e)
+        {
+            var shown = control?.PrintingSystem != null;
+            foreach (var i in CommandItems) i.Enabled = shown && Supported.Contains(i.Command);
+            if (!shown) return;
+            foreach (var s in Items.OfType<PrintPreviewStaticItem>())
+                if (s.Type == "PageOfPages") s.Caption = string.Format("Page {0} of {1}", control.StartPage + 1, control.Controls.Count);
+                else if (s.Type == "ZoomFactorText") s.Caption = Math.Round(control.Zoom * 100) + "%";
+        }
     }
 
     // The ribbon items of the print preview; a command item runs its command on the controller's document.
@@ -354,7 +405,7 @@ namespace DevExpress.XtraPrinting.Preview
         public bool Down { get; set; }
         public int GroupIndex { get; set; }
         public Utils.SuperToolTip SuperTip { get; set; }
-        internal override void PerformClick() { base.PerformClick(); (ContextSpecifier as PrintRibbonController)?.PrintControl?.PrintingSystem?.ExecCommand(Command); }
+        internal override void PerformClick() { if (!Enabled) return; base.PerformClick(); (ContextSpecifier as PrintRibbonController)?.PrintControl?.PrintingSystem?.ExecCommand(Command); }
     }
 
     public class PrintPreviewStaticItem : XtraBars.BarStaticItem
