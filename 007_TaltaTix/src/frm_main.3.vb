@@ -74,6 +74,7 @@ Partial Public Class frm_main
             _uc_calc.FillPlnDatatable(GetSelEmps)
             _uc_calc.Ids = GetSelEmps()
             tp_rec_info.Controls.Add(_uc_calc)
+            PrintRibbonController1.PrintControl = _uc_calc.Uc_rep_view.PrintControl1
             _uc_calc.Dock = DockStyle.Fill
 
         End If
