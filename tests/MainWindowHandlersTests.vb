@@ -158,5 +158,14 @@ Public Class MainWindowHandlersTests
         calc.Uc_rep_view.PrintControl1.PrintingSystem = Nothing
         Click(mf.bbtn_view_report)
         Assert.NotNull(calc.Uc_rep_view.PrintControl1.PrintingSystem)
+
+        ' The Rapport page's Export To › XLSX File writes the report shown.
+        Dim xlsx = Path.GetTempFileName() & ".xlsx", ask = DevExpress.XtraPrinting.PrintingSystem.AskFileName
+        DevExpress.XtraPrinting.PrintingSystem.AskFileName = Function(ext) xlsx
+        Click(mf.PrintPreviewBarItem23.DropDownControl.ItemLinks.Single(Function(l) l.Item.Caption = "XLSX File").Item)
+        DevExpress.XtraPrinting.PrintingSystem.AskFileName = ask
+        Dim sheet = New NPOI.XSSF.UserModel.XSSFWorkbook(xlsx).GetSheetAt(0)
+        File.Delete(xlsx)
+        Assert.Equal("Martin|Paul|04/03/2024|Semaine|Nuit|Point 2|08:20|08:30|raté", String.Join("|", sheet.GetRow(3).Cells.Select(Function(c) c.ToString())))
     End Sub
 End Class
