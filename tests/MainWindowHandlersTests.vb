@@ -73,6 +73,17 @@ Public Class MainWindowHandlersTests
     End Sub
 
     <Fact>
+    Public Sub The_tree_focuses_its_first_node_which_Employes_Modifier_edits()
+        Dim mf = MainWindow(), name As Object = Nothing
+        Answering(Sub() Click(mf.bbtn_edit_emps),
+                  Sub(f)
+                      name = DirectCast(f, frm_emps).ed_lname.EditValue
+                      f.DialogResult = DialogResult.Cancel
+                  End Sub)
+        Assert.Equal("Martin", name)
+    End Sub
+
+    <Fact>
     Public Sub The_reader_panel_reads_the_reader_sets_its_clock_resets_and_closes_it()
         Dim mf = MainWindow()
         Click(mf.bbtn_test_reader)

@@ -1,6 +1,7 @@
 // Stand-in for DevExpress.XtraTreeList: a tree list on a WinForms TreeView. Its nodes are built from the
 // rows of DataSource (KeyFieldName/ParentFieldName), show the visible columns' values, carry a check
-// state (with Indeterminate) and give their row's values by field name.
+// state (with Indeterminate) and give their row's values by field name. Once filled, the first node
+// is focused unless the focused row is still there.
 using System;
 using System.Collections;
 using System.Collections.Generic;
@@ -301,6 +302,8 @@ namespace DevExpress.XtraTreeList
                 }
             }
             view.EndUpdate();
+            // Filled with no focused node: the first node takes the focus.
+            if (focused == null && nodes.Count > 0) SetFocusedNode(nodes[0]);
         }
     }
 }
