@@ -38,7 +38,7 @@ namespace DevExpress.XtraGrid.Views.Base
         internal List<object> Rows = new List<object>();
         CurrencyManager cm;
         IBindingList list;
-        int focused = GridControl.InvalidRowHandle, locks;
+        int focused = GridControl.InvalidRowHandle, locks, loaded;
         bool syncing, pending;
 
         public ColumnView() { Columns = new GridColumnCollection(this); SortInfo = new GridColumnSortInfoCollection(this); }
@@ -109,6 +109,7 @@ namespace DevExpress.XtraGrid.Views.Base
             var l = new List<object>();
             if (cm == null) return l;
             foreach (var o in cm.List) l.Add(o);
+            loaded = l.Count;
             var f = string.Join(" And ", Columns.Where(c => c.FilterInfo.FilterString.Length > 0).Select(c => "(" + c.FilterInfo.FilterString + ")"));
             if (f.Length > 0 && l.FirstOrDefault() is DataRowView v)
             {
@@ -144,6 +145,17 @@ namespace DevExpress.XtraGrid.Views.Base
             if (g == null || !g.IsHandleCreated || !g.InvokeRequired) return false;
             if (!pending) { pending = true; g.BeginInvoke(new Action(() => { pending = false; RefreshData(); })); }
             return true;
+        }
+
+        // A change whose event an earlier handler of the data source broke off never reached the view
+        // (Mono's DataView drops the exception: a PositionChanged handler reading Current while Mono's
+        // CurrencyManager is still at -1 over new rows): the grid reads its rows again as it paints.
+        internal void CatchUp()
+        {
+            var g = GridControl;
+            if (cm == null || cm.List.Count == loaded || pending || g == null || !g.IsHandleCreated) return;
+            pending = true;
+            g.BeginInvoke(new Action(() => { pending = false; RefreshData(); }));
         }
 
         void OnListChanged(object sender, ListChangedEventArgs e)

@@ -54,6 +54,7 @@ namespace DevExpress.XtraGrid
             Grid.CellValueNeeded += (s, e) => View?.CellValueNeeded(e);
             Grid.CellFormatting += (s, e) => View?.CellFormatting(e);
             Grid.CellPainting += (s, e) => View?.CellPainting(e);
+            Grid.Paint += (s, e) => View?.CatchUp();
             Grid.CellMouseClick += (s, e) => { if (e.RowIndex >= 0) View?.CellMouseClick(e); };
             Grid.ColumnHeaderMouseClick += (s, e) => View?.CellMouseClick(e);
             Grid.CurrentCellChanged += (s, e) => View?.CurrentCellChanged();
