@@ -81,8 +81,7 @@ Public Class DayTypesStaffEventsTests
         Dim mf As frm_main = Nothing
         Dim show = Function()
                        mf = MainWindow()
-                       ' The item also opens the day planning dialog of the joined window: cancelled.
-                       Answering(Sub() Click(mf.bbtn_dtype))
+                       Click(mf.bbtn_dtype)
                        Return mf.tp_dtype.Controls.OfType(Of uc_dtype)().Single()
                    End Function
         Dim u = show()

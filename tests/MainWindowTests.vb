@@ -141,11 +141,21 @@ Public Class MainWindowTests
     Public Sub The_paths_and_day_planning_buttons_open_their_windows_on_the_data()
         Dim ta As New CRDal.ds_pathsTableAdapters.pathsTableAdapter, ds As New PrireNo.ds_paths
         ta.Update(ds.paths.AddpathsRow("Ronde nord", ""))
-        Dim mf = MainWindow(LogIn("admin", "admin")), paths As String = Nothing, itins As Integer = -1
+        Call "INSERT INTO daytype (dt_libelle, dt_desc, dt_color) VALUES ('Semaine', '', -1)".xExecuteSql()
+        Dim mf = MainWindow(LogIn("admin", "admin")), paths As String = Nothing, itins As Integer = -1, dtype As Object = Nothing
         Answering(Sub() Click(mf.bbtn_path), Sub(f) paths = DirectCast(f, frm_path).Uc_paths1.Ds_paths.paths.Single().p_lib)
-        Answering(Sub() Click(mf.bbtn_dtype), Sub(f) itins = DirectCast(f, frm_dplanning).Uc_itinerary1.Ds_itinerary.paths.Count)
+        Answering(Sub() Click(mf.bbtn_dtype_dplanning),
+                  Sub(f)
+                      itins = DirectCast(f, frm_dplanning).Uc_itinerary1.Ds_itinerary.paths.Count
+                      Application.DoEvents() ' painted, the day-type grid shows the rows filled after it was bound
+                      dtype = DirectCast(f, frm_dplanning).Uc_dtype1.gv_dtype.GetFocusedRowCellValue("dt_libelle")
+                  End Sub)
         Assert.Equal("Ronde nord", paths)
         Assert.Equal(1, itins)
+        Assert.Equal("Semaine", dtype)
+        ' Menu Principal's Jours types (Navigation) selects the tab and opens no dialog.
+        Assert.Throws(Of Xunit.Sdk.TrueException)(Sub() Answering(Sub() Click(mf.bbtn_dtype), Sub(f) f.DialogResult = DialogResult.Cancel))
+        Assert.Same(mf.tp_dtype, mf.tc.SelectedTabPage)
     End Sub
 
     <Fact>

@@ -96,7 +96,7 @@ Partial Public Class frm_main
         frm.ShowDialog()
     End Sub
 
-    Private Sub bbtn_dtype_dplanning_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_dtype.ItemClick
+    Private Sub bbtn_dtype_dplanning_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_dtype_dplanning.ItemClick
         Dim frm As New frm_dplanning()
         frm.ShowDialog()
     End Sub

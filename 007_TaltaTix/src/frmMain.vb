@@ -20,6 +20,7 @@ Partial Public Class frm_main
     Friend WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Friend WithEvents bbtn_tags As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents bbtn_path As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn_dtype_dplanning As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents bbtn_add_site As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents rpg_site As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Friend WithEvents rpg_guard As DevExpress.XtraBars.Ribbon.RibbonPageGroup

@@ -12,6 +12,7 @@ Partial Class frm_main
         Me.RibbonPageGroup1 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
         Me.bbtn_tags = New DevExpress.XtraBars.BarButtonItem()
         Me.bbtn_path = New DevExpress.XtraBars.BarButtonItem()
+        Me.bbtn_dtype_dplanning = New DevExpress.XtraBars.BarButtonItem()
         Me.bbtn_add_site = New DevExpress.XtraBars.BarButtonItem()
         Me.rpg_site = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
         Me.rpg_guard = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
@@ -406,7 +407,7 @@ Partial Class frm_main
         Me.RibbonPageGroup1.AllowTextClipping = False
         Me.RibbonPageGroup1.ItemLinks.Add(Me.bbtn_tags)
         Me.RibbonPageGroup1.ItemLinks.Add(Me.bbtn_path)
-        Me.RibbonPageGroup1.ItemLinks.Add(Me.bbtn_dtype)
+        Me.RibbonPageGroup1.ItemLinks.Add(Me.bbtn_dtype_dplanning)
         Me.RibbonPageGroup1.Name = "RibbonPageGroup1"
         Me.RibbonPageGroup1.Text = "Paramètres"
         '
@@ -425,6 +426,14 @@ Partial Class frm_main
         Me.bbtn_path.LargeGlyph = My.Resources.Resources.branch32
         Me.bbtn_path.Name = "bbtn_path"
         Me.bbtn_path.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
+        '
+        'bbtn_dtype_dplanning
+        '
+        Me.bbtn_dtype_dplanning.Caption = "Jours types"
+        Me.bbtn_dtype_dplanning.Id = 357
+        Me.bbtn_dtype_dplanning.LargeGlyph = My.Resources.Resources.day_6
+        Me.bbtn_dtype_dplanning.Name = "bbtn_dtype_dplanning"
+        Me.bbtn_dtype_dplanning.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large
         '
         'rpg_site
         '
@@ -776,7 +785,7 @@ Partial Class frm_main
         '
         'RibbonControl
         '
-        Me.RibbonControl.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.bbtn_tags, Me.bbtn_path, Me.bbtn_add_site, Me.bbtn_dte_p, Me.bed_sdate_p, Me.bbtn_show_pln, Me.bed_check_pln, Me.rg, Me.btn_down_chks, Me.bbtn_delete_recs, Me.bbtn_reset, Me.bbtn_power_reader, Me.bbtn_test_reader, Me.bbtn_dte_r, Me.bed_sdate_calc, Me.bed_edate_calc, Me.bed_calc, Me.bed_check_only, Me.rgb, Me.bbtn_view_report, Me.bbtn_refresh_report, Me.bes_export, Me.bbtn_excel_2003, Me.bbtn_excel_2007, Me.bbtn_pdf, Me.bbtn_export_pln, Me.bbtn_export_mac, Me.bbtn_export_real, Me.rgb_config, Me.bbtn_register, Me.bbtn_db_connect})
+        Me.RibbonControl.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.bbtn_tags, Me.bbtn_path, Me.bbtn_dtype_dplanning, Me.bbtn_add_site, Me.bbtn_dte_p, Me.bed_sdate_p, Me.bbtn_show_pln, Me.bed_check_pln, Me.rg, Me.btn_down_chks, Me.bbtn_delete_recs, Me.bbtn_reset, Me.bbtn_power_reader, Me.bbtn_test_reader, Me.bbtn_dte_r, Me.bed_sdate_calc, Me.bed_edate_calc, Me.bed_calc, Me.bed_check_only, Me.rgb, Me.bbtn_view_report, Me.bbtn_refresh_report, Me.bes_export, Me.bbtn_excel_2003, Me.bbtn_excel_2007, Me.bbtn_pdf, Me.bbtn_export_pln, Me.bbtn_export_mac, Me.bbtn_export_real, Me.rgb_config, Me.bbtn_register, Me.bbtn_db_connect})
         Me.RibbonControl.MaxItemId = 357
         Me.RibbonControl.Pages.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPage() {Me.rp})
         Me.RibbonControl.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemDateEdit3, Me.RepositoryItemDateEdit4})

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The day planning in a window of its own (the ribbon's bbtn_dtype): the itineraries (uc_itinerary)
+''' The day planning in a window of its own (the ribbon's bbtn_dtype_dplanning): the itineraries (uc_itinerary)
 ''' beside the day types they make up (uc_dtype), filled as the main window's tabs fill them.
 ''' </summary>
 Public Class frm_dplanning
