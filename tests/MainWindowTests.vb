@@ -167,6 +167,16 @@ Public Class MainWindowTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub The_administrator_finds_both_user_buttons_on_the_configuration_page()
+        Dim mf = MainWindow(LogIn("admin", "admin")) ' the rights code shows the users button once the ribbon is laid out
+        mf.RibbonControl.SelectedPage = mf.RibbonPage1
+        Application.DoEvents()
+        Dim strip = mf.Controls.Find("rpg_users", True).Single().Controls.OfType(Of ToolStrip)().Single() ' the group as laid out
+        Assert.Equal({"Gestion des utilisateurs", "Changer le mot de passe"},
+                     From i As ToolStripItem In strip.Items Where i.Visible AndAlso i.Placement = ToolStripItemPlacement.Main Select i.Text)
+    End Sub
+
     ''' <summary>A ribbon or menu item clicked.</summary>
     Private Shared Sub Click(ByVal item As DevExpress.XtraBars.BarItem)
         GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, Nothing)

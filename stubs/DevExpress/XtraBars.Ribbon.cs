@@ -28,7 +28,16 @@ namespace DevExpress.XtraBars.Ribbon
     {
         bool visible = true;
         internal RibbonPage Page;
-        public RibbonPageGroup() { ItemLinks.Changed += (s, e) => Page?.Build(); }
+        // The group lays itself out again when its links or an item's visibility change.
+        public RibbonPageGroup()
+        {
+            ItemLinks.Changed += (s, e) =>
+            {
+                foreach (var l in ItemLinks) { l.Item.VisibilityChanged -= Relayout; l.Item.VisibilityChanged += Relayout; }
+                Page?.Build();
+            };
+        }
+        void Relayout(object sender, EventArgs e) => Page?.Build();
         public string Name { get; set; }
         public string Text { get; set; }
         public bool AllowMinimize { get; set; }

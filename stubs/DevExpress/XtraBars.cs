@@ -43,6 +43,7 @@ namespace DevExpress.XtraBars
         BarItemVisibility visibility;
         readonly List<ToolStripItem> views = new List<ToolStripItem>();
         public event ItemClickEventHandler ItemClick;
+        internal event EventHandler VisibilityChanged;
         public string Name { get; set; }
         public int Id { get; set; }
         public object Tag { get; set; }
@@ -56,7 +57,7 @@ namespace DevExpress.XtraBars
         public Image Glyph { get => glyph; set { glyph = value; Update(); } }
         public Image LargeGlyph { get => largeGlyph; set { largeGlyph = value; Update(); } }
         public bool Enabled { get => enabled; set { enabled = value; Update(); } }
-        public BarItemVisibility Visibility { get => visibility; set { visibility = value; Update(); } }
+        public BarItemVisibility Visibility { get => visibility; set { visibility = value; Update(); VisibilityChanged?.Invoke(this, EventArgs.Empty); } }
 
         internal virtual void PerformClick() { if (enabled) ItemClick?.Invoke(this, new ItemClickEventArgs(this)); }
 
