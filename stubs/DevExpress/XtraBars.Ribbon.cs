@@ -160,7 +160,9 @@ namespace DevExpress.XtraBars.Ribbon
             BarItem.Fill(header.Items, PageHeaderItemLinks);
             if (ApplicationButtonDropDownControl != null)
             {
-                var app = new ToolStripDropDownButton(ApplicationButtonText ?? "", ApplicationIcon) { ShowDropDownArrow = false };
+                // The application button: its icon and its text, "Menu" when it has none, in colour so that it is seen.
+                var app = new ToolStripDropDownButton(string.IsNullOrEmpty(ApplicationButtonText) ? "Menu" : ApplicationButtonText, ApplicationIcon)
+                    { Name = "ApplicationButton", ShowDropDownArrow = false, ImageScaling = ToolStripItemImageScaling.None, BackColor = SystemColors.Highlight, ForeColor = SystemColors.HighlightText };
                 app.DropDownItems.Add(new ToolStripSeparator());
                 app.DropDownOpening += (s, e) => ApplicationButtonDropDownControl.FillMenu(app.DropDownItems);
                 header.Items.Insert(0, app);
