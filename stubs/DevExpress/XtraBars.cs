@@ -110,13 +110,21 @@ namespace DevExpress.XtraBars
         public PopupMenu DropDownControl { get; set; }
         public bool ActAsDropDown { get; set; }
 
+        // One that acts as a drop-down is a menu item whose list opens with the mouse, in a collapsed group's
+        // menu too; another is a split button whose button part clicks the item, and whose list opens in a
+        // menu as the mouse comes on it, as a submenu's does (a click there closed the menu).
         protected override ToolStripItem CreateView()
         {
             if (ButtonStyle != BarButtonStyle.DropDown || DropDownControl == null) return base.CreateView();
-            var v = new ToolStripSplitButton { TextImageRelation = TextImageRelation.ImageAboveText };
+            ToolStripDropDownItem v = ActAsDropDown ? new ToolStripMenuItem() : (ToolStripDropDownItem)new ToolStripSplitButton();
+            v.TextImageRelation = TextImageRelation.ImageAboveText;
             v.DropDownItems.Add(new ToolStripSeparator());
             v.DropDownOpening += (s, e) => DropDownControl.FillMenu(v.DropDownItems);
-            v.ButtonClick += (s, e) => { if (ActAsDropDown) v.ShowDropDown(); else PerformClick(); };
+            if (v is ToolStripSplitButton split)
+            {
+                split.ButtonClick += (s, e) => PerformClick();
+                split.MouseEnter += (s, e) => { if (split.Owner is ToolStripDropDown) split.ShowDropDown(); };
+            }
             return v;
         }
     }
