@@ -9,15 +9,19 @@ Public Class LayoutBarsTests
         Using frm As New TaltaTix.frm_path_edit()
             frm.Show()
             Dim ctl = Function(name As String) frm.Controls.Find(name, True).Single()
-            ' Each editor fills its row right of its 60-pixel caption; the buttons share the last row.
+            ' Each editor fills its row right of its caption, which takes its designed 60 pixels or more if its text
+            ' needs it, both alike; the buttons share the last row, each as wide as its text needs.
             ' The 289 x 74 design stretches to the size the layout control has on this screen.
             Dim lc = ctl("LayoutControl1")
             Dim sx = lc.ClientSize.Width / 289, sy = lc.ClientSize.Height / 74
             Dim place = Function(x As Integer, y As Integer, w As Integer, h As Integer) Rectangle.FromLTRB(
                 CInt(Math.Round(x * sx)), CInt(Math.Round(y * sy)), CInt(Math.Round((x + w) * sx)), CInt(Math.Round((y + h) * sy)))
-            Assert.Equal(place(67, 2, 220, 20), ctl("ed_path_lib").Bounds)
-            Assert.Equal(place(67, 26, 220, 20), ctl("ed_path_desc").Bounds)
-            Assert.Equal(place(173, 50, 43, 22), ctl("btn_valid").Bounds)
+            Dim editor = ctl("ed_path_lib").Bounds
+            Assert.True(editor.Left >= place(67, 2, 220, 20).Left)
+            Assert.Equal(Rectangle.FromLTRB(editor.Left, place(67, 2, 220, 20).Top, place(67, 2, 220, 20).Right, place(67, 2, 220, 20).Bottom), editor)
+            Assert.Equal(Rectangle.FromLTRB(editor.Left, place(67, 26, 220, 20).Top, editor.Right, place(67, 26, 220, 20).Bottom), ctl("ed_path_desc").Bounds)
+            Assert.Equal(place(173, 50, 43, 22).Top, ctl("btn_valid").Top)
+            Assert.True(ctl("btn_valid").Width >= ctl("btn_valid").GetPreferredSize(Size.Empty).Width)
 
             CType(ctl("ed_path_lib"), TextEdit).EditValue = "Ronde nord"
             CType(ctl("ed_path_desc"), TextEdit).EditValue = "Parking et quais"

@@ -1,6 +1,6 @@
 // Stand-in for DevExpress.XtraEditors.DXErrorProvider: validation rules checked against a control's
 // value, a validation provider that runs them and marks failing controls with a WinForms
-// ErrorProvider icon and the rule's ErrorText, and a plain error provider.
+// ErrorProvider icon (inside the control) and the rule's ErrorText, and a plain error provider.
 using System;
 using System.Collections;
 using System.Collections.Generic;
@@ -110,7 +110,21 @@ namespace DevExpress.XtraEditors.DXErrorProvider
         }
     }
 
-    /// <summary>Shows an error icon with its text beside controls.</summary>
+    static class ErrorIcon
+    {
+        // The icon shows inside the control's right end, left of an editor's buttons, as the editors show it
+        // (beside the control, it was cut at a dialog's right edge).
+        internal static void Place(ErrorProvider provider, Control control, string errorText)
+        {
+            provider.SetIconAlignment(control, ErrorIconAlignment.MiddleRight);
+            provider.SetIconPadding(control, -(provider.Icon.Width + 2 + (control is ButtonEdit b ? b.RightButtonsWidth : 0)));
+            provider.SetError(control, errorText ?? "");
+            if (control.Parent != null)
+                foreach (Control w in control.Parent.Controls) if (w.GetType().DeclaringType == typeof(ErrorProvider)) w.BringToFront();
+        }
+    }
+
+    /// <summary>Shows an error icon with its text inside controls.</summary>
     public class DXErrorProvider : Component, ISupportInitialize
     {
         public void BeginInit() { }
@@ -125,7 +139,7 @@ namespace DevExpress.XtraEditors.DXErrorProvider
         public void SetError(Control control, string errorText, ErrorType errorType)
         {
             if (string.IsNullOrEmpty(errorText)) errors.Remove(control); else errors[control] = errorText;
-            provider.SetError(control, errorText ?? "");
+            ErrorIcon.Place(provider, control, errorText);
         }
 
         public void ClearErrors()
@@ -186,7 +200,7 @@ namespace DevExpress.XtraEditors.DXErrorProvider
                 return true;
             }
             if (!invalid.Contains(control)) invalid.Add(control);
-            provider.SetError(control, rule.ErrorText ?? "");
+            ErrorIcon.Place(provider, control, rule.ErrorText);
             return false;
         }
 

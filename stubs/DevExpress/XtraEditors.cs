@@ -351,7 +351,7 @@ namespace DevExpress.XtraEditors
                 var btn = new Button
                 {
                     Text = b.DisplayText, Image = b.Image, Tag = b, Enabled = b.Enabled, TabStop = false,
-                    Width = b.Width > 0 ? b.Width : (b.Image != null ? b.Image.Width + 8 : 22),
+                    Width = b.Width > 0 ? b.Width : Math.Max(b.Image != null ? b.Image.Width + 8 : 22, TextRenderer.MeasureText(b.DisplayText ?? "", Font).Width + 10),
                     Dock = DockStyle.Left, FlatStyle = FlatStyle.System,
                 };
                 var current = b;
@@ -364,6 +364,9 @@ namespace DevExpress.XtraEditors
         }
 
         static int Sum(Panel p) { int w = 0; foreach (Control c in p.Controls) w += c.Width; return w; }
+
+        /// <summary>The width of the buttons at the right, a drop-down's arrow included.</summary>
+        internal int RightButtonsWidth => rightButtons.Width + (EditorControl is ComboBox || EditorControl is DateTimePicker ? SystemInformation.VerticalScrollBarWidth : 0);
 
 
         protected override void OnKeyDown(KeyEventArgs e)
@@ -1114,10 +1117,13 @@ namespace DevExpress.XtraEditors
 
     public class SimpleButton : Button, ISupportLookAndFeel
     {
+        Font font;
         public SimpleButton()
         {
             Appearance.Changed += (s, e) => Appearance.ApplyTo(this);
         }
+        /// <summary>Its own or its appearance's font: a parent's font is not taken, as the editors draw with their appearance.</summary>
+        public override Font Font { get => font ?? DefaultFont; set { font = value; base.Font = value; } }
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
         public AppearanceObject Appearance { get; } = new AppearanceObject();
         public object StyleController { get; set; }
@@ -1191,7 +1197,8 @@ namespace DevExpress.XtraEditors
     public class SplitContainerControl : SplitContainer
     {
         bool collapsed;
-        public SplitContainerControl() { Orientation = Orientation.Vertical; }
+        // Panel1 keeps its size (SplitterPosition) as the control is resized.
+        public SplitContainerControl() { Orientation = Orientation.Vertical; FixedPanel = FixedPanel.Panel1; }
         public SplitCollapsePanel CollapsePanel { get; set; }
         public bool FireScrollEventOnMouseWheel { get; set; }
         public bool Horizontal { get => Orientation == Orientation.Vertical; set => Orientation = value ? Orientation.Vertical : Orientation.Horizontal; }

@@ -1,12 +1,17 @@
 // Stand-in for DevExpress.XtraLayout: a LayoutControl (a Panel) that places each item's control at the
-// item's designer bounds inside its groups, paints captions and group frames, hides items that are
-// not visible, and shows only the selected page of a tabbed group. No resizing or customization.
+// item's designer bounds inside its groups, stretched to the layout control's size, paints captions and
+// group frames, hides items that are not visible, and shows only the selected page of a tabbed group.
+// Captions, buttons and one-line editors get the room their text needs (the font here is wider than the
+// one the layout was designed with); grids and the like give it up. No customization.
 using System;
+using System.Collections.Generic;
 using System.Collections.ObjectModel;
 using System.ComponentModel;
 using System.Drawing;
+using System.Linq;
 using System.Windows.Forms;
 using DevExpress.Utils;
+using DevExpress.XtraEditors;
 using DevExpress.XtraLayout.Utils;
 
 namespace DevExpress.XtraLayout.Utils
@@ -60,18 +65,23 @@ namespace DevExpress.XtraLayout
         internal virtual void Arrange(Rectangle r, bool shown, Graphics g)
         {
             if (g == null || !shown || !TextVisible || string.IsNullOrEmpty(Text) && Image == null) return;
-            var cap = Owner.Map(CaptionBounds(r));
+            var cap = CaptionBounds(r);
             if (Image != null) { g.DrawImage(Image, cap.X, cap.Y + (cap.Height - Image.Height) / 2); cap.X += Image.Width + 2; cap.Width -= Image.Width + 2; }
             var a = AppearanceItemCaption;
             var h = a.TextOptions.HAlignment == HorzAlignment.Far ? TextFormatFlags.Right : a.TextOptions.HAlignment == HorzAlignment.Center ? TextFormatFlags.HorizontalCenter : TextFormatFlags.Left;
             TextRenderer.DrawText(g, Text, a.Options.UseFont ? a.Font : Owner.Font, cap, a.Options.UseForeColor ? a.ForeColor : Owner.ForeColor, h | TextFormatFlags.SingleLine | TextFormatFlags.VerticalCenter | TextFormatFlags.NoClipping);
         }
 
+        internal Rectangle Inner(Rectangle r) => new Rectangle(r.X + Padding.Left, r.Y + Padding.Top, r.Width - Padding.Left - Padding.Right, r.Height - Padding.Top - Padding.Bottom);
+
+        // The caption's bounds on screen.
         internal virtual Rectangle CaptionBounds(Rectangle r)
         {
-            r = new Rectangle(r.X + Padding.Left, r.Y + Padding.Top, r.Width - Padding.Left - Padding.Right, r.Height - Padding.Top - Padding.Bottom);
-            return TextLocation == Locations.Top ? new Rectangle(r.X, r.Y, r.Width, TextSize.Height) : r;
+            r = Inner(r);
+            return Owner.Map(TextLocation == Locations.Top ? new Rectangle(r.X, r.Y, r.Width, TextSize.Height) : r);
         }
+
+        internal int CaptionNeed => TextRenderer.MeasureText(Text ?? "", AppearanceItemCaption.Options.UseFont ? AppearanceItemCaption.Font : Owner.Font).Width + (Image != null ? Image.Width + 2 : 0);
     }
 
     public class EmptySpaceItem : LayoutControlItem // the program hands one where a LayoutControlItem is asked (frm_calc_prgs.ChangeText)
@@ -103,11 +113,25 @@ namespace DevExpress.XtraLayout
             }
         }
 
+        bool LeftCaption => TextVisible && TextLocation != Locations.Top && TextSize.Width > 0;
+
+        // A caption on the left is as wide as its text needs, at least as designed.
         internal override Rectangle CaptionBounds(Rectangle r)
         {
-            var c = base.CaptionBounds(r);
-            if (TextLocation != Locations.Top) c.Width = TextSize.Width;
+            if (!LeftCaption) return base.CaptionBounds(r);
+            var c = Owner.Map(new Rectangle(Inner(r).Location, new Size(TextSize.Width, Inner(r).Height)));
+            c.Width = Math.Max(c.Width, Owner.CaptionWidth(this));
             return c;
+        }
+
+        // The room the item needs on screen: a button its text and image; a one-line editor or a label its
+        // designed height, a button its text's too.
+        internal Size Need(Rectangle r)
+        {
+            if (control == null) return Size.Empty;
+            var text = control is ButtonBase ? control.GetPreferredSize(Size.Empty) + new Size(Padding.Left + Padding.Right, Padding.Top + Padding.Bottom) : Size.Empty;
+            bool oneLine = control is ButtonBase || control is Label || control is CheckEdit || control is TextEdit && !(control is MemoEdit);
+            return new Size(text.Width, oneLine ? Math.Max(r.Height, text.Height) : 0);
         }
 
         internal override void Arrange(Rectangle r, bool shown, Graphics g)
@@ -115,11 +139,18 @@ namespace DevExpress.XtraLayout
             shown &= contentVisible;
             if (g != null) { base.Arrange(r, shown, g); return; }
             if (control == null) return;
+            if (Owner.Measured != null) { if (shown) Owner.Measured.Add(Tuple.Create(this, r)); return; }
             control.Visible = shown;
-            var c = new Rectangle(r.X + Padding.Left, r.Y + Padding.Top, r.Width - Padding.Left - Padding.Right, r.Height - Padding.Top - Padding.Bottom);
+            var c = Inner(r);
+            int extra = 0;
             if (TextVisible && TextLocation == Locations.Top) { c.Y += TextSize.Height + TextToControlDistance; c.Height -= TextSize.Height + TextToControlDistance; }
-            else if (TextVisible && TextSize.Width > 0) { c.X += TextSize.Width + TextToControlDistance; c.Width -= TextSize.Width + TextToControlDistance; }
-            control.Bounds = Owner.Map(c);
+            else if (LeftCaption)
+            {
+                extra = CaptionBounds(r).Width - Owner.Map(new Rectangle(c.Location, new Size(TextSize.Width, c.Height))).Width;
+                c.X += TextSize.Width + TextToControlDistance; c.Width -= TextSize.Width + TextToControlDistance;
+            }
+            var b = Owner.Map(c);
+            control.Bounds = new Rectangle(b.X + extra, b.Y, b.Width - extra, b.Height);
         }
     }
 
@@ -239,6 +270,9 @@ namespace DevExpress.XtraLayout
     {
         LayoutControlGroup root;
         bool arranging;
+        double[] cutsX, posX, cutsY, posY;
+        Dictionary<int, int> captionWidths = new Dictionary<int, int>();
+        internal List<Tuple<LayoutControlItem, Rectangle>> Measured;
         internal readonly System.Collections.Generic.Dictionary<Rectangle, LayoutGroup> TabHeaders = new System.Collections.Generic.Dictionary<Rectangle, LayoutGroup>();
         public LayoutAppearanceCollection Appearance { get; } = new LayoutAppearanceCollection();
         public OptionsCustomizationForm OptionsCustomizationForm { get; } = new OptionsCustomizationForm();
@@ -251,12 +285,55 @@ namespace DevExpress.XtraLayout
 
         Rectangle RootBounds => new Rectangle(root.Location, root.Size);
 
+        // Design coordinates on screen: the design stretches to the control's size, but items that would get
+        // less than they need keep what they need and the others share what is left.
         internal Rectangle Map(Rectangle r)
         {
             if (root.Size.Width == 0 || root.Size.Height == 0) return r;
-            double sx = ClientSize.Width / (double)root.Size.Width, sy = ClientSize.Height / (double)root.Size.Height;
-            int x = (int)Math.Round(r.X * sx), y = (int)Math.Round(r.Y * sy);
-            return new Rectangle(x, y, (int)Math.Round(r.Right * sx) - x, (int)Math.Round(r.Bottom * sy) - y);
+            int x = Along(cutsX, posX, r.X, root.Size.Width, ClientSize.Width), y = Along(cutsY, posY, r.Y, root.Size.Height, ClientSize.Height);
+            return new Rectangle(x, y, Along(cutsX, posX, r.Right, root.Size.Width, ClientSize.Width) - x, Along(cutsY, posY, r.Bottom, root.Size.Height, ClientSize.Height) - y);
+        }
+
+        static int Along(double[] cuts, double[] pos, int v, int length, int pixels)
+        {
+            if (cuts == null) return (int)Math.Round(v * (pixels / (double)length));
+            int k = 1;
+            while (k < cuts.Length - 1 && cuts[k] < v) k++;
+            return (int)Math.Round(pos[k - 1] + (v - cuts[k - 1]) * (pos[k] - pos[k - 1]) / (cuts[k] - cuts[k - 1]));
+        }
+
+        // Cuts design 0..length at the spans' ends; a span (lo, hi, need) given less than its need at the
+        // shared scale gets its need, the other stretches share what is left. Null when nothing needs more.
+        static double[][] Axis(IEnumerable<Tuple<int, int, int>> spans, int length, int pixels)
+        {
+            var rigid = spans.Where(s => s.Item2 > s.Item1 && s.Item3 > 0).ToList();
+            var cuts = rigid.SelectMany(s => new double[] { s.Item1, s.Item2 }).Concat(new double[] { 0, length }).Distinct().OrderBy(c => c).ToArray();
+            var scale = new double[cuts.Length - 1];
+            double free = pixels / (double)length;
+            for (int count = -1; ;)
+            {
+                var need = rigid.Where(s => s.Item3 > (s.Item2 - s.Item1) * free).ToList();
+                if (need.Count == count) break;
+                count = need.Count;
+                for (int k = 0; k < scale.Length; k++)
+                    scale[k] = need.Where(s => s.Item1 <= cuts[k] && cuts[k + 1] <= s.Item2).Select(s => s.Item3 / (double)(s.Item2 - s.Item1)).DefaultIfEmpty(0).Max();
+                double taken = 0, rest = 0;
+                for (int k = 0; k < scale.Length; k++) if (scale[k] > 0) taken += scale[k] * (cuts[k + 1] - cuts[k]); else rest += cuts[k + 1] - cuts[k];
+                if (count == 0 || rest == 0 || taken >= pixels) return null;
+                free = (pixels - taken) / rest;
+            }
+            var pos = new double[cuts.Length];
+            for (int k = 0; k < scale.Length; k++) pos[k + 1] = pos[k] + (cuts[k + 1] - cuts[k]) * (scale[k] > 0 ? scale[k] : free);
+            return new[] { cuts, pos };
+        }
+
+        // A left caption's width: captions designed to one width share the widest one's need, an auto-sized
+        // one its own, a custom-sized one none.
+        internal int CaptionWidth(LayoutControlItem item)
+        {
+            if (item.TextAlignMode == TextAlignModeItem.CustomSize) return 0;
+            if (item.TextAlignMode == TextAlignModeItem.AutoSize) return item.CaptionNeed;
+            return captionWidths.TryGetValue(item.TextSize.Width, out var w) ? w : item.CaptionNeed;
         }
 
         protected override void OnLayout(LayoutEventArgs e)
@@ -264,7 +341,25 @@ namespace DevExpress.XtraLayout
             base.OnLayout(e);
             if (root == null || arranging) return;
             arranging = true;
-            try { root.Arrange(RootBounds, root.Shown, null); } finally { arranging = false; }
+            try
+            {
+                Measured = new List<Tuple<LayoutControlItem, Rectangle>>();
+                root.Arrange(RootBounds, root.Shown, null);
+                var items = Measured;
+                Measured = null;
+                captionWidths = items.Select(t => t.Item1).Where(i => i.TextVisible && i.TextLocation != Locations.Top && i.TextAlignMode != TextAlignModeItem.CustomSize)
+                    .GroupBy(i => i.TextSize.Width).ToDictionary(g => g.Key, g => g.Max(i => i.CaptionNeed));
+                cutsX = cutsY = null;
+                if (root.Size.Width > 0 && root.Size.Height > 0)
+                {
+                    var needs = items.Select(t => Tuple.Create(t.Item2, t.Item1.Need(t.Item2))).ToList();
+                    var x = Axis(needs.Select(n => Tuple.Create(n.Item1.Left, n.Item1.Right, n.Item2.Width)), root.Size.Width, ClientSize.Width);
+                    var y = Axis(needs.Select(n => Tuple.Create(n.Item1.Top, n.Item1.Bottom, n.Item2.Height)), root.Size.Height, ClientSize.Height);
+                    cutsX = x?[0]; posX = x?[1]; cutsY = y?[0]; posY = y?[1];
+                }
+                root.Arrange(RootBounds, root.Shown, null);
+            }
+            finally { arranging = false; Measured = null; }
             Invalidate();
         }
 
