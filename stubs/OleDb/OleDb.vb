@@ -64,13 +64,28 @@ Namespace Global.System.Data.OleDb
             End Set
         End Property
 
+        ''' <summary>The file, as Jet reads the Data Source: |DataDirectory| is the program's folder.
+        ''' A file in that folder is written back as |DataDirectory|\name, so that the string kept in
+        ''' config.ini still works from any folder.</summary>
         Public Property DataSource As String
             Get
-                Return GetText("Data Source")
+                Dim v As String = GetText("Data Source")
+                If Not v.StartsWith("|DataDirectory|") Then Return v
+                Return Path.Combine(DataDirectory, v.Substring(15).TrimStart("\"c, "/"c).Replace("\"c, Path.DirectorySeparatorChar))
             End Get
             Set(ByVal value As String)
+                Dim folder As String = DataDirectory.TrimEnd(Path.DirectorySeparatorChar) & Path.DirectorySeparatorChar
+                If value IsNot Nothing AndAlso value.StartsWith(folder) Then
+                    value = "|DataDirectory|\" & value.Substring(folder.Length).Replace(Path.DirectorySeparatorChar, "\"c)
+                End If
                 Me("Data Source") = value
             End Set
+        End Property
+
+        Private Shared ReadOnly Property DataDirectory As String
+            Get
+                Return If(CStr(AppDomain.CurrentDomain.GetData("DataDirectory")), AppDomain.CurrentDomain.BaseDirectory)
+            End Get
         End Property
 
         Public Property PersistSecurityInfo As Boolean
@@ -142,7 +157,7 @@ Namespace Global.System.Data.OleDb
             If Not cs.Provider.Equals("Microsoft.Jet.OLEDB.4.0", StringComparison.OrdinalIgnoreCase) Then
                 Throw New InvalidOperationException(String.Format("The provider '{0}' can't be had here: only Microsoft.Jet.OLEDB.4.0 databases open.", cs.Provider))
             End If
-            Dim file As String = cs.DataSource.Replace("|DataDirectory|", If(CStr(AppDomain.CurrentDomain.GetData("DataDirectory")), AppDomain.CurrentDomain.BaseDirectory))
+            Dim file As String = cs.DataSource
             If Path.DirectorySeparatorChar <> "\"c Then file = file.Replace("\"c, Path.DirectorySeparatorChar)
             Dim db As New SqliteConnection(New SqliteConnectionStringBuilder With {.DataSource = file, .FailIfMissing = True}.ConnectionString)
             Try
