@@ -656,9 +656,14 @@ namespace DevExpress.XtraEditors
             DatePicker.ValueChanged += (s, e) =>
             {
                 if (IsUpdating) return;
-                Picker.Show(DatePicker, DatePicker.Value, PickerFormat);
-                OnEditorValueChanged(DatePicker.Value);
+                // A day picked is that day at 00:00, unless the editor shows the time.
+                var d = ShowsTime ? DatePicker.Value : DatePicker.Value.Date;
+                Picker.Show(DatePicker, d, PickerFormat);
+                OnEditorValueChanged(d);
             };
+            // Mono's calendar makes a day cell as high as its font's Height and leaves out a day
+            // whose text line is higher, as DejaVu Sans's is: Arial's (or its stand-in's) fits.
+            DatePicker.CalendarFont = new Font("Arial", DatePicker.Font.Size);
             DatePicker.DropDown += (s, e) => RaisePopup();
             DatePicker.CloseUp += (s, e) => RaiseCloseUp();
             UpdateDisplay();
@@ -680,6 +685,7 @@ namespace DevExpress.XtraEditors
 
         string PickerFormat
             => !string.IsNullOrEmpty(Properties.Mask.EditMask) ? Properties.Mask.EditMask : Properties.VistaEditTime ? "g" : "d";
+        bool ShowsTime => Picker.ToCustomFormat(PickerFormat).IndexOfAny(new[] { 'h', 'H', 'm' }) >= 0;
 
         protected override void ShowValue(object value) { Picker.Show(DatePicker, value, PickerFormat); }
 
@@ -706,35 +712,75 @@ namespace DevExpress.XtraEditors
         protected override bool IsBuiltIn(EditorButton b) => b.Tag == null;
     }
 
-    /// <summary>A time spinner; EditValue and Time are a DateTime.</summary>
+    /// <summary>A text box with spin buttons: the buttons and the Up and Down keys call Spin.</summary>
+    sealed class TimeUpDown : UpDownBase
+    {
+        internal Action<int> Spin;
+        public override void UpButton() => Spin?.Invoke(1);
+        public override void DownButton() => Spin?.Invoke(-1);
+        protected override void UpdateEditText() { }
+
+        /// <summary>The text box of an up-down control.</summary>
+        internal static TextBox Box(UpDownBase u)
+        {
+            foreach (Control c in u.Controls) if (c is TextBox t) return t;
+            return null;
+        }
+    }
+
+    /// <summary>A time editor: a time is typed, or the spin buttons and the Up and Down keys step
+    /// the hour, minute or second under the caret. EditValue and Time are a DateTime whose time of
+    /// day is shown, whatever its date.</summary>
     public class TimeEdit : BaseSpinEdit
     {
         public TimeEdit() : base(new RepositoryItemTimeEdit())
         {
-            TimePicker.ValueChanged += (s, e) =>
-            {
-                if (IsUpdating) return;
-                Picker.Show(TimePicker, TimePicker.Value, TimeFormat);
-                OnEditorValueChanged(TimePicker.Value);
-            };
+            ((TimeUpDown)EditorControl).Spin = Spin;
             UpdateDisplay();
         }
 
         [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
 
         public new RepositoryItemTimeEdit Properties => (RepositoryItemTimeEdit)base.Properties;
-        protected override Control CreateEditorControl() => new DateTimePicker { ShowUpDown = true };
-        protected DateTimePicker TimePicker => (DateTimePicker)EditorControl;
-        string TimeFormat => !string.IsNullOrEmpty(Properties.Mask.EditMask) ? Properties.Mask.EditMask : "t";
+        protected override Control CreateEditorControl() => new TimeUpDown();
+        string TimeFormat => Picker.ToCustomFormat(!string.IsNullOrEmpty(Properties.Mask.EditMask) ? Properties.Mask.EditMask : "t");
         public DateTime Time { get => Picker.AsDate(EditValue) ?? DateTime.MinValue; set => EditValue = value; }
-        protected override void ShowValue(object value) { Picker.Show(TimePicker, value, TimeFormat); }
+
+        protected override void ShowValue(object value)
+        {
+            var d = Picker.AsDate(value);
+            EditorText = d.HasValue ? d.Value.ToString(TimeFormat) : "";
+        }
+
+        /// <summary>Typed text: a time keeps the value's date, no text clears the value.</summary>
+        protected override void OnEditorTextChanged()
+        {
+            if (IsUpdating) return;
+            if (EditorText.Trim().Length == 0) OnEditorValueChanged(null);
+            else if (DateTime.TryParse(EditorText, CultureInfo.CurrentCulture, DateTimeStyles.NoCurrentDateDefault, out var t))
+                OnEditorValueChanged(Time.Date + t.TimeOfDay);
+        }
+
+        /// <summary>Steps the part under the caret (hour, minute, second) by one, round the day.</summary>
+        void Spin(int step)
+        {
+            var box = TimeUpDown.Box((UpDownBase)EditorControl);
+            int caret = box.SelectionStart;
+            var before = EditorText.Substring(0, Math.Min(caret, EditorText.Length));
+            int part = before.Split(new[] { CultureInfo.CurrentCulture.DateTimeFormat.TimeSeparator }, StringSplitOptions.None).Length - 1;
+            long ticks = part == 0 ? TimeSpan.TicksPerHour : part == 1 ? TimeSpan.TicksPerMinute : TimeSpan.TicksPerSecond;
+            long day = TimeSpan.TicksPerDay;
+            EditValue = Time.Date + new TimeSpan(((Time.TimeOfDay.Ticks + step * ticks) % day + day) % day);
+            box.SelectionStart = Math.Min(caret, EditorText.Length);
+        }
+
         protected override object ParseText(string text) => DateTime.TryParse(text, out var d) ? (object)d : null;
         public override string Text { get => IsNull(EditValue) ? "" : Properties.GetDisplayText(EditValue); set => EditValue = ParseText(value); }
 
         protected override void ApplyProperties()
         {
             base.ApplyProperties();
-            if (EditorControl is DateTimePicker p) p.Enabled = !Properties.ReadOnly;
+            if (EditorControl != null) EditorControl.Enabled = !Properties.ReadOnly;
         }
     }
 
@@ -744,6 +790,12 @@ namespace DevExpress.XtraEditors
         public SpinEdit() : base(new RepositoryItemSpinEdit())
         {
             Spinner.ValueChanged += (s, e) => { if (!IsUpdating) OnEditorValueChanged(Spinner.Value); };
+            // Mono's NumericUpDown raises nothing for typed text: the number is taken as it is typed.
+            TimeUpDown.Box(Spinner).TextChanged += (s, e) =>
+            {
+                if (!IsUpdating && decimal.TryParse(Spinner.Text, NumberStyles.Number, CultureInfo.CurrentCulture, out var d))
+                    OnEditorValueChanged(Math.Min(Math.Max(d, Spinner.Minimum), Spinner.Maximum));
+            };
             EditValue = 0m;
         }
 
