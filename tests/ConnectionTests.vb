@@ -15,4 +15,19 @@ Public Class ConnectionTests
         Assert.False(File.Exists(Path.Combine(bin, "none.mdb")))
         Assert.False("Provider=SQLOLEDB;Data Source=localhost;Integrated Security=SSPI".xTestOleDbConnection(False, False))
     End Sub
+
+    <Fact>
+    Public Sub The_connection_dialog_shows_and_keeps_the_shipped_database()
+        Using fc As New CRDal.frm_connect
+            fc.Show()
+            fc.SetConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\db.mdb")
+            ' The file shown is the program's database (Tester's rule: it exists); Valid keeps the
+            ' shipped string.
+            Dim bin = AppDomain.CurrentDomain.BaseDirectory
+            Assert.Equal(Path.Combine(bin, "db.mdb"), fc.Controls.Find("ed_mdb_file", True).Single().Text)
+            DirectCast(fc.Controls.Find("btn_ok", True).Single(), DevExpress.XtraEditors.SimpleButton).PerformClick()
+            Assert.Equal(DialogResult.OK, fc.DialogResult)
+            Assert.Equal("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\db.mdb;Persist Security Info=True", fc.ConnectionString)
+        End Using
+    End Sub
 End Class

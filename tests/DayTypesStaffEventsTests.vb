@@ -124,7 +124,7 @@ Public Class DayTypesStaffEventsTests
     Private Shared Function Dep(ByVal mode As frm_main.EdMode, ByVal code As Object, ByVal lib_ As String, Optional ByVal parent As Integer = 0, Optional ByVal id As Integer = 0) As frm_deps
         Dim frm As New frm_deps With {.EditMode = mode, .ParentId = parent, .CurrId = id}
         frm.Show()
-        frm.ed_code.EditValue = code
+        EditorTests.Type(frm.ed_code, CStr(code))
         frm.ed_lib.EditValue = lib_
         frm.btn_valid.PerformClick()
         Return frm

@@ -3,6 +3,30 @@ Imports DevExpress.XtraEditors.DXErrorProvider
 Imports Xunit
 
 Public Class EditorTests
+    ''' <summary>Types text into an editor's text box, as the keyboard does.</summary>
+    Friend Shared Sub Type(ed As Control, text As String)
+        ed.Controls.Cast(Of Control).SelectMany(Function(c) c.Controls.Cast(Of Control)).OfType(Of TextBox).Single().Text = text
+    End Sub
+
+    ''' <summary>The text an editor shows.</summary>
+    Friend Shared Function Shown(ed As Control) As String
+        Return ed.Controls.Cast(Of Control).Single(Function(c) c.Dock = DockStyle.Fill).Text
+    End Function
+
+    <Fact>
+    Public Sub A_checkpoints_pass_time_and_tolerance_are_typed()
+        Using f As New TaltaTix.frm_aff With {.p_id = 1, .t_id = 2}
+            f.Show()
+            ' Both start empty, and the dialog refuses a blank one.
+            Type(f.ed_dtime, "01:15") : Type(f.ed_tol, "00:10")
+            f.btn_valid.PerformClick()
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+            Dim row = New PrireNo.ds_paths().dd1.Newdd1Row()
+            f.Form2Rows(row)
+            Assert.Equal({75, 10}, {row.pt_dtime, row.pt_tol})
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Path_rule_refuses_a_passage_time_not_longer_than_the_path()
         Using frm As New Form()

@@ -75,6 +75,23 @@ Public Class PlanningResultsTests
     End Sub
 
     <Fact>
+    Public Sub Fast_planning_twice_over_days_picked_in_the_calendar_plans_each_day_once()
+        For i = 1 To 2
+            Using frm As New frm_dt_add_fast With {.Ids = _ids}
+                frm.Show()
+                frm.ed_dt_id.EditValue = 1
+                ' The calendar gives the day picked at the time of day its picker stood at.
+                frm.ed_dstart.Controls.OfType(Of DateTimePicker).Single().Value = #3/4/2024 6:50:13 AM#
+                frm.ed_dend.Controls.OfType(Of DateTimePicker).Single().Value = #3/6/2024 6:50:13 AM#
+                frm.btn_ok.PerformClick()
+            End Using
+        Next
+        Dim pls As New uc_pls With {.Ids = _ids}
+        pls.ShowPlanning(#3/1/2024#, #3/31/2024#)
+        Assert.Equal({"04 00:00", "05 00:00", "06 00:00"}, pls.ds.plx.Select(Function(r) r.pl_date.ToString("dd HH:mm")))
+    End Sub
+
+    <Fact>
     Public Sub Results_show_visits_done_late_and_missed_and_a_report_lists_them()
         Checkpoint(1, 0, "op0") : Checkpoint(2, 10, "op0") : Checkpoint(3, 20, "op0")
         Read(1, "2024-03-04 08:02:00") : Read(2, "2024-03-04 08:18:00")

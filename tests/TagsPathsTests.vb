@@ -244,6 +244,13 @@ Public Class TagsPathsTests
         Assert.Equal({"Ronde nord-est Bâtiment A", "Ronde sud Bâtiment A"}, Texts(uc.GridView1, "p_lib", "p_desc"))
         uc.bs_paths.Position = 0
         Assert.Equal(rows, Texts(uc.gv_p2tags, "t_lib", "pt_dtime", "pt_tol", "pt_option"))
+        ' Reopened, the configuration shows the stored end time and tolerance.
+        Answering(AddressOf uc.btn_add_tag.PerformClick,
+                  Sub(f)
+                      Dim fa = DirectCast(f, frm_affect_tags)
+                      Assert.Equal({"00:45", "00:05"}, {EditorTests.Shown(fa.ed_etime), EditorTests.Shown(fa.ed_tol2)})
+                      fa.DialogResult = DialogResult.Cancel
+                  End Sub)
     End Sub
     <Fact>
     Public Sub Timed_checkpoints_take_distinct_times_and_a_removed_first_one_shifts_the_others()
