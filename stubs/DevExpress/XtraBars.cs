@@ -175,7 +175,7 @@ namespace DevExpress.XtraBars
             ed.Width = Width > 0 ? Width : 100;
             ed.EditValue = editValue;
             ed.EditValueChanged += (s, e) => EditValue = ed.EditValue;
-            var v = new ToolStripControlHost(ed);
+            var v = new EditHost(ed);
             GC.SuppressFinalize(v);
             return v;
         }
@@ -185,6 +185,14 @@ namespace DevExpress.XtraBars
             base.Show(v);
             ((BaseEdit)((ToolStripControlHost)v).Control).EditValue = editValue;
         }
+    }
+
+    /// <summary>Hosts an editor in a tool strip. Mono's drop-down sees a key before the control in it
+    /// does: while the editor has the focus, Enter is the editor's, not a click on the item.</summary>
+    sealed class EditHost : ToolStripControlHost
+    {
+        internal EditHost(Control c) : base(c) { }
+        protected override bool ProcessDialogKey(Keys keyData) => !Control.ContainsFocus && base.ProcessDialogKey(keyData);
     }
 
     public abstract class BarLinksHolder : BarItem

@@ -643,6 +643,7 @@ namespace DevExpress.XtraEditors
             var date = AsDate(value);
             p.Format = DateTimePickerFormat.Custom;
             p.CustomFormat = date.HasValue ? ToCustomFormat(format) : " ";
+            p.Invalidate();
             if (!date.HasValue) return;
             var d = date.Value;
             if (d < p.MinDate) d = p.MinDate;
@@ -651,11 +652,47 @@ namespace DevExpress.XtraEditors
         }
     }
 
+    /// <summary>A date picker that takes a typed date, as Mono's takes none (a digit edits one part of
+    /// the date, none when empty): the text typed shows in place of the date and is handed on (Typed) on
+    /// Enter, Tab or leaving. A click focuses it, in a tool strip's drop-down too.</summary>
+    sealed class DateBox : DateTimePicker
+    {
+        string typed;
+        internal Action<string> Typed;
+        protected override void OnMouseDown(MouseEventArgs e) { Focus(); base.OnMouseDown(e); }
+        protected override void OnLeave(EventArgs e) { Take(); base.OnLeave(e); }
+        protected override void OnLostFocus(EventArgs e) { Take(); base.OnLostFocus(e); }
+        protected override bool ProcessDialogKey(Keys keyData)
+        {
+            if (keyData == Keys.Enter || keyData == Keys.Tab) Take();
+            return base.ProcessDialogKey(keyData);
+        }
+
+        protected override void OnKeyPress(KeyPressEventArgs e)
+        {
+            if (e.KeyChar == '\b') typed = (typed ?? "").Substring(0, Math.Max(0, (typed ?? "").Length - 1));
+            else if (!char.IsControl(e.KeyChar)) typed += e.KeyChar;
+            else return;
+            CustomFormat = typed.Length == 0 ? " " : "'" + typed.Replace("'", "") + "'";
+            Invalidate();
+        }
+
+        void Take()
+        {
+            if (typed == null) return;
+            var t = typed;
+            typed = null;
+            Typed(t);
+        }
+    }
+
     /// <summary>A date picker; EditValue is a DateTime, or null when empty.</summary>
     public class DateEdit : PopupBaseEdit
     {
         public DateEdit() : base(new RepositoryItemDateEdit())
         {
+            // A typed date is that day (at 00:00 unless a time is typed); no text clears it, a text that is no date is dropped.
+            ((DateBox)DatePicker).Typed = t => { if (t.Trim().Length == 0 || ParseText(t) != null) Text = t; else UpdateDisplay(); };
             DatePicker.ValueChanged += (s, e) =>
             {
                 if (IsUpdating) return;
@@ -675,7 +712,7 @@ namespace DevExpress.XtraEditors
         [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
 
         public new RepositoryItemDateEdit Properties => (RepositoryItemDateEdit)base.Properties;
-        protected override Control CreateEditorControl() => new DateTimePicker();
+        protected override Control CreateEditorControl() => new DateBox();
         protected DateTimePicker DatePicker => (DateTimePicker)EditorControl;
         protected override void OnEditorTextChanged() { }
         protected override bool IsBuiltIn(EditorButton b) => b.Kind == ButtonPredefines.Combo || b.Kind == ButtonPredefines.DropDown;
