@@ -187,6 +187,35 @@ Public Class MainWindowTests
                      From i As ToolStripItem In strip.Items Where i.Visible AndAlso i.Placement = ToolStripItemPlacement.Main Select i.Text)
     End Sub
 
+    <Fact>
+    Public Sub The_calculation_runs_over_dates_typed_into_its_collapsed_ribbon_group()
+        Dim mf = MainWindow(LogIn("admin", "admin"))
+        mf.RibbonControl.SelectedPage = mf.rp
+        Application.DoEvents()
+        Dim calc = CType(mf.Controls.Find("rpg_calc", True).Single().Controls.OfType(Of ToolStrip)().Single().Items(0), ToolStripDropDownButton) ' the page is too narrow
+        ' The user opens the group's menu, clicks into Début and Fin, types a date in each and presses Enter:
+        ' mouse and keys go through the message loop as the screen's do.
+        Dim post = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethods(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).First(Function(m) m.Name = "PostMessage" AndAlso m.GetParameters().Length = 4)
+        Dim send = Sub(c As Control, msg As Integer, w As Integer, at As Point) post.Invoke(Nothing, {c.Handle, [Enum].ToObject(post.GetParameters()(1).ParameterType, msg), New IntPtr(w), New IntPtr(at.Y << 16 Or at.X)})
+        Dim typing As New Timer With {.Interval = 300}, ticks = 0, messages As New ApplicationContext()
+        AddHandler typing.Tick, Sub()
+                                    ticks += 1
+                                    If ticks > 1 Then typing.Stop() : calc.HideDropDown() : messages.ExitThread() : Return
+                                    calc.ShowDropDown()
+                                    For Each day In {4, 5}
+                                        Dim host = calc.DropDownItems.OfType(Of ToolStripControlHost)().ElementAt(day - 4), box = host.Control.Controls.OfType(Of DateTimePicker)().Single()
+                                        send(calc.DropDown, &H200, 0, host.Bounds.Location + New Size(5, 5)) ' WM_MOUSEMOVE over the menu's item
+                                        send(box, &H201, 1, New Point(5, 5)) : send(box, &H202, 0, New Point(5, 5)) ' WM_LBUTTONDOWN, WM_LBUTTONUP
+                                        For Each ch In New Date(2024, 3, day).ToString("d") : send(box, &H102, AscW(ch), Point.Empty) : Next ' WM_CHAR
+                                        send(box, &H100, Keys.Enter, Point.Empty) ' WM_KEYDOWN
+                                    Next
+                                End Sub
+        typing.Start()
+        Application.Run(messages)
+        Click(mf.bed_calc) ' Calculer
+        Assert.Equal({New Date(2024, 3, 4), New Date(2024, 3, 5)}, {mf.bed_sdate.EditValue, mf.bed_edate.EditValue})
+    End Sub
+
     ''' <summary>A ribbon or menu item clicked.</summary>
     Private Shared Sub Click(ByVal item As DevExpress.XtraBars.BarItem)
         GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, Nothing)
