@@ -66,3 +66,18 @@ Partial Public Class ReaderTests
         frm.Close()
     End Sub
 End Class
+
+' A checkpoint read after a guard's badge is that guard's reading (uc_mac types them so).
+Partial Public Class ReaderTests
+    <Fact>
+    Public Sub A_checkpoint_read_after_a_badge_is_the_guards()
+        TaltaTix.Ext.xExecuteSql("INSERT INTO emps (e_id, d_id, e_mat, e_lname, e_fname, e_activ, e_tag) VALUES (7, 0, 101, 'Martin', 'Paul', 1, '10597059')")
+        TaltaTix.Ext.xExecuteSql("INSERT INTO tags (t_id, t_lib, t_num) VALUES (1, 'Porte', '258')")
+        MacOper("-downchks")
+        Dim rlxtb = Rlx()
+        Dim panel As New TaltaTix.uc_recs_info
+        panel.SetTagType(rlxtb)
+        panel.UpdateRlx(rlxtb)
+        Assert.Equal({"emp 7", "tag 7"}, Rlx().Select(Function(r) r.r_type & " " & r.e_id))
+    End Sub
+End Class

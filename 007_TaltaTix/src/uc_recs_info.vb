@@ -11,11 +11,11 @@ Public Class uc_recs_info
     End Sub
 
     Public Sub SetTagType(ByVal rlx As PrireNo.ds_recs.rlxDataTable)
+        Dim eid As Integer = 0 ' the guard whose badge was read last
         For Each r In rlx
-            r.e_id = 0
             r.t_id = 0
             If ta_emps.FindEmps(r.t_num) > 0 Then
-                r.e_id = ta_emps.GetEid(r.t_num)
+                eid = ta_emps.GetEid(r.t_num)
                 r.r_type = "emp"
             ElseIf ta_tags.FindTag(r.t_num) > 0 Then
                 r.t_id = ta_tags.GetTid(r.t_num)
@@ -23,6 +23,7 @@ Public Class uc_recs_info
             Else
                 r.r_type = "unknown"
             End If
+            r.e_id = eid
         Next
     End Sub
 
