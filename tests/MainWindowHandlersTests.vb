@@ -93,10 +93,12 @@ Public Class MainWindowHandlersTests
 
     <Fact>
     Public Sub An_unknown_record_added_from_the_readings_becomes_a_checkpoint_and_shows_its_type()
-        Sql("INSERT INTO rlx (e_id, t_id, t_num, r_dte, r_type) VALUES (0, 0, '258', '2024-03-05 14:20:00', 'unknown')")
+        Sql("INSERT INTO rlx (e_id, t_id, t_num, r_dte, r_type) VALUES (0, 0, '258', '2024-03-05 14:20:00', 'unknown')",
+            "INSERT INTO rlx (e_id, t_id, t_num, r_dte, r_type) VALUES (1, 0, '4660', '2024-03-05 14:10:00', 'emp')", "UPDATE emps SET e_tag = '4660'")
         Dim mf = MainWindow()
         Dim panel = CType(GetType(frm_main).GetField("_uc_recs_info", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(mf), uc_recs_info)
-        panel.Ds_recs.rlx.AddrlxRow(Nothing, 0, "258", #3/5/2024 2:20:00 PM#, "unknown", "") ' as the last download left it
+        panel.Ds_recs.rlx.AddrlxRow(Nothing, 1, "4660", #3/5/2024 2:10:00 PM#, "emp", "") ' as the last download left it: the guard's badge,
+        panel.Ds_recs.rlx.AddrlxRow(Nothing, 0, "258", #3/5/2024 2:20:00 PM#, "unknown", "") ' then a number not known yet
         mf.ta_rlx.Fill(mf.ds_recs.rlx)
         Assert.Equal("Inconnu", Text(mf.gv_recs, 0, "r_type"))
         Dim defined = False ' the checkpoint defined
@@ -116,7 +118,7 @@ Public Class MainWindowHandlersTests
                               Application.OpenForms("frm_tag_identify").Tag = Nothing
                       End Select
                   End Sub)
-        Assert.Equal("Point de contrôle Porte", Text(mf.gv_recs, 0, "r_type") & " " & Text(mf.gv_recs, 0, "t_lib"))
+        Assert.Equal("Point de contrôle Porte 101 - Paul Martin", Text(mf.gv_recs, 0, "r_type") & " " & Text(mf.gv_recs, 0, "t_lib") & " " & Text(mf.gv_recs, 0, "e_fullname"))
     End Sub
 
     <Fact>
@@ -148,7 +150,7 @@ Public Class MainWindowHandlersTests
         Assert.Contains("Non réalisé    50", mf.ch_pourcent.GraphPane.GraphObjList.OfType(Of ZedGraph.TextObj).Select(Function(t) t.Text))
         mf.bed_check_only.Checked = True
         Assert.Same(mf.lcg_report_real, mf.tcg.SelectedTabPage)
-        Assert.Equal({"Réalisé", ""}, Enumerable.Range(0, 2).Select(Function(i) Text(mf.gv_report_real, i, "r_statut")))
+        Assert.Equal({"Réalisé 101 - Paul Martin", " 101 - Paul Martin"}, Enumerable.Range(0, 2).Select(Function(i) Text(mf.gv_report_real, i, "r_statut") & " " & Text(mf.gv_report_real, i, "e_fullname")))
 
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "rpts", "Résultats des rondes.repx"), Path.Combine(Path.GetDirectoryName(GetType(frm_main).Assembly.Location), "rpts", "Résultats des rondes.repx"), True)
         Click(mf.bbtn_refresh_report)

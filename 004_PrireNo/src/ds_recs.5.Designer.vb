@@ -2360,6 +2360,8 @@ Partial Public Class ds_recs
             Me.columnr_statut = New Global.System.Data.DataColumn("r_statut", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnr_statut)
             Me.columnr_statut.DefaultValue = CType("",String)
+            MyBase.Columns.Add("e_mat", GetType(String)) ' the guard's, as rlx's (ds_recs.InitExpressions)
+            MyBase.Columns.Add("e_fullname", GetType(String))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnrl_id}, true))
             Me.columnrl_id.AutoIncrement = true
             Me.columnrl_id.AutoIncrementSeed = -1

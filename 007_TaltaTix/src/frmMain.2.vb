@@ -113,6 +113,7 @@ Partial Public Class frm_main
     End Sub
 
     Private Sub ShowRecs()
+        ta_emp_recs.Fill(ds_recs.emps1) ' the guards named in the readings' Employé column
         ta_rlx.Fill(ds_recs.rlx)
         For Each r In ds_recs.rlx.Where(Function(x) Not _uc_recs_info.Ds_recs.rlx.Any(Function(d) d.t_num = x.t_num AndAlso d.r_dte = x.r_dte)).ToList()
             r.Delete()
@@ -200,6 +201,7 @@ Partial Public Class frm_main
         bbtn_refrech_ItemClick(sender, e)
         ds_calc.calc_res.Clear()
         ds_calc.calc_res.Merge(_uc_calc.ds_pls.pls_det, False, MissingSchemaAction.Ignore)
+        ta_emp_recs.Fill(ds_recs.emps1)
         ds_recs.rlx_calc.Clear()
         ds_recs.rlx_calc.Merge(_uc_calc.ds_recs.rlx_calc, False, MissingSchemaAction.Ignore)
         Dim s As New DevExpress.XtraCharts.Series With {.Name = "Pourcentage réalisé"}
