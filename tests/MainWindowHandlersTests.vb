@@ -148,6 +148,9 @@ Public Class MainWindowHandlersTests
         Assert.Equal({"Réalisé 25", "Hors délai 25", "Non réalisé 50"}, mf.ch_pourcent.Series(0).Points.Select(Function(p) p.Tag & " " & p.Values(0)))
         mf.ch_pourcent.DrawToBitmap(New Bitmap(300, 200), New Rectangle(0, 0, 300, 200))
         Assert.Contains("Non réalisé    50", mf.ch_pourcent.GraphPane.GraphObjList.OfType(Of ZedGraph.TextObj).Select(Function(t) t.Text))
+        Dim hwnd = Type.GetType("System.Windows.Forms.Hwnd, System.Windows.Forms") ' Mono's record of a window: the chart's lies in its parent's, so it is seen
+        Dim window = Function(c As Control) hwnd.GetMethod("ObjectFromHandle").Invoke(Nothing, {c.Handle})
+        Assert.Same(window(mf.ch_pourcent.Parent), hwnd.GetProperty("Parent").GetValue(window(mf.ch_pourcent)))
         mf.bed_check_only.Checked = True
         Assert.Same(mf.lcg_report_real, mf.tcg.SelectedTabPage)
         Assert.Equal({"Réalisé 101 - Paul Martin", " 101 - Paul Martin"}, Enumerable.Range(0, 2).Select(Function(i) Text(mf.gv_report_real, i, "r_statut") & " " & Text(mf.gv_report_real, i, "e_fullname")))

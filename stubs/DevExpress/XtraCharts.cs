@@ -38,6 +38,22 @@ namespace DevExpress.XtraCharts
             GraphPane.YAxis.ScaleFormatEvent += AxisLabel;
         }
 
+        // ZedGraphControl makes its window before the chart has a parent, and Mono leaves such a window
+        // out of the parent's when the chart was hidden meanwhile (a layout item on a page not shown):
+        // shown, it is made again within its parent.
+        bool parked;
+        protected override void OnHandleCreated(EventArgs e)
+        {
+            parked = Parent == null || !Parent.IsHandleCreated;
+            base.OnHandleCreated(e);
+        }
+
+        protected override void OnVisibleChanged(EventArgs e)
+        {
+            base.OnVisibleChanged(e);
+            if (parked && Visible && Parent != null && Parent.IsHandleCreated) RecreateHandle();
+        }
+
         public SeriesCollection Series { get; } = new SeriesCollection();
         public Series[] SeriesSerializable
         {
@@ -70,7 +86,8 @@ namespace DevExpress.XtraCharts
             base.OnPaint(e);
         }
 
-        // Builds the pane from the series: one line a series, a point with no value breaks the line,
+        // Builds the pane from the series: one line a series of a line view (bars for a series with no
+        // view, the chart's default kind), a point with no value breaks the line,
         // and each point's label is the text CustomDrawSeriesPoint leaves.
         void Apply()
         {
@@ -107,7 +124,8 @@ namespace DevExpress.XtraCharts
                     t.Location.AlignV = AlignV.Bottom;
                     g.GraphObjList.Add(t);
                 }
-                g.AddCurve(s.Name, points, color, SymbolType.Circle);
+                if (s.View == null) g.AddBar(s.Name, points, color);
+                else g.AddCurve(s.Name, points, color, SymbolType.Circle);
             }
             g.AxisChange();
         }
