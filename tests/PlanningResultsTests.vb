@@ -43,11 +43,11 @@ Public Class PlanningResultsTests
 
     ''' <summary>Runs the results tab's calculation from the 4th to the 5th of March 2024 and returns the
     ''' status and read time of each planned visit, by date and checkpoint.</summary>
-    Private Function Calc(ByVal uc As uc_calc) As Dictionary(Of String, String)
+    Private Function Calc(ByVal uc As uc_calc, Optional ByVal edate As Date = #3/5/2024#) As Dictionary(Of String, String)
         Sql("INSERT INTO pls (e_id, dt_id, pl_date) VALUES (1, 1, '2024-03-04 00:00:00')", "INSERT INTO pls (e_id, dt_id, pl_date) VALUES (1, 1, '2024-03-05 00:00:00')")
         uc.frm_main = New frm_main
         uc.frm_main.bed_sdate.EditValue = #3/4/2024#
-        uc.frm_main.bed_edate.EditValue = #3/5/2024#
+        uc.frm_main.bed_edate.EditValue = edate
         uc.FillPlnDatatable(_ids)
         uc.Calc_res()
         Return uc.ds_pls.pls_det.ToDictionary(Function(r) r.pl_date.ToString("dd ") & r.t_id, Function(r) r.p_statut & If(r.Isr_dteNull, "", r.r_dte.ToString(" HH:mm")))
@@ -111,6 +111,21 @@ Public Class PlanningResultsTests
             Dim res = Calc(uc)
             Assert.Equal({"ok 07:55", "ok 08:15", "raté 08:26", "ok 08:01", "ok 08:45"}, Enumerable.Range(1, 5).Select(Function(t) res("04 " & t)))
             Assert.Equal("non", res("05 5"))
+        End Using
+    End Sub
+
+    ''' <summary>Calculated again with an end date that has a time of day (the shown visits are filtered
+    ''' up to it), while the results grid shows the visits the calculation rebuilds.</summary>
+    <Fact>
+    Public Sub An_end_date_with_a_time_of_day_calculates_again_while_the_visits_are_shown()
+        For t = 1 To 50 : Checkpoint(t, t, "op0") : Next
+        Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(GetType(frm_main).Assembly.Location), "rpts"))
+        Using f As New Form, uc As New uc_calc With {.Dock = DockStyle.Fill}
+            f.Controls.Add(uc)
+            f.Show()
+            Calc(uc, #3/5/2024 12:30:00 PM#)
+            uc.Calc_res()
+            Assert.Equal(100, uc.gv_calc.RowCount)
         End Using
     End Sub
 End Class

@@ -40,6 +40,7 @@ namespace DevExpress.XtraGrid.Views.Base
         IBindingList list;
         int focused = GridControl.InvalidRowHandle, locks;
         bool syncing, pending;
+        List<object> loaded = new List<object>();
 
         public ColumnView() { Columns = new GridColumnCollection(this); SortInfo = new GridColumnSortInfoCollection(this); }
         public GridColumnCollection Columns { get; }
@@ -109,6 +110,7 @@ namespace DevExpress.XtraGrid.Views.Base
             var l = new List<object>();
             if (cm == null) return l;
             foreach (var o in cm.List) l.Add(o);
+            loaded = l;
             var f = string.Join(" And ", Columns.Where(c => c.FilterInfo.FilterString.Length > 0).Select(c => "(" + c.FilterInfo.FilterString + ")"));
             if (f.Length > 0 && l.FirstOrDefault() is DataRowView v)
             {
@@ -138,17 +140,20 @@ namespace DevExpress.XtraGrid.Views.Base
         static object Key(object row) => (row as DataRowView)?.Row ?? row;
         int HandleOf(object row) { var k = Key(row); return Rows.FindIndex(r => Equals(Key(r), k)); }
 
-        bool OffThread()
+        bool OffThread(bool rows = true)
         {
             var g = GridControl;
             if (g == null || !g.IsHandleCreated || !g.InvokeRequired) return false;
-            if (!pending) { pending = true; g.BeginInvoke(new Action(() => { pending = false; RefreshData(); })); }
+            // Other rows are read while that thread waits: read meanwhile, the table's indexes could change
+            // under the grid. The same rows (compared on that thread) are only drawn again.
+            if (rows && !cm.List.Cast<object>().Select(Key).SequenceEqual(loaded.Select(Key))) g.Invoke(new Action(RefreshData));
+            else if (!pending) { pending = true; g.BeginInvoke(new Action(() => { pending = false; Summaries(); Invalidate(); })); }
             return true;
         }
 
         void OnListChanged(object sender, ListChangedEventArgs e)
         {
-            if (OffThread()) return;
+            if (OffThread(e.ListChangedType != ListChangedType.ItemChanged)) return;
             if (e.ListChangedType != ListChangedType.ItemChanged) { RefreshData(); return; }
             Summaries();
             Invalidate();
