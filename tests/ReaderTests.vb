@@ -46,9 +46,10 @@ Public Class ReaderTests
         psi.EnvironmentVariables("DLLK500_STATE") = _state
         psi.EnvironmentVariables("MONO_IOMAP") = "all"
         Using p = Process.Start(psi)
-            Dim out As String = p.StandardOutput.ReadToEnd()
-            Assert.True(p.WaitForExit(60000))
-            Return out.Trim()
+            Dim ended = p.WaitForExit(60000)
+            If Not ended Then p.Kill()
+            Assert.True(ended)
+            Return p.StandardOutput.ReadToEnd().Trim()
         End Using
     End Function
 
@@ -69,6 +70,14 @@ Public Class ReaderTests
         Dim rlxtb As New PrireNo.ds_recs.rlxDataTable
         rlxtb.Merge(ds.Tables(0))
         Assert.Equal({"10597059", "258"}, rlxtb.Select(Function(r) r.t_num))
+    End Sub
+
+    <Fact>
+    Public Sub An_empty_readers_download_ends_and_leaves_no_records_to_show()
+        MacOper("-downchks")
+        File.WriteAllText(_state, "machine 01" & vbLf)
+        MacOper("-downchks")
+        Assert.False(File.Exists(Path.Combine(_bin, "temp", "rlx.xml")))
     End Sub
 
     <Fact>
