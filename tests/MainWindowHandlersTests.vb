@@ -104,10 +104,12 @@ Public Class MainWindowHandlersTests
 
     <Fact>
     Public Sub An_unknown_record_added_from_the_readings_becomes_a_checkpoint_and_shows_its_type()
-        Sql("INSERT INTO rlx (e_id, t_id, t_num, r_dte, r_type) VALUES (0, 0, '258', '2024-03-05 14:20:00', 'unknown')")
+        Sql("INSERT INTO rlx (e_id, t_id, t_num, r_dte, r_type) VALUES (0, 0, '258', '2024-03-05 14:20:00', 'unknown')",
+            "INSERT INTO rlx (e_id, t_id, t_num, r_dte, r_type) VALUES (1, 0, '4660', '2024-03-05 14:10:00', 'emp')", "UPDATE emps SET e_tag = '4660'")
         Dim mf = MainWindow()
         Dim panel = CType(GetType(frm_main).GetField("_uc_recs_info", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(mf), uc_recs_info)
-        panel.Ds_recs.rlx.AddrlxRow(Nothing, 0, "258", #3/5/2024 2:20:00 PM#, "unknown", "") ' as the last download left it
+        panel.Ds_recs.rlx.AddrlxRow(Nothing, 1, "4660", #3/5/2024 2:10:00 PM#, "emp", "") ' as the last download left it: the guard's badge,
+        panel.Ds_recs.rlx.AddrlxRow(Nothing, 0, "258", #3/5/2024 2:20:00 PM#, "unknown", "") ' then a number not known yet
         mf.ta_rlx.Fill(mf.ds_recs.rlx)
         Assert.Equal("Inconnu", Text(mf.gv_recs, 0, "r_type"))
         Dim defined = False ' the checkpoint defined
@@ -127,7 +129,7 @@ Public Class MainWindowHandlersTests
                               Application.OpenForms("frm_tag_identify").Tag = Nothing
                       End Select
                   End Sub)
-        Assert.Equal("Point de contrôle Porte", Text(mf.gv_recs, 0, "r_type") & " " & Text(mf.gv_recs, 0, "t_lib"))
+        Assert.Equal("Point de contrôle Porte 101 - Paul Martin", Text(mf.gv_recs, 0, "r_type") & " " & Text(mf.gv_recs, 0, "t_lib") & " " & Text(mf.gv_recs, 0, "e_fullname"))
     End Sub
 
     <Fact>
@@ -158,9 +160,12 @@ Public Class MainWindowHandlersTests
         Assert.Equal({"Réalisé 25", "Hors délai 25", "Non réalisé 50"}, mf.ch_pourcent.Series(0).Points.Select(Function(p) p.Tag & " " & p.Values(0)))
         mf.ch_pourcent.DrawToBitmap(New Bitmap(300, 200), New Rectangle(0, 0, 300, 200))
         Assert.Contains("Non réalisé    50", mf.ch_pourcent.GraphPane.GraphObjList.OfType(Of ZedGraph.TextObj).Select(Function(t) t.Text))
+        Dim hwnd = Type.GetType("System.Windows.Forms.Hwnd, System.Windows.Forms") ' Mono's record of a window: the chart's lies in its parent's, so it is seen
+        Dim window = Function(c As Control) hwnd.GetMethod("ObjectFromHandle").Invoke(Nothing, {c.Handle})
+        Assert.Same(window(mf.ch_pourcent.Parent), hwnd.GetProperty("Parent").GetValue(window(mf.ch_pourcent)))
         mf.bed_check_only.Checked = True
         Assert.Same(mf.lcg_report_real, mf.tcg.SelectedTabPage)
-        Assert.Equal({"Réalisé", ""}, Enumerable.Range(0, 2).Select(Function(i) Text(mf.gv_report_real, i, "r_statut")))
+        Assert.Equal({"Réalisé 101 - Paul Martin", " 101 - Paul Martin"}, Enumerable.Range(0, 2).Select(Function(i) Text(mf.gv_report_real, i, "r_statut") & " " & Text(mf.gv_report_real, i, "e_fullname")))
 
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "rpts", "Résultats des rondes.repx"), Path.Combine(Path.GetDirectoryName(GetType(frm_main).Assembly.Location), "rpts", "Résultats des rondes.repx"), True)
         Click(mf.bbtn_refresh_report)
