@@ -249,6 +249,8 @@ Partial Public Class ds_pln
         Me.pls_det.e_lnameColumn.Expression = "Parent(e2pls_det).e_lname"
         Me.pls_det.i_dstartColumn.Expression = "Parent(p2ii).i_dstart"
         Me.pls_det.i_dendColumn.Expression = "Parent(p2ii).i_dend"
+        Me.calc_res.e_matColumn.Expression = "Parent(e2calc).e_mat"
+        Me.calc_res.e_fullnameColumn.Expression = "e_mat+' - ' +Parent(e2calc).e_fname+' '+ Parent(e2calc).e_lname"
     End Sub
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

@@ -208,6 +208,7 @@ Partial Public Class frm_main
         bbtn_refrech_ItemClick(sender, e)
         ds_calc.calc_res.Clear()
         ds_calc.calc_res.Merge(_uc_calc.ds_pls.pls_det, False, MissingSchemaAction.Ignore)
+        ta_emppln.Fill(ds_calc.emps) ' the guards named in the results' Employé and Matricule columns
         ta_emp_recs.Fill(ds_recs.emps1)
         ds_recs.rlx_calc.Clear()
         ds_recs.rlx_calc.Merge(_uc_calc.ds_recs.rlx_calc, False, MissingSchemaAction.Ignore)
