@@ -166,7 +166,7 @@ Public Class MainWindowHandlersTests
         Assert.Same(window(mf.ch_pourcent.Parent), hwnd.GetProperty("Parent").GetValue(window(mf.ch_pourcent)))
         mf.bed_check_only.Checked = True
         Assert.Same(mf.lcg_report_real, mf.tcg.SelectedTabPage)
-        Assert.Equal({"Réalisé 101 - Paul Martin", " 101 - Paul Martin"}, Enumerable.Range(0, 2).Select(Function(i) Text(mf.gv_report_real, i, "r_statut") & " " & Text(mf.gv_report_real, i, "e_fullname")))
+        Assert.Equal({"Réalisé Point 1 101 - Paul Martin", " Point 2 101 - Paul Martin"}, Enumerable.Range(0, 2).Select(Function(i) Text(mf.gv_report_real, i, "r_statut") & " " & Text(mf.gv_report_real, i, "t_lib") & " " & Text(mf.gv_report_real, i, "e_fullname")))
 
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "rpts", "Résultats des rondes.repx"), Path.Combine(Path.GetDirectoryName(GetType(frm_main).Assembly.Location), "rpts", "Résultats des rondes.repx"), True)
         Click(mf.bbtn_refresh_report)

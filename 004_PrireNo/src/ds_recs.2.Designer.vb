@@ -71,6 +71,7 @@ Partial Public Class ds_recs
         Me.rlx.e_fullnameColumn.Expression = "e_mat+' - ' +e_fname+' '+ e_lname"
         Me.rlx_calc.Columns("e_mat").Expression = "Parent(e2calc).e_mat"
         Me.rlx_calc.Columns("e_fullname").Expression = "e_mat+' - ' +Parent(e2calc).e_fname+' '+ Parent(e2calc).e_lname"
+        Me.rlx_calc.Columns("t_lib").Expression = "Parent(t2calc).t_lib"
         Me.rec_info.e_fnameColumn.Expression = "Parent(em2rec).e_fname"
         Me.rec_info.e_lnameColumn.Expression = "Parent(em2rec).e_lname"
         Me.rec_info.t_libColumn.Expression = "Parent(t2rec).t_lib"

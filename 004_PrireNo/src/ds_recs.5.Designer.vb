@@ -2362,6 +2362,7 @@ Partial Public Class ds_recs
             Me.columnr_statut.DefaultValue = CType("",String)
             MyBase.Columns.Add("e_mat", GetType(String)) ' the guard's, as rlx's (ds_recs.InitExpressions)
             MyBase.Columns.Add("e_fullname", GetType(String))
+            MyBase.Columns.Add("t_lib", GetType(String)) ' the checkpoint's, as rlx's
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnrl_id}, true))
             Me.columnrl_id.AutoIncrement = true
             Me.columnrl_id.AutoIncrementSeed = -1

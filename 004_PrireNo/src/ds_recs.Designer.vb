@@ -538,6 +538,7 @@ Partial Public Class ds_recs
         Me.relatione2rkx = New Global.System.Data.DataRelation("e2rkx", New Global.System.Data.DataColumn() {Me.tableemps1.e_idColumn}, New Global.System.Data.DataColumn() {Me.tablerlx.e_idColumn}, false)
         Me.Relations.Add(Me.relatione2rkx)
         Me.Relations.Add("e2calc", Me.tableemps1.e_idColumn, Me.tablerlx_calc.e_idColumn, false)
+        Me.Relations.Add("t2calc", Me.tabletags1.t_idColumn, Me.tablerlx_calc.t_idColumn, false)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -210,6 +210,7 @@ Partial Public Class frm_main
         ds_calc.calc_res.Merge(_uc_calc.ds_pls.pls_det, False, MissingSchemaAction.Ignore)
         ta_emppln.Fill(ds_calc.emps) ' the guards named in the results' Employé and Matricule columns
         ta_emp_recs.Fill(ds_recs.emps1)
+        ta_tagrecs.Fill(ds_recs.tags1) ' the checkpoints named in the readings' Point de contrôle column
         ds_recs.rlx_calc.Clear()
         ds_recs.rlx_calc.Merge(_uc_calc.ds_recs.rlx_calc, False, MissingSchemaAction.Ignore)
         Dim s As New DevExpress.XtraCharts.Series With {.Name = "Pourcentage réalisé"}
