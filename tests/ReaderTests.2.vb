@@ -18,7 +18,9 @@ Partial Public Class ReaderTests
         panel.SetTagType(rlxtb)
         panel.UpdateRlx(rlxtb)
         panel.FillRecs(rlxtb)
-        Assert.Equal(2, CType(CType(panel.Controls(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView).RowCount)
+        Dim gv = CType(CType(panel.Controls(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+        Assert.Equal(2, gv.RowCount)
+        Assert.Equal({"10597059 ", "258 Porte"}, {0, 1}.Select(Function(h) gv.GetRowCellValue(h, "t_num") & " " & gv.GetRowCellValue(h, "t_lib").ToString()))
         Assert.Equal({"10597059 unknown ", "258 tag Porte"}, Rlx().Select(Function(r) r.t_num & " " & r.r_type & " " & r("t_lib").ToString()))
     End Sub
 End Class

@@ -12,6 +12,8 @@ Public Class uc_recs_info
 
     Public Sub SetTagType(ByVal rlx As PrireNo.ds_recs.rlxDataTable)
         Dim eid As Integer = 0 ' the guard whose badge was read last
+        Dim tags As New PrireNo.ds_tags.tagsDataTable ' the checkpoints' labels, for the panel's Point de contrôle
+        ta_tags.Fill(tags)
         For Each r In rlx
             r.t_id = 0
             If ta_emps.FindEmps(r.t_num) > 0 Then
@@ -19,6 +21,7 @@ Public Class uc_recs_info
                 r.r_type = "emp"
             ElseIf ta_tags.FindTag(r.t_num) > 0 Then
                 r.t_id = ta_tags.GetTid(r.t_num)
+                r.t_lib = tags.First(Function(t) t.t_id = r.t_id).t_lib
                 r.r_type = "tag"
             Else
                 r.r_type = "unknown"
