@@ -13,6 +13,45 @@ Public Class EditorTests
         Return ed.Controls.Cast(Of Control).Single(Function(c) c.Dock = DockStyle.Fill).Text
     End Function
 
+    ''' <summary>Posts a window message (mouse, keys) to a control, as the screen's input comes.</summary>
+    Friend Shared Sub Send(c As Control, msg As Integer, w As Integer, Optional at As Point = Nothing)
+        Dim post = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethods(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).First(Function(m) m.Name = "PostMessage" AndAlso m.GetParameters().Length = 4)
+        post.Invoke(Nothing, {c.Handle, [Enum].ToObject(post.GetParameters()(1).ParameterType, msg), New IntPtr(w), New IntPtr(at.Y << 16 Or at.X)})
+    End Sub
+
+    ''' <summary>A click of the left button at a point of a control.</summary>
+    Friend Shared Sub ClickAt(c As Control, at As Point)
+        Send(c, &H201, 1, at) : Send(c, &H202, 0, at) ' WM_LBUTTONDOWN, WM_LBUTTONUP
+    End Sub
+
+    ''' <summary>Runs the steps one a tick in Mono's message loop, which handles what each sends before the next.</summary>
+    Friend Shared Sub Steps(ParamArray actions() As Action)
+        Dim t As New Timer With {.Interval = 300}, i = 0, ctx As New ApplicationContext()
+        AddHandler t.Tick, Sub()
+                               If i = actions.Length Then t.Stop() : ctx.ExitThread() Else i += 1 : actions(i - 1)()
+                           End Sub
+        t.Start()
+        Application.Run(ctx)
+    End Sub
+
+    <Fact>
+    Public Sub Today_picked_in_the_calendar_of_an_empty_date_editor_is_taken()
+        Using frm As New Form()
+            Dim ed As New DateEdit()
+            frm.Controls.Add(ed)
+            frm.Show()
+            Dim box = ed.Controls.OfType(Of DateTimePicker)().Single()
+            ' The user opens the calendar with its arrow and clicks the day it highlights, today.
+            Steps(Sub() ClickAt(box, New Point(box.Width - 6, box.Height \ 2)),
+                  Sub()
+                      Dim cal = CType(GetType(DateTimePicker).GetField("month_calendar", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box), MonthCalendar)
+                      ClickAt(cal, (From x In Enumerable.Range(0, cal.Width) From y In Enumerable.Range(0, cal.Height) Let h = cal.HitTest(x, y)
+                                    Where h.HitArea = MonthCalendar.HitArea.Date AndAlso h.Time.Date = Date.Today Select New Point(x, y)).First())
+                  End Sub)
+            Assert.Equal(Date.Today, ed.EditValue)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub A_checkpoints_pass_time_and_tolerance_are_typed()
         Using f As New TaltaTix.frm_aff With {.p_id = 1, .t_id = 2}

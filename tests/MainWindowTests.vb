@@ -195,8 +195,7 @@ Public Class MainWindowTests
         Dim calc = CType(mf.Controls.Find("rpg_calc", True).Single().Controls.OfType(Of ToolStrip)().Single().Items(0), ToolStripDropDownButton) ' the page is too narrow
         ' The user opens the group's menu, clicks into Début and Fin, types a date in each and presses Enter:
         ' mouse and keys go through the message loop as the screen's do.
-        Dim post = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethods(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).First(Function(m) m.Name = "PostMessage" AndAlso m.GetParameters().Length = 4)
-        Dim send = Sub(c As Control, msg As Integer, w As Integer, at As Point) post.Invoke(Nothing, {c.Handle, [Enum].ToObject(post.GetParameters()(1).ParameterType, msg), New IntPtr(w), New IntPtr(at.Y << 16 Or at.X)})
+        Dim send As Action(Of Control, Integer, Integer, Point) = AddressOf EditorTests.Send
         Dim typing As New Timer With {.Interval = 300}, ticks = 0, messages As New ApplicationContext()
         AddHandler typing.Tick, Sub()
                                     ticks += 1

@@ -654,12 +654,23 @@ namespace DevExpress.XtraEditors
 
     /// <summary>A date picker that takes a typed date, as Mono's takes none (a digit edits one part of
     /// the date, none when empty): the text typed shows in place of the date and is handed on (Typed) on
-    /// Enter, Tab or leaving. A click focuses it, in a tool strip's drop-down too.</summary>
-    sealed class DateBox : DateTimePicker
+    /// Enter, Tab or leaving. A click focuses it, in a tool strip's drop-down too. Mono's calendar changes
+    /// nothing when the day clicked is the one it stands on (today, in an empty box): while it is open for
+    /// an empty box, the day clicked in it is handed on (Picked).</summary>
+    sealed class DateBox : DateTimePicker, IMessageFilter
     {
         string typed;
         internal Action<string> Typed;
+        internal Action<DateTime> Picked;
         protected override void OnMouseDown(MouseEventArgs e) { Focus(); base.OnMouseDown(e); }
+        internal DateBox() { DropDown += (s, e) => { if (CustomFormat == " ") Application.AddMessageFilter(this); }; }
+        protected override void OnGotFocus(EventArgs e) { Application.RemoveMessageFilter(this); base.OnGotFocus(e); }
+        public bool PreFilterMessage(ref Message m)
+        {
+            var h = m.Msg == 0x201 && FromHandle(m.HWnd) is MonthCalendar c ? c.HitTest((short)(long)m.LParam, (int)(long)m.LParam >> 16) : null;
+            if (h?.HitArea == MonthCalendar.HitArea.Date) Picked(h.Time);
+            return false;
+        }
         protected override void OnLeave(EventArgs e) { Take(); base.OnLeave(e); }
         protected override void OnLostFocus(EventArgs e) { Take(); base.OnLostFocus(e); }
         protected override bool ProcessDialogKey(Keys keyData)
@@ -693,6 +704,7 @@ namespace DevExpress.XtraEditors
         {
             // A typed date is that day (at 00:00 unless a time is typed); no text clears it, a text that is no date is dropped.
             ((DateBox)DatePicker).Typed = t => { if (t.Trim().Length == 0 || ParseText(t) != null) Text = t; else UpdateDisplay(); };
+            ((DateBox)DatePicker).Picked = d => EditValue = ShowsTime ? d.Date + DatePicker.Value.TimeOfDay : d.Date;
             DatePicker.ValueChanged += (s, e) =>
             {
                 if (IsUpdating) return;
