@@ -63,7 +63,17 @@ Public Class PlanningResultsTests
             wz.ed_cylcle_tot.EditValue = 2
             wz.btn2_next.PerformClick()
             Assert.Equal({"Jour 1", "Jour 2"}, wz.ds.dt_days.Select(Function(d) d.d_name))
-            wz.ds.dt_days(0).dt_id = 1
+            ' The user clicks Jour 1's day type, opens its list with a click, takes its first line with the keys and
+            ' clicks Jour 2.
+            Dim grid = wz.GridControl1.Controls.OfType(Of DataGridView)().Single(), combo As Control = Nothing
+            Dim cell = Function(c As Integer, r As Integer) grid.GetCellDisplayRectangle(c, r, False).Location + New Size(5, 5)
+            EditorTests.Steps(Sub() EditorTests.ClickAt(grid, cell(1, 0)),
+                              Sub()
+                                  combo = grid.Controls.OfType(Of DevExpress.XtraEditors.GridLookUpEdit)().Single().Controls.OfType(Of ComboBox)().Single()
+                                  EditorTests.ClickAt(combo, New Point(5, 5))
+                              End Sub,
+                              Sub() EditorTests.Send(combo, &H100, Keys.Down), Sub() EditorTests.Send(combo, &H100, Keys.Enter), ' WM_KEYDOWN
+                              Sub() EditorTests.ClickAt(grid, cell(0, 1)))
             wz.btn3_next.PerformClick()
             Assert.Equal({1, 0, 1, 0, 1}, wz.ds.dt_pldates.Select(Function(d) d.dt_id))
             wz.btn4_next.PerformClick()

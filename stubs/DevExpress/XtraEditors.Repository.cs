@@ -238,7 +238,7 @@ namespace DevExpress.XtraEditors.Repository
         {
             base.AssignSettings(item);
             if (item is RepositoryItemLookUpEditBase l)
-            { dataSource = l.dataSource; displayMember = l.displayMember; valueMember = l.valueMember; NullText = l.NullText; DropDownRows = l.DropDownRows; }
+            { dataSource = l.dataSource; displayMember = l.displayMember; valueMember = l.valueMember; NullText = l.NullText; DropDownRows = l.DropDownRows; OnPropertiesChanged(); }
         }
 
         /// <summary>The list behind the data source (a table's default view, a binding source...).</summary>
