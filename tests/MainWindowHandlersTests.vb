@@ -158,6 +158,7 @@ Public Class MainWindowHandlersTests
         Assert.Same(mf.lcg_calc, mf.tcg.SelectedTabPage)
         Assert.Equal({"Réalisé", "Hors délai", "Non réalisé", "Non réalisé"}, Enumerable.Range(0, 4).Select(Function(i) Text(mf.gv_calc, i, "p_statut")))
         Assert.Equal("101 - Paul Martin 101", Text(mf.gv_calc, 0, "e_fullname") & " " & Text(mf.gv_calc, 0, "e_mat"))
+        Assert.Equal({"1", "2", "3", "4"}, Enumerable.Range(0, 4).Select(Function(i) Text(mf.gv_calc, i, "pt_order"))) ' each visit's order in its path
         Assert.Equal({"Réalisé 25", "Hors délai 25", "Non réalisé 50"}, mf.ch_pourcent.Series(0).Points.Select(Function(p) p.Tag & " " & p.Values(0)))
         mf.ch_pourcent.DrawToBitmap(New Bitmap(300, 200), New Rectangle(0, 0, 300, 200))
         Assert.Contains("Non réalisé    50", mf.ch_pourcent.GraphPane.GraphObjList.OfType(Of ZedGraph.TextObj).Select(Function(t) t.Text))

@@ -67,7 +67,7 @@ Public Class uc_pls
         Fill(ds.tags, "SELECT t_id, t_lib, t_num, t_desc FROM tags")
         Fill(ds.plx_emps, "SELECT e_id, d_id, e_mat, e_lname, e_fname, e_activ, e_tag FROM emps WHERE e_id IN(#)")
         Fill(ds.pls_det, "SELECT pls.e_id, pls.dt_id, pls.pl_date, dt2itinerary.i_start, it2paths.p_start, path2tags.pt_dtime, path2tags.t_id, " &
-            "path2tags.pt_tol, path2tags.pt_option, daytype.dt_libelle, dt2itinerary.i_id, itinerary.i_lib, dt2itinerary.dt2it_id AS ii_id " &
+            "path2tags.pt_tol, path2tags.pt_option, path2tags.pt_order, daytype.dt_libelle, dt2itinerary.i_id, itinerary.i_lib, dt2itinerary.dt2it_id AS ii_id " &
             "FROM ((((pls INNER JOIN daytype ON pls.dt_id = daytype.dt_id) INNER JOIN dt2itinerary ON pls.dt_id = dt2itinerary.dt_id) " &
             "INNER JOIN itinerary ON dt2itinerary.i_id = itinerary.i_id) INNER JOIN it2paths ON dt2itinerary.i_id = it2paths.i_id) " &
             "INNER JOIN path2tags ON it2paths.p_id = path2tags.p_id WHERE pls.e_id IN(#) AND pls.pl_date BETWEEN ? AND ? " &
