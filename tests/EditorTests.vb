@@ -5,8 +5,13 @@ Imports Xunit
 Public Class EditorTests
     ''' <summary>Types text into an editor's text box, as the keyboard does.</summary>
     Friend Shared Sub Type(ed As Control, text As String)
-        ed.Controls.Cast(Of Control).SelectMany(Function(c) c.Controls.Cast(Of Control)).OfType(Of TextBox).Single().Text = text
+        Box(ed).Text = text
     End Sub
+
+    ''' <summary>The text box of an editor.</summary>
+    Friend Shared Function Box(ed As Control) As TextBox
+        Return ed.Controls.Cast(Of Control).SelectMany(Function(c) c.Controls.Cast(Of Control)).OfType(Of TextBox).Single()
+    End Function
 
     ''' <summary>The text an editor shows.</summary>
     Friend Shared Function Shown(ed As Control) As String
@@ -63,6 +68,25 @@ Public Class EditorTests
             Dim row = New PrireNo.ds_paths().dd1.Newdd1Row()
             f.Form2Rows(row)
             Assert.Equal({75, 10}, {row.pt_dtime, row.pt_tol})
+        End Using
+    End Sub
+
+    ''' <summary>The day types' itinerary dialog, shown on the shipped database, which it only reads.</summary>
+    Private Shared Function ItineraryDialog() As TaltaTix.frm_affect_it
+        Global.My.MySettings.Default.Conn_User = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "db.mdb")
+        Dim f As New TaltaTix.frm_affect_it()
+        f.Show()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub A_run_time_is_typed_digit_by_digit_from_the_caret()
+        Using f = ItineraryDialog()
+            ' 0830 typed from the start of the field, which shows 00:00.
+            Dim b = Box(f.ed_start1)
+            b.Select(0, 0)
+            Steps(Sub() Array.ForEach("0830".ToCharArray(), Sub(c) Send(b, &H102, AscW(c)))) ' WM_CHAR
+            Assert.Equal(New TimeSpan(8, 30, 0), f.ed_start1.Time.TimeOfDay)
         End Using
     End Sub
 

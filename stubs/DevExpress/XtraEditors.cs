@@ -788,6 +788,7 @@ namespace DevExpress.XtraEditors
         public TimeEdit() : base(new RepositoryItemTimeEdit())
         {
             ((TimeUpDown)EditorControl).Spin = Spin;
+            TimeUpDown.Box((UpDownBase)EditorControl).KeyPress += (s, e) => { if (!char.IsControl(e.KeyChar)) { e.Handled = true; TypeChar(e.KeyChar); } };
             UpdateDisplay();
         }
 
@@ -811,6 +812,21 @@ namespace DevExpress.XtraEditors
             if (EditorText.Trim().Length == 0) OnEditorValueChanged(null);
             else if (DateTime.TryParse(EditorText, CultureInfo.CurrentCulture, DateTimeStyles.NoCurrentDateDefault, out var t))
                 OnEditorValueChanged(Time.Date + t.TimeOfDay);
+        }
+
+        /// <summary>A typed digit takes the place of the next digit from the caret on (an empty
+        /// editor shows 00:00 first), and the caret passes it: 0830 typed from the start is 08:30.
+        /// A typed separator passes the next one; other characters are refused.</summary>
+        void TypeChar(char c)
+        {
+            var box = TimeUpDown.Box((UpDownBase)EditorControl);
+            var text = EditorText.Length > 0 ? EditorText : Time.Date.ToString(TimeFormat);
+            int i = box.SelectionStart;
+            if (!char.IsDigit(c)) { i = text.IndexOf(c, Math.Min(i, text.Length)); if (i >= 0) box.Select(i + 1, 0); return; }
+            while (i < text.Length && !char.IsDigit(text[i])) i++;
+            if (i == text.Length) return;
+            EditorText = text.Remove(i, 1).Insert(i, c.ToString());
+            box.Select(i + 1, 0);
         }
 
         /// <summary>Steps the part under the caret (hour, minute, second) by one, round the day.</summary>
