@@ -91,6 +91,17 @@ Public Class EditorTests
     End Sub
 
     <Fact>
+    Public Sub A_repetition_count_is_typed()
+        Using f = ItineraryDialog()
+            ' The caret after the count shown (1): the user rubs it out and types 3.
+            Dim b = Box(f.ed_nb_rep1)
+            b.Select(b.TextLength, 0)
+            Steps(Sub() Send(b, &H102, 8), Sub() Send(b, &H102, AscW("3"c)))
+            Assert.Equal(3, CInt(f.ed_nb_rep1.EditValue))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Path_rule_refuses_a_passage_time_not_longer_than_the_path()
         Using frm As New Form()
             ' The path takes 90 minutes: the passage time must exceed it.

@@ -891,6 +891,14 @@ namespace DevExpress.XtraEditors
             }
         }
 
+        /// <summary>Right to left, the spin buttons go to the left of the number (Mono's text box
+        /// puts the number right under them).</summary>
+        protected override void OnRightToLeftChanged(EventArgs e)
+        {
+            base.OnRightToLeftChanged(e);
+            Spinner.UpDownAlign = RightToLeft == RightToLeft.Yes ? LeftRightAlignment.Left : LeftRightAlignment.Right;
+        }
+
         protected override void ShowValue(object value)
         {
             var d = IsNull(value) ? 0m : Convert.ToDecimal(value);
@@ -906,7 +914,8 @@ namespace DevExpress.XtraEditors
             n.Minimum = HasRange ? Properties.MinValue : decimal.MinValue;
             n.Maximum = HasRange ? Properties.MaxValue : decimal.MaxValue;
             n.Increment = Properties.Increment;
-            n.DecimalPlaces = Properties.IsFloatValue ? 2 : 0;
+            // A "d" mask takes whole numbers only.
+            n.DecimalPlaces = Properties.IsFloatValue && !(Properties.Mask.EditMask ?? "").StartsWith("d", StringComparison.OrdinalIgnoreCase) ? 2 : 0;
             n.ReadOnly = Properties.ReadOnly;
         }
     }
