@@ -76,4 +76,26 @@ Public Class LayoutBarsTests
             Assert.Equal({"15"}, sel.EidList)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Login_captions_relabelled_from_English_to_French_keep_the_room_they_need()
+        Dim db = IO.Path.GetTempFileName(), ui = Threading.Thread.CurrentThread.CurrentUICulture
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "db.mdb"), db, True)
+        Global.My.MySettings.Default.Conn_User = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & db
+        ' The user picks Langue > English, the login is laid out in English (here again by the error that Entrer
+        ' shows with no user), then Langue > Français.
+        Try
+            Using f As New TaltaTix.frm_users()
+                f.Show()
+                f.ed_lang.EditValue = "en-GB"
+                f.btn_ok.PerformClick()
+                f.ed_lang.EditValue = "fr-FR"
+                Assert.Equal("Mot de passe", f.lci_psw.Text)
+                Assert.True(f.ed_psw.Left >= TextRenderer.MeasureText(f.lci_psw.Text, f.LayoutControl1.Font).Width)
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentUICulture = ui
+            IO.File.Delete(db)
+        End Try
+    End Sub
 End Class

@@ -39,7 +39,7 @@ namespace DevExpress.XtraLayout
         string text;
         internal LayoutGroup Parent;
         public string Name { get; set; }
-        public virtual string Text { get => text; set { text = value; Owner?.Invalidate(); } }
+        public virtual string Text { get => text; set { text = value; Owner?.PerformLayout(); } }
         public string CustomizationFormText { get; set; }
         public Point Location { get; set; }
         public Size Size { get; set; }
