@@ -98,4 +98,37 @@ Public Class LayoutBarsTests
             IO.File.Delete(db)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub Main_window_page_headers_stand_whole_in_one_column_and_open_their_page()
+        Dim db = IO.Path.GetTempFileName()
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "db.mdb"), db, True)
+        Global.My.MySettings.Default.Conn_User = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & db
+        IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(TaltaTix.frm_main).Assembly.Location), "rpts")) ' as beside the program
+        ' The administrator logs in (every page shown) and the main window opens, as Program.LunchProgSplash opens it.
+        Dim login As New TaltaTix.frm_users
+        login.Show()
+        login.ed_u_id.EditValue = login.ds.syrevan_user.Single(Function(u) u.u_name = "admin").u_id
+        login.ed_psw.EditValue = "admin"
+        login.btn_ok.PerformClick()
+        Dim um As New TaltaTix.UserManagementClass(CInt(login.ed_u_id.EditValue), login.ds)
+        Dim mf As New TaltaTix.frm_main With {.ds_users = login.ds}
+        mf.DoLoad()
+        mf.Show()
+        Try
+            Dim tc = mf.tc, shown = CType(tc, TabControl).TabPages
+            For i = 0 To tc.TabCount - 1 ' one column, each header as long as its caption needs
+                Assert.Equal(tc.GetTabRect(0).X, tc.GetTabRect(i).X)
+                Assert.True(tc.GetTabRect(i).Height >= TextRenderer.MeasureText(shown(i).Text, tc.Font).Width)
+                If i > 0 Then Assert.Equal(tc.GetTabRect(i - 1).Bottom, tc.GetTabRect(i).Top)
+            Next
+            ' The user clicks the header above the page shown (Rapport).
+            Dim k = tc.SelectedIndex - 1, head = tc.GetTabRect(k)
+            EditorTests.Steps(Sub() EditorTests.ClickAt(tc, New Point(head.X + head.Width \ 2, head.Y + head.Height \ 2)))
+            Assert.Same(shown(k), tc.SelectedTab)
+        Finally
+            mf.Close() : login.Close()
+            IO.File.Delete(db)
+        End Try
+    End Sub
 End Class
