@@ -324,4 +324,39 @@ Public Class DayTypesStaffEventsTests
         Assert.False(mf.tp_events.PageVisible)
         mf.Close()
     End Sub
+
+    <Fact>
+    Public Sub The_tree_refills_after_an_employee_is_added_with_a_top_level_department_focused()
+        Dim ds As New ds_emps
+        ds.deps.AdddepsRow(0, "1", "Nord") : ds.deps.AdddepsRow(0, "2", "Sud")
+        Call New CRDal.ds_empsTableAdapters.depsTableAdapter().Update(ds.deps)
+        Dim mf = MainWindow()
+        Answering(Sub() Click(mf.bbtn_add_emps), Sub(f)
+                                                     With DirectCast(f, frm_emps)
+                                                         .ed_e_mat.EditValue = 15
+                                                         .ed_lname.EditValue = "Alaoui"
+                                                         .ed_fname.EditValue = "Ali"
+                                                         .btn_valid.PerformClick()
+                                                     End With
+                                                 End Sub)
+        Assert.Equal("Ali Alaoui", mf.tr_deps.FocusedNode("lib"))
+        mf.Close()
+    End Sub
+
+    <Fact>
+    Public Sub A_top_level_department_modified_stays_top_level()
+        Dim site = Dep(frm_main.EdMode.Add, 5, "Site Nord")
+        Dep(frm_main.EdMode.Modif, 5, "Site Nord-Est", 0, site.CurrId)
+        Dim deps As New ds_emps.depsDataTable
+        Call New CRDal.ds_empsTableAdapters.depsTableAdapter().Fill(deps)
+        Assert.Equal({"0 Site Nord-Est"}, deps.Select(Function(r) r.d_pid & " " & r.d_lib))
+        For Each f In Application.OpenForms.Cast(Of Form).ToList() : f.Close() : Next
+    End Sub
+
+    <Fact>
+    Public Sub With_no_department_Modifier_and_Supprimer_are_greyed()
+        Dim mf = MainWindow()
+        Assert.False(mf.bbtn_deps_modif.Enabled OrElse mf.bbtn_deps_del.Enabled)
+        mf.Close()
+    End Sub
 End Class

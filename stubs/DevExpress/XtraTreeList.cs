@@ -1,7 +1,8 @@
 // Stand-in for DevExpress.XtraTreeList: a tree list on a WinForms TreeView. Its nodes are built from the
 // rows of DataSource (KeyFieldName/ParentFieldName), show the visible columns' values, carry a check
-// state (with Indeterminate) and give their row's values by field name. Once filled, the first node
-// is focused unless the focused row is still there.
+// state (with Indeterminate) and give their row's values by field name. Filled from empty, the
+// first node is focused; filled again, the focused row keeps the focus, or none stays focused. Each fill
+// reports the focus it ends with.
 using System;
 using System.Collections;
 using System.Collections.Generic;
@@ -153,7 +154,7 @@ namespace DevExpress.XtraTreeList
         IList rows;
         PropertyDescriptorCollection props;
         TreeListNode focused;
-        bool checking, dirty;
+        bool checking, dirty, filling;
         readonly TreeListNodes nodes = new TreeListNodes();
 
         public TreeList()
@@ -161,7 +162,7 @@ namespace DevExpress.XtraTreeList
             OptionsView.View = view;
             Controls.Add(view);
             view.BeforeCheck += (s, e) => { if (!checking) { e.Cancel = true; UserCheck((TreeListNode)e.Node.Tag); } };
-            view.AfterSelect += (s, e) => FocusNode((TreeListNode)e.Node?.Tag);
+            view.AfterSelect += (s, e) => { if (!filling) FocusNode((TreeListNode)e.Node?.Tag); };
             view.MouseClick += (s, e) => OnMouseClick(e);
             NodesIterator = new TreeListNodesIterator(this);
         }
@@ -269,6 +270,8 @@ namespace DevExpress.XtraTreeList
             if (!dirty) return;
             dirty = false;
             props = rows == null ? null : ListBindingHelper.GetListItemProperties(rows);
+            var first = nodes.Count == 0;
+            filling = true; // the old nodes' rows may have left the table: the view's selection while filling is not read
             view.BeginUpdate();
             view.Nodes.Clear();
             nodes.Clear();
@@ -302,8 +305,10 @@ namespace DevExpress.XtraTreeList
                 }
             }
             view.EndUpdate();
-            // Filled with no focused node: the first node takes the focus.
-            if (focused == null && nodes.Count > 0) SetFocusedNode(nodes[0]);
+            filling = false;
+            // Filled from empty, or the focused row gone: the first node takes the focus.
+            if (focused == null && nodes.Count > 0 && (first || focusedKey != null)) SetFocusedNode(nodes[0]);
+            else FocusedNodeChanged?.Invoke(this, new FocusedNodeChangedEventArgs(focused));
         }
     }
 }
