@@ -136,6 +136,8 @@ Public Class PlanningResultsTests
             File.Delete(xlsx)
             Assert.Contains("Martin|Paul|04/03/2024|Semaine|Nuit|Point 2|08:10|08:18|raté", rows)
             Assert.Contains("Martin|Paul|05/03/2024|Semaine|Nuit|Point 3|08:20||non", rows)
+            ' Each column is as wide as its caption and values (widths in 1/256 of a character).
+            Assert.All(Enumerable.Range(0, 9), Sub(i) Assert.InRange(sheet.GetColumnWidth(i), 256 * rows.Skip(1).Max(Function(r) r.Split("|"c)(i).Length), 65280))
         End Using
     End Sub
 

@@ -61,6 +61,7 @@ namespace DevExpress.XtraPrinting
         internal readonly PrintDocument Document = new PrintDocument();
         internal PrintControl View;
         PrintPreviewFormEx preview;
+        (object Key, List<List<(float X, float Y, float Width, string Text, bool Bold)>> Pages, float Scale) drawn; // DrawPage's layout, kept for the document's other pages
 
         /// <summary>Asks where an export goes (the extension is given); null cancels it.</summary>
         public static Func<string, string> AskFileName = ext =>
@@ -82,18 +83,26 @@ namespace DevExpress.XtraPrinting
         internal bool DrawPage(Graphics g, Rectangle m, int page)
         {
             const float line = 16;
-            var pages = Layout(m.Width, m.Height, line);
             using (var f = new Font("Arial", 9))
             using (var b = new Font(f, FontStyle.Bold))
-                foreach (var c in pages[page])
-                    g.DrawString(c.Text, c.Bold ? b : f, Brushes.Black, new RectangleF(m.Left + c.X, m.Top + c.Y, c.Width, line));
-            return page + 1 < pages.Count;
+            {
+                var key = (m, g.PageUnit, g.DpiX);
+                if (!Equals(drawn.Key, key)) drawn = (key, Layout(m.Width, m.Height, line, (t, bold) => g.MeasureString(t, bold ? b : f).Width, out var scale), scale);
+                var state = g.Save();
+                g.TranslateTransform(m.Left, m.Top);
+                g.ScaleTransform(drawn.Scale, drawn.Scale);
+                foreach (var c in drawn.Pages[page])
+                    g.DrawString(c.Text, c.Bold ? b : f, Brushes.Black, c.X, c.Y);
+                g.Restore(state);
+                return page + 1 < drawn.Pages.Count;
+            }
         }
 
         internal void SetDocument(IEnumerable<PrintSection> sections)
         {
             Sections.Clear();
             Sections.AddRange(sections);
+            drawn = default;
             View?.InvalidatePreview();
         }
 
@@ -137,9 +146,16 @@ namespace DevExpress.XtraPrinting
         }
 
         // Lays the tables out on pages of width x height: each line is lineHeight high, the captions
-        // start each table and each page, and columns share the width by the length of their longest text.
-        internal List<List<(float X, float Y, float Width, string Text, bool Bold)>> Layout(float width, float height, float lineHeight)
+        // start each table and each page, and each column is as wide as its widest text (measure gives
+        // a text's width, bold for captions) and a gap. Where a table is wider than the page, all is laid
+        // out on a page 1 / scale times as large, which the caller draws scaled by scale.
+        internal List<List<(float X, float Y, float Width, string Text, bool Bold)>> Layout(float width, float height, float lineHeight, Func<string, bool, float> measure, out float scale)
         {
+            var widths = Sections.Select(s => s.Header.Select((h, i) => s.Rows.Select(r => measure(r[i] ?? "", false))
+                .Concat(new[] { measure(h, true) }).Max() + lineHeight / 2).ToArray()).ToList();
+            scale = Math.Min(1, width / widths.Select(w => w.Sum()).DefaultIfEmpty(0).Max());
+            width /= scale;
+            height /= scale;
             var pages = new List<List<(float, float, float, string, bool)>>();
             float y = height;
             bool NewPage()
@@ -149,15 +165,13 @@ namespace DevExpress.XtraPrinting
                 y = 0;
                 return true;
             }
-            foreach (var s in Sections)
+            foreach (var (s, w) in Sections.Zip(widths, (s, w) => (s, w)))
             {
-                var w = s.Header.Select((h, i) => (float)Math.Max(4, s.Rows.Select(r => (r[i] ?? "").Length).Concat(new[] { h.Length }).Max())).ToArray();
-                float sum = w.Sum();
                 void Put(string[] cells, bool bold)
                 {
                     float x = 0;
-                    for (int i = 0; i < cells.Length; i++, x += w[i - 1] * width / sum)
-                        pages[pages.Count - 1].Add((x, y, cells.Length == 1 && bold ? width : w[i] * width / sum, cells[i], bold));
+                    for (int i = 0; i < cells.Length; i++, x += w[i - 1])
+                        pages[pages.Count - 1].Add((x, y, cells.Length == 1 && bold ? width : w[i], cells[i], bold));
                     y += lineHeight;
                 }
                 NewPage();
@@ -199,6 +213,9 @@ namespace DevExpress.XtraPrinting
                 Put(s.Header, bold);
                 foreach (var r in s.Rows) Put(r, null);
                 n++;
+                // each column as wide as its longest text, in 1/256 of a character, with a character to spare
+                for (int i = 0; i < s.Header.Length; i++)
+                    sheet.SetColumnWidth(i, Math.Max(sheet.GetColumnWidth(i), 256 * Math.Min(254, 1 + s.Rows.Select(r => (r[i] ?? "").Length).Concat(new[] { s.Header[i].Length }).Max())));
             }
             using (var fs = File.Create(file)) wb.Write(fs);
         }
@@ -211,16 +228,22 @@ namespace DevExpress.XtraPrinting
             var doc = new PdfDocument();
             var f = new XFont("Arial", 8);
             var b = new XFont("Arial", 8, XFontStyleEx.Bold);
-            foreach (var p in Layout((float)(width - 2 * margin), (float)(height - 2 * margin), (float)line))
+            var m = XGraphics.CreateMeasureContext(new XSize(width, height), XGraphicsUnit.Point, XPageDirection.Downwards);
+            var pages = Layout((float)(width - 2 * margin), (float)(height - 2 * margin), (float)line, (t, bold) => (float)m.MeasureString(t, bold ? b : f).Width, out var scale);
+            foreach (var p in pages)
                 using (var g = XGraphics.FromPdfPage(doc.AddPage()))
+                {
+                    g.TranslateTransform(margin, margin);
+                    g.ScaleTransform(scale);
                     foreach (var c in p)
                     {
-                        var r = new XRect(margin + c.X, margin + c.Y, c.Width, line);
+                        var r = new XRect(c.X, c.Y, c.Width, line);
                         g.Save();
                         g.IntersectClip(r);
                         g.DrawString(c.Text ?? "", c.Bold ? b : f, XBrushes.Black, r, XStringFormats.TopLeft);
                         g.Restore();
                     }
+                }
             doc.Save(file);
         }
     }
