@@ -132,6 +132,33 @@ Public Class MainWindowHandlersTests
         Assert.Equal("Point de contrôle Porte 101 - Paul Martin", Text(mf.gv_recs, 0, "r_type") & " " & Text(mf.gv_recs, 0, "t_lib") & " " & Text(mf.gv_recs, 0, "e_fullname"))
     End Sub
 
+    ''' <summary>Calculer for two guards: the results grid (six visits, a scroll bar's height from fitting) settles
+    ''' once painted instead of painting without end.</summary>
+    <Fact>
+    Public Sub The_results_of_two_guards_are_painted_once_and_the_window_goes_idle()
+        Sql("INSERT INTO emps (e_id, d_id, e_mat, e_lname, e_fname, e_activ, e_tag) VALUES (2, 0, 102, 'Dupont', 'Jean', 1, '')",
+            "INSERT INTO paths (p_id, p_lib) VALUES (1, 'Ronde')", "INSERT INTO itinerary (i_id, i_lib) VALUES (1, 'Nuit')",
+            "INSERT INTO it2paths (i_id, p_id, p_start) VALUES (1, 1, 0)", "INSERT INTO daytype (dt_id, dt_libelle, dt_color) VALUES (1, 'Semaine', 0)",
+            "INSERT INTO dt2itinerary (dt_id, i_id, i_start) VALUES (1, 1, 480)", "INSERT INTO pls (e_id, dt_id, pl_date) VALUES (1, 1, '2024-03-04 00:00:00')",
+            "INSERT INTO pls (e_id, dt_id, pl_date) VALUES (2, 1, '2024-03-04 00:00:00')")
+        For t = 1 To 3
+            Sql(String.Format("INSERT INTO tags (t_id, t_lib, t_num) VALUES ({0}, 'Point {0}', '{1}')", t, 10 + t),
+                String.Format("INSERT INTO path2tags (p_id, t_id, pt_dtime, pt_tol, pt_order, pt_option) VALUES (1, {0}, {1}, 5, {0}, 'op0')", t, 10 * t))
+        Next
+        Dim mf = MainWindow()
+        mf.tr_deps.FindNodeByFieldValue("id", "e2").Checked = True
+        mf.bed_sdate_calc.EditValue = #3/4/2024# : mf.bed_edate_calc.EditValue = #3/4/2024#
+        Click(mf.bed_calc)
+        Dim grid = mf.gc_calc.Controls.OfType(Of DataGridView)().Single(), paints = 0
+        AddHandler grid.Paint, Sub()
+                                   paints += 1
+                                   If paints = 100 Then grid.ScrollBars = ScrollBars.None ' ends the loop, so that the test ends
+                               End Sub
+        Application.DoEvents()
+        Assert.Equal(6, mf.gv_calc.RowCount)
+        Assert.InRange(paints, 1, 10)
+    End Sub
+
     <Fact>
     Public Sub The_planning_and_the_calculation_show_the_visits_their_status_share_readings_and_report()
         Sql("INSERT INTO paths (p_id, p_lib) VALUES (1, 'Ronde')", "INSERT INTO itinerary (i_id, i_lib) VALUES (1, 'Nuit')",
