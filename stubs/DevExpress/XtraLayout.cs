@@ -39,7 +39,9 @@ namespace DevExpress.XtraLayout
         string text;
         internal LayoutGroup Parent;
         public string Name { get; set; }
-        public virtual string Text { get => text; set { text = value; Owner?.PerformLayout(); } }
+        // A caption set from a worker is laid out at the next layout: Mono runs a worker's Invoke in place until the
+        // form's handle is made (frm_calc_prgs starts its worker from HandleCreated), and a layout off the UI thread breaks.
+        public virtual string Text { get => text; set { text = value; if (Owner?.UiThread == System.Threading.Thread.CurrentThread) Owner.PerformLayout(); } }
         public string CustomizationFormText { get; set; }
         public Point Location { get; set; }
         public Size Size { get; set; }
@@ -272,6 +274,7 @@ namespace DevExpress.XtraLayout
         bool arranging;
         double[] cutsX, posX, cutsY, posY;
         Dictionary<int, int> captionWidths = new Dictionary<int, int>();
+        internal readonly System.Threading.Thread UiThread = System.Threading.Thread.CurrentThread;
         internal List<Tuple<LayoutControlItem, Rectangle>> Measured;
         internal readonly System.Collections.Generic.Dictionary<Rectangle, LayoutGroup> TabHeaders = new System.Collections.Generic.Dictionary<Rectangle, LayoutGroup>();
         public LayoutAppearanceCollection Appearance { get; } = new LayoutAppearanceCollection();
