@@ -115,6 +115,26 @@ Public Class PlanningResultsTests
     End Sub
 
     <Fact>
+    Public Sub Dates_typed_in_fast_planning_are_read_day_first_as_their_mask_shows()
+        Using frm As New frm_dt_add_fast With {.Ids = _ids}
+            frm.Show()
+            frm.ed_dt_id.EditValue = 1
+            Dim typeIn = Sub(ed As Control, d As String)
+                             Dim box = ed.Controls.OfType(Of DateTimePicker).Single()
+                             Array.ForEach(d.ToCharArray(), Sub(c) EditorTests.Send(box, &H102, AscW(c))) ' WM_CHAR
+                             EditorTests.Send(box, &H100, Keys.Enter) ' WM_KEYDOWN
+                         End Sub
+            EditorTests.Steps(Sub() frm.ed_dstart.Focus(), Sub() typeIn(frm.ed_dstart, "04/03/2024"),
+                              Sub() frm.ed_dend.Focus(), Sub() typeIn(frm.ed_dend, "06/03/2024"))
+            Assert.Equal("04/03/2024", EditorTests.Shown(frm.ed_dstart))
+            frm.btn_ok.PerformClick()
+        End Using
+        Dim pls As New uc_pls With {.Ids = _ids}
+        pls.ShowPlanning(#3/1/2024#, #3/31/2024#)
+        Assert.Equal({"04", "05", "06"}, pls.ds.plx.Select(Function(r) r.pl_date.ToString("dd")))
+    End Sub
+
+    <Fact>
     Public Sub Results_show_visits_done_late_and_missed_and_a_report_lists_them()
         Checkpoint(1, 0, "op0") : Checkpoint(2, 10, "op0") : Checkpoint(3, 20, "op0")
         Read(1, "2024-03-04 08:02:00") : Read(2, "2024-03-04 08:18:00")

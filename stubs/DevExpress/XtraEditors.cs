@@ -747,7 +747,13 @@ namespace DevExpress.XtraEditors
             if (EditorControl is DateTimePicker p) p.Enabled = !Properties.ReadOnly;
         }
 
-        protected override object ParseText(string text) => DateTime.TryParse(text, out var d) ? (object)d : null;
+        // A typed date is read in the order of the format it is shown in (its mask, where it has one).
+        protected override object ParseText(string text)
+        {
+            var c = (CultureInfo)CultureInfo.CurrentCulture.Clone();
+            if (PickerFormat.Length > 1) c.DateTimeFormat.ShortDatePattern = PickerFormat;
+            return DateTime.TryParse(text, c, DateTimeStyles.None, out var d) ? (object)d : null;
+        }
         public override string Text { get => IsNull(EditValue) ? "" : Properties.GetDisplayText(EditValue); set => EditValue = ParseText(value); }
         public override bool IsPopupOpen => false;
         public override void ShowPopup() { DatePicker.Focus(); SendKeys.Send("%{DOWN}"); }
