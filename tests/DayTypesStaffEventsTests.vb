@@ -308,6 +308,27 @@ Public Class DayTypesStaffEventsTests
         mf.Close()
     End Sub
 
+    <Fact>
+    Public Sub A_department_whose_last_sub_department_is_deleted_can_be_deleted_at_once()
+        Dim dep = Function(name As String) As Action(Of Form)
+                      Return Sub(f)
+                                 DirectCast(f, frm_deps).ed_lib.EditValue = name
+                                 DirectCast(f, frm_deps).btn_valid.PerformClick()
+                             End Sub
+                  End Function
+        Dim mf = MainWindow()
+        Answering(Sub()
+                      Click(mf.bbtn_deps_add)
+                      Click(mf.bbtn_deps_add)
+                  End Sub, dep("Site"), dep("Poste"))
+        mf.tr_deps.SetFocusedNode(mf.tr_deps.FindNodeByFieldValue("lib", "Poste"))
+        Answering(Sub() Click(mf.bbtn_deps_del), Confirm)
+        Application.DoEvents()
+        Assert.Equal("Site", mf.tr_deps.FocusedNode("lib"))
+        Assert.True(mf.bbtn_deps_del.Enabled)
+        mf.Close()
+    End Sub
+
     Private Class FindNode
         Inherits DevExpress.XtraTreeList.Nodes.Operations.TreeListOperation
         Public [Lib] As String, Found As DevExpress.XtraTreeList.Nodes.TreeListNode

@@ -9,6 +9,7 @@ using System.Collections.Generic;
 using System.Collections.ObjectModel;
 using System.ComponentModel;
 using System.Drawing;
+using System.Linq;
 using System.Windows.Forms;
 using DevExpress.Utils;
 using DevExpress.Utils.Menu;
@@ -52,6 +53,7 @@ namespace DevExpress.XtraTreeList.Nodes
         internal readonly TreeNode View = new TreeNode();
         internal TreeListNode(TreeList tree, object row) { this.tree = tree; Row = row; View.Tag = this; }
         internal object Row { get; }
+        internal string Key;
         public TreeListNodes Nodes { get; } = new TreeListNodes();
         public TreeListNode ParentNode { get; internal set; }
         public bool HasChildren => Nodes.Count > 0;
@@ -199,7 +201,13 @@ namespace DevExpress.XtraTreeList
         }
 
         public TreeListNode FocusedNode { get { PopulateNodes(); return focused; } set => SetFocusedNode(value); }
-        public void SetFocusedNode(TreeListNode node) { view.SelectedNode = node?.View; FocusNode(node); }
+        public void SetFocusedNode(TreeListNode node)
+        {
+            PopulateNodes();
+            // A node of an earlier fill stands for the node of its row in this one, as DevExpress keeps its nodes.
+            if (node != null && !AllNodes(nodes).Contains(node)) node = AllNodes(nodes).FirstOrDefault(n => n.Key == node.Key);
+            view.SelectedNode = node?.View; FocusNode(node);
+        }
         public void ExpandAll() { PopulateNodes(); view.ExpandAll(); }
         public void BeginInit() { }
         public void EndInit() { dirty = true; }
@@ -291,7 +299,7 @@ namespace DevExpress.XtraTreeList
                     foreach (var c in shown) text.Add(Convert.ToString(n.GetValue(c.FieldName)));
                     n.View.Text = string.Join("  ", text);
                     if (!string.IsNullOrEmpty(ImageIndexFieldName)) n.View.ImageIndex = n.View.SelectedImageIndex = int.TryParse(Convert.ToString(n.GetValue(ImageIndexFieldName)), out var img) ? img : 0;
-                    byKey[Convert.ToString(n.GetValue(KeyFieldName))] = n;
+                    byKey[n.Key = Convert.ToString(n.GetValue(KeyFieldName))] = n;
                     all.Add(n);
                 }
                 foreach (var n in all)
