@@ -111,6 +111,31 @@ Public Class ChartsExportTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub The_report_exported_to_pdf_ends_each_compressed_stream_whole()
+        Dim file = Path.GetTempFileName(), ask = DevExpress.XtraPrinting.PrintingSystem.AskFileName
+        DevExpress.XtraPrinting.PrintingSystem.AskFileName = Function(ext) file
+        Try
+            ' The report shown on the Rapport page, exported as its Export To › PDF File does.
+            Using uc As New uc_calc
+                uc.ViewReport(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "rpts", "Résultats des rondes.repx"))
+                uc.Uc_rep_view.PrintControl1.PrintingSystem.ExecCommand(DevExpress.XtraPrinting.PrintingSystemCommand.ExportPdf)
+            End Using
+            ' Each FlateDecode stream, as long as its /Length says, is a whole zlib stream: SharpZipLib's inflater
+            ' reads its last block and the Adler-32 after it, and throws where either is missing or wrong.
+            Dim doc = PdfSharp.Pdf.IO.PdfReader.Open(file, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import)
+            Assert.Equal(1, doc.PageCount)
+            For Each d In doc.Internals.GetAllObjects().OfType(Of PdfSharp.Pdf.PdfDictionary)().Where(Function(o) o.Stream IsNot Nothing AndAlso o.Elements.GetName("/Filter") = "/FlateDecode")
+                Using z As New ICSharpCode.SharpZipLib.Zip.Compression.Streams.InflaterInputStream(New MemoryStream(d.Stream.Value))
+                    z.CopyTo(Stream.Null)
+                End Using
+            Next
+        Finally
+            DevExpress.XtraPrinting.PrintingSystem.AskFileName = ask
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
     ''' <summary>Lets the windows shown paint what is pending.</summary>
     Private Shared Sub Settle()
         For i = 1 To 10 : Application.DoEvents() : Threading.Thread.Sleep(20) : Next

@@ -225,7 +225,9 @@ namespace DevExpress.XtraPrinting
             // PDFsharp finds no fonts of the system on Linux by itself: its fail-safe resolver has fonts of its own.
             if (GlobalFontSettings.FontResolver == null) GlobalFontSettings.FontResolver = new PdfSharp.Snippets.Font.FailsafeFontResolver();
             const double margin = 40, line = 12, width = 595, height = 842; // A4 in points, PDFsharp's default page
-            var doc = new PdfDocument();
+            // PDFsharp 6.2.4 flates its streams as a zlib header and a raw deflate, with no Adler-32 after it (gs: "incorrect data
+            // check", strict readers refuse it): the streams are written uncompressed, contents, fonts and their maps alike.
+            var doc = new PdfDocument { Options = { NoCompression = true, CompressContentStreams = false } };
             var f = new XFont("Arial", 8);
             var b = new XFont("Arial", 8, XFontStyleEx.Bold);
             var m = XGraphics.CreateMeasureContext(new XSize(width, height), XGraphicsUnit.Point, XPageDirection.Downwards);
