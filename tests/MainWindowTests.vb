@@ -142,17 +142,19 @@ Public Class MainWindowTests
         Dim ta As New CRDal.ds_pathsTableAdapters.pathsTableAdapter, ds As New PrireNo.ds_paths
         ta.Update(ds.paths.AddpathsRow("Ronde nord", ""))
         Call "INSERT INTO daytype (dt_libelle, dt_desc, dt_color) VALUES ('Semaine', '', -1)".xExecuteSql()
-        Dim mf = MainWindow(LogIn("admin", "admin")), paths As String = Nothing, itins As Integer = -1, dtype As Object = Nothing
+        Dim mf = MainWindow(LogIn("admin", "admin")), paths As String = Nothing, itins As Integer = -1, dtype As Object = Nothing, chart As Integer = 0
         Answering(Sub() Click(mf.bbtn_path), Sub(f) paths = DirectCast(f, frm_path).Uc_paths1.Ds_paths.paths.Single().p_lib)
         Answering(Sub() Click(mf.bbtn_dtype_dplanning),
                   Sub(f)
                       itins = DirectCast(f, frm_dplanning).Uc_itinerary1.Ds_itinerary.paths.Count
                       Application.DoEvents() ' painted, the day-type grid shows the rows filled after it was bound
                       dtype = DirectCast(f, frm_dplanning).Uc_dtype1.gv_dtype.GetFocusedRowCellValue("dt_libelle")
+                      chart = DirectCast(f, frm_dplanning).Uc_itinerary1.ch_control.Width
                   End Sub)
         Assert.Equal("Ronde nord", paths)
         Assert.Equal(1, itins)
         Assert.Equal("Semaine", dtype)
+        Assert.True(chart >= 300, "the itineraries' chart beside its grids is " & chart & " px wide")
         ' Menu Principal's Jours types (Navigation) selects the tab and opens no dialog.
         Assert.Throws(Of Xunit.Sdk.TrueException)(Sub() Answering(Sub() Click(mf.bbtn_dtype), Sub(f) f.DialogResult = DialogResult.Cancel))
         Assert.Same(mf.tp_dtype, mf.tc.SelectedTabPage)
