@@ -135,6 +135,18 @@ Public Class PlanningResultsTests
     End Sub
 
     <Fact>
+    Public Sub Enter_on_the_open_day_type_list_picks_it_and_leaves_fast_planning_open()
+        Using frm As New frm_dt_add_fast With {.Ids = _ids}
+            frm.Show()
+            Dim combo = frm.ed_dt_id.Controls.OfType(Of ComboBox)().Single()
+            EditorTests.Steps(Sub() EditorTests.ClickAt(combo, New Point(5, 5)),
+                              Sub() EditorTests.Send(combo, &H100, Keys.Down), Sub() EditorTests.Send(combo, &H100, Keys.Enter)) ' WM_KEYDOWN
+            Assert.Equal(1, frm.ed_dt_id.EditValue)
+            Assert.Equal(DialogResult.None, frm.DialogResult)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Results_show_visits_done_late_and_missed_and_a_report_lists_them()
         Checkpoint(1, 0, "op0") : Checkpoint(2, 10, "op0") : Checkpoint(3, 20, "op0")
         Read(1, "2024-03-04 08:02:00") : Read(2, "2024-03-04 08:18:00")

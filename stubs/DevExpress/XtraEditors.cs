@@ -424,7 +424,7 @@ namespace DevExpress.XtraEditors
         [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
 
         public new RepositoryItemComboBox Properties => (RepositoryItemComboBox)base.Properties;
-        protected override Control CreateEditorControl() => new ComboBox { DropDownStyle = ComboBoxStyle.DropDown };
+        protected override Control CreateEditorControl() => new DropDownBox { DropDownStyle = ComboBoxStyle.DropDown };
         protected ComboBox Combo => (ComboBox)EditorControl;
         public event EventHandler SelectedIndexChanged;
 
@@ -523,7 +523,7 @@ namespace DevExpress.XtraEditors
         [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
 
         public new RepositoryItemLookUpEditBase Properties => (RepositoryItemLookUpEditBase)base.Properties;
-        protected override Control CreateEditorControl() => new ComboBox { DropDownStyle = ComboBoxStyle.DropDownList };
+        protected override Control CreateEditorControl() => new DropDownBox { DropDownStyle = ComboBoxStyle.DropDownList };
         protected ComboBox Combo => (ComboBox)EditorControl;
         protected override void OnEditorTextChanged() { }
 
@@ -768,6 +768,13 @@ namespace DevExpress.XtraEditors
         protected override void OnEditorTextChanged() { }
         /// <summary>The spin buttons are the hosted control's; buttons the program tags are shown.</summary>
         protected override bool IsBuiltIn(EditorButton b) => b.Tag == null;
+    }
+
+    /// <summary>A combo box whose open list takes Enter and Escape, as DevExpress's popups do, so they do not reach the
+    /// dialog's accept or cancel button (Mono's ComboBox lets them through).</summary>
+    sealed class DropDownBox : ComboBox
+    {
+        protected override bool IsInputKey(Keys keyData) => DroppedDown && (keyData == Keys.Enter || keyData == Keys.Escape) || base.IsInputKey(keyData);
     }
 
     /// <summary>A text box with spin buttons: the buttons and the Up and Down keys call Spin.</summary>
