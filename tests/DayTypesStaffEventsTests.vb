@@ -257,19 +257,27 @@ Public Class DayTypesStaffEventsTests
         GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, Nothing)
     End Sub
 
+    Private Shared Function EmpAnswer(ByVal lname As String, ByVal mat As Integer) As Action(Of Form)
+        Return Sub(f)
+                   With DirectCast(f, frm_emps)
+                       .ed_e_mat.EditValue = mat
+                       .ed_lname.EditValue = lname
+                       .ed_fname.EditValue = "Ali"
+                       .ed_tag.EditValue = CStr(100 + mat)
+                       .btn_valid.PerformClick()
+                   End With
+               End Sub
+    End Function
+
+    Private Shared Function DepAnswer(ByVal name As String) As Action(Of Form)
+        Return Sub(f)
+                   DirectCast(f, frm_deps).ed_lib.EditValue = name
+                   DirectCast(f, frm_deps).btn_valid.PerformClick()
+               End Sub
+    End Function
+
     <Fact>
     Public Sub Employees_are_added_modified_and_deleted_from_the_main_windows_tree()
-        Dim emp = Function(lname As String, mat As Integer) As Action(Of Form)
-                      Return Sub(f)
-                                 With DirectCast(f, frm_emps)
-                                     .ed_e_mat.EditValue = mat
-                                     .ed_lname.EditValue = lname
-                                     .ed_fname.EditValue = "Ali"
-                                     .ed_tag.EditValue = CStr(100 + mat)
-                                     .btn_valid.PerformClick()
-                                 End With
-                             End Sub
-                  End Function
         Dim mf = MainWindow()
         Answering(Sub()
                       Click(mf.bbtn_deps_add)
@@ -282,7 +290,7 @@ Public Class DayTypesStaffEventsTests
                                    .ed_lib.EditValue = "Siège"
                                    .btn_valid.PerformClick()
                                End With
-                           End Sub, emp("Alaoui", 15), emp("Idrissi", 16), emp("Idrissi-Benali", 16))
+                           End Sub, EmpAnswer("Alaoui", 15), EmpAnswer("Idrissi", 16), EmpAnswer("Idrissi-Benali", 16))
         Assert.Equal({"Siège", "Ali Alaoui", "Ali Idrissi-Benali"}, mf.Ds_emps.info.Select(Function(r) r.lib))
         Answering(Sub() Click(mf.bbtn_del_emps), Confirm)
         mf.Close()
@@ -310,22 +318,41 @@ Public Class DayTypesStaffEventsTests
 
     <Fact>
     Public Sub A_department_whose_last_sub_department_is_deleted_can_be_deleted_at_once()
-        Dim dep = Function(name As String) As Action(Of Form)
-                      Return Sub(f)
-                                 DirectCast(f, frm_deps).ed_lib.EditValue = name
-                                 DirectCast(f, frm_deps).btn_valid.PerformClick()
-                             End Sub
-                  End Function
         Dim mf = MainWindow()
         Answering(Sub()
                       Click(mf.bbtn_deps_add)
                       Click(mf.bbtn_deps_add)
-                  End Sub, dep("Site"), dep("Poste"))
+                  End Sub, DepAnswer("Site"), DepAnswer("Poste"))
         mf.tr_deps.SetFocusedNode(mf.tr_deps.FindNodeByFieldValue("lib", "Poste"))
         Answering(Sub() Click(mf.bbtn_deps_del), Confirm)
         Application.DoEvents()
         Assert.Equal("Site", mf.tr_deps.FocusedNode("lib"))
         Assert.True(mf.bbtn_deps_del.Enabled)
+        mf.Close()
+    End Sub
+
+    <Fact>
+    Public Sub A_node_of_the_fill_before_the_top_department_was_deleted_given_back_to_the_tree_focuses_none()
+        Dim mf = MainWindow()
+        Answering(Sub() Click(mf.bbtn_deps_add), DepAnswer("Solo"))
+        Dim view = DirectCast(mf.tr_deps.Controls(0), TreeView), solo = view.SelectedNode
+        Answering(Sub() Click(mf.bbtn_deps_del), Confirm)
+        view.SelectedNode = solo ' as Mono's TreeView does when it gets the focus back with nothing selected
+        Assert.Null(mf.tr_deps.FocusedNode)
+        mf.Close()
+    End Sub
+
+    <Fact>
+    Public Sub With_no_node_focused_after_the_top_department_is_deleted_the_employee_buttons_are_off()
+        Dim mf = MainWindow()
+        Answering(Sub()
+                      mf.EmpAddFromUnk(115) ' an unknown badge read, with no department yet: a top-level employee
+                      Click(mf.bbtn_deps_add)
+                  End Sub, EmpAnswer("Alaoui", 15), DepAnswer("Solo"))
+        Answering(Sub() Click(mf.bbtn_deps_del), Confirm)
+        Assert.Null(mf.tr_deps.FocusedNode)
+        Assert.False(mf.bbtn_edit_emps.Enabled)
+        Assert.False(mf.bbtn_del_emps.Enabled)
         mf.Close()
     End Sub
 

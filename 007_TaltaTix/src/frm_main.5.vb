@@ -131,8 +131,7 @@ Partial Public Class frm_main
             bbtn_edit_emps.Enabled = fnode("id").ToString().StartsWith("e")
             bbtn_del_emps.Enabled = fnode("id").ToString().StartsWith("e")
 
-            ' With no focused node, only the department buttons and the add-employee button are
-            ' turned off here.
+            ' With no focused node, the department buttons and the employee buttons are turned off.
             fnode = Nothing
 
         Else
@@ -140,6 +139,8 @@ Partial Public Class frm_main
             bbtn_deps_del.Enabled = False
             bbtn_deps_modif.Enabled = False
             bbtn_add_emps.Enabled = False
+            bbtn_edit_emps.Enabled = False
+            bbtn_del_emps.Enabled = False
 
         End If
 

@@ -164,7 +164,8 @@ namespace DevExpress.XtraTreeList
             OptionsView.View = view;
             Controls.Add(view);
             view.BeforeCheck += (s, e) => { if (!checking) { e.Cancel = true; UserCheck((TreeListNode)e.Node.Tag); } };
-            view.AfterSelect += (s, e) => { if (!filling) FocusNode((TreeListNode)e.Node?.Tag); };
+            // Mono's view, given the focus back, may select a node of an earlier fill: SetFocusedNode maps it.
+            view.AfterSelect += (s, e) => { if (!filling) SetFocusedNode((TreeListNode)e.Node?.Tag); };
             view.MouseClick += (s, e) => OnMouseClick(e);
             NodesIterator = new TreeListNodesIterator(this);
         }
