@@ -244,12 +244,12 @@ namespace DevExpress.XtraEditors.Drawing
             {
                 foreach (KeyValuePair<double, Color> kv in item.SpecialValues)
                 {
-                    // A special value maps to tick index value / TickFrequency, floored. Example:
-                    // value 25 with TickFrequency 10 gives index 2. That index must exist in
+                    // A special value maps to tick index (value - Minimum) / TickFrequency, floored. Example:
+                    // value 25 with Minimum 0 and TickFrequency 10 gives index 2. That index must exist in
                     // PointList or the lookup throws KeyNotFoundException.
-                    double xd = Convert.ToDouble(kv.Key) / item.TickFrequency;
+                    double xd = (Convert.ToDouble(kv.Key) - item.Minimum) / item.TickFrequency;
                     int x = (int)(Math.Floor(xd));
-                    p1.X = (int)(_vInfo.PointList[x].Key.X + (_vInfo.PointList[x].Key.X - _vInfo.PointList[x].Key.X) * (xd - x));
+                    p1.X = (int)(_vInfo.PointList[x].Key.X + (xd > x ? _vInfo.PointList[x + 1].Key.X - _vInfo.PointList[x].Key.X : 0) * (xd - x));
                     p2.X = p1.X;
                     p2.Y = p1.Y + e.ViewInfo.PointsRect.Height;
                     // The coloured line runs from y=12 to 12 px above the control's bottom, and
