@@ -64,9 +64,9 @@ public static class XGridColumn
         col.UnboundExpression.Length == 0)
             return new List<string>();
 
-        // Matches word characters directly before a closing bracket; for "[Qty] * [Price]" this
+        // Matches the text between an opening and a closing bracket; for "[Qty] * [Price]" this
         // yields "Qty" and "Price" after the bracket is stripped.
-        var r = new Regex("\\w{1,}]");
+        var r = new Regex("(?<=\\[)[^\\[\\]]+]");
         var matches = r.Matches(col.UnboundExpression);
 
         var q = new List<string>();
@@ -219,9 +219,9 @@ public static class XGridColumn
         }
         public void CustomDrawCell(object sender, DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs e)
         {
-            // DBNull cells keep their default appearance; other values must convert to an integer
+            // Null and DBNull cells keep their default appearance; other values must convert to an integer
             // ARGB colour.
-            if (e.Column.FieldName == _fn && !e.CellValue.Equals(DBNull.Value))
+            if (e.Column.FieldName == _fn && e.CellValue != null && !e.CellValue.Equals(DBNull.Value))
             {
                 int val = Convert.ToInt32(e.CellValue);
                 e.Appearance.BackColor = Color.FromArgb(val);
