@@ -55,7 +55,7 @@ public static class XSpinEdit
     static void xFixSpin_EditValueChanging(object sender, ChangingEventArgs e)
     {
         // Cancelling the change keeps the previous value, so a negative value is never accepted.
-        if (e.NewValue.xConvertTo<int>() < 0)
+        if (e.NewValue.xConvertTo<decimal>() < 0)
         {
             e.Cancel = true;
         }
