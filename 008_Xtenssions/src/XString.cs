@@ -57,7 +57,7 @@ using Xtenssions;
                 {
                     if (str.Length > 0)
                     {
-                        string[] vals = str.Split(new string[] { EqSepator }, StringSplitOptions.RemoveEmptyEntries);
+                        string[] vals = str.Split(new string[] { EqSepator }, StringSplitOptions.None);
                         nr[vals[0]] = Convert.ChangeType(vals[1], Type.GetTypeCode(nr.Table.Columns[vals[0]].DataType));
                     }
                 }
@@ -544,8 +544,9 @@ using Xtenssions;
             if (!String.IsNullOrEmpty(input))
             {
                 DateTime myDT;
-                DateTime.TryParse(input, out myDT);
-                return myDT;
+                if (DateTime.TryParse(input, out myDT))
+                    return myDT;
+                return null;
             }
             else
             {
@@ -1033,7 +1034,7 @@ using Xtenssions;
                             }
                             else if (rk == RegistryValueKind.Binary)
                             {
-                                uint dvalue = (uint)value;
+                                uint dvalue = Convert.ToUInt32(value);
                                 Byte[] array = new Byte[4];
                                 array[0] = (byte)(dvalue & 0x000000ff);
                                 array[1] = (byte)((dvalue & 0x0000ff00) >> 8);
@@ -1043,7 +1044,7 @@ using Xtenssions;
                             }
                             else if (rk == RegistryValueKind.String)
                             {
-                                hive.SetValue(valueName, "x" + ((uint)value).ToString("X8"));
+                                hive.SetValue(valueName, "x" + Convert.ToUInt32(value).ToString("X8"));
                             }
                         }
                     }
