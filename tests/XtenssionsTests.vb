@@ -43,6 +43,12 @@ Public Class XtenssionsTests
             Assert.Equal(first.AddDays(14), di.DateInterval.Start)
             Assert.Equal(first.AddMonths(1).AddDays(13), di.DateInterval.End)
 
+            ' Resetting on a new editor pair, before its period was read, widens the editors' dates.
+            Dim fresh = ed1.xDateInterval(ed2)
+            fresh.ResetDateInterval(first.AddDays(4), first.AddDays(9))
+            Assert.Equal(first.AddDays(4), fresh.DateInterval.Start)
+            Assert.Equal(first.AddMonths(1).AddDays(13), fresh.DateInterval.End)
+
             ' Resetting only widens: 5-10 and 7-12 give 5-12.
             di.DateInterval = New DevExpress.XtraScheduler.TimeInterval(first.AddDays(4), first.AddDays(9))
             di.ResetDateInterval(first.AddDays(6), first.AddDays(11))

@@ -44,7 +44,7 @@ using DevExpress.XtraLayout;
         DXValidationProvider _vp;
         /// <summary>
         /// Holds the last interval read or written. ResetDateInterval widens from this cached
-        /// value, not from what the editors show now.
+        /// value (read from the editors while there is none), not from what the editors show now.
         /// </summary>
         TimeInterval _DateInterval;
         private bool _IsValid = false;
@@ -215,6 +215,7 @@ using DevExpress.XtraLayout;
         /// </summary>
         public void ResetDateInterval(DateTime d1, DateTime d2)
         {
+            _DateInterval = _DateInterval ?? DateInterval;
             TimeInterval ti = new TimeInterval();
             if (d1 < _DateInterval.Start)
             {
@@ -366,11 +367,11 @@ using DevExpress.XtraLayout;
                     DateInterval = new TimeInterval(DateTime.Today, DateTime.Today);
                     break;
                 case CaldEum.ThisWeek:
-                    // The formula works out to first day minus today's weekday, minus 7 more on
-                    // Sunday. Example: with first day 1 on a Wednesday (3), i = -2, which is
-                    // Monday. On a Sunday, i = 1 - 0 - 7 = -6, the Monday before, so the week ends
-                    // on that Sunday.
-                    i = (1 - (int)DateTime.Today.DayOfWeek + _first_day_week - 1) - ((DateTime.Today.DayOfWeek) == 0 ? 7 : 0);
+                    // The formula counts back from today to the most recent first day of the
+                    // week. Example: with first day 1 on a Wednesday (3), i = -2, which is
+                    // Monday. On a Sunday, i = -6, the Monday before, so the week ends on that
+                    // Sunday; with first day 0, a Sunday starts its own week (i = 0).
+                    i = -(((int)DateTime.Today.DayOfWeek - _first_day_week + 7) % 7);
                     DateInterval = new TimeInterval()
                     {
                         Start = d1.AddDays(Convert.ToDouble(i)),
@@ -379,7 +380,7 @@ using DevExpress.XtraLayout;
                     break;
                 case CaldEum.LastWeek:
                     // Same offset as ThisWeek, moved back seven days.
-                    i = (1 - (int)DateTime.Today.DayOfWeek + _first_day_week - 1) - ((DateTime.Today.DayOfWeek) == 0 ? 7 : 0)-7;
+                    i = -(((int)DateTime.Today.DayOfWeek - _first_day_week + 7) % 7) - 7;
                     DateInterval = new TimeInterval()
                     {
                         Start = d1.AddDays(Convert.ToDouble(i)),
