@@ -22,10 +22,12 @@ namespace Xtenssions.Controls
             {
                 this.LookAndFeel.Assign((c as DevExpress.LookAndFeel.ISupportLookAndFeel).LookAndFeel);
             }
-            // The left edge is a quarter of c's width in from c.X, the width is half of c's width,
-            // and the bar is centred vertically in c's height. Example: c at (100, 40), 200x50,
-            // H=30 gives (150, 50), width 100.
-            this.Location = new System.Drawing.Point(Convert.ToInt32(c.Location.X + c.Width / 4), c.Location.Y + Convert.ToInt32((c.Height - H) / 2));
+            // The left edge is a quarter of c's width in from c's left edge on the form, the width
+            // is half of c's width, and the bar is centred vertically in c's height. Example: c at
+            // (100, 40) on the form, 200x50, H=30 gives (150, 50), width 100.
+            Form f = c.FindForm();
+            System.Drawing.Point p = (f != null && c.Parent != null) ? f.PointToClient(c.Parent.PointToScreen(c.Location)) : c.Location;
+            this.Location = new System.Drawing.Point(Convert.ToInt32(p.X + c.Width / 4), p.Y + Convert.ToInt32((c.Height - H) / 2));
             this.Width = Convert.ToInt32(c.Width / 2);
             this.Height = H;
             this.Parent = c.FindForm();
