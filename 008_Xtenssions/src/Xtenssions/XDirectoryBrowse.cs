@@ -65,12 +65,12 @@ namespace Xtenssions
         }
 
         /// <summary>
-        /// The rule fails on a null value and on any path that xFile.xFileExist rejects.
+        /// The rule fails on a null value and on any path that is not an existing directory.
         /// </summary>
         public CustomValidationRule SetValidationRule(
       ref DXValidationProvider vp)
         {
-            return vp.xSetValidationRule(_ed, (Control ed, object v) => !(v == null) && xFile.xFileExist(v.ToString()));
+            return vp.xSetValidationRule(_ed, (Control ed, object v) => !(v == null) && System.IO.Directory.Exists(v.ToString()));
         }
     }
 }
