@@ -267,11 +267,7 @@ namespace DevExpress.XtraEditors
             }
         }
 
-        public string SelectedText
-        {
-            get => TextBox?.SelectedText ?? "";
-            set { if (TextBox != null) TextBox.SelectedText = value; }
-        }
+        public void SelectAll() { TextBox?.SelectAll(); }
     }
 
     public class MemoEdit : TextEdit

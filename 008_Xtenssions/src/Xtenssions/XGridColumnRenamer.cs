@@ -88,6 +88,8 @@ namespace Xtenssions
             // Only the editor button commits the new caption. Validation through Enter or leaving
             // the editor just hides and clears it.
             _Column.Caption = _Editor.Text;
+            // Raised once the new caption is committed, so subscribers see the new caption.
+            if (OnRenamedEvent != null) OnRenamedEvent(_Column);
             _Editor.Visible = false;
             _Editor.EditValue = null;
         }
@@ -118,9 +120,6 @@ namespace Xtenssions
         void OnRenameColumn(object sender, EventArgs e)
         {
             UpdateRenameEditor(_Column);
-            // Raised when editing starts, before any caption is committed, so subscribers still
-            // see the old caption.
-            if (OnRenamedEvent != null) OnRenamedEvent(_Column);
         }
 
         void UpdateRenameEditor(GridColumn col)
@@ -142,7 +141,7 @@ namespace Xtenssions
             _Editor.Visible = true;
             _Editor.Select();
             // Selecting all the text lets typing replace the old caption at once.
-            _Editor.SelectedText = _Editor.Text;
+            _Editor.SelectAll();
         }
 
         public void DisableRenameColumnOption()
