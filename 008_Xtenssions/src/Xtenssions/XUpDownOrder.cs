@@ -146,8 +146,8 @@ namespace Xtenssions {
             dr2[_order_fld] = Convert.ToInt32(dr2[_order_fld]) - UpOrDown2;
             _GridView.EndDataUpdate();
             // The pair passed here comes from the last focus change, not from this move.
-            HasMoved?.Invoke(mt, dr1.Field<int>(_order_fld) + UpOrDown2, _OldNewValue);
-            return dr1.Field<int>(_order_fld) + UpOrDown2;
+            HasMoved?.Invoke(mt, dr1.Field<int>(_order_fld), _OldNewValue);
+            return dr1.Field<int>(_order_fld);
         }
 
         public void HideButtons(bool b = true) {
