@@ -621,8 +621,8 @@ namespace DevExpress.XtraGrid.Views.Grid
 
         public GridViewInfo GetViewInfo()
         {
-            var vi = new GridViewInfo();
             var g = Grid;
+            var vi = new GridViewInfo { Grid = g };
             if (g == null) return vi;
             if (g.RowHeadersVisible) vi.ColumnsInfo.Add(new GridColumnInfoArgs { Type = GridColumnInfoType.Indicator, Bounds = g.GetCellDisplayRectangle(-1, -1, false) });
             for (int i = 0; i < g.ColumnCount; i++)
@@ -734,7 +734,15 @@ namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
 
     public class GridViewInfo
     {
+        internal DataGridView Grid;
         public GridColumnsInfo ColumnsInfo { get; } = new GridColumnsInfo();
+        // A shown row's bounds on the grid; none for a handle that isn't a row.
+        public GridRowInfo GetGridRowInfo(int rowHandle) => Grid != null && rowHandle >= 0 && rowHandle < Grid.RowCount ? new GridRowInfo { Bounds = Grid.GetRowDisplayRectangle(rowHandle, false) } : null;
+    }
+
+    public class GridRowInfo
+    {
+        public Rectangle Bounds { get; internal set; }
     }
 }
 

@@ -85,7 +85,14 @@ namespace Xtenssions
                 resizeStartPos = e.Y - resizeStartPos;
                 object rowSize = rowsSizes[View.GetDataRow(resizingRowHandle)];
                 int newHeight;
-                if (rowSize != null) newHeight = Convert.ToInt32(rowSize); else newHeight = defaultRowHeight;
+                if (rowSize != null) newHeight = Convert.ToInt32(rowSize);
+                else
+                {
+                    // Start from the row's current on-screen height.
+                    GridViewInfo viewInfo = View.GetViewInfo() as GridViewInfo;
+                    GridRowInfo rowInfo = viewInfo != null ? viewInfo.GetGridRowInfo(resizingRowHandle) : null;
+                    newHeight = rowInfo != null ? rowInfo.Bounds.Height : defaultRowHeight;
+                }
                 newHeight += resizeStartPos;
                 // A row is never made shorter than defaultRowHeight.
                 if (newHeight < defaultRowHeight) newHeight = defaultRowHeight;
