@@ -13,7 +13,7 @@ namespace Xtenssions
     /// Lets the user retitle a tree list's columns, as XGridColumnRenamer does for a grid view: a
     /// right click on the tree offers "Rename Column" for each column; the caption is edited in a
     /// button editor laid over the top of the tree and committed by the editor's button. OnRenamed
-    /// is raised when editing starts.
+    /// is raised once the new caption is committed.
     /// </summary>
     public class XTreeListColumnRenamer
     {
@@ -29,7 +29,7 @@ namespace Xtenssions
             _Tree = tr;
             _Editor.Parent = tr;
             _Editor.Properties.Buttons[0].Kind = ButtonPredefines.Left;
-            _Editor.ButtonClick += (s, e) => { _Column.Caption = _Editor.Text; _Editor.Visible = false; };
+            _Editor.ButtonClick += (s, e) => { _Column.Caption = _Editor.Text; if (OnRenamed != null) OnRenamed(_Column); _Editor.Visible = false; };
             _Editor.Validated += (s, e) => _Editor.Visible = false;
             if (Enabled) EnableRenameColumnOption();
         }
@@ -64,7 +64,6 @@ namespace Xtenssions
             _Editor.Visible = true;
             _Editor.BringToFront();
             _Editor.Select();
-            if (OnRenamed != null) OnRenamed(c);
         }
     }
 }
