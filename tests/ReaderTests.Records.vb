@@ -1,7 +1,7 @@
 Imports System.IO
 Imports Xunit
 
-' The records panel after a download, as the main window fills it (frm_main.5.vb, bbtn_dow_chks).
+' The records panel after a download, as the main window fills it (frm_main.Commands.vb, bbtn_dow_chks).
 Partial Public Class ReaderTests
     <Fact>
     Public Sub Download_shows_the_records_in_the_panel_typed_and_types_them_in_the_database()
