@@ -6,9 +6,9 @@ Imports DevExpress.XtraGrid
 Imports DevExpress.XtraGrid.Views.Grid
 Imports Xunit
 
-''' <summary>The README's example of 002: GridViewQuickMenu on a grid, a column retitled through
-''' its header's Options, a column added and its expression given from its header, the layout saved
-''' as "std" from the corner's panel and loaded back with the rows.</summary>
+''' <summary>The README's example of DevExpressXtraEditorsxHelpers: GridViewQuickMenu on a grid, a
+''' column retitled through its header's Options, a column added and its expression given from its
+''' header, the layout saved as "std" from the corner's panel and loaded back with the rows.</summary>
 Public Class GridQuickMenuTests
     Shared Sub Click(c As Control, button As MouseButtons, p As Point)
         Dim e As New MouseEventArgs(button, 1, p.X, p.Y, 0)

@@ -4,7 +4,7 @@ Imports Xunit
 
 Public Class GridTests
     ' uc_tags shows its tags through bs_tags and modifies or deletes the row at bs_tags.Position;
-    ' frmMain hides the edit buttons of its grids' navigators with xHasEditButtons, and 008's
+    ' frmMain hides the edit buttons of its grids' navigators with xHasEditButtons, and Xtenssions'
     ' xCurrentId reads the focused row's id.
     <Fact>
     Public Sub Sorted_tags_grid_moves_with_its_navigator_and_keeps_the_binding_source_in_step()

@@ -5,7 +5,7 @@ Imports DevExpress.XtraEditors.DXErrorProvider
 Imports Xtenssions
 Imports Xunit
 
-''' <summary>The rules 008's helpers apply for the program: the login's password hash, the period
+''' <summary>The rules Xtenssions' helpers apply for the program: the login's password hash, the period
 ''' of a pair of date editors, the validation of its dialogs.</summary>
 Public Class XtenssionsTests
 

@@ -1,7 +1,7 @@
 // Stand-in for DevExpress.XtraGrid: the GridControl (a DataGridView that its main view fills,
 // with an embedded navigator and a footer of summaries), grid columns and their options, sort and
 // filter settings, summaries, the column menu (sorting, and the expression of an unbound column that
-// shows its expression menu), and the registration and printing namespaces 008
+// shows its expression menu), and the registration and printing namespaces Xtenssions
 // names. The grid is printable: the printing part reads the rows its DataGridView shows.
 using System;
 using System.Collections.Generic;
@@ -398,6 +398,6 @@ namespace DevExpress.XtraGrid.Registrator
 
 namespace DevExpress.XtraGrid.Views.Printing
 {
-    // 008 imports this namespace; a grid prints through the DataGridView it holds (XtraPrinting).
+    // Xtenssions imports this namespace; a grid prints through the DataGridView it holds (XtraPrinting).
     public class GridViewPrintInfo { }
 }

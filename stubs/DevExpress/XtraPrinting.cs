@@ -272,7 +272,7 @@ namespace DevExpress.XtraPrinting
     }
 }
 
-namespace DevExpress.XtraPrinting.BarCode // 008 names the namespace
+namespace DevExpress.XtraPrinting.BarCode // Xtenssions names the namespace
 {
     public enum BarCodeOrientation { Normal, UpsideDown, RotateLeft, RotateRight }
 }

@@ -1,4 +1,4 @@
-// Stand-in for DevExpress.XtraScheduler: only the time interval the date helpers of 008 use.
+// Stand-in for DevExpress.XtraScheduler: only the time interval the date helpers of Xtenssions use.
 using System;
 
 namespace DevExpress.XtraScheduler

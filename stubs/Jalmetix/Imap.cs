@@ -1,5 +1,5 @@
 // Stand-in for Jalmetix.Client.IMAP (an IMAP mail client library that can't be had): the server's
-// answer to a command, and the command response that 006's ImapSearchResponse derives from.
+// answer to a command, and the command response that Html2Text's ImapSearchResponse derives from.
 using System;
 using System.Linq;
 
