@@ -64,12 +64,10 @@ Public Class GridViewQuickMenu
     End Sub
 
     Private Sub _ShowGridMenu(sender As Object, e As PopupMenuShowingEventArgs)
-        ' This integer is used as a flag. It is 1 when the menu belongs to a column header and is
-        ' read as True below.
-        Dim _vbool = If(e.MenuType = GridMenuType.Column AndAlso e.HitInfo.InColumn, 1, 0)
+        Dim isColumnMenu = e.MenuType = GridMenuType.Column AndAlso e.HitInfo.InColumn
         Dim _showcol As DevExpress.XtraGrid.Menu.GridViewColumnMenu
         Dim subitemcols As DevExpress.Utils.Menu.DXMenuItem
-        If _vbool Then
+        If isColumnMenu Then
             _showcol = CType(e.Menu, DevExpress.XtraGrid.Menu.GridViewColumnMenu)
             If _showcol.Column IsNot Nothing Then
                 subitemcols = New DevExpress.Utils.Menu.DXMenuItem("Options", AddressOf ColOptionsItemClick)

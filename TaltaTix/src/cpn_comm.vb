@@ -642,9 +642,8 @@ Public Class cpn_comm
         For Each r In ds_recs.rlx
             If r.r_type <> "evt" Then
                 'check if is already there
-                Dim res As Integer = 0
-                Dim is_there As Boolean = If(res = ta_rlx.FindRow(r.r_dte, r.t_num), True, False)
-                If is_there Then
+                Dim is_new As Boolean = If(ta_rlx.FindRow(r.r_dte, r.t_num) = 0, True, False)
+                If is_new Then
                     ta_rlx.Update(r)
                 End If
             Else

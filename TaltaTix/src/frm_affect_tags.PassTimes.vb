@@ -21,16 +21,16 @@ Partial Public Class frm_affect_tags
             _isModif = value
         End Set
     End Property
-    Private selection_Renamed As GridCheckMarksSelection
+    Private _selection As GridCheckMarksSelection
     Friend ReadOnly Property Selection() As GridCheckMarksSelection
         Get
-            Return selection_Renamed
+            Return _selection
         End Get
     End Property
-    Private selection_Renamed2 As GridCheckMarksSelection
+    Private _selection2 As GridCheckMarksSelection
     Friend ReadOnly Property Selection2() As GridCheckMarksSelection
         Get
-            Return selection_Renamed2
+            Return _selection2
         End Get
     End Property
     ''' <summary>
@@ -38,7 +38,7 @@ Partial Public Class frm_affect_tags
     ''' </summary>
     Friend ReadOnly Property Selection3() As GridCheckMarksSelection
         Get
-            Return selection_Renamed
+            Return _selection
         End Get
     End Property
     Public Property position() As Integer
@@ -99,7 +99,7 @@ Partial Public Class frm_affect_tags
         Me.ta_tags.Fill(Me.Ds_paths.tags)
 
 
-        selection_Renamed2 = New GridCheckMarksSelection(gv_tags1)
+        _selection2 = New GridCheckMarksSelection(gv_tags1)
         ' Puts the check-mark column first and keeps it narrow.
         Selection2.CheckMarkColumn.VisibleIndex = 0
         Selection2.CheckMarkColumn.MaxWidth = 10
@@ -134,18 +134,18 @@ Partial Public Class frm_affect_tags
                     End If
 
                     If (f.ShowDialog() = Windows.Forms.DialogResult.OK) Then
-                        Dim oz = Me.Ds_paths.dd1.Newdd1Row
-                        f.Form2Rows(oz)
-                        oz.t_lib = Me.Ds_tags.tags(bs_tagss.Position).t_lib
+                        Dim newRow = Me.Ds_paths.dd1.Newdd1Row
+                        f.Form2Rows(newRow)
+                        newRow.t_lib = Me.Ds_tags.tags(bs_tagss.Position).t_lib
                         ' Two checkpoints on a route may not share a pass time. A duplicate is
                         ' refused and the row is not added.
-                        Dim w = From X In Me.Ds_paths.dd1 Where X.pt_dtime = oz.pt_dtime
-                        If w.Count <> 0 Then
+                        Dim sameTime = From X In Me.Ds_paths.dd1 Where X.pt_dtime = newRow.pt_dtime
+                        If sameTime.Count <> 0 Then
                             If (DevExpress.XtraEditors.XtraMessageBox.Show("Impossible d avoir 2 tag avec le même temps de passage",
                                                                "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.OK) Then
                             End If
                         Else
-                            Me.Ds_paths.dd1.Adddd1Row(oz)
+                            Me.Ds_paths.dd1.Adddd1Row(newRow)
 
                             Me.Ds_paths.dd1.AcceptChanges()
                         End If
@@ -273,16 +273,16 @@ Partial Public Class frm_affect_tags
                 Me.ta_path2tags.DeletePid(Me._p_id)
                 For i = 0 To Me.Ds_paths.dd1.Count - 1
                     Dim oRow = Me.Ds_paths.dd1(i)
-                    Dim z = Me.Ds_paths.path2tags.Newpath2tagsRow
-                    z.p_id = Me._p_id
-                    z.t_id = oRow.t_id
-                    z.pt_dtime = oRow.pt_dtime
-                    z.pt_tol = oRow.pt_tol
+                    Dim p2tRow = Me.Ds_paths.path2tags.Newpath2tagsRow
+                    p2tRow.p_id = Me._p_id
+                    p2tRow.t_id = oRow.t_id
+                    p2tRow.pt_dtime = oRow.pt_dtime
+                    p2tRow.pt_tol = oRow.pt_tol
                     ' Every saved row gets the option "op0", whatever option it had before.
-                    z.pt_option = "op0"
-                    z.pt_order = oRow.pt_order
-                    Me.Ds_paths.path2tags.Addpath2tagsRow(z)
-                    Me.ta_path2tags.Update(z)
+                    p2tRow.pt_option = "op0"
+                    p2tRow.pt_order = oRow.pt_order
+                    Me.Ds_paths.path2tags.Addpath2tagsRow(p2tRow)
+                    Me.ta_path2tags.Update(p2tRow)
 
                 Next
             End If
@@ -300,9 +300,9 @@ Partial Public Class frm_affect_tags
                 Dim p_tagsRow As ds_paths.p_tagsRow = Me.Ds_paths.p_tags.Newp_tagsRow()
                 ' The selected grid row is read by column index: 0 is t_id, 1 is t_lib and 2 is
                 ' t_num. Changing the source column order breaks this.
-                p_tagsRow.t_id = (TryCast(selection_Renamed2.GetSelectedRow(i), DataRowView)(0)).ToString
-                p_tagsRow.t_lib = TryCast(selection_Renamed2.GetSelectedRow(i), DataRowView)(1).ToString()
-                p_tagsRow.t_num = TryCast(selection_Renamed2.GetSelectedRow(i), DataRowView)(2).ToString
+                p_tagsRow.t_id = (TryCast(_selection2.GetSelectedRow(i), DataRowView)(0)).ToString
+                p_tagsRow.t_lib = TryCast(_selection2.GetSelectedRow(i), DataRowView)(1).ToString()
+                p_tagsRow.t_num = TryCast(_selection2.GetSelectedRow(i), DataRowView)(2).ToString
 
                 p_tagsRow.p_id = Me._p_id
                 ' New assignments start with zero pass time and zero tolerance.

@@ -69,7 +69,6 @@ Public Class frm_emps
         If _EditMode = frm_main.EdMode.Modif Then
             ' Single throws if no row, or more than one row, has _CurrId.
             Dim r As ds_emps.empsRow = (From row In Me.ds.emps Where row.e_id = _CurrId).Single
-            Dim Last As ds_emps.empsRow = (From row In Me.ds.emps Where row.e_id = _CurrId).Single
             ed_e_mat.EditValue = r.e_mat
             ed_e_mat.Tag = r.e_mat
             ed_lname.EditValue = r.e_lname
@@ -81,8 +80,8 @@ Public Class frm_emps
         ElseIf ds.emps.Count > 0 Then
             ' The proposed staff number is the highest existing one plus one, e.g. 41 gives 42.
             ' With no employees the field keeps its default.
-            Dim Last As Double = (Aggregate q In Me.ds.emps Into Max(q.e_mat)) + 1
-            ed_e_mat.EditValue = CDbl(Last)
+            Dim nextMat As Double = (Aggregate q In Me.ds.emps Into Max(q.e_mat)) + 1
+            ed_e_mat.EditValue = nextMat
         End If
 
         ' id en provenance d'un  lecteur, non-enrôlé

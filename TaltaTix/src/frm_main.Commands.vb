@@ -291,9 +291,9 @@ Partial Public Class frm_main
     ''' per check.
     ''' </summary>
     Function GetSelEmps() As List(Of String)
-        Dim cnt As New GetSelectedDeps
-        tr_deps.NodesIterator.DoOperation(cnt) 'fah iyar 3ath lista men 3anaseru
-        Return cnt.EidList
+        Dim sel As New GetSelectedDeps
+        tr_deps.NodesIterator.DoOperation(sel) 'fah iyar 3ath lista men 3anaseru
+        Return sel.EidList
 
     End Function
 

@@ -87,7 +87,7 @@ Partial Public Class frm_main
         ' Rights must be built from ds_users before SetUserRights applies them.
         _UserRights = New UserRightsClass(ds_users)
         ' Single throws unless exactly one user row matches ev.
-        Me.Text = xFormat("{0} - [{1}]", Me.Text, ds_users.syrevan_user.Single(AddressOf ev).u_name)
+        Me.Text = xFormat("{0} - [{1}]", Me.Text, ds_users.syrevan_user.Single(AddressOf IsLoggedInUser).u_name)
         SetUserRights()
 
         ' The events tab shows only when x is -1: a registered copy.

@@ -44,7 +44,7 @@ Partial Public Class frm_main
     ''' <summary>
     ''' The logged-in user's row: the one whose id the login stored in My.Settings.UserId.
     ''' </summary>
-    Private Function ev(ByVal u As ds_su.syrevan_userRow) As Boolean
+    Private Function IsLoggedInUser(ByVal u As ds_su.syrevan_userRow) As Boolean
         Return u.u_id = My.Settings.UserId
     End Function
 

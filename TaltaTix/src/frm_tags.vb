@@ -20,11 +20,11 @@ Public Class frm_tags
         ' Forbidden numbers are the employee tags plus every tag's number.
         fr.lst_t = _lis_t.Union(From q In Ds_tags.tags Select q.t_num.Trim).ToList
         If fr.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Dim hu As PrireNo.ds_tags.tagsRow = Ds_tags.tags.NewtagsRow()
-            fr.Form2Row(hu)
-            Ds_tags.tags.AddtagsRow(hu)
-            ta_tags.Update(hu)
-            hu.t_id = ta_tags.getLast()
+            Dim row As PrireNo.ds_tags.tagsRow = Ds_tags.tags.NewtagsRow()
+            fr.Form2Row(row)
+            Ds_tags.tags.AddtagsRow(row)
+            ta_tags.Update(row)
+            row.t_id = ta_tags.getLast()
             Ds_tags.tags.AcceptChanges()
         End If
     End Sub
@@ -38,19 +38,19 @@ Public Class frm_tags
             Else
                 _lis_t = New List(Of String)
             End If
-            Dim hu As PrireNo.ds_tags.tagsRow = Ds_tags.tags(bs_tags.Position)
+            Dim row As PrireNo.ds_tags.tagsRow = Ds_tags.tags(bs_tags.Position)
             ' Forbidden numbers are the employee tags plus every other tag's number; the edited
             ' tag's own number is left out so saving it unchanged is accepted.
-            _lis_t = _lis_t.Union(((From q In Ds_tags.tags Where q.t_num <> hu.t_num Select q.t_num.Trim).Distinct).ToList).ToList
+            _lis_t = _lis_t.Union(((From q In Ds_tags.tags Where q.t_num <> row.t_num Select q.t_num.Trim).Distinct).ToList).ToList
             fr.lst_t = _lis_t
-            With hu
+            With row
                 fr.ed_tag_lib.EditValue = .t_lib
                 fr.ed_tag_num.EditValue = .t_num
                 fr.ed_tag_desc.EditValue = .t_desc
             End With
             If fr.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                fr.Form2Row(hu)
-                ta_tags.Update(hu)
+                fr.Form2Row(row)
+                ta_tags.Update(row)
                 Ds_tags.tags.AcceptChanges()
             End If
         End If

@@ -61,10 +61,9 @@ Public Class uc_tags
     Public Sub DoDel()
         If Me.Ds_tags.tags.Count > 0 Then
             Dim p As Nullable(Of Boolean)
-            Dim count As Integer = 0
 
             ' Deletion is refused while any path still references this tag.
-            p = Me.ta_path2tags.FindTag(Me.Ds_tags.tags.Item(Me.bs_tags.Position).t_id) > count
+            p = Me.ta_path2tags.FindTag(Me.Ds_tags.tags.Item(Me.bs_tags.Position).t_id) > 0
 
             If p Then
 

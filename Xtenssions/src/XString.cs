@@ -83,10 +83,9 @@ using Xtenssions;
 
         public static int xSetReaderInfo(this string s, string strToSet)
         {
-            int rcode = 0;
             Byte[] bytesToSet = Encoding.Default.GetBytes(strToSet);
-            rcode = bytesToSet.Length;
-            int result = V51_SetUserDefinedInfo(ref bytesToSet[0], rcode);
+            int infoLen = bytesToSet.Length;
+            int result = V51_SetUserDefinedInfo(ref bytesToSet[0], infoLen);
 
             return result;
         }

@@ -200,13 +200,13 @@ using DevExpress.XtraLayout;
         /// The first day of the week is taken only by this overload. The week picks count from it,
         /// as DayOfWeek numbers where Sunday is 0.
         /// </summary>
-        public void IniDropDownButton(BarButtonItem ddb, int fdq)
+        public void IniDropDownButton(BarButtonItem ddb, int firstDayOfWeek)
         {            
             ddb.ActAsDropDown = true;
             ddb.ButtonStyle = BarButtonStyle.DropDown;
             _PopupMenu = GetDropDownMenu();
             ddb.DropDownControl = _PopupMenu;
-            _first_day_week = fdq;
+            _first_day_week = firstDayOfWeek;
         }
 
         /// <summary>

@@ -101,9 +101,9 @@ namespace Xtenssions
         /// </summary>
         public void XDirectoryBrowse(ButtonEdit ed)
         {
-            EditorButton _Button = XButtonEdit.xButtonFromTag(ed, "directory");
-            _Button.Kind = ButtonPredefines.Glyph;
-            _Button.Image = Resources.folder_16;
+            EditorButton dirButton = XButtonEdit.xButtonFromTag(ed, "directory");
+            dirButton.Kind = ButtonPredefines.Glyph;
+            dirButton.Image = Resources.folder_16;
 
             _SaveDirectoryDialog = new FolderBrowserDialog();
 
@@ -113,9 +113,9 @@ namespace Xtenssions
 
         public void XDirectoryBrowse(RepositoryItemButtonEdit ed)
         {
-            EditorButton _Button = XButtonEdit.xButtonFromTag(ed, "directory");
-            _Button.Kind = ButtonPredefines.Glyph;
-            _Button.Image = Resources.folder_16;
+            EditorButton dirButton = XButtonEdit.xButtonFromTag(ed, "directory");
+            dirButton.Kind = ButtonPredefines.Glyph;
+            dirButton.Image = Resources.folder_16;
 
             _SaveDirectoryDialog = new FolderBrowserDialog();
             ed.ButtonClick += _ButtonClick;

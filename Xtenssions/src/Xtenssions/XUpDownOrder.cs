@@ -128,7 +128,7 @@ namespace Xtenssions {
         /// </summary>
         public int OrderRows(MoveType mt) {
             bool bln = mt == MoveType.Up;
-            int FocusedParentHandle = _GridView.FocusedRowHandle;
+            int focusedRowHandle = _GridView.FocusedRowHandle;
             int UpOrDown = 0;
             int UpOrDown2 = 0;
             if (bln) { UpOrDown = -1; } else { UpOrDown = 1; }
@@ -138,7 +138,7 @@ namespace Xtenssions {
             if (bln) { UpOrDown2 = -1; } else { UpOrDown2 = 1; }
             // The neighbour row must exist. The buttons are disabled on the first and last rows
             // for this reason.
-            DataRow dr1 = _GridView.GetDataRow(FocusedParentHandle), dr2 = _GridView.GetDataRow(FocusedParentHandle + UpOrDown);
+            DataRow dr1 = _GridView.GetDataRow(focusedRowHandle), dr2 = _GridView.GetDataRow(focusedRowHandle + UpOrDown);
             // Both writes land before the grid re-sorts, so the two rows are not reshuffled
             // between them.
             _GridView.BeginDataUpdate();
