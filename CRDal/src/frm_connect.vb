@@ -36,7 +36,7 @@ Public Class frm_connect
         ' GetConnectionString is called with False here because the msaccess branch with
         ' validation checks vp_test again, which would re-enter this same rule.
         vp_test.xSetValidationRule(ed_conn_type,
-                          Function(ed As Control, v As Object) XValidation.xTestOleDbConnection(GetConnectionString(False).ToString(), False, False)) _
+                          Function(ed As Control, v As Object) XValidation.xTestOleDbConnection(GetConnectionString(False), False, False)) _
                       .ErrorText = "Invalid Connection Infos"
 
     End Sub

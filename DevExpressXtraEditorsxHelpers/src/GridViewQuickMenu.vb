@@ -447,8 +447,7 @@ Public Class GridViewQuickColumnCustomizationContainerEdit
     End Sub
     Protected Overrides Function CreatePopupForm() As XtraEditors.Popup.PopupBaseForm
         ' Each popup gets the same view and helper, so its hosted control acts on this grid.
-        Dim form As XtraEditors.Popup.PopupBaseForm = New GridViewQuickColumnCustomizationPopup(Me, view, _gqm)
-        Return form
+        Return New GridViewQuickColumnCustomizationPopup(Me, view, _gqm)
     End Function
 
     Protected Overrides Sub OnPopupClosing(ByVal e As DevExpress.XtraEditors.Controls.CloseUpEventArgs)

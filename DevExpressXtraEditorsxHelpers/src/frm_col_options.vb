@@ -75,8 +75,7 @@ Public Class frm_col_options
             Case "time"
                 ' The duration display needs both the Custom type and this formatter.
                 _col.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Custom
-                Dim format As New Int2DurationFormatter
-                _col.DisplayFormat.Format = format
+                _col.DisplayFormat.Format = New Int2DurationFormatter
         End Select
         _col.DisplayFormat.FormatString = ed_format_string.EditValue
         _col.Caption = ed_caption.EditValue

@@ -293,7 +293,7 @@ Public Class cpn_comm
                 rResult = New Byte(12) {}
                 Dim num As String = info.mac_num.ToString()
                 If (num.Length = 1) Then
-                    num = CStr("0" + num)
+                    num = "0" + num
                 End If
                 ' Time is sent as yyMMddHHmm, so 5 March 2024 14:07 gives "2403051407". The
                 ' weekday is sent as the DayOfWeek number, with Sunday as 0 and Saturday as 6.

@@ -18,8 +18,7 @@ Public Class MatriculeValidationRule
         Dim ta As CRDal.ds_empsTableAdapters.empsTableAdapter = CType(ed.FindForm, frm_emps).ta_emps
 
         If d = frm_main.EdMode.Add Then
-            Dim eq As Boolean = ta.IsUnique(CInt(value)) = 0
-            Return eq
+            Return ta.IsUnique(CInt(value)) = 0
 
         ElseIf ta.IsUnique(CInt(value)) = 0 Then
             Return True
@@ -27,8 +26,7 @@ Public Class MatriculeValidationRule
         Else
             ' The number is taken, so accept it only when its owner matches the edited employee
             ' held in the editor's Tag.
-            Dim eq As Boolean = ta.EditEmat(CInt(value)) = ed.Tag
-            Return eq
+            Return ta.EditEmat(CInt(value)) = ed.Tag
 
         End If
 

@@ -132,7 +132,7 @@ Public Class UserRightsClass
         Public ReadOnly Property Items As List(Of SpUserRights)
             Get
                 ' Returns a new list on each call, so changing it does not alter the collection.
-                Return DirectCast(Me.InnerList, ArrayList).Cast(Of SpUserRights)().ToList()
+                Return Me.InnerList.Cast(Of SpUserRights)().ToList()
             End Get
         End Property
         
@@ -159,7 +159,7 @@ Public Class UserRightsClass
 
         Public Function Item(fx As String) As SpUserRights
             ' First throws when no item has this name.
-            Return DirectCast(Me.InnerList, ArrayList).Cast(Of SpUserRights)().Where(Function(q) q.FxName = fx).First
+            Return Me.InnerList.Cast(Of SpUserRights)().Where(Function(q) q.FxName = fx).First
         End Function
 
 

@@ -114,8 +114,7 @@ Public Class frm_add_evt
 
 
     Private Sub tc_SelectedPageChanged(sender As Object, e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles tc.SelectedPageChanged
-        Dim strtpname As String = tc.SelectedTabPage.Name
-        Select Case strtpname
+        Select Case tc.SelectedTabPage.Name
             Case "tp_clavier"
                 ' The flag follows the visible tab, so Form2Row writes what that tab offers.
                 _FromClavier = True

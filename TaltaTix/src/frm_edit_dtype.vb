@@ -39,7 +39,7 @@ Public Class frm_edit_dtype
     Private Sub frm_edit_dtype_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If _isAdd = True Then
             ' Colours are stored as integers, so the add-mode default is an Integer.
-            ed_dt_color.EditValue = CObj(-1)
+            ed_dt_color.EditValue = -1
         End If
     End Sub
 

@@ -511,9 +511,7 @@ Partial Public Class frm_main
     ''' cannot read. A Nothing string returns Date.MinValue.
     ''' </summary>
     Public Function stringToDate(ByVal strDate As String) As Date
-        Dim d As Date
-        d = Convert.ToDateTime(strDate)
-        Return d
+        Return Convert.ToDateTime(strDate)
     End Function
 
     Private Sub BarButtonItem13_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbtn_reg.ItemClick, bbtn_register.ItemClick

@@ -256,7 +256,7 @@ Public Class uc_itinerary
                     last_pstart = Me.ta_it2paths.getLastPstart(Me.Ds_itinerary.itinerary(Me.bs_itinerary.Position).i_id)
                     ' The length of the last assigned path and its start are passed. The first
                     ' path gets (0, -1) and isFirstPath instead.
-                    frm_affect.MinPStart(CInt(max_time), CInt(last_pstart))
+                    frm_affect.MinPStart(max_time, last_pstart)
                 Else
                     frm_affect.MinPStart(0, -1)
                     frm_affect.isFirstPath = True
@@ -282,7 +282,7 @@ Public Class uc_itinerary
                     Dim ov = (Me.Ds_itinerary.it2paths1(Me.bs_it2paths1.Position).p_start)
                     Me.ta_it2paths.DeleteIT2Pid(Me.Ds_itinerary.it2paths1(Me.bs_it2paths1.Position).ip_id)
                     AfficheItineraryPaths()
-                    refrechPStart(Me.Ds_itinerary.itinerary.Item(Me.bs_itinerary.Position).i_id, CInt(ov), 0)
+                    refrechPStart(Me.Ds_itinerary.itinerary.Item(Me.bs_itinerary.Position).i_id, ov, 0)
                 Else
                     If Me.bs_it2paths1.Position = Me.Ds_itinerary.it2paths1.Count - 1 Then
                         Me.ta_it2paths.DeleteIT2Pid(Me.Ds_itinerary.it2paths1(Me.bs_it2paths1.Position).ip_id)
@@ -295,7 +295,7 @@ Public Class uc_itinerary
                             Dim opst = Me.bs_it2paths1.Position
                             Me.ta_it2paths.DeleteIT2Pid(Me.Ds_itinerary.it2paths1(Me.bs_it2paths1.Position).ip_id)
                             AfficheItineraryPaths()
-                            refrechPStart(Me.Ds_itinerary.itinerary.Item(Me.bs_itinerary.Position).i_id, CInt(ov), opst)
+                            refrechPStart(Me.Ds_itinerary.itinerary.Item(Me.bs_itinerary.Position).i_id, ov, opst)
                         Else
                             Me.ta_it2paths.DeleteIT2Pid(Me.Ds_itinerary.it2paths1(Me.bs_it2paths1.Position).ip_id)
                         End If

@@ -610,7 +610,7 @@ using Xtenssions;
 
             for (int i = columnName.Length - 1; i >= 0; i--)
             {
-                sum += (int)((columnName[i] - 'A' + 1) * digit);
+                sum += (columnName[i] - 'A' + 1) * digit;
                 digit *= 26;
             }
 

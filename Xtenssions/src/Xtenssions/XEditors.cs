@@ -374,8 +374,8 @@ using DevExpress.XtraLayout;
                     i = -(((int)DateTime.Today.DayOfWeek - _first_day_week + 7) % 7);
                     DateInterval = new TimeInterval()
                     {
-                        Start = d1.AddDays(Convert.ToDouble(i)),
-                        End = d1.AddDays(Convert.ToDouble(i) + Convert.ToDouble(6))
+                        Start = d1.AddDays(i),
+                        End = d1.AddDays(i + 6)
                     };
                     break;
                 case CaldEum.LastWeek:
@@ -383,8 +383,8 @@ using DevExpress.XtraLayout;
                     i = -(((int)DateTime.Today.DayOfWeek - _first_day_week + 7) % 7) - 7;
                     DateInterval = new TimeInterval()
                     {
-                        Start = d1.AddDays(Convert.ToDouble(i)),
-                        End = d1.AddDays(Convert.ToDouble(i) + Convert.ToDouble(6))
+                        Start = d1.AddDays(i),
+                        End = d1.AddDays(i + 6)
                     };
                     break;
                 case CaldEum.Yesterday:

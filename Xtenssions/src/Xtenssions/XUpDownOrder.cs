@@ -42,8 +42,8 @@ namespace Xtenssions {
         public struct OldNewValueStruc{
             public int OldValue;       public int NewValue;
         }
-        public OldNewValueStruc OldNewValue {get{ return (OldNewValueStruc)_OldNewValue;}
-            set { _OldNewValue = (OldNewValueStruc)value; }
+        public OldNewValueStruc OldNewValue {get{ return _OldNewValue;}
+            set { _OldNewValue = value; }
         }
 
         public XUpDownRowOrder(GridView gv, string order_fld, int UpButtonImageIndex = 15, int DownButtonImageIndex = 16) {

@@ -195,7 +195,7 @@ namespace DevExpress.XtraEditors.Drawing
             for (i = 0; i < e.ViewInfo.TickCount; i++)
             {
                 p1.X = (int)(e.ViewInfo.PointsRect.X + deltaX + 0.01f);		// This fixes an error after resizing the PointRect to a small size
-                p2.X = (int)(p1.X);
+                p2.X = p1.X;
                 // First and last ticks span the full strip height. Inner ticks span three quarters
                 // of it, at least 1 px. Example: height 8 gives 6 px.
                 if (i == 0 || i == e.ViewInfo.TickCount - 1)
@@ -247,7 +247,7 @@ namespace DevExpress.XtraEditors.Drawing
                     // A special value maps to tick index (value - Minimum) / TickFrequency, floored. Example:
                     // value 25 with Minimum 0 and TickFrequency 10 gives index 2. That index must exist in
                     // PointList or the lookup throws KeyNotFoundException.
-                    double xd = (Convert.ToDouble(kv.Key) - item.Minimum) / item.TickFrequency;
+                    double xd = (kv.Key - item.Minimum) / item.TickFrequency;
                     int x = (int)(Math.Floor(xd));
                     p1.X = (int)(_vInfo.PointList[x].Key.X + (xd > x ? _vInfo.PointList[x + 1].Key.X - _vInfo.PointList[x].Key.X : 0) * (xd - x));
                     p2.X = p1.X;

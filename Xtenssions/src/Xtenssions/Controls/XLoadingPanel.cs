@@ -27,8 +27,8 @@ namespace Xtenssions.Controls
             // (100, 40) on the form, 200x50, H=30 gives (150, 50), width 100.
             Form f = c.FindForm();
             System.Drawing.Point p = (f != null && c.Parent != null) ? f.PointToClient(c.Parent.PointToScreen(c.Location)) : c.Location;
-            this.Location = new System.Drawing.Point(Convert.ToInt32(p.X + c.Width / 4), p.Y + Convert.ToInt32((c.Height - H) / 2));
-            this.Width = Convert.ToInt32(c.Width / 2);
+            this.Location = new System.Drawing.Point(p.X + c.Width / 4, p.Y + (c.Height - H) / 2);
+            this.Width = c.Width / 2;
             this.Height = H;
             this.Parent = c.FindForm();
             this.BringToFront();
