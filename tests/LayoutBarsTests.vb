@@ -44,9 +44,9 @@ Public Class LayoutBarsTests
         Using frm As New TaltaTix.frm_affect_it()
             frm.Show()
             Dim tc = CType(frm.Controls.Find("XtraTabControl2", True).Single(), DevExpress.XtraTab.XtraTabControl)
-            tc.SelectedTabPage = tc.TabPages(1)
+            tc.SelectedTabPage = frm.tp_date
             Assert.True(frm.isOption2)
-            tc.SelectedTabPageIndex = 0
+            tc.SelectedTabPage = frm.tp_nbre_rep
             Assert.False(frm.isOption2)
         End Using
         IO.File.Delete(db)

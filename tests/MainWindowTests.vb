@@ -166,7 +166,7 @@ Public Class MainWindowTests
         Dim file = Path.GetTempFileName(), ask = DevExpress.XtraPrinting.PrintingSystem.AskFileName
         DevExpress.XtraPrinting.PrintingSystem.AskFileName = Function(ext) file
         Try
-            mf.tcg.SelectedTabPageIndex = 1 ' the planning
+            mf.tcg.SelectedTabPage = mf.lcg_pln
             For Each b In {mf.bbtn_export_pln, mf.bbtn_excel_2003, mf.bbtn_pdf}
                 IO.File.Delete(file)
                 Click(b)

@@ -349,9 +349,9 @@ Public Class GridViewQuickMenu
             If View.Columns.Count > 0 Then
                 View.BeginUpdate()
 
-                ' Rows with col_dtype 0 are data-source columns pinned left. The rest are computed
+                ' Rows with col_dtype Bound are data-source columns pinned left. The rest are computed
                 ' columns, added back with AddField and pinned right.
-                For Each row As ds_grids.colsRow In ds_view.cols.Where(Function(q) q.col_dtype = 0)
+                For Each row As ds_grids.colsRow In ds_view.cols.Where(Function(q) q.col_dtype = UnboundColumnType.Bound)
                     If Not View.Columns(row.col_field) Is Nothing Then
                         With View.Columns(row.col_field)
                             .Caption = row.col_caption
@@ -374,7 +374,7 @@ Public Class GridViewQuickMenu
                     End If
                 Next
 
-                For Each row As ds_grids.colsRow In ds_view.cols.Where(Function(q) Not q.col_dtype = 0)
+                For Each row As ds_grids.colsRow In ds_view.cols.Where(Function(q) Not q.col_dtype = UnboundColumnType.Bound)
                     With View.Columns.AddField(row.col_field)
                         .Caption = row.col_caption
                         .VisibleIndex = row.col_position

@@ -55,10 +55,10 @@ Public Class frm_col_options
         With DT2
             ' These integer keys are written straight into UnboundType on confirm, so each must
             ' stay a valid value of that enumeration.
-            .Adddt_kviRow(2, "Numerique")
-            .Adddt_kviRow(3, "Date/Temps")
-            .Adddt_kviRow(4, "Charactères")
-            .Adddt_kviRow(5, "Binaire")
+            .Adddt_kviRow(DevExpress.Data.UnboundColumnType.Decimal, "Numerique")
+            .Adddt_kviRow(DevExpress.Data.UnboundColumnType.DateTime, "Date/Temps")
+            .Adddt_kviRow(DevExpress.Data.UnboundColumnType.String, "Charactères")
+            .Adddt_kviRow(DevExpress.Data.UnboundColumnType.Boolean, "Binaire")
         End With
         ed_type.Properties.DataSource = DT2
 

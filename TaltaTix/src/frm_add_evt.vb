@@ -14,7 +14,7 @@ Public Class frm_add_evt
     Private Sub frm_add_evt_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ta_t_evts.FillUnique(Ds_evnts.t_evts)
         If _FromClavier Then
-            tc.SelectedTabPageIndex = 1
+            tc.SelectedTabPage = tp_clavier
         End If
     End Sub
 
@@ -129,7 +129,7 @@ Public Class frm_add_evt
     Private Sub btn_config_Click(sender As Object, e As EventArgs) Handles btn_config.Click
         Dim frm_cfg As New frm_evts_config
         If frm_cfg.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            If (tc.SelectedTabPageIndex = 1) Then
+            If (tc.SelectedTabPage Is tp_clavier) Then
                 ta_t_evts.FillClavier(Ds_evnts.t_evts)
                 InilialiseButtonEvents()
             Else

@@ -26,7 +26,7 @@ Public Class uc_pln
         ed_cylcle_type.Properties.DisplayMember = "v" : ed_cylcle_type.Properties.ValueMember = "k"
         ed_fdw.Properties.DataSource = KeyValues((From d In Enumerable.Range(0, 7) Select Globalization.CultureInfo.CurrentCulture.DateTimeFormat.DayNames(d)).ToArray())
         ed_pl_upd_mthd.Properties.DataSource = KeyValues("Remplacer le planning existant", "Compléter les dates libres")
-        ed_cylcle_type.EditValue = 0 : ed_fdw.EditValue = 1 : ed_pl_upd_mthd.EditValue = 0 : ed_cylcle_tot.EditValue = 7
+        ed_cylcle_type.EditValue = CInt(pl_type.semaine) : ed_fdw.EditValue = 1 : ed_pl_upd_mthd.EditValue = 0 : ed_cylcle_tot.EditValue = 7
         ed_sdate.EditValue = Date.Today : ed_edate.EditValue = Date.Today.AddDays(6)
         ta_dts.Fill(ds.dts)
         GridControl1.DataSource = ds.dt_days
