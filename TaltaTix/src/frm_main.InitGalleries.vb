@@ -86,7 +86,7 @@ Partial Public Class frm_main
 
         ' Rights must be built from ds_users before SetUserRights applies them.
         _UserRights = New UserRightsClass(ds_users)
-        ' Single throws unless exactly one user row matches ev.
+        ' Single throws unless exactly one user row matches IsLoggedInUser.
         Me.Text = xFormat("{0} - [{1}]", Me.Text, ds_users.syrevan_user.Single(AddressOf IsLoggedInUser).u_name)
         SetUserRights()
 

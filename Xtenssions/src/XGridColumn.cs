@@ -219,8 +219,8 @@ public static class XGridColumn
         }
         public void CustomDrawCell(object sender, DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs e)
         {
-            // Null and DBNull cells keep their default appearance; other values must convert to an integer
-            // ARGB colour.
+            // Null and DBNull cells keep their default appearance; other values must convert to an
+            // integer ARGB colour.
             if (e.Column.FieldName == _fn && e.CellValue != null && !e.CellValue.Equals(DBNull.Value))
             {
                 int val = Convert.ToInt32(e.CellValue);

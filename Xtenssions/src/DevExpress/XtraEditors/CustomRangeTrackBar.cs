@@ -244,9 +244,9 @@ namespace DevExpress.XtraEditors.Drawing
             {
                 foreach (KeyValuePair<double, Color> kv in item.SpecialValues)
                 {
-                    // A special value maps to tick index (value - Minimum) / TickFrequency, floored. Example:
-                    // value 25 with Minimum 0 and TickFrequency 10 gives index 2. That index must exist in
-                    // PointList or the lookup throws KeyNotFoundException.
+                    // A special value maps to tick index (value - Minimum) / TickFrequency, floored.
+                    // Example: value 25 with Minimum 0 and TickFrequency 10 gives index 2. That index
+                    // must exist in PointList or the lookup throws KeyNotFoundException.
                     double xd = (kv.Key - item.Minimum) / item.TickFrequency;
                     int x = (int)(Math.Floor(xd));
                     p1.X = (int)(_vInfo.PointList[x].Key.X + (xd > x ? _vInfo.PointList[x + 1].Key.X - _vInfo.PointList[x].Key.X : 0) * (xd - x));
