@@ -52,12 +52,6 @@ Public Class frm_connect
             Case "SQLOLEDB"
                 ed_conn_type.EditValue = "sqls"
                 ed_sqls_server.EditValue = ocs.DataSource
-                ' The database list has to be loaded before the catalog below can be selected in
-                ' the lookup.
-                ed_sqls_dbs_ButtonClick(Nothing, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(XButtonEdit.xButtonFromTag(ed_sqls_dbs, "refresh")))
-                ' The catalog is set only when the list loads, so an unreachable server leaves it
-                ' empty.
-                If GetSqlsDbs(False) Then ed_sqls_dbs.EditValue = ocs("Initial Catalog")
                 ' "SSPI" must match what TestSqlsHost, GetSqlsDbs and GetConnectionString write,
                 ' so that saved strings round-trip.
                 ed_sqlswin.Checked = (ocs("Integrated Security") = "SSPI")
@@ -65,6 +59,12 @@ Public Class frm_connect
                     ed_sqls_admin.EditValue = ocs("User ID")
                     ed_sqls_psw.EditValue = ocs("Password")
                 End If
+                ' The database list has to be loaded before the catalog below can be selected in
+                ' the lookup.
+                ed_sqls_dbs_ButtonClick(Nothing, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(XButtonEdit.xButtonFromTag(ed_sqls_dbs, "refresh")))
+                ' The catalog is set only when the list loads, so an unreachable server leaves it
+                ' empty.
+                If GetSqlsDbs(False) Then ed_sqls_dbs.EditValue = ocs("Initial Catalog")
         End Select
 
         Return ocs.ConnectionString
@@ -204,7 +204,7 @@ Public Class frm_connect
 
         ' Validating ed_conn_type runs the full connection test, so the dialog only closes with OK
         ' once the connection opens.
-        If vp_test.Validate(ed_conn_type) Then
+        If vp.xIsValid AndAlso vp_test.Validate(ed_conn_type) Then
             _ConnectionString = GetConnectionString(True)
             Me.DialogResult = Windows.Forms.DialogResult.OK
         End If
