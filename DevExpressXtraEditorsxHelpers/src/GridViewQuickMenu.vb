@@ -22,6 +22,7 @@ Public Class GridViewQuickMenu
         Dim cr As Rectangle = CType(curView.GetViewInfo(), DevExpress.XtraGrid.Views.Grid.ViewInfo.GridViewInfo).ColumnsInfo(col).Bounds
         Dim frm As New frm_col_options(col, New Point(-1, 0))
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub ColDeleteItemClick(sender As Object, e As EventArgs)
         Dim col As GridColumn = CType(CType(sender, DevExpress.Utils.Menu.DXMenuItem).Tag, GridColumn)
@@ -61,6 +62,7 @@ Public Class GridViewQuickMenu
                 View.EndUpdate()
             End With
         End If
+        frm.Dispose()
     End Sub
 
     Private Sub _ShowGridMenu(sender As Object, e As PopupMenuShowingEventArgs)
@@ -184,6 +186,9 @@ Public Class GridViewQuickMenu
             Return
         End If
         e.Info.ImageIndex = -1
+        If Not State = ColumnCustomizationState.None Then
+            CType(e.Info, ObjectInfoArgs).State = ObjectState.Pressed
+        End If
         e.Painter.DrawObject(e.Info)
         Dim indicatorBounds As Rectangle = e.Bounds
         indicatorBounds.Inflate(-1, -1)
@@ -198,10 +203,6 @@ Public Class GridViewQuickMenu
         CType(e.Info, StyleObjectInfoArgs).Appearance.ForeColor = Color.Blue
 
         e.Handled = True
-
-        If Not State = ColumnCustomizationState.None Then
-            CType(e.Info, ObjectInfoArgs).State = ObjectState.Pressed
-        End If
     End Sub
 
     Private Enum ColumnCustomizationState
@@ -417,6 +418,7 @@ Public Class GridViewQuickMenu
                 ' Grouping is applied last, in ascending saved group index, so the levels come
                 ' back in their saved order. A value of -1 means not grouped.
                 For Each row As ds_grids.colsRow In ds_view.cols.Where(Function(q) Not q.col_grp_idx = -1).OrderBy(Function(q) q.col_grp_idx)
+                    If View.Columns(row.col_field) Is Nothing Then Continue For
                     With View.Columns(row.col_field)
                         .GroupIndex = row.col_grp_idx
                         .GroupInterval = row.col_grp_tvl
