@@ -84,6 +84,9 @@ Public Class GridViewQuickMenuForm
         link.Component = _View.GridControl
         link.CreateDocument()
         printControl.PrintingSystem.ExecCommand(DevExpress.XtraPrinting.PrintingSystemCommand.ExportXls)
+        printControl.Dispose()
+        link.PrintingSystem.Dispose()
+        link.Dispose()
     End Sub
 
     Private Sub btn_xlsx_Click(sender As System.Object, e As System.EventArgs) Handles btn_xlsx.Click
@@ -94,6 +97,9 @@ Public Class GridViewQuickMenuForm
         link.Component = _View.GridControl
         link.CreateDocument()
         printControl.PrintingSystem.ExecCommand(DevExpress.XtraPrinting.PrintingSystemCommand.ExportXlsx)
+        printControl.Dispose()
+        link.PrintingSystem.Dispose()
+        link.Dispose()
     End Sub
 
     Private Sub btn_pdf_Click(sender As System.Object, e As System.EventArgs) Handles btn_pdf.Click
@@ -104,6 +110,9 @@ Public Class GridViewQuickMenuForm
         link.Component = _View.GridControl
         link.CreateDocument()
         printControl.PrintingSystem.ExecCommand(DevExpress.XtraPrinting.PrintingSystemCommand.ExportPdf)
+        printControl.Dispose()
+        link.PrintingSystem.Dispose()
+        link.Dispose()
     End Sub
 
     Private Sub btn_pview_Click(sender As System.Object, e As System.EventArgs) Handles btn_pview.Click
@@ -147,6 +156,7 @@ Public Class GridViewQuickMenuForm
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
     End Sub
@@ -216,7 +226,7 @@ Public Class GridViewQuickMenuForm
         Public Overrides Function Validate(ed As System.Windows.Forms.Control, value As Object) As Boolean
             If ValidationHelper.Validate(value, ConditionOperator.IsNotBlank, Nothing, Nothing, Nothing, False) Then
                 ' A name passes only if it is not blank and no existing layout has the same lyt.
-                If (From r As ds_grids.dt_lytRow In DirectCast(ed.Tag, GridViewQuickMenuForm).ds.dt_lyt Where r.lyt = value.ToString).Count = 0 Then
+                If (From r As ds_grids.dt_lytRow In DirectCast(ed.Tag, GridViewQuickMenuForm).ds.dt_lyt Where String.Equals(r.lyt, value.ToString, StringComparison.OrdinalIgnoreCase)).Count = 0 Then
                     Return True
                 Else
                     ErrorText = "Nom de vue déjà utilisée!"
@@ -277,6 +287,7 @@ Public Class GridViewQuickMenuForm
                     gc.EmbeddedNavigator.Buttons.CustomButtons(2).Enabled = True
             End Select
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
 
