@@ -46,11 +46,13 @@ Module Ext
     End Function
     <Extension()> _
     Public Sub xExecuteSql(ByVal sql As String)
-        Dim cn As New System.Data.OleDb.OleDbConnection(AppClass.GetConn)
-        cn.Open()
-        Dim cmd As New System.Data.OleDb.OleDbCommand(sql, cn)
-        cmd.ExecuteNonQuery()
-        cn.Close()
+        Using cn As New System.Data.OleDb.OleDbConnection(AppClass.GetConn)
+            cn.Open()
+            Using cmd As New System.Data.OleDb.OleDbCommand(sql, cn)
+                cmd.ExecuteNonQuery()
+            End Using
+            cn.Close()
+        End Using
     End Sub
 
     ''' <summary>
