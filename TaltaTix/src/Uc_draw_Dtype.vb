@@ -83,11 +83,13 @@ Public Class uc_draw_Dtype
                         ' fixes the Y axis at 0 to 7, so these levels stay apart.
                         Me.ch_control.Series(0).Points.Add(p1)
                     Next
-                    ' Each route needs at least one checkpoint row. With none, Count - 1 is -1.
-                    p2 = New DevExpress.XtraCharts.SeriesPoint(Me.Ds_dtype.dt2itinerary1(i).i_start + Me.Ds_itinerary.it2paths1(j).p_start + Me.Ds_paths.path2tags1(Me.Ds_paths.path2tags1.Count - 1).pt_dtime)
-                    ' A point with only an argument has no value, so it breaks the checkpoint line
-                    ' between routes.
-                    Me.ch_control.Series(0).Points.Add(p2)
+                    ' A route with no checkpoint rows adds no break point.
+                    If Me.Ds_paths.path2tags1.Count > 0 Then
+                        p2 = New DevExpress.XtraCharts.SeriesPoint(Me.Ds_dtype.dt2itinerary1(i).i_start + Me.Ds_itinerary.it2paths1(j).p_start + Me.Ds_paths.path2tags1(Me.Ds_paths.path2tags1.Count - 1).pt_dtime)
+                        ' A point with only an argument has no value, so it breaks the checkpoint
+                        ' line between routes.
+                        Me.ch_control.Series(0).Points.Add(p2)
+                    End If
 
                     p3 = New DevExpress.XtraCharts.SeriesPoint(Me.Ds_dtype.dt2itinerary1(i).i_start + Me.Ds_itinerary.it2paths1(j).p_start, 3)
                     p3.Tag = " début du  " + Me.Ds_itinerary.it2paths1(j).p_lib
@@ -105,19 +107,21 @@ Public Class uc_draw_Dtype
                     Me.ch_control.Series(1).Points.Add(p4)
 
                 Next
-                p1 = New DevExpress.XtraCharts.SeriesPoint(Me.Ds_dtype.dt2itinerary1(i).i_start + Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_start + Me.ta_path_tags.getPathLength(Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_id))
-                p2 = New DevExpress.XtraCharts.SeriesPoint(Me.Ds_dtype.dt2itinerary1(i).i_start, 1)
-                p2.Tag = " début du  " + Me.Ds_dtype.dt2itinerary1(i).i_lib
+                If Me.Ds_itinerary.it2paths1.Count > 0 Then
+                    p1 = New DevExpress.XtraCharts.SeriesPoint(Me.Ds_dtype.dt2itinerary1(i).i_start + Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_start + Me.ta_path_tags.getPathLength(Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_id))
+                    p2 = New DevExpress.XtraCharts.SeriesPoint(Me.Ds_dtype.dt2itinerary1(i).i_start, 1)
+                    p2.Tag = " début du  " + Me.Ds_dtype.dt2itinerary1(i).i_lib
 
-                ' The itinerary ends where its last route ends. it2paths1 must still hold this
-                ' itinerary's routes, and it needs at least one.
-                p3 = New DevExpress.XtraCharts.SeriesPoint(Me.Ds_dtype.dt2itinerary1(i).i_start + Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_start + Me.ta_path2tags.getPathLength(Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_id))
-                p4 = New DevExpress.XtraCharts.SeriesPoint(Me.Ds_dtype.dt2itinerary1(i).i_start + Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_start + Me.ta_path2tags.getPathLength(Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_id), 1)
-                p4.Tag = " Fin  du  " + Me.Ds_dtype.dt2itinerary1(i).i_lib
-                Me.ch_control.Series(2).Points.Add(p2)
-                Me.ch_control.Series(2).Points.Add(p4)
-                ' The empty point goes after the end label so itineraries stay separate lines.
-                Me.ch_control.Series(2).Points.Add(p3)
+                    ' The itinerary ends where its last route ends. it2paths1 must still hold this
+                    ' itinerary's routes; with none, no itinerary label is drawn.
+                    p3 = New DevExpress.XtraCharts.SeriesPoint(Me.Ds_dtype.dt2itinerary1(i).i_start + Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_start + Me.ta_path2tags.getPathLength(Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_id))
+                    p4 = New DevExpress.XtraCharts.SeriesPoint(Me.Ds_dtype.dt2itinerary1(i).i_start + Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_start + Me.ta_path2tags.getPathLength(Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_id), 1)
+                    p4.Tag = " Fin  du  " + Me.Ds_dtype.dt2itinerary1(i).i_lib
+                    Me.ch_control.Series(2).Points.Add(p2)
+                    Me.ch_control.Series(2).Points.Add(p4)
+                    ' The empty point goes after the end label so itineraries stay separate lines.
+                    Me.ch_control.Series(2).Points.Add(p3)
+                End If
             Next
             ' Legend names for the itinerary and route label series.
             ch_control.Series(2).Name = "Etiquette des Itinéraires "
@@ -197,8 +201,10 @@ Public Class uc_draw_Dtype
                     p1.Tag = Me.Ds_paths.path2tags1(k).t_lib
                     Me.ch_control.Series(0).Points.Add(p1)
                 Next
-                p2 = New DevExpress.XtraCharts.SeriesPoint(Me.Ds_dtype.d_it(i).i_start + Me.Ds_itinerary.it2paths1(j).p_start + Me.Ds_paths.path2tags1(Me.Ds_paths.path2tags1.Count - 1).pt_dtime)
-                Me.ch_control.Series(0).Points.Add(p2)
+                If Me.Ds_paths.path2tags1.Count > 0 Then
+                    p2 = New DevExpress.XtraCharts.SeriesPoint(Me.Ds_dtype.d_it(i).i_start + Me.Ds_itinerary.it2paths1(j).p_start + Me.Ds_paths.path2tags1(Me.Ds_paths.path2tags1.Count - 1).pt_dtime)
+                    Me.ch_control.Series(0).Points.Add(p2)
+                End If
 
                 p3 = New DevExpress.XtraCharts.SeriesPoint(Me.Ds_dtype.d_it(i).i_start + Me.Ds_itinerary.it2paths1(j).p_start, 3)
                 p3.Tag = " début du  " + Me.Ds_itinerary.it2paths1(j).p_lib
@@ -215,16 +221,18 @@ Public Class uc_draw_Dtype
             ' Set inside the loop, so the last itinerary's day-type name becomes the name of the
             ' checkpoint series.
             Me.ch_control.Series(0).Name = Me.Ds_dtype.d_it(i).dt_name
-            p1 = New DevExpress.XtraCharts.SeriesPoint(Me.Ds_dtype.d_it(i).i_start + Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_start + Me.ta_path_tags.getPathLength(Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_id))
-            p2 = New DevExpress.XtraCharts.SeriesPoint(Me.Ds_dtype.d_it(i).i_start, 1)
-            p2.Tag = " début du  " + Me.Ds_dtype.d_it(i).i_lib
+            If Me.Ds_itinerary.it2paths1.Count > 0 Then
+                p1 = New DevExpress.XtraCharts.SeriesPoint(Me.Ds_dtype.d_it(i).i_start + Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_start + Me.ta_path_tags.getPathLength(Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_id))
+                p2 = New DevExpress.XtraCharts.SeriesPoint(Me.Ds_dtype.d_it(i).i_start, 1)
+                p2.Tag = " début du  " + Me.Ds_dtype.d_it(i).i_lib
 
-            p3 = New DevExpress.XtraCharts.SeriesPoint(Me.Ds_dtype.d_it(i).i_start + Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_start + Me.ta_path2tags.getPathLength(Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_id))
-            p4 = New DevExpress.XtraCharts.SeriesPoint(Me.Ds_dtype.d_it(i).i_start + Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_start + Me.ta_path2tags.getPathLength(Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_id), 1)
-            p4.Tag = " Fin  du  " + Me.Ds_dtype.d_it(i).i_lib
-            Me.ch_control.Series(2).Points.Add(p2)
-            Me.ch_control.Series(2).Points.Add(p4)
-            Me.ch_control.Series(2).Points.Add(p3)
+                p3 = New DevExpress.XtraCharts.SeriesPoint(Me.Ds_dtype.d_it(i).i_start + Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_start + Me.ta_path2tags.getPathLength(Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_id))
+                p4 = New DevExpress.XtraCharts.SeriesPoint(Me.Ds_dtype.d_it(i).i_start + Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_start + Me.ta_path2tags.getPathLength(Me.Ds_itinerary.it2paths1(Me.Ds_itinerary.it2paths1.Count - 1).p_id), 1)
+                p4.Tag = " Fin  du  " + Me.Ds_dtype.d_it(i).i_lib
+                Me.ch_control.Series(2).Points.Add(p2)
+                Me.ch_control.Series(2).Points.Add(p4)
+                Me.ch_control.Series(2).Points.Add(p3)
+            End If
         Next
         ch_control.Series(2).Name = "Etiquette des Itinéraires "
         ch_control.Series(1).Name = " Etiquettes des routes "
