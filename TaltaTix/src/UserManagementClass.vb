@@ -24,6 +24,7 @@ Public Class UserManagementClass
 
 
         ta_syrevan_ui.FillBy(ds.syrevan_ui, u_id)
+        ta_syrevan_intrf.Fill(ds.syrevan_intrf)
         Me.UserInfoRow = ta_syrevan_user.GetDataById(u_id).FirstOrDefault
         Me.UserId = u_id
         ' If no user row is found, IsBoss stays False and UserInfoRow stays Nothing.
