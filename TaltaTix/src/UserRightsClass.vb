@@ -46,14 +46,16 @@ Public Class UserRightsClass
         If ui IsNot Nothing Then
             can_view = My.Settings.IsBoss OrElse ui.can_view
             can_edit = My.Settings.IsBoss OrElse ui.can_edit
-            Dim ra = _ds.syrevan_access.Newsft_accessRow
+            Dim ra = _ds.syrevan_access.FirstOrDefault(Function(r) r.si_lib = ui.si_lib)
+            Dim isNewRow As Boolean = ra Is Nothing
+            If isNewRow Then ra = _ds.syrevan_access.Newsft_accessRow
             ra.si_id = ui.si_id
             ra.si_lib = ui.si_lib
             ra.can_view = can_view
             ra.can_edit = can_edit
             ' GetUserRight later looks up these rows. AcceptChanges marks them unchanged, so they
             ' are not pending inserts.
-            _ds.syrevan_access.Addsft_accessRow(ra)
+            If isNewRow Then _ds.syrevan_access.Addsft_accessRow(ra)
             _ds.syrevan_access.AcceptChanges()
         End If
         XVisible.xVisible(kv.Key, can_view)
@@ -114,10 +116,11 @@ Public Class UserRightsClass
 
         If Not My.Settings.IsBoss Then
             ' Single throws if no syrevan_ui row matches.
-            XVisible.xVisible(CType(o.lcg_btns, DevExpress.XtraLayout.LayoutControlGroup), _ds.syrevan_ui.Single(Function(q) q.si_lib = s).can_edit())
+            XVisible.xVisible(CType(o.lcg_btns, DevExpress.XtraLayout.LayoutControlGroup), _ds.syrevan_ui.Single(Function(q) q.si_lib = "frm" & e.Item.Name.Substring(4)).can_edit())
         End If
 
         o.ShowDialog()
+        o.Dispose()
     End Sub
 
     Public Class SpUserRightsClass
