@@ -527,37 +527,40 @@ Public Class cpn_comm
 
         isOpen = OpenCommPort(chars)
         If isOpen = True Then
-            Dim result_s As String
+            Try
+                Dim result_s As String
 
-            Dim MachInfo As cpn_comm.ConnectInfo = IsConnected()
+                Dim MachInfo As cpn_comm.ConnectInfo = IsConnected()
 
-            result_s = ""
+                result_s = ""
 
 
-            If MachInfo.connected Then
-                _mac_n = MachInfo.mac_num
-                _rec_n = MachInfo.tot_rec
-                Dim rec As cpn_comm.RecData
-                Dim strRec As String = ""
-                Dim r As Integer
-                ' The bound is inclusive, so this makes _rec_n + 1 reads starting at 0. Only the
-                ' string from the final read survives the loop.
-                For r = 0 To _rec_n
-                    rec = GetRecData(r)
-                    strRec = rec.rString
-                Next
-                Dim tmp() As String = strRec.Split(",")
-                Dim t As String = tmp.ElementAt(2)
-                ' This throws when the last record string has fewer than three comma fields or a
-                ' tag shorter than six characters.
-                lastTagNum = Convert.ToInt32(t.Substring(t.Length - 6), 16)
+                If MachInfo.connected Then
+                    _mac_n = MachInfo.mac_num
+                    _rec_n = MachInfo.tot_rec
+                    Dim rec As cpn_comm.RecData
+                    Dim strRec As String = ""
+                    Dim r As Integer
+                    ' The bound is inclusive, so this makes _rec_n + 1 reads starting at 0. Only the
+                    ' string from the final read survives the loop.
+                    For r = 0 To _rec_n
+                        rec = GetRecData(r)
+                        strRec = rec.rString
+                    Next
+                    Dim tmp() As String = strRec.Split(",")
+                    Dim t As String = tmp.ElementAt(2)
+                    ' This throws when the last record string has fewer than three comma fields or a
+                    ' tag shorter than six characters.
+                    lastTagNum = Convert.ToInt32(t.Substring(t.Length - 6), 16)
 
-            Else
-                Dim tst As DialogResult = XtraMessageBox.Show(" Veuillez connectez un contrôleur de ronde  ", "Avertissement", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                If tst = DialogResult.OK Then
+                Else
+                    Dim tst As DialogResult = XtraMessageBox.Show(" Veuillez connectez un contrôleur de ronde  ", "Avertissement", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    If tst = DialogResult.OK Then
+                    End If
                 End If
-            End If
-            isOpen = Not CloseCommPort()
+            Finally
+                isOpen = Not CloseCommPort()
+            End Try
 
         Else
             Dim tst As DialogResult = XtraMessageBox.Show("Veuillez connecter un controleur de ronde ", "Avertissement", MessageBoxButtons.OK, MessageBoxIcon.Warning)
