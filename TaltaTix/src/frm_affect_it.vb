@@ -93,10 +93,9 @@ Public Class frm_affect_it
                         emins = emins + 60 * 24
                     End If
                     Dim total_min As Double = emins - ismin
-                    ' Assigning the Double to an Integer rounds to the nearest whole number
-                    ' instead of truncating. For example, 240 / (45 + 10) = 4.36 gives 4, while
-                    ' 250 / 55 = 4.55 gives 5.
-                    nbRp = total_min / (itLength + ed_brk2.Time.Minute + ed_brk2.Time.Hour * 60)
+                    ' The quotient is rounded down to a whole number. For example,
+                    ' 240 / (45 + 10) = 4.36 gives 4, and 250 / 55 = 4.55 also gives 4.
+                    nbRp = CInt(Math.Floor(total_min / (itLength + ed_brk2.Time.Minute + ed_brk2.Time.Hour * 60)))
                     breakIt = ed_brk2.Time.Minute + ed_brk2.Time.Hour * 60
                     istrt = ismin
                 Else
