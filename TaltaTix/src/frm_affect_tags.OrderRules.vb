@@ -358,7 +358,7 @@ Partial Public Class frm_affect_tags
 
     Private Sub tc_SelectedPageChanged(ByVal sender As Object, ByVal e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles tc.SelectedPageChanged
         Select Case tc.SelectedTabPage.Name
-            Case "tp_order"
+            Case "tp_ordre"
                 bs_tags.EndEdit()
 
         End Select
