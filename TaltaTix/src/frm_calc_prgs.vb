@@ -108,7 +108,7 @@ Public Class frm_calc_prgs
         ' Returns before the Clear, so rlx_calc keeps whatever rows it already held.
         If idstring = "" Then Exit Sub
         Dim _edate As Date
-        If (edate = edate) Then
+        If (edate = edate.Date) Then
             ' Moves the end 1440 minutes (one day) later, so that BETWEEN takes in readings from
             ' the whole end day when edate falls at midnight.
             _edate = edate.AddMinutes(1440)
@@ -331,6 +331,7 @@ Public Class frm_calc_prgs
                             .ev_name = c_evt.ElementAt(0).ev_name
                             .ev_desc = c_evt.ElementAt(0).ev_desc
                             Dim i As Integer = 0
+                            ev_aff.tag2 = ""
                             For i = index + 1 To Me._uc_calc.ds_recs.rlx_calc.Count - 1
                                 If Me._uc_calc.ds_recs.rlx_calc(i).r_type = "tag" Then
                                     ev_aff.tag2 = Me._uc_calc.ds_recs.rlx_calc(i).t_num
@@ -345,7 +346,7 @@ Public Class frm_calc_prgs
                                 .t_2_id = 0
                             End If
                             ' The first reading has no earlier tag reading, so t_id is set to 0.
-                            If index <> 0 Then
+                            If index <> 0 AndAlso ev_aff.tag1 <> "" Then
                                 .t_id = Me._uc_calc.Ds_evnts.tags.Single(Function(tt As ds_evnts.tagsRow) tt.t_num = ev_aff.tag1).t_id
                             Else
                                 .t_id = 0
@@ -363,6 +364,7 @@ Public Class frm_calc_prgs
                                 .ev_dte = Me._uc_calc.ds_recs.rlx_calc(index).r_dte
                                 .ev_name = c_evt.ElementAt(0).ev_name
                                 .ev_desc = c_evt.ElementAt(0).ev_desc
+                                ev_aff.tag2 = ""
                                 For i = index + 1 To Me._uc_calc.ds_recs.rlx_calc.Count - 1
                                     If Me._uc_calc.ds_recs.rlx_calc(i).r_type = "tag" Then
                                         ev_aff.tag2 = Me._uc_calc.ds_recs.rlx_calc(i).t_num
@@ -374,7 +376,7 @@ Public Class frm_calc_prgs
                                 Else
                                     .t_2_id = 0
                                 End If
-                                If index <> 0 Then
+                                If index <> 0 AndAlso ev_aff.tag1 <> "" Then
                                     .t_id = Me._uc_calc.Ds_evnts.tags.Single(Function(tt As ds_evnts.tagsRow) tt.t_num = ev_aff.tag1).t_id
                                 Else
                                     ' At index 0 a combined event leaves t_id unset and writes
