@@ -80,7 +80,7 @@ Partial Class frm_clavier
         Me.ed_nb_tags.TabIndex = 4
         ConditionValidationRule1.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.Between
         ConditionValidationRule1.ErrorText = "This value is not valid"
-        ConditionValidationRule1.Value1 = New Decimal(New Integer() {2, 0, 0, 0})
+        ConditionValidationRule1.Value1 = New Decimal(New Integer() {1, 0, 0, 0})
         ConditionValidationRule1.Value2 = New Decimal(New Integer() {10, 0, 0, 0})
         Me.vp.SetValidationRule(Me.ed_nb_tags, ConditionValidationRule1)
         '

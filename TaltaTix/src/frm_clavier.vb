@@ -2,7 +2,7 @@ Public Class frm_clavier
 
     Private Sub btn_valid_Click(sender As Object, e As EventArgs) Handles btn_valid.Click
         vp.Validate()
-        ' The rule in vp needs 2 to 10, so the default of 1 keeps the dialog open.
+        ' The rule in vp needs 1 to 10, the editor's own bounds.
         If vp.GetInvalidControls.Count = 0 Then
             DialogResult = Windows.Forms.DialogResult.OK
         End If
