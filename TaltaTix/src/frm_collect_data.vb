@@ -80,26 +80,33 @@ Public Class frm_collect_data
 
         Dim rd As cpn_comm.RecData
 
-        ' Invoke waits until SetProgressBar has run on the UI thread, so _tot_recs is filled
-        ' before the loop reads it.
-        Me.Invoke(_SetProgressBarDelegate, prc, _Comm.rec_n)
+        Try
+            ' Invoke waits until SetProgressBar has run on the UI thread, so _tot_recs is filled
+            ' before the loop reads it.
+            Me.Invoke(_SetProgressBarDelegate, prc, _Comm.rec_n)
 
-        ' With zero records the loop is skipped but UpdateData still runs.
-        For i = 1 To _tot_recs
-            rd = _Comm.GetRecData(i)
+            ' With zero records the loop is skipped but UpdateData still runs.
+            For i = 1 To _tot_recs
+                rd = _Comm.GetRecData(i)
 
-            If rd.rIgnore = False Then
-                _Comm.AddRecords(rd.rString)
-                ' Skipped records do not move the bar, so it can stop short of Maximum: 10 records
-                ' with 2 skipped ends at 8 of 10.
-                Me.Invoke(_IncreaseProgressBarDelegate, prc, 1)
-                Thread.Sleep(10)
-            Else
+                If rd.rIgnore = False Then
+                    _Comm.AddRecords(rd.rString)
+                    ' Skipped records move the bar too, so it reaches Maximum at the end.
+                    Me.Invoke(_IncreaseProgressBarDelegate, prc, 1)
+                    Thread.Sleep(10)
+                Else
+                    Me.Invoke(_IncreaseProgressBarDelegate, prc, 1)
+                End If
 
-            End If
-
-        Next
-        _Comm.UpdateData()
+            Next
+            _Comm.UpdateData()
+        Catch ex As Exception When Not TypeOf ex Is ThreadAbortException
+            Me.Invoke(New Windows.Forms.MethodInvoker(Sub()
+                                                          _CanClose = True
+                                                          Me.DialogResult = Windows.Forms.DialogResult.Abort
+                                                      End Sub))
+            Return
+        End Try
 
         Me.Invoke(_ThreadHasFinishedDelegate)
     End Sub
