@@ -42,8 +42,8 @@ Public Class frm_dp_config
             ' A route with no rows keeps l at 0 and shows 00:00.
             If cri.Count > 0 Then
                 ' For an "op4" route the duration is the largest pt_dtime of its rows; otherwise
-                ' it is the first row's value, in table order.
-                If cri.First.pt_option = "op4" Then l = cri.Max(Function(fields As PrireNo.ds_paths.path2tags2Row) fields.pt_dtime) Else l = cri.First.pt_dtime
+                ' it is the last row's value, in table order.
+                If cri.First.pt_option = "op4" Then l = cri.Max(Function(fields As PrireNo.ds_paths.path2tags2Row) fields.pt_dtime) Else l = cri.Last.pt_dtime
             End If
             cri = Nothing
             ' pt_dtime is taken as seconds: 125 gives Floor(125/60)=2 and 125 Mod 60=5, shown as "
