@@ -92,9 +92,9 @@ Public Class frm_dt_add
         ' These strings must match the Tag values set on the menu items in the designer.
         Select Case e.ClickedItem.Tag
             Case "all"
-                ' This loop also ticks disabled items when the filter is off.
+                ' Only enabled items are ticked; disabled days keep their state.
                 For Each it As CheckedListBoxItem In ed_days_list.Items
-                    it.CheckState = CheckState.Checked
+                    If it.Enabled Then it.CheckState = CheckState.Checked
                 Next
             Case "none"
                 For Each it As CheckedListBoxItem In ed_days_list.Items
@@ -102,7 +102,7 @@ Public Class frm_dt_add
                 Next
             Case "inv"
                 For Each it As CheckedListBoxItem In ed_days_list.Items
-                    it.CheckState = IIf(it.CheckState = CheckState.Unchecked, CheckState.Checked, CheckState.Unchecked)
+                    If it.Enabled Then it.CheckState = IIf(it.CheckState = CheckState.Unchecked, CheckState.Checked, CheckState.Unchecked)
                 Next
         End Select
     End Sub
