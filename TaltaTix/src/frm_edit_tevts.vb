@@ -47,22 +47,23 @@ Public Class frm_edit_tevts
     End Sub
 
     Private Sub btn_download_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_download.Click
-        Dim prcss As New Process
-        prcss.StartInfo = New Diagnostics.ProcessStartInfo(Application.StartupPath + "\MacOper.exe", "-last")
-        Dim codeoutput As String
-        With prcss.StartInfo
-            .UseShellExecute = False
-            .RedirectStandardOutput = True
-            .RedirectStandardError = True
-            .RedirectStandardInput = True
-        End With
-        prcss.Start()
-        ' Output is read to the end before waiting, so a full output pipe cannot block the reader
-        ' tool.
-        codeoutput = prcss.StandardOutput.ReadToEnd()
-        prcss.WaitForExit()
-        ' Trim drops the trailing newline from the tool output.
-        ed_tag_num.EditValue = codeoutput.Trim
+        Using prcss As New Process
+            prcss.StartInfo = New Diagnostics.ProcessStartInfo(Application.StartupPath + "\MacOper.exe", "-last")
+            Dim codeoutput As String
+            With prcss.StartInfo
+                .UseShellExecute = False
+                .RedirectStandardOutput = True
+                .RedirectStandardError = True
+                .RedirectStandardInput = True
+            End With
+            prcss.Start()
+            ' Output is read to the end before waiting, so a full output pipe cannot block the
+            ' reader tool.
+            codeoutput = prcss.StandardOutput.ReadToEnd()
+            prcss.WaitForExit()
+            ' Trim drops the trailing newline from the tool output.
+            ed_tag_num.EditValue = codeoutput.Trim
+        End Using
     End Sub
 
     Private Sub frm_edit_tevts_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
