@@ -141,13 +141,11 @@ Public Class frm_evts_config
         Dim myFrm As New frm_clavier()
 
         If myFrm.ShowDialog = Windows.Forms.DialogResult.OK Then
-            InilialiseButtonEvents(CInt(myFrm.ed_nb_tags.EditValue))
-            My.Settings.nbre_tags_evts = myFrm.ed_nb_tags.EditValue
             Dim nb_tags As Object = myFrm.ed_nb_tags.EditValue
             Dim req = From q As ds_evnts.evtsRow In Ds_evnts.evts Where q.ev_type = "c"
-            ' Any "c" combination whose first or second number reaches the requested count blocks
+            ' Any "c" combination whose first or second number exceeds the requested count blocks
             ' the change. The loop finds the highest such number for the message.
-            Dim req1 = From q As ds_evnts.evtsRow In req Where q.ev_comb.Split(",")(0) >= nb_tags Or q.ev_comb.Split(",")(1) >= nb_tags
+            Dim req1 = From q As ds_evnts.evtsRow In req Where q.ev_comb.Split(",")(0) > nb_tags Or q.ev_comb.Split(",")(1) > nb_tags
             If req1.Count > 0 Then
                 Dim maxi = 0
                 For i = 0 To req1.Count - 1
@@ -167,6 +165,8 @@ Public Class frm_evts_config
 
             ' CreateData replaces the keypad rows. They are then reloaded so the rows carry their
             ' stored ids.
+            InilialiseButtonEvents(CInt(myFrm.ed_nb_tags.EditValue))
+            My.Settings.nbre_tags_evts = myFrm.ed_nb_tags.EditValue
             CreateData()
             Ds_evnts.t_evts.Clear()
             ta_t_evts.FillClavier(Ds_evnts.t_evts)
