@@ -27,8 +27,12 @@ Public Class frm_load_assembly
                 If dllFile.FullName <> path + "\DLLK500.dll" Then
                     If File.Exists(dllFile.FullName) Then
                         v += 1
-                        Dim asse As Assembly = Assembly.LoadFrom(dllFile.FullName)
-                        pgw.ReportProgress(v, asse.FullName)
+                        Try
+                            Dim asse As Assembly = Assembly.LoadFrom(dllFile.FullName)
+                            pgw.ReportProgress(v, asse.FullName)
+                        Catch ex As BadImageFormatException
+                        Catch ex As FileLoadException
+                        End Try
                         System.Threading.Thread.Sleep(10)
                     End If
                 End If
@@ -53,6 +57,10 @@ Public Class frm_load_assembly
     Private Sub pgw_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles pgw.RunWorkerCompleted
         ' By RunWorkerCompleted the worker no longer reports busy, so FormClosing does not cancel
         ' the close this causes.
-        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        If e.Error IsNot Nothing Then
+            Me.DialogResult = System.Windows.Forms.DialogResult.Abort
+        Else
+            Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        End If
     End Sub
 End Class
