@@ -532,7 +532,7 @@ Partial Class frm_main
         Me.nb_mac.Caption = "Controleur de ronde "
         Me.nb_mac.ItemLinks.AddRange(New DevExpress.XtraNavBar.NavBarItemLink() {New DevExpress.XtraNavBar.NavBarItemLink(Me.NavBarItem22), New DevExpress.XtraNavBar.NavBarItemLink(Me.NavBarItem23), New DevExpress.XtraNavBar.NavBarItemLink(Me.NavBarItem24)})
         Me.nb_mac.Name = "nb_mac"
-        Me.nb_mac.SelectedLinkIndex = 3
+        Me.nb_mac.SelectedLinkIndex = 0
         Me.nb_mac.SmallImage = My.Resources.Resources.mac24
         '
         'NavBarItem22
