@@ -100,6 +100,8 @@ Partial Public Class frm_main
         Dim rpt_out = New XtraReport
         Dim rpt_f_rf_name = Path.GetFileNameWithoutExtension(rpt_fn)
         Dim rpt_out_file As New FileInfo(rpt_fn)
+        ' Names of the other reports in the same folder whose names begin with this report's name.
+        Dim rpt_longer_names = rpt_out_file.Directory.GetFiles("*.repx").Select(Function(f) Path.GetFileNameWithoutExtension(f.Name)).Where(Function(n) n.Length > rpt_f_rf_name.Length AndAlso n.StartsWith(rpt_f_rf_name)).ToList()
         rpt_out.LoadLayout(rpt_fn)
         Dim dt = New DirectoryInfo(String.Concat(rpt_out_file.Directory.FullName, "\sub"))
         ' The sub folder is created first so GetFiles does not fail on a new reports folder; an
@@ -108,7 +110,7 @@ Partial Public Class frm_main
             Then My.Computer.FileSystem.CreateDirectory(String.Concat(rpt_out_file.Directory.FullName, "\sub"))
         For Each sub_rep_fi In dt.GetFiles("*.repx")
             Dim rpt_in_i_name As String = Path.GetFileNameWithoutExtension(sub_rep_fi.FullName)
-            If rpt_in_i_name.StartsWith(rpt_f_rf_name) Then
+            If rpt_in_i_name.StartsWith(rpt_f_rf_name) AndAlso Not rpt_longer_names.Any(Function(n) rpt_in_i_name.StartsWith(n)) Then
                 Dim rpt_in_i As New XtraReport
                 rpt_in_i.LoadLayout(sub_rep_fi.FullName)
                 ' The sub file must be named as the report, one separator character, then the
