@@ -71,7 +71,12 @@ Public Class frm_mprgss
     End Property
 
     Private Sub bgw_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgw.RunWorkerCompleted
-        ' Closing with OK succeeds because IsBusy is already false when this event runs.
+        ' Closing succeeds because IsBusy is already false when this event runs.
+        If e.Error IsNot Nothing Then
+            System.Windows.Forms.MessageBox.Show(e.Error.Message)
+            DialogResult = Windows.Forms.DialogResult.Abort
+            Return
+        End If
         DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
