@@ -62,6 +62,7 @@ Public Class frm_tag_identify
                 ta_rlx.Update(Ds_recs.rlx)
                 Ds_recs.rlx.AcceptChanges()
             End If
+            frm.Dispose()
         End If
     End Sub
 
