@@ -30,29 +30,30 @@ Public Class frm_tags
     End Sub
     Public Sub DoModif()
         If Ds_tags.tags.Count > 0 Then
-            Dim fr As New frm_tags_edit
-            ' Rebuilt on each edit because the previous edit added that call's tag numbers to this
-            ' list.
-            If ds_emps.emps.Count > 0 Then
-                _lis_t = ((From q In ds_emps.emps Select q.e_tag.Trim).Distinct).ToList
-            Else
-                _lis_t = New List(Of String)
-            End If
-            Dim row As PrireNo.ds_tags.tagsRow = Ds_tags.tags(bs_tags.Position)
-            ' Forbidden numbers are the employee tags plus every other tag's number; the edited
-            ' tag's own number is left out so saving it unchanged is accepted.
-            _lis_t = _lis_t.Union(((From q In Ds_tags.tags Where q.t_num <> row.t_num Select q.t_num.Trim).Distinct).ToList).ToList
-            fr.lst_t = _lis_t
-            With row
-                fr.ed_tag_lib.EditValue = .t_lib
-                fr.ed_tag_num.EditValue = .t_num
-                fr.ed_tag_desc.EditValue = .t_desc
-            End With
-            If fr.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                fr.Form2Row(row)
-                ta_tags.Update(row)
-                Ds_tags.tags.AcceptChanges()
-            End If
+            Using fr As New frm_tags_edit
+                ' Rebuilt on each edit because the previous edit added that call's tag numbers to
+                ' this list.
+                If ds_emps.emps.Count > 0 Then
+                    _lis_t = ((From q In ds_emps.emps Select q.e_tag.Trim).Distinct).ToList
+                Else
+                    _lis_t = New List(Of String)
+                End If
+                Dim row As PrireNo.ds_tags.tagsRow = Ds_tags.tags(bs_tags.Position)
+                ' Forbidden numbers are the employee tags plus every other tag's number; the edited
+                ' tag's own number is left out so saving it unchanged is accepted.
+                _lis_t = _lis_t.Union(((From q In Ds_tags.tags Where q.t_num <> row.t_num Select q.t_num.Trim).Distinct).ToList).ToList
+                fr.lst_t = _lis_t
+                With row
+                    fr.ed_tag_lib.EditValue = .t_lib
+                    fr.ed_tag_num.EditValue = .t_num
+                    fr.ed_tag_desc.EditValue = .t_desc
+                End With
+                If fr.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                    fr.Form2Row(row)
+                    ta_tags.Update(row)
+                    Ds_tags.tags.AcceptChanges()
+                End If
+            End Using
         End If
     End Sub
     Public Sub DoDel()
