@@ -38,7 +38,7 @@ Public Class frm_tags_edit
     End Sub
 
     Private Sub btn_download_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim myProcess As New Process
+        Using myProcess As New Process
             myProcess.StartInfo = New ProcessStartInfo(Application.StartupPath & "\MacOper.exe", "-last")
         With myProcess.StartInfo
             .UseShellExecute = False
@@ -50,14 +50,18 @@ Public Class frm_tags_edit
         Dim sout As String = myProcess.StandardOutput.ReadToEnd
         myProcess.WaitForExit()
         Me.ed_tag_num.EditValue = sout.Trim
+        End Using
 
     End Sub
 
     Private Sub ed_tag_num_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles ed_tag_num.ButtonClick
         DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(GetType(WaitForm1))
-        Dim lt_num As String = ReaderWarper.GetLastTag(False, False, False, True, True, True)
+        Try
+            Dim lt_num As String = ReaderWarper.GetLastTag(False, False, False, True, True, True)
 
-        Me.ed_tag_num.EditValue = lt_num
-        DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm()
+            Me.ed_tag_num.EditValue = lt_num
+        Finally
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm()
+        End Try
     End Sub
 End Class
