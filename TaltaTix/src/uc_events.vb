@@ -33,6 +33,7 @@ Public Class uc_events
             ' as an edit.
             Ds_evnts.evts.AcceptChanges()
         End If
+        fevt.Dispose()
     End Sub
     ''' <summary>
     ''' Config des evt.
@@ -41,6 +42,7 @@ Public Class uc_events
         Dim evtsconfig As New frm_evts_config
         If evtsconfig.ShowDialog = DialogResult.OK Then
         End If
+        evtsconfig.Dispose()
     End Sub
 
     Public Sub DoDel()
@@ -96,6 +98,7 @@ Public Class uc_events
                     Ds_evnts.evts.AcceptChanges()
                 End If
             End If
+            _fe.Dispose()
 
         End If
     End Sub
