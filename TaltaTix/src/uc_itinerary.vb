@@ -151,10 +151,10 @@ Public Class uc_itinerary
 
     End Sub
     Private Sub DrawPaths()
+        ' The designer defines exactly two series, and both indexes are used here.
+        Me.ch_control.Series(0).Points.Clear()
+        Me.ch_control.Series(1).Points.Clear()
         If Me.Ds_itinerary.itinerary.Count > 0 Then
-            ' The designer defines exactly two series, and both indexes are used here.
-            Me.ch_control.Series(0).Points.Clear()
-            Me.ch_control.Series(1).Points.Clear()
 
             If Me.bs_itinerary.Position >= 0 Then
                 For i = 0 To Me.Ds_itinerary.it2paths1.Count - 1
