@@ -1,5 +1,7 @@
 Public Class uc_mac
 
+    Private linkedReadings As New System.Collections.Generic.HashSet(Of String)
+
     Private Sub frm_mac_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         CpnComm.Datasource = Ds_mac
         CpnComm.TableAdapter = ta_records
@@ -54,7 +56,9 @@ Public Class uc_mac
             rlx_rec.r_dte = rec.r_dte
             rlx_rec.t_num = rec.r_tag
             rlx_rec.r_type = rtype
-            ds_recs.rlx.AddrlxRow(rlx_rec)
+            If linkedReadings.Add(rec.r_dte.ToString() & "|" & rec.r_tag.ToString()) Then
+                ds_recs.rlx.AddrlxRow(rlx_rec)
+            End If
         Next
 
         ta_rlx.Update(ds_recs.rlx)
