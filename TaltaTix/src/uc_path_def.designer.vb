@@ -41,10 +41,11 @@ Partial Class uc_path_def
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(uc_path_def))
         Me.LayoutControl1 = New DevExpress.XtraLayout.LayoutControl()
         Me.gc_path = New DevExpress.XtraGrid.GridControl()
-        Me.bs_paths = New System.Windows.Forms.BindingSource()
+        Me.bs_paths = New System.Windows.Forms.BindingSource(Me.components)
         Me.Ds_paths = New PrireNo.ds_paths()
         Me.gv_paths = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.colp_lib = New DevExpress.XtraGrid.Columns.GridColumn()
@@ -53,7 +54,7 @@ Partial Class uc_path_def
         Me.LayoutControlGroup1 = New DevExpress.XtraLayout.LayoutControlGroup()
         Me.LayoutControlGroup2 = New DevExpress.XtraLayout.LayoutControlGroup()
         Me.LayoutControlItem1 = New DevExpress.XtraLayout.LayoutControlItem()
-        Me.BarManager1 = New DevExpress.XtraBars.BarManager()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
         Me.Bar2 = New DevExpress.XtraBars.Bar()
         Me.bbtn_add = New DevExpress.XtraBars.BarButtonItem()
         Me.bbtn_edit = New DevExpress.XtraBars.BarButtonItem()
