@@ -16,40 +16,45 @@ Public Class uc_path_def
         ' With an empty table the edit does nothing.
         If Ds_paths.paths.Count > 0 Then
             frm = New frm_path_edit
-            Dim rowt As ds_paths.pathsRow = Ds_paths.paths(Me.bs_paths.Position)
-            With rowt
-                frm.ed_path_lib.EditValue = .p_lib
-                frm.ed_path_desc.EditValue = .p_desc
-            End With
-            If Me.bs_paths.Current IsNot Nothing Then
-                If Me.bs_paths.Position <= Ds_paths.paths.Count - 1 Then
-                    peId = Ds_paths.paths.ElementAt(Me.bs_paths.Position).p_id
+            Try
+                Dim rowt As ds_paths.pathsRow = Ds_paths.paths(Me.bs_paths.Position)
+                With rowt
+                    frm.ed_path_lib.EditValue = .p_lib
+                    frm.ed_path_desc.EditValue = .p_desc
+                End With
+                If Me.bs_paths.Current IsNot Nothing Then
+                    If Me.bs_paths.Position <= Ds_paths.paths.Count - 1 Then
+                        peId = Ds_paths.paths.ElementAt(Me.bs_paths.Position).p_id
+                    End If
                 End If
-            End If
-            If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                frm.Form2Row(rowt)
-                ta_paths.Update(rowt)
-                ' FindForm must return a frm_path, otherwise the cast throws.
-                DirectCast(Me.FindForm(), frm_path).lci_pname.Text = XString.xFormat("Ronde <<{0}>>", rowt.p_lib)
-                Ds_paths.paths.AcceptChanges()
-            End If
+                If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                    frm.Form2Row(rowt)
+                    ta_paths.Update(rowt)
+                    ' FindForm must return a frm_path, otherwise the cast throws.
+                    DirectCast(Me.FindForm(), frm_path).lci_pname.Text = XString.xFormat("Ronde <<{0}>>", rowt.p_lib)
+                    Ds_paths.paths.AcceptChanges()
+                End If
+            Finally
+                frm.Dispose()
+            End Try
         End If
     End Sub
     Sub DoAdd()
-        Dim frm As New frm_path_edit
-        If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Dim rowt As ds_paths.pathsRow
-            rowt = Ds_paths.paths.NewpathsRow
-            frm.Form2Row(rowt)
-            Ds_paths.paths.AddpathsRow(rowt)
-            ta_paths.Update(rowt)
-            ' The new key is read back with getLast after the insert, then the table is refilled
-            ' and the last row selected.
-            rowt.p_id = ta_paths.getLast()
-            ta_paths.Fill(Ds_paths.paths)
-            Ds_paths.paths.AcceptChanges()
-            Me.bs_paths.MoveLast()
-        End If
+        Using frm As New frm_path_edit
+            If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                Dim rowt As ds_paths.pathsRow
+                rowt = Ds_paths.paths.NewpathsRow
+                frm.Form2Row(rowt)
+                Ds_paths.paths.AddpathsRow(rowt)
+                ta_paths.Update(rowt)
+                ' The new key is read back with getLast after the insert, then the table is refilled
+                ' and the last row selected.
+                rowt.p_id = ta_paths.getLast()
+                ta_paths.Fill(Ds_paths.paths)
+                Ds_paths.paths.AcceptChanges()
+                Me.bs_paths.MoveLast()
+            End If
+        End Using
     End Sub
 
     Sub DoDel()
