@@ -329,8 +329,8 @@ Partial Public Class uc_paths
                 ' Deleting the last row needs no shift because nothing follows it. Only a middle
                 ' row asks the user.
                 If bs_dd.Position = 0 Then
-                    ' The time is read before the delete. refrechDtime then works on the rows
-                    ' still held locally in dd.
+                    ' The time is read before the delete. dd is then reloaded so refrechDtime
+                    ' works on the remaining rows only.
                     Dim oldDtime As Integer = Ds_paths.dd.Item(bs_dd.Position).pt_dtime
                     ta_path2tags.DeleteTid(Ds_paths.paths.Item(bs_paths.Position).p_id, Ds_paths.dd.Item(bs_dd.Position).pt_id)
                     AffichePathTag()
