@@ -45,6 +45,9 @@ Public Class ChartsExportTests
         ta_dtype.Update(dd.dayType.AdddayTypeRow("Semaine", "", 0))
         Dim did As Integer = ta_dtype.getLast()
         Call New CRDal.ds_dtype2TableAdapters.dt2itineraryTableAdapter().Update(dd.dt2itinerary.Adddt2itineraryRow(did, iid, 480))
+        ' An itinerary with no route yet, from 12:00, draws nothing.
+        ta_it.Update(di.itinerary.AdditineraryRow("Vide", ""))
+        Call New CRDal.ds_dtype2TableAdapters.dt2itineraryTableAdapter().Update(dd.dt2itinerary.Adddt2itineraryRow(did, ta_it.getLast(), 720))
 
         Using f As New Form With {.Size = New Size(1000, 600)}
             Dim u As New uc_draw_Dtype With {.Dock = DockStyle.Fill}

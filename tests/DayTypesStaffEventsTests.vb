@@ -104,6 +104,22 @@ Public Class DayTypesStaffEventsTests
                   End Sub)
         Assert.Equal({"08:00 Nuit", "08:30 Nuit"}, u.Ds_dtype.dt2itinerary1.Select(Function(r) Date.Today.AddMinutes(r.i_start).ToString("HH:mm") & " " & r.i_lib))
         Dim week As Integer = u.Ds_dtype.dayType(0).dt_id
+        ' From 10:00 to 14:16 with 10-minute breaks: eight runs fit, the last from 13:30; a ninth
+        ' would end at 14:20.
+        u.bs_dtype.Position = 1
+        Answering(Sub() u.btn_add_it.PerformClick(),
+                  Sub(f)
+                      With DirectCast(f, frm_affect_it)
+                          .bs_itinerary.Position = .Ds_dtype.itinerary.Count - 1
+                          .XtraTabControl2.SelectedTabPage = .tp_date
+                          .ed_start2.EditValue = Date.Today.AddHours(10)
+                          .ed_end2.EditValue = Date.Today.AddHours(14).AddMinutes(16)
+                          .ed_brk2.EditValue = Date.Today.AddMinutes(10)
+                          .SimpleButton2.PerformClick()
+                      End With
+                  End Sub)
+        Assert.Equal({"10:00", "13:30"}, {u.Ds_dtype.dt2itinerary1.Min(Function(r) r.i_start), u.Ds_dtype.dt2itinerary1.Max(Function(r) r.i_start)}.Select(Function(m) Date.Today.AddMinutes(m).ToString("HH:mm")))
+        u.bs_dtype.Position = 0
         mf.Close()
 
         u = show()
@@ -223,6 +239,22 @@ Public Class DayTypesStaffEventsTests
         u = show()
         Assert.Equal({"Porte forcée"}, u.Ds_evnts.evts.Select(Function(r) r.ev_name))
         u.FindForm.Close()
+
+        ' A keypad event on keys 1 and 3 leaves room for a keypad of three keys, not of two.
+        Call New CRDal.ds_evntsTableAdapters.evtsTableAdapter().Update(New ds_evnts().evts.AddevtsRow("Ronde", "", "1,3", "0,0", "c"))
+        cfg = New frm_evts_config
+        cfg.Show()
+        cfg.tc.SelectedTabPage = cfg.tp_claviers
+        For Each keys In {3, 2}
+            Answering(Sub() cfg.btn_config.PerformClick(),
+                      Sub(f)
+                          DirectCast(f, frm_clavier).ed_nb_tags.EditValue = keys
+                          DirectCast(f, frm_clavier).btn_valid.PerformClick()
+                      End Sub)
+        Next
+        Assert.Equal({"1", "2", "3"}, cfg.Ds_evnts.t_evts.Select(Function(r) r.t_evts_lib))
+        Assert.Equal(3, cfg.tlp_tags.Controls.Count)
+        cfg.Close()
     End Sub
     <Fact>
     Public Sub Time_rules_refuse_a_blank_time_a_start_not_after_the_minimum_and_a_zero_break()
