@@ -1,7 +1,5 @@
 Public Class uc_mac
 
-    Private linkedReadings As New System.Collections.Generic.HashSet(Of String)
-
     Private Sub frm_mac_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         CpnComm.Datasource = Ds_mac
         CpnComm.TableAdapter = ta_records
@@ -56,7 +54,9 @@ Public Class uc_mac
             rlx_rec.r_dte = rec.r_dte
             rlx_rec.t_num = rec.r_tag
             rlx_rec.r_type = rtype
-            If linkedReadings.Add(rec.r_dte.ToString() & "|" & rec.r_tag.ToString()) Then
+            ' As SaveData does for records, a reading already stored for this date and tag is not
+            ' linked again.
+            If ta_rlx.FindRow(rec.r_dte, rec.r_tag) = 0 Then
                 ds_recs.rlx.AddrlxRow(rlx_rec)
             End If
         Next
