@@ -163,6 +163,8 @@ Public Class DayTypesStaffEventsTests
         Assert.Equal(DialogResult.OK, siege.DialogResult)
         Dim accueil = Dep(frm_main.EdMode.Add, 2, "Accueil", siege.CurrId)
         Assert.Equal(DialogResult.OK, Dep(frm_main.EdMode.Modif, 2, "Accueil nord", siege.CurrId, accueil.CurrId).DialogResult)
+        ' Put under its own sub-department, a department keeps its parent.
+        Assert.Equal(DialogResult.OK, Dep(frm_main.EdMode.Modif, 1, "Siège", accueil.CurrId, siege.CurrId).DialogResult)
         Assert.Equal(DialogResult.None, Dep(frm_main.EdMode.Add, 3, "").DialogResult)
 
         Dim ali = Emp(frm_main.EdMode.Add, 15, "Alaoui", "Ali", "d" & accueil.CurrId)

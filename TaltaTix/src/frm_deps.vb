@@ -53,7 +53,8 @@ Public Class frm_deps
 
     ''' <summary>
     ''' Requires _Row to be set first; the focused tree node becomes the parent, and with no focused
-    ''' node the parent id is 0.
+    ''' node the parent id is 0. A department edited keeps its parent when the focused node is itself
+    ''' or one of its sub-departments.
     ''' </summary>
     Private Sub FillRow()
         With Me._Row
@@ -64,6 +65,11 @@ Public Class frm_deps
             If Not (Me.tr_deps.FocusedNode Is Nothing) Then
                 prt = Me.tr_deps.FocusedNode("d_id")
             End If
+            Dim nd = Me.tr_deps.FocusedNode
+            Do Until nd Is Nothing OrElse CInt(nd("d_id")) = Me._CurrId
+                nd = nd.ParentNode
+            Loop
+            If nd IsNot Nothing Then prt = .d_pid
             .d_pid = prt
         End With
     End Sub
