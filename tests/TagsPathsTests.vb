@@ -284,6 +284,18 @@ Public Class TagsPathsTests
         Answering(AddressOf uc.btn_del_tag.PerformClick, OK)
         uc = ShowPaths()
         Assert.Equal({"Quai 0 0", "Parking 15 5"}, Texts(uc.gv_p2tags, "t_lib", "pt_dtime", "pt_tol"))
+
+        ' Both left removed in the dialog and saved: the path keeps none.
+        Answering(AddressOf uc.btn_add_tag.PerformClick,
+                  Sub(f)
+                      Dim fa = DirectCast(f, frm_affect_tags)
+                      fa.tc.SelectedTabPage = fa.tp_time
+                      fa.SimpleButton1.PerformClick()
+                      fa.SimpleButton1.PerformClick()
+                      fa.btn_valid.PerformClick()
+                  End Sub, OK, OK, OK)
+        uc = ShowPaths()
+        Assert.Empty(Texts(uc.gv_p2tags, "t_lib"))
     End Sub
     <Fact>
     Public Sub The_animation_shows_a_paths_checkpoints_in_pass_order()

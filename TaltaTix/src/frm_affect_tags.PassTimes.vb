@@ -266,10 +266,10 @@ Partial Public Class frm_affect_tags
     Private Sub btn_valid_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_valid.Click
         If (DevExpress.XtraEditors.XtraMessageBox.Show("Voulez vous enregistrer ces données ?",
                                                            "Confirmation ", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.OK) Then
-            ' With an empty list nothing is deleted, so the route's saved checkpoints are kept.
-            ' Otherwise the saved rows for this route are all removed first, and then every row in
-            ' the list is inserted again.
-            If Me.Ds_paths.dd1.Count > 0 Then
+            ' The saved rows for this route are all removed first, and then every row in the list
+            ' is inserted again. An empty list clears only a route timed here (op0): the checkpoints
+            ' of a route ordered on the other tab never enter this list, and are kept.
+            If Me.Ds_paths.dd1.Count > 0 OrElse Me.Ds_paths.dd.Any(Function(r) r.pt_option = "op0") Then
                 Me.ta_path2tags.DeletePid(Me._p_id)
                 For i = 0 To Me.Ds_paths.dd1.Count - 1
                     Dim oRow = Me.Ds_paths.dd1(i)
