@@ -88,9 +88,10 @@ Public Class frm_userrights
                     Dim llNext? As Integer = (lNew.GetValueOrDefault(0) + 1)
                     ur.u_id = llNext
                     ur.u_boss = 0
+                    ur.u_psw = XString.xMD5Encrypt(Math.Pow(ur.u_id + 35, 7) & ur.u_psw)
                     ds.syrevan_user.Addsft_userRow(ur)
                     ta_syrevan_user.Update(ur)
-                    ta_syrevan_user.UpdatePsw(XString.xMD5Encrypt(Math.Pow(ur.u_id + 35, 7) & ur.u_psw), ur.u_id)
+                    ta_syrevan_user.UpdatePsw(ur.u_psw, ur.u_id)
                     ta_syrevan_user.Fill(Me.ds.syrevan_user)
                     ds.syrevan_user.AcceptChanges()
                     AppModule.DoReportLog(Me, AppEnums.EditOperationEnum.Add, frm.ed_user.EditValue.ToString)
