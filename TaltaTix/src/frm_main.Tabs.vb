@@ -214,7 +214,6 @@ Partial Public Class frm_main
                     bbtn_dow_chks.Enabled = False
                     bbtn_sync_time.Enabled = False
                     bbtn_clear_chks.Enabled = False
-                    tp_pln.PageVisible = False
                     tp_mac.PageVisible = False
                 Else
                     If uc_mac.CanEdit = UserRightsClass.SpUserRights.SpBoolean.False Then
@@ -233,7 +232,6 @@ Partial Public Class frm_main
                     bbtn_add_events.Enabled = False
                     bbtn_modif_events.Enabled = False
                     bbtn_del_events.Enabled = False
-                    tp_mac.PageVisible = False
                     tp_events.PageVisible = False
                 Else
                     If uc_events.CanEdit = UserRightsClass.SpUserRights.SpBoolean.False Then
