@@ -16,6 +16,16 @@ Public Class XtenssionsTests
     End Sub
 
     <Fact>
+    Public Sub A_text_saved_to_a_file_is_loaded_back()
+        Dim f = Path.GetTempFileName()
+        Assert.Null("Ronde de nuit".xSaveToFile(f))
+        Dim s As String = Nothing
+        Assert.Null(XString.xLoadFromFile(s, f))
+        Assert.Equal("Ronde de nuit", s)
+        File.Delete(f)
+    End Sub
+
+    <Fact>
     Public Sub Period_picks_give_whole_weeks_from_the_first_day_and_whole_months()
         Using frm As New Form()
             Dim ed1 As New DateEdit(), ed2 As New DateEdit()

@@ -557,10 +557,10 @@ using Xtenssions;
         /// <summary>
         /// Reads the contents of a file.
         /// </summary>
-        /// <param name="Expression"></param>
+        /// <param name="Expression">receives the contents</param>
         /// <param name="Filename"></param>
         /// <returns>null if successful, otherwise the exception that occurred</returns>
-        public static Exception xLoadFromFile(this string Expression, string Filename)
+        public static Exception xLoadFromFile(ref string Expression, string Filename)
         {
 
             try
