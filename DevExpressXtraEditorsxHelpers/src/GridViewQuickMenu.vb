@@ -433,7 +433,9 @@ Public Class GridViewQuickMenu
             End If
 
         Catch ex As Exception
-
+            ' A layout that fails part way is reported, and the view is let out of its update.
+            View.EndUpdate()
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message)
         End Try
     End Sub
 
